@@ -1,0 +1,4 @@
+Partial Class InGame
+    Inherits System.Windows.Forms.Form
+
+End Class

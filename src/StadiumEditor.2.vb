@@ -1,0 +1,120 @@
+Partial Public Class StadiumEditor
+    Inherits System.Windows.Forms.Form
+
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Process.Start("https://www.weatherbase.com")
+    End Sub
+
+    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub LoadFromTeam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim AddFile As String = ""
+        AddFile = MsgBox("You should only do this if you want to add a team's stadium to the " & _
+                         "list of neutral sites available in the game, and you KNOW that it isn't " & _
+                         "currently in the list.  Proceed?", MsgBoxStyle.YesNo, "PELNORIX Football")
+        If AddFile = MsgBoxResult.No Then
+            Exit Sub
+        End If
+
+        Dim pelnoRixFile As String = ""
+        OpenFileDialog2.Title = "Please Select a Team"
+        ' Clearing the name first means a cancelled dialog leaves an empty path, which fails
+        ' File.Exists so nothing loads.
+        OpenFileDialog2.FileName = ""
+        OpenFileDialog2.InitialDirectory = "C:\IAFL\"
+        OpenFileDialog2.Filter = "PELNORIX Team Files (.pelnorix) | *.pelnorix"
+
+        OpenFileDialog2.ShowDialog()
+
+        Dim mydocs As String = OpenFileDialog2.FileName
+
+        If System.IO.File.Exists(mydocs) Then
+            Dim testextension As String = System.IO.Path.GetExtension(mydocs)
+            ' This comparison is case-sensitive, so ".PELNORIX" is not loaded.
+            If testextension = ".pelnorix" Then
+
+                Dim objReader As New System.IO.StreamReader(mydocs)
+                If System.IO.File.Exists(mydocs) = True Then
+                    Do While objReader.Peek() <> -1
+                        ' Lines are joined with no separator, so a line break in the file counts
+                        ' for nothing when fields are split on commas.
+                        pelnoRixFile = pelnoRixFile & objReader.ReadLine()
+                    Loop
+                    objReader.Close()
+                Else
+                    MsgBox("File Does Not Exist")
+                End If
+                Dim exportstring As String = pelnoRixFile
+                ' Fields are located purely by comma position, so the file must have at least 463
+                ' fields; a shorter file throws on the first out-of-range index below.
+                hraw = pelnoRixFile.Split(","c)
+                'set the appropriate text fields to match what the hraw array has read from
+                'the file we just opened.
+
+                Dim x As Integer
+                For x = 0 To UBound(hraw)
+                Next
+                ' The preset list goes back to its first entry so the loaded team values are not
+                ' tied to a preset.
+                presetplacelist.SelectedIndex = 0
+                citynameload.Text = hraw(434)
+                Stadiumnameload.Text = hraw(435)
+                capacityload.Text = hraw(437)
+                ' Field 438 packs the roof type into January's temperature. Above 1500 means a
+                ' retractable roof, stored as temperature plus 2000, so 2045 shows 45. Exactly
+                ' 1000 means a dome, shown as 0. Anything else is the plain temperature. CInt
+                ' throws on non-numeric text.
+                If CInt(hraw(438)) > 1500 Then
+                    JANTedit.Text = CStr(CInt(hraw(438)) - 2000)
+                    isretractable.Checked = True
+                    isadome.Checked = False
+                ElseIf CInt(hraw(438)) = 1000 Then
+                    JANTedit.Text = "0"
+                    isretractable.Checked = False
+                    isadome.Checked = True
+                Else
+                    JANTedit.Text = hraw(438)
+                    isretractable.Checked = False
+                    isadome.Checked = False
+                End If
+                ' Fields 439 to 449 hold February to December temperatures, and fields 450 to 461
+                ' hold January to December rainfall.
+                FEBTedit.Text = hraw(439)
+                MARTedit.Text = hraw(440)
+                APRTedit.Text = hraw(441)
+                MAYTedit.Text = hraw(442)
+                JUNTedit.Text = hraw(443)
+                JULTedit.Text = hraw(444)
+                AUGTedit.Text = hraw(445)
+                SEPTedit.Text = hraw(446)
+                OCTTedit.Text = hraw(447)
+                NOVTedit.Text = hraw(448)
+                DECTedit.Text = hraw(449)
+                JANRedit.Text = hraw(450)
+                FEBRedit.Text = hraw(451)
+                MARRedit.Text = hraw(452)
+                APRRedit.Text = hraw(453)
+                MAYRedit.Text = hraw(454)
+                JUNRedit.Text = hraw(455)
+                JULRedit.Text = hraw(456)
+                AUGRedit.Text = hraw(457)
+                SEPRedit.Text = hraw(458)
+                OCTRedit.Text = hraw(459)
+                NOVRedit.Text = hraw(460)
+                DECRedit.Text = hraw(461)
+                ' Only 0 selects the first wind entry; every other number selects the second.
+                If CInt(hraw(462)) = 0 Then
+                    windSpeedBox.SelectedIndex = 0
+                Else
+                    windSpeedBox.SelectedIndex = 1
+                End If
+
+            End If
+        End If
+
+
+    End Sub
+End Class

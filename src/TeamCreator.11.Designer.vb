@@ -1,0 +1,50 @@
+Partial Class TeamCreator
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents APRR As System.Windows.Forms.Label
+    Friend WithEvents MARR As System.Windows.Forms.Label
+    Friend WithEvents FEBR As System.Windows.Forms.Label
+    Friend WithEvents JANR As System.Windows.Forms.Label
+    Friend WithEvents DECT As System.Windows.Forms.Label
+    Friend WithEvents NOVT As System.Windows.Forms.Label
+    Friend WithEvents OCTT As System.Windows.Forms.Label
+    Friend WithEvents SEPT As System.Windows.Forms.Label
+    Friend WithEvents AUGT As System.Windows.Forms.Label
+    Friend WithEvents JULT As System.Windows.Forms.Label
+    Friend WithEvents JUNT As System.Windows.Forms.Label
+    Friend WithEvents MAYT As System.Windows.Forms.Label
+    Friend WithEvents APRT As System.Windows.Forms.Label
+    Friend WithEvents MART As System.Windows.Forms.Label
+    Friend WithEvents FEBT As System.Windows.Forms.Label
+    Friend WithEvents JANT As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents DL3sk As System.Windows.Forms.TextBox
+    Friend WithEvents DL4sk As System.Windows.Forms.TextBox
+    Friend WithEvents LB2sk As System.Windows.Forms.TextBox
+    Friend WithEvents LB3sk As System.Windows.Forms.TextBox
+    Friend WithEvents LB4sk As System.Windows.Forms.TextBox
+    Friend WithEvents DL1sk As System.Windows.Forms.TextBox
+    Friend WithEvents DL2sk As System.Windows.Forms.TextBox
+    Friend WithEvents LB1sk As System.Windows.Forms.TextBox
+    Friend WithEvents DB1sk As System.Windows.Forms.TextBox
+    Friend WithEvents DB4sk As System.Windows.Forms.TextBox
+    Friend WithEvents DB2sk As System.Windows.Forms.TextBox
+    Friend WithEvents DB3sk As System.Windows.Forms.TextBox
+    Friend WithEvents DL3int As System.Windows.Forms.TextBox
+    Friend WithEvents DL4int As System.Windows.Forms.TextBox
+    Friend WithEvents LB2int As System.Windows.Forms.TextBox
+    Friend WithEvents LB3int As System.Windows.Forms.TextBox
+    Friend WithEvents LB4int As System.Windows.Forms.TextBox
+    Friend WithEvents DL1int As System.Windows.Forms.TextBox
+    Friend WithEvents DL2int As System.Windows.Forms.TextBox
+    Friend WithEvents LB1int As System.Windows.Forms.TextBox
+    Friend WithEvents DB1int As System.Windows.Forms.TextBox
+    Friend WithEvents DB4int As System.Windows.Forms.TextBox
+    Friend WithEvents DB2int As System.Windows.Forms.TextBox
+    Friend WithEvents DB3int As System.Windows.Forms.TextBox
+    Friend WithEvents DL3tfl As System.Windows.Forms.TextBox
+    Friend WithEvents DL4tfl As System.Windows.Forms.TextBox
+    Friend WithEvents LB2tfl As System.Windows.Forms.TextBox
+    Friend WithEvents LB3tfl As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class TeamCreator
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents K2midmade As System.Windows.Forms.TextBox
+    Friend WithEvents K2midatt As System.Windows.Forms.TextBox
+    Friend WithEvents K2notes As System.Windows.Forms.TextBox
+    Friend WithEvents K2tb As System.Windows.Forms.TextBox
+    Friend WithEvents K2name As System.Windows.Forms.TextBox
+    Friend WithEvents K2shmade As System.Windows.Forms.TextBox
+    Friend WithEvents K2shatt As System.Windows.Forms.TextBox
+    Friend WithEvents K2lg As System.Windows.Forms.TextBox
+    Friend WithEvents K2p As System.Windows.Forms.TextBox
+    Friend WithEvents K2pyds As System.Windows.Forms.TextBox
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents K1lgmade As System.Windows.Forms.TextBox
+    Friend WithEvents K1lgatt As System.Windows.Forms.TextBox
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents K1midmade As System.Windows.Forms.TextBox
+    Friend WithEvents K1midatt As System.Windows.Forms.TextBox
+    Friend WithEvents WR7exp As System.Windows.Forms.TextBox
+    Friend WithEvents WR8exp As System.Windows.Forms.TextBox
+    Friend WithEvents WR6exp As System.Windows.Forms.TextBox
+    Friend WithEvents WR4exp As System.Windows.Forms.TextBox
+    Friend WithEvents WR5exp As System.Windows.Forms.TextBox
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents WR1exp As System.Windows.Forms.TextBox
+    Friend WithEvents WR2exp As System.Windows.Forms.TextBox
+    Friend WithEvents WR3exp As System.Windows.Forms.TextBox
+    Friend WithEvents RB4exp As System.Windows.Forms.TextBox
+    Friend WithEvents RB5exp As System.Windows.Forms.TextBox
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents RB1exp As System.Windows.Forms.TextBox
+    Friend WithEvents RB2exp As System.Windows.Forms.TextBox
+    Friend WithEvents RB3exp As System.Windows.Forms.TextBox
+    Friend WithEvents QB4exp As System.Windows.Forms.TextBox
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents QB1exp As System.Windows.Forms.TextBox
+    Friend WithEvents QB2exp As System.Windows.Forms.TextBox
+    Friend WithEvents QB3exp As System.Windows.Forms.TextBox
+    Friend WithEvents DL6exp As System.Windows.Forms.TextBox
+    Friend WithEvents DL4exp As System.Windows.Forms.TextBox
+    Friend WithEvents DL5exp As System.Windows.Forms.TextBox
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents DL1exp As System.Windows.Forms.TextBox
+    Friend WithEvents DL2exp As System.Windows.Forms.TextBox
+End Class

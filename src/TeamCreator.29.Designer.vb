@@ -1,0 +1,57 @@
+Partial Class TeamCreator
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents Label168 As System.Windows.Forms.Label
+    Friend WithEvents Label169 As System.Windows.Forms.Label
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents DLstarter4 As System.Windows.Forms.Label
+    Friend WithEvents DLstarter3 As System.Windows.Forms.Label
+    Friend WithEvents DLstarter2 As System.Windows.Forms.Label
+    Friend WithEvents DLstarter1 As System.Windows.Forms.Label
+    Friend WithEvents LBstarter4 As System.Windows.Forms.Label
+    Friend WithEvents LBstarter3 As System.Windows.Forms.Label
+    Friend WithEvents LBstarter2 As System.Windows.Forms.Label
+    Friend WithEvents LBstarter1 As System.Windows.Forms.Label
+    Friend WithEvents DBstarter4 As System.Windows.Forms.Label
+    Friend WithEvents DBstarter3 As System.Windows.Forms.Label
+    Friend WithEvents DBstarter2 As System.Windows.Forms.Label
+    Friend WithEvents DBstarter1 As System.Windows.Forms.Label
+    Friend WithEvents OLstarter5 As System.Windows.Forms.Label
+    Friend WithEvents OLstarter4 As System.Windows.Forms.Label
+    Friend WithEvents OLstarter3 As System.Windows.Forms.Label
+    Friend WithEvents OLstarter2 As System.Windows.Forms.Label
+    Friend WithEvents OLstarter1 As System.Windows.Forms.Label
+    Friend WithEvents WRstarter3 As System.Windows.Forms.Label
+    Friend WithEvents WRstarter2 As System.Windows.Forms.Label
+    Friend WithEvents WRstarter1 As System.Windows.Forms.Label
+    Friend WithEvents RBstarter2 As System.Windows.Forms.Label
+    Friend WithEvents RBstarter1 As System.Windows.Forms.Label
+    Friend WithEvents QBstarter1 As System.Windows.Forms.Label
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents blitzstyle As System.Windows.Forms.ComboBox
+    Friend WithEvents Label222 As System.Windows.Forms.Label
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents PreloadHelmet As System.Windows.Forms.CheckBox
+    Friend WithEvents Level As System.Windows.Forms.ComboBox
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents HhelmetPL As System.Windows.Forms.ComboBox
+    Friend WithEvents VhelmetPL As System.Windows.Forms.ComboBox
+    Friend WithEvents Flipper As System.Windows.Forms.ComboBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents thirdplayer As System.Windows.Forms.Label
+    Friend WithEvents ThirdBack As System.Windows.Forms.Button
+    Friend WithEvents ThirdFore As System.Windows.Forms.Button
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents thirdforer As System.Windows.Forms.TextBox
+    Friend WithEvents thirdforeG As System.Windows.Forms.TextBox
+    Friend WithEvents ThirdforeB As System.Windows.Forms.TextBox
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents ThirdbackR As System.Windows.Forms.TextBox
+    Friend WithEvents ThirdbackG As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,4 @@
+Partial Class TeamDeveloper
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class TeamEditor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AUGTedit As System.Windows.Forms.TextBox
+    Friend WithEvents JULTedit As System.Windows.Forms.TextBox
+    Friend WithEvents JUNTedit As System.Windows.Forms.TextBox
+    Friend WithEvents MAYTedit As System.Windows.Forms.TextBox
+    Friend WithEvents APRTedit As System.Windows.Forms.TextBox
+    Friend WithEvents MARTedit As System.Windows.Forms.TextBox
+    Friend WithEvents JANRedit As System.Windows.Forms.TextBox
+    Friend WithEvents DECRedit As System.Windows.Forms.TextBox
+    Friend WithEvents NOVRedit As System.Windows.Forms.TextBox
+    Friend WithEvents OCTRedit As System.Windows.Forms.TextBox
+    Friend WithEvents SEPRedit As System.Windows.Forms.TextBox
+    Friend WithEvents AUGRedit As System.Windows.Forms.TextBox
+    Friend WithEvents JULRedit As System.Windows.Forms.TextBox
+    Friend WithEvents JUNRedit As System.Windows.Forms.TextBox
+    Friend WithEvents MAYRedit As System.Windows.Forms.TextBox
+    Friend WithEvents APRRedit As System.Windows.Forms.TextBox
+    Friend WithEvents MARRedit As System.Windows.Forms.TextBox
+    Friend WithEvents FEBRedit As System.Windows.Forms.TextBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents Helmetwarning As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents RB3notes As System.Windows.Forms.TextBox
+    Friend WithEvents RB2notes As System.Windows.Forms.TextBox
+    Friend WithEvents RB1notes As System.Windows.Forms.TextBox
+    Friend WithEvents QB2notes As System.Windows.Forms.TextBox
+    Friend WithEvents QB1notes As System.Windows.Forms.TextBox
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents DL1notes As System.Windows.Forms.TextBox
+    Friend WithEvents DL4notes As System.Windows.Forms.TextBox
+    Friend WithEvents DL2notes As System.Windows.Forms.TextBox
+    Friend WithEvents DL3notes As System.Windows.Forms.TextBox
+    Friend WithEvents LB1notes As System.Windows.Forms.TextBox
+    Friend WithEvents LB4notes As System.Windows.Forms.TextBox
+    Friend WithEvents LB2notes As System.Windows.Forms.TextBox
+    Friend WithEvents LB3notes As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class TeamEditor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents WR1fml As System.Windows.Forms.TextBox
+    Friend WithEvents WR2fml As System.Windows.Forms.TextBox
+    Friend WithEvents WR3fml As System.Windows.Forms.TextBox
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents WR3notes As System.Windows.Forms.TextBox
+    Friend WithEvents WR2notes As System.Windows.Forms.TextBox
+    Friend WithEvents WR1notes As System.Windows.Forms.TextBox
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents WR1name As System.Windows.Forms.TextBox
+    Friend WithEvents WR1car As System.Windows.Forms.TextBox
+    Friend WithEvents WR2name As System.Windows.Forms.TextBox
+    Friend WithEvents WR2car As System.Windows.Forms.TextBox
+    Friend WithEvents WR3name As System.Windows.Forms.TextBox
+    Friend WithEvents WR3car As System.Windows.Forms.TextBox
+    Friend WithEvents RB4rec As System.Windows.Forms.TextBox
+    Friend WithEvents RB5rec As System.Windows.Forms.TextBox
+    Friend WithEvents RB5style As System.Windows.Forms.ComboBox
+    Friend WithEvents RB4style As System.Windows.Forms.ComboBox
+    Friend WithEvents RB4fml As System.Windows.Forms.TextBox
+    Friend WithEvents RB5fml As System.Windows.Forms.TextBox
+    Friend WithEvents RB5notes As System.Windows.Forms.TextBox
+    Friend WithEvents RB4notes As System.Windows.Forms.TextBox
+    Friend WithEvents RB4name As System.Windows.Forms.TextBox
+    Friend WithEvents RB4car As System.Windows.Forms.TextBox
+    Friend WithEvents RB5name As System.Windows.Forms.TextBox
+    Friend WithEvents RB5car As System.Windows.Forms.TextBox
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents RB1rec As System.Windows.Forms.TextBox
+    Friend WithEvents RB2rec As System.Windows.Forms.TextBox
+    Friend WithEvents RB3rec As System.Windows.Forms.TextBox
+    Friend WithEvents RB3style As System.Windows.Forms.ComboBox
+    Friend WithEvents RB2style As System.Windows.Forms.ComboBox
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents RB1style As System.Windows.Forms.ComboBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents RB1fml As System.Windows.Forms.TextBox
+    Friend WithEvents RB2fml As System.Windows.Forms.TextBox
+    Friend WithEvents RB3fml As System.Windows.Forms.TextBox
+    Friend WithEvents QB4mob As System.Windows.Forms.CheckBox
+    Friend WithEvents QB3mob As System.Windows.Forms.CheckBox
+    Friend WithEvents QB3car As System.Windows.Forms.TextBox
+    Friend WithEvents QB4car As System.Windows.Forms.TextBox
+    Friend WithEvents QB4notes As System.Windows.Forms.TextBox
+    Friend WithEvents QB3notes As System.Windows.Forms.TextBox
+    Friend WithEvents QB3name As System.Windows.Forms.TextBox
+    Friend WithEvents QB4name As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class TeamEditor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents QB2mob As System.Windows.Forms.CheckBox
+    Friend WithEvents QB1mob As System.Windows.Forms.CheckBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents QB1car As System.Windows.Forms.TextBox
+    Friend WithEvents QB2car As System.Windows.Forms.TextBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents LB6notes As System.Windows.Forms.TextBox
+    Friend WithEvents LB6name As System.Windows.Forms.TextBox
+    Friend WithEvents LB6tkl As System.Windows.Forms.TextBox
+    Friend WithEvents LB5notes As System.Windows.Forms.TextBox
+    Friend WithEvents LB5name As System.Windows.Forms.TextBox
+    Friend WithEvents LB5tkl As System.Windows.Forms.TextBox
+    Friend WithEvents DL6notes As System.Windows.Forms.TextBox
+    Friend WithEvents DL5notes As System.Windows.Forms.TextBox
+    Friend WithEvents DL5name As System.Windows.Forms.TextBox
+    Friend WithEvents DL5tkl As System.Windows.Forms.TextBox
+    Friend WithEvents DL6name As System.Windows.Forms.TextBox
+    Friend WithEvents DL6tkl As System.Windows.Forms.TextBox
+    Friend WithEvents DB6notes As System.Windows.Forms.TextBox
+    Friend WithEvents DB5notes As System.Windows.Forms.TextBox
+    Friend WithEvents DB6tkl As System.Windows.Forms.TextBox
+    Friend WithEvents DB6name As System.Windows.Forms.TextBox
+    Friend WithEvents DB5tkl As System.Windows.Forms.TextBox
+    Friend WithEvents DB5name As System.Windows.Forms.TextBox
+    Friend WithEvents KR4notes As System.Windows.Forms.TextBox
+    Friend WithEvents KR3notes As System.Windows.Forms.TextBox
+    Friend WithEvents KR2notes As System.Windows.Forms.TextBox
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents KR1notes As System.Windows.Forms.TextBox
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents KR3name As System.Windows.Forms.TextBox
+    Friend WithEvents KR4name As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents K5notes As System.Windows.Forms.TextBox
+    Friend WithEvents K5tb As System.Windows.Forms.TextBox
+    Friend WithEvents K5name As System.Windows.Forms.TextBox
+    Friend WithEvents K5lg As System.Windows.Forms.TextBox
+    Friend WithEvents K4notes As System.Windows.Forms.TextBox
+    Friend WithEvents K4tb As System.Windows.Forms.TextBox
+    Friend WithEvents K4name As System.Windows.Forms.TextBox
+    Friend WithEvents K4lg As System.Windows.Forms.TextBox
+    Friend WithEvents K3notes As System.Windows.Forms.TextBox
+    Friend WithEvents K3tb As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class TeamEditor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents K3name As System.Windows.Forms.TextBox
+    Friend WithEvents K3lg As System.Windows.Forms.TextBox
+    Friend WithEvents K2notes As System.Windows.Forms.TextBox
+    Friend WithEvents K2tb As System.Windows.Forms.TextBox
+    Friend WithEvents K2name As System.Windows.Forms.TextBox
+    Friend WithEvents K2lg As System.Windows.Forms.TextBox
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents WR7exp As System.Windows.Forms.TextBox
+    Friend WithEvents WR8exp As System.Windows.Forms.TextBox
+    Friend WithEvents WR6exp As System.Windows.Forms.TextBox
+    Friend WithEvents WR4exp As System.Windows.Forms.TextBox
+    Friend WithEvents WR5exp As System.Windows.Forms.TextBox
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents WR1exp As System.Windows.Forms.TextBox
+    Friend WithEvents WR2exp As System.Windows.Forms.TextBox
+    Friend WithEvents WR3exp As System.Windows.Forms.TextBox
+    Friend WithEvents RB4exp As System.Windows.Forms.TextBox
+    Friend WithEvents RB5exp As System.Windows.Forms.TextBox
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents RB1exp As System.Windows.Forms.TextBox
+    Friend WithEvents RB2exp As System.Windows.Forms.TextBox
+    Friend WithEvents RB3exp As System.Windows.Forms.TextBox
+    Friend WithEvents QB4exp As System.Windows.Forms.TextBox
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents QB1exp As System.Windows.Forms.TextBox
+    Friend WithEvents QB2exp As System.Windows.Forms.TextBox
+    Friend WithEvents QB3exp As System.Windows.Forms.TextBox
+    Friend WithEvents DL6exp As System.Windows.Forms.TextBox
+    Friend WithEvents DL4exp As System.Windows.Forms.TextBox
+    Friend WithEvents DL5exp As System.Windows.Forms.TextBox
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents DL1exp As System.Windows.Forms.TextBox
+    Friend WithEvents DL2exp As System.Windows.Forms.TextBox
+    Friend WithEvents DL3exp As System.Windows.Forms.TextBox
+    Friend WithEvents LB6exp As System.Windows.Forms.TextBox
+    Friend WithEvents LB4exp As System.Windows.Forms.TextBox
+    Friend WithEvents LB5exp As System.Windows.Forms.TextBox
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents LB1exp As System.Windows.Forms.TextBox
+    Friend WithEvents LB2exp As System.Windows.Forms.TextBox
+    Friend WithEvents LB3exp As System.Windows.Forms.TextBox
+    Friend WithEvents DB6exp As System.Windows.Forms.TextBox
+    Friend WithEvents DB4exp As System.Windows.Forms.TextBox
+    Friend WithEvents DB5exp As System.Windows.Forms.TextBox
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents DB1exp As System.Windows.Forms.TextBox
+End Class
