@@ -1,7 +1,15 @@
+<Collection("forms")>
 Public Class SmokeTests
     <Fact>
-    Public Sub Module1FieldsAreShared()
-        Module1.LN = 3
-        Assert.Equal(3, Module1.LN)
+    Public Sub DialogProbe()
+        Dim p = Path.Combine(Path.GetTempPath(), "probe.pelnorix")
+        File.WriteAllText(p, "x")
+        Dialogs.Answer(p)
+        Dim d As New SaveFileDialog()
+        Assert.Equal(DialogResult.OK, d.ShowDialog())
+        Assert.Equal(p, d.FileName)
+        Dialogs.Answer()
+        MsgBox("hello there")
+        Assert.Contains("hello there", Dialogs.Messages(0))
     End Sub
 End Class
