@@ -415,7 +415,7 @@ Partial Public Class InGame
     ''' chose. Any new layout must keep the visitor buttons left of 300 and the home buttons right
     ''' of it.
     ''' </summary>
-    Sub ActionKick()
+    Sub ActionKick() Handles Kick.Click
         Timer3.Start()
         Receive.Visible = False
         Kick.Visible = False
@@ -491,7 +491,7 @@ Partial Public Class InGame
     ''' Receive.Left is set together with Kick.Left by the coin toss (127 visitors, 646 home), so
     ''' the 300 split here follows the same rule as ActionKick.
     ''' </summary>
-    Sub ActionReceive()
+    Sub ActionReceive() Handles Receive.Click
         Timer3.Start()
         Kick.Visible = False
         Receive.Visible = False
