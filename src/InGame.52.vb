@@ -6,8 +6,8 @@ Partial Public Class InGame
         ToolTip1.Active = True
     End Sub
 
-    Private Sub playerChooser_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles playerchooser.Click
-        ' Tips go off when the player list is clicked open, so they cannot cover it.
+    Private Sub playerChooser_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles playerchooser.Click, FGchooser.Click
+        ' Tips go off when either list is clicked open, so they cannot cover it.
         ToolTip1.Active = False
     End Sub
 
