@@ -382,7 +382,7 @@ Partial Public Class InGame
         If punthelper >= togo Then
             pbp.Text = blockedfgreturner & " takes it all the way for the TOUCHDOWN!"
             pbp.Refresh()
-            Kicktouchdown(kicker & puntORFG.Trim() & " blocked, returned " & punthelper & " yards for a touchdown by " & blockedfgreturner, blockedfgreturner, punthelper, "Blocked" & puntORFG.TrimEnd() & " Return")
+            Kicktouchdown(kicker & puntORFG & "blocked, returned " & punthelper & " yards for a touchdown by " & blockedfgreturner, blockedfgreturner, punthelper, "Blocked" & puntORFG.TrimEnd() & " Return")
         Else
             If vposssb.Visible = True Then
                 yardline = yardline + punthelper
@@ -393,7 +393,7 @@ Partial Public Class InGame
             soundtackle()
             pbp.Text = blockedfgreturner & " is brought down at the " & BallOn & " after a " & punthelper & "-yard return."
             pbp.Refresh()
-            Kickend(hposssb.Visible, kicker & puntORFG.Trim() & " blocked, returned " & punthelper & " yards by " & blockedfgreturner)
+            Kickend(hposssb.Visible, kicker & puntORFG & "blocked, returned " & punthelper & " yards by " & blockedfgreturner)
         End If
     End Sub
 

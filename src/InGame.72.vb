@@ -337,7 +337,6 @@ Partial Public Class InGame
         gofor2.Visible = False
         twoptkneel.Visible = False
         Fillkickers()
-        XPattempt = True
         pbp.Text = FGchooser.SelectedItem & " comes on for the extra point..."
         pbp.Refresh()
         Timer3.Interval = speeed * 2
@@ -460,6 +459,7 @@ Partial Public Class InGame
         twoptkneel.Visible = False
         goingfortwo = True
         yardline = If(vposssb.Visible, 98, 2)
+        BallOn = 2
         pbp.Text = "They're going for two!"
         pbp.Refresh()
         If vposssb.Visible = True And hdcontrol = True Or hposssb.Visible = True And vdcontrol = True Then

@@ -1,0 +1,55 @@
+' The game form is created but not shown, so vposssb reads hidden and every step acts for the
+' home side, which has the ball.
+<Collection("forms")>
+Public Class InGame2Tests
+
+    Private Function NewGame() As InGame
+        Module1.hraw = Enumerable.Repeat("", 600).ToArray()
+        Module1.vraw = Enumerable.Repeat("", 600).ToArray()
+        Module1.hraw(27) = "HOM" : Module1.vraw(27) = "VIS"
+        Module1.hraw(223) = "Kicker"
+        Module1.hscore = 0 : Module1.vscore = 0
+        Module1.halfover = 0 : Module1.gameover = 0 : Module1.weathernumber = 0
+        Module1.hpregameprekick = False
+        Dim g As New InGame()
+        g.FGchooser.Items.Add("Kicker")
+        g.FGchooser.SelectedItem = "Kicker"
+        Return g
+    End Function
+
+    <Fact>
+    Public Sub ExtraPointAddsOneForKickingSideAndKicksOff()
+        Dim g = NewGame()
+        Module1.hraw(225) = "100"
+        Module1.yardline = 2
+        g.ActionPATresult()
+        Assert.Equal(1, Module1.hscore)
+        Assert.Equal("1", g.hscoresb.Text)
+        Assert.True(Module1.hpregameprekick)
+    End Sub
+
+    <Fact>
+    Public Sub TwoPointPassCaughtAddsTwoAndRunStoppedAddsNone()
+        Dim g = NewGame()
+        Module1.passresult = 1
+        g.Action2ptpassEND()
+        Assert.Equal(2, Module1.hscore)
+        Module1.RC = -5
+        g.Action2ptrunEND()
+        Assert.Equal(2, Module1.hscore)
+        Assert.Contains("fails", g.pbp.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FieldGoalSetupUsesKickerRatingAndRange()
+        Dim g = NewGame()
+        Module1.hraw(226) = "80"
+        Module1.hraw(228) = "35"
+        Module1.yardline = 20
+        g.PreFG1action()
+        Assert.Equal(37, Module1.FGlength)
+        Assert.Equal(80 - 6 * 2, Module1.FGPercent)
+        Assert.True(Module1.preFG1point1)
+    End Sub
+
+End Class
