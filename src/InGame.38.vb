@@ -66,55 +66,55 @@ Partial Public Class InGame
                     ' 241, 250 and 259. A name matching none of them is not counted. If two slots
                     ' hold the same name, only the first matching Case runs.
                     Select Case FGchooser.SelectedItem
-                        Case vraw.Item(223)
+                        Case vraw(223)
                             vK1shortatt += 1
                             vK1shortmade += 1
-                        Case vraw.Item(232)
+                        Case vraw(232)
                             vK2shortatt += 1
                             vK2shortmade += 1
-                        Case vraw.Item(241)
+                        Case vraw(241)
                             vK3shortatt += 1
                             vK3shortmade += 1
-                        Case vraw.Item(250)
+                        Case vraw(250)
                             vK4shortatt += 1
                             vK4shortmade += 1
-                        Case vraw.Item(259)
+                        Case vraw(259)
                             vK5shortatt += 1
                             vK5shortmade += 1
                     End Select
                 ElseIf AttLength > 49 Then
                     Select Case FGchooser.SelectedItem
-                        Case vraw.Item(223)
+                        Case vraw(223)
                             vK1longatt += 1
                             vK1longmade += 1
-                        Case vraw.Item(232)
+                        Case vraw(232)
                             vK2longatt += 1
                             vK2longmade += 1
-                        Case vraw.Item(241)
+                        Case vraw(241)
                             vK3longatt += 1
                             vK3longmade += 1
-                        Case vraw.Item(250)
+                        Case vraw(250)
                             vK4longatt += 1
                             vK4longmade += 1
-                        Case vraw.Item(259)
+                        Case vraw(259)
                             vK5longatt += 1
                             vK5longmade += 1
                     End Select
                 Else
                     Select Case FGchooser.SelectedItem
-                        Case vraw.Item(223)
+                        Case vraw(223)
                             vK1midatt += 1
                             vK1midmade += 1
-                        Case vraw.Item(232)
+                        Case vraw(232)
                             vK2midatt += 1
                             vK2midmade += 1
-                        Case vraw.Item(241)
+                        Case vraw(241)
                             vK3midatt += 1
                             vK3midmade += 1
-                        Case vraw.Item(250)
+                        Case vraw(250)
                             vK4midatt += 1
                             vK4midmade += 1
-                        Case vraw.Item(259)
+                        Case vraw(259)
                             vK5midatt += 1
                             vK5midmade += 1
                     End Select
@@ -122,23 +122,23 @@ Partial Public Class InGame
 
                 ' The longest kick is only raised on a made attempt. Misses leave it unchanged.
                 Select Case FGchooser.SelectedItem
-                    Case vraw.Item(223)
+                    Case vraw(223)
                         If AttLength > vK1long Then
                             vK1long = AttLength
                         End If
-                    Case vraw.Item(232)
+                    Case vraw(232)
                         If AttLength > vK2long Then
                             vK2long = AttLength
                         End If
-                    Case vraw.Item(241)
+                    Case vraw(241)
                         If AttLength > vK3long Then
                             vK3long = AttLength
                         End If
-                    Case vraw.Item(250)
+                    Case vraw(250)
                         If AttLength > vK4long Then
                             vK4long = AttLength
                         End If
-                    Case vraw.Item(259)
+                    Case vraw(259)
                         If AttLength > vK5long Then
                             vK5long = AttLength
                         End If
@@ -153,29 +153,29 @@ Partial Public Class InGame
                     If vKdata.Item(0, I).Value = FGchooser.SelectedItem Or vKdata.Item(0, I).Value = "" Then
                         vKdata.Item(0, I).Value = FGchooser.SelectedItem
                         Select Case FGchooser.SelectedItem
-                            Case vraw.Item(223)
+                            Case vraw(223)
                                 ' Each bucket is written as made/attempts text, e.g. 3 made of 4
                                 ' tried shows as 3/4.
                                 vKdata.Item(1, I).Value = vK1shortmade & "/" & vK1shortatt
                                 vKdata.Item(2, I).Value = vK1midmade & "/" & vK1midatt
                                 vKdata.Item(3, I).Value = vK1longmade & "/" & vK1longatt
                                 vKdata.Item(4, I).Value = vK1long
-                            Case vraw.Item(232)
+                            Case vraw(232)
                                 vKdata.Item(1, I).Value = vK2shortmade & "/" & vK2shortatt
                                 vKdata.Item(2, I).Value = vK2midmade & "/" & vK2midatt
                                 vKdata.Item(3, I).Value = vK2longmade & "/" & vK2longatt
                                 vKdata.Item(4, I).Value = vK2long
-                            Case vraw.Item(241)
+                            Case vraw(241)
                                 vKdata.Item(1, I).Value = vK3shortmade & "/" & vK3shortatt
                                 vKdata.Item(2, I).Value = vK3midmade & "/" & vK3midatt
                                 vKdata.Item(3, I).Value = vK3longmade & "/" & vK3longatt
                                 vKdata.Item(4, I).Value = vK3long
-                            Case vraw.Item(250)
+                            Case vraw(250)
                                 vKdata.Item(1, I).Value = vK4shortmade & "/" & vK4shortatt
                                 vKdata.Item(2, I).Value = vK4midmade & "/" & vK4midatt
                                 vKdata.Item(3, I).Value = vK4longmade & "/" & vK4longatt
                                 vKdata.Item(4, I).Value = vK4long
-                            Case vraw.Item(259)
+                            Case vraw(259)
                                 vKdata.Item(1, I).Value = vK5shortmade & "/" & vK5shortatt
                                 vKdata.Item(2, I).Value = vK5midmade & "/" & vK5midatt
                                 vKdata.Item(3, I).Value = vK5longmade & "/" & vK5longatt
@@ -193,12 +193,12 @@ Partial Public Class InGame
                 If ballOnsb.Text = "50" Then
                     Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ 50     " & KickerName & " " & FGlength & " yard field goal is good")
                 ElseIf ballonvsb.Visible Then
-                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & vraw.Item(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is good")
+                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & vraw(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is good")
                 Else
-                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & hraw.Item(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is good")
+                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & hraw(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is good")
                 End If
                 ' The score line lists the scoring side first.
-                Gamesummary.AppendText(Environment.NewLine + "--- " + vraw.Item(27) + " " + vscore.ToString + ", " + hraw.Item(27) + " " + hscore.ToString + " ---")
+                Gamesummary.AppendText(Environment.NewLine + "--- " + vraw(27) + " " + vscore.ToString + ", " + hraw(27) + " " + hscore.ToString + " ---")
                 Gamesummary.Refresh()
                 Vfgsb()
                 vscoresb.Text = vscore
@@ -208,78 +208,78 @@ Partial Public Class InGame
                 hscore += 3
                 If AttLength < 30 Then
                     Select Case FGchooser.SelectedItem
-                        Case hraw.Item(223)
+                        Case hraw(223)
                             hK1shortatt += 1
                             hK1shortmade += 1
-                        Case hraw.Item(232)
+                        Case hraw(232)
                             hK2shortatt += 1
                             hK2shortmade += 1
-                        Case hraw.Item(241)
+                        Case hraw(241)
                             hK3shortatt += 1
                             hK3shortmade += 1
-                        Case hraw.Item(250)
+                        Case hraw(250)
                             hK4shortatt += 1
                             hK4shortmade += 1
-                        Case hraw.Item(259)
+                        Case hraw(259)
                             hK5shortatt += 1
                             hK5shortmade += 1
                     End Select
                 ElseIf AttLength > 49 Then
                     Select Case FGchooser.SelectedItem
-                        Case hraw.Item(223)
+                        Case hraw(223)
                             hK1longatt += 1
                             hK1longmade += 1
-                        Case hraw.Item(232)
+                        Case hraw(232)
                             hK2longatt += 1
                             hK2longmade += 1
-                        Case hraw.Item(241)
+                        Case hraw(241)
                             hK3longatt += 1
                             hK3longmade += 1
-                        Case hraw.Item(250)
+                        Case hraw(250)
                             hK4longatt += 1
                             hK4longmade += 1
-                        Case hraw.Item(259)
+                        Case hraw(259)
                             hK5longatt += 1
                             hK5longmade += 1
                     End Select
                 Else
                     Select Case FGchooser.SelectedItem
-                        Case hraw.Item(223)
+                        Case hraw(223)
                             hK1midatt += 1
                             hK1midmade += 1
-                        Case hraw.Item(232)
+                        Case hraw(232)
                             hK2midatt += 1
                             hK2midmade += 1
-                        Case hraw.Item(241)
+                        Case hraw(241)
                             hK3midatt += 1
                             hK3midmade += 1
-                        Case hraw.Item(250)
+                        Case hraw(250)
                             hK4midatt += 1
                             hK4midmade += 1
-                        Case hraw.Item(259)
+                        Case hraw(259)
                             hK5midatt += 1
                             hK5midmade += 1
                     End Select
                 End If
 
                 Select Case FGchooser.SelectedItem
-                    Case hraw.Item(223)
+                    Case hraw(223)
                         If AttLength > hK1long Then
                             hK1long = AttLength
                         End If
-                    Case hraw.Item(232)
+                    Case hraw(232)
                         If AttLength > hK2long Then
                             hK2long = AttLength
                         End If
-                    Case hraw.Item(241)
+                    Case hraw(241)
                         If AttLength > hK3long Then
                             hK3long = AttLength
                         End If
-                    Case hraw.Item(250)
+                    Case hraw(250)
                         If AttLength > hK4long Then
                             hK4long = AttLength
                         End If
-                    Case hraw.Item(259)
+                    Case hraw(259)
                         If AttLength > hK5long Then
                             hK5long = AttLength
                         End If
@@ -290,27 +290,27 @@ Partial Public Class InGame
                     If hKdata.Item(0, I).Value = FGchooser.SelectedItem Or hKdata.Item(0, I).Value = "" Then
                         hKdata.Item(0, I).Value = FGchooser.SelectedItem
                         Select Case FGchooser.SelectedItem
-                            Case hraw.Item(223)
+                            Case hraw(223)
                                 hKdata.Item(1, I).Value = hK1shortmade & "/" & hK1shortatt
                                 hKdata.Item(2, I).Value = hK1midmade & "/" & hK1midatt
                                 hKdata.Item(3, I).Value = hK1longmade & "/" & hK1longatt
                                 hKdata.Item(4, I).Value = hK1long
-                            Case hraw.Item(232)
+                            Case hraw(232)
                                 hKdata.Item(1, I).Value = hK2shortmade & "/" & hK2shortatt
                                 hKdata.Item(2, I).Value = hK2midmade & "/" & hK2midatt
                                 hKdata.Item(3, I).Value = hK2longmade & "/" & hK2longatt
                                 hKdata.Item(4, I).Value = hK2long
-                            Case hraw.Item(241)
+                            Case hraw(241)
                                 hKdata.Item(1, I).Value = hK3shortmade & "/" & hK3shortatt
                                 hKdata.Item(2, I).Value = hK3midmade & "/" & hK3midatt
                                 hKdata.Item(3, I).Value = hK3longmade & "/" & hK3longatt
                                 hKdata.Item(4, I).Value = hK3long
-                            Case hraw.Item(250)
+                            Case hraw(250)
                                 hKdata.Item(1, I).Value = hK4shortmade & "/" & hK4shortatt
                                 hKdata.Item(2, I).Value = hK4midmade & "/" & hK4midatt
                                 hKdata.Item(3, I).Value = hK4longmade & "/" & hK4longatt
                                 hKdata.Item(4, I).Value = hK4long
-                            Case hraw.Item(259)
+                            Case hraw(259)
                                 hKdata.Item(1, I).Value = hK5shortmade & "/" & hK5shortatt
                                 hKdata.Item(2, I).Value = hK5midmade & "/" & hK5midatt
                                 hKdata.Item(3, I).Value = hK5longmade & "/" & hK5longatt
@@ -324,12 +324,12 @@ Partial Public Class InGame
                 If ballOnsb.Text = "50" Then
                     Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ 50     " & KickerName & " " & FGlength & " yard field goal is good")
                 ElseIf ballonvsb.Visible Then
-                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & vraw.Item(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is good")
+                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & vraw(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is good")
                 Else
-                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & hraw.Item(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is good")
+                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & hraw(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is good")
                 End If
                 ' Same layout as the visitor line, with the home side first because it scored.
-                Gamesummary.AppendText(Environment.NewLine + "--- " + hraw.Item(27) + " " + hscore.ToString + ", " + vraw.Item(27) + " " + vscore.ToString + " ---")
+                Gamesummary.AppendText(Environment.NewLine + "--- " + hraw(27) + " " + hscore.ToString + ", " + vraw(27) + " " + vscore.ToString + " ---")
                 Gamesummary.Refresh()
                 Hfgsb()
                 hscoresb.Text = hscore
@@ -358,7 +358,7 @@ Partial Public Class InGame
                 ' Example: time 2:05 padded to "02:05", label padded to 4 characters, and score
                 ' "10-7" padded to "10-7   " so the kicker names line up. The scoring side's score
                 ' comes first.
-                Summary.AppendText(Environment.NewLine + qtr.ToString + "Q " + timetosumm.PadLeft(5, "0") + "  " + vraw.Item(27).ToString.PadRight(4, " ") + " " + (vscore.ToString + "-" + hscore.ToString).ToString.PadRight(7, " ") + KickerName + " " + FGlength.ToString + " yd Field Goal")
+                Summary.AppendText(Environment.NewLine + qtr.ToString + "Q " + timetosumm.PadLeft(5, "0") + "  " + vraw(27).ToString.PadRight(4, " ") + " " + (vscore.ToString + "-" + hscore.ToString).ToString.PadRight(7, " ") + KickerName + " " + FGlength.ToString + " yd Field Goal")
             Else
                 hscoresb.Refresh()
                 If Summary.Text = "---------------------------------------------------------------------------" Then
@@ -366,7 +366,7 @@ Partial Public Class InGame
                 Else : Summary.AppendText(Environment.NewLine + "----------")
                 End If
                 Timeforsum()
-                Summary.AppendText(Environment.NewLine + qtr.ToString + "Q " + timetosumm.PadLeft(5, "0") + "  " + hraw.Item(27).ToString.PadRight(4, " ") + " " + (hscore.ToString + "-" + vscore.ToString).ToString.PadRight(7, " ") + KickerName + " " + FGlength.ToString + " yd Field Goal")
+                Summary.AppendText(Environment.NewLine + qtr.ToString + "Q " + timetosumm.PadLeft(5, "0") + "  " + hraw(27).ToString.PadRight(4, " ") + " " + (hscore.ToString + "-" + vscore.ToString).ToString.PadRight(7, " ") + KickerName + " " + FGlength.ToString + " yd Field Goal")
             End If
             ' timeoutallow is cleared after every made kick.
             timeoutallow = 0
@@ -423,8 +423,8 @@ Partial Public Class InGame
             Dim yellowlabeltext As String
             ' The takeover text uses the other side's item 465, since a miss gives them the ball.
             If vposssb.Visible Then
-                yellowlabeltext = hraw.Item(465)
-            Else : yellowlabeltext = vraw.Item(465)
+                yellowlabeltext = hraw(465)
+            Else : yellowlabeltext = vraw(465)
             End If
             ' Misses of 35 yards or less: uprights on 1 and 2, then 34 rolls each for wide left (3
             ' to 36) and wide right (37 to 70).
@@ -544,41 +544,41 @@ Partial Public Class InGame
             If vposssb.Visible Then
                 If AttLength < 30 Then
                     Select Case FGchooser.SelectedItem
-                        Case vraw.Item(223)
+                        Case vraw(223)
                             vK1shortatt += 1
-                        Case vraw.Item(232)
+                        Case vraw(232)
                             vK2shortatt += 1
-                        Case vraw.Item(241)
+                        Case vraw(241)
                             vK3shortatt += 1
-                        Case vraw.Item(250)
+                        Case vraw(250)
                             vK4shortatt += 1
-                        Case vraw.Item(259)
+                        Case vraw(259)
                             vK5shortatt += 1
                     End Select
                 ElseIf AttLength > 49 Then
                     Select Case FGchooser.SelectedItem
-                        Case vraw.Item(223)
+                        Case vraw(223)
                             vK1longatt += 1
-                        Case vraw.Item(232)
+                        Case vraw(232)
                             vK2longatt += 1
-                        Case vraw.Item(241)
+                        Case vraw(241)
                             vK3longatt += 1
-                        Case vraw.Item(250)
+                        Case vraw(250)
                             vK4longatt += 1
-                        Case vraw.Item(259)
+                        Case vraw(259)
                             vK5longatt += 1
                     End Select
                 Else
                     Select Case FGchooser.SelectedItem
-                        Case vraw.Item(223)
+                        Case vraw(223)
                             vK1midatt += 1
-                        Case vraw.Item(232)
+                        Case vraw(232)
                             vK2midatt += 1
-                        Case vraw.Item(241)
+                        Case vraw(241)
                             vK3midatt += 1
-                        Case vraw.Item(250)
+                        Case vraw(250)
                             vK4midatt += 1
-                        Case vraw.Item(259)
+                        Case vraw(259)
                             vK5midatt += 1
                     End Select
                 End If
@@ -589,27 +589,27 @@ Partial Public Class InGame
                     If vKdata.Item(0, I).Value = FGchooser.SelectedItem Or vKdata.Item(0, I).Value = "" Then
                         vKdata.Item(0, I).Value = FGchooser.SelectedItem
                         Select Case FGchooser.SelectedItem
-                            Case vraw.Item(223)
+                            Case vraw(223)
                                 vKdata.Item(1, I).Value = vK1shortmade & "/" & vK1shortatt
                                 vKdata.Item(2, I).Value = vK1midmade & "/" & vK1midatt
                                 vKdata.Item(3, I).Value = vK1longmade & "/" & vK1longatt
                                 vKdata.Item(4, I).Value = vK1long
-                            Case vraw.Item(232)
+                            Case vraw(232)
                                 vKdata.Item(1, I).Value = vK2shortmade & "/" & vK2shortatt
                                 vKdata.Item(2, I).Value = vK2midmade & "/" & vK2midatt
                                 vKdata.Item(3, I).Value = vK2longmade & "/" & vK2longatt
                                 vKdata.Item(4, I).Value = vK2long
-                            Case vraw.Item(241)
+                            Case vraw(241)
                                 vKdata.Item(1, I).Value = vK3shortmade & "/" & vK3shortatt
                                 vKdata.Item(2, I).Value = vK3midmade & "/" & vK3midatt
                                 vKdata.Item(3, I).Value = vK3longmade & "/" & vK3longatt
                                 vKdata.Item(4, I).Value = vK3long
-                            Case vraw.Item(250)
+                            Case vraw(250)
                                 vKdata.Item(1, I).Value = vK4shortmade & "/" & vK4shortatt
                                 vKdata.Item(2, I).Value = vK4midmade & "/" & vK4midatt
                                 vKdata.Item(3, I).Value = vK4longmade & "/" & vK4longatt
                                 vKdata.Item(4, I).Value = vK4long
-                            Case vraw.Item(259)
+                            Case vraw(259)
                                 vKdata.Item(1, I).Value = vK5shortmade & "/" & vK5shortatt
                                 vKdata.Item(2, I).Value = vK5midmade & "/" & vK5midatt
                                 vKdata.Item(3, I).Value = vK5longmade & "/" & vK5longatt
@@ -623,9 +623,9 @@ Partial Public Class InGame
                 If ballOnsb.Text = "50" Then
                     Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ 50     " & KickerName & " " & FGlength & " yard field goal is no good")
                 ElseIf ballonvsb.Visible Then
-                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & vraw.Item(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is no good")
+                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & vraw(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is no good")
                 Else
-                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & hraw.Item(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is no good")
+                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & hraw(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is no good")
                 End If
                 ' Timeforsum must refresh timetosumm before the header line uses it.
                 Timeforsum()
@@ -633,55 +633,55 @@ Partial Public Class InGame
                 ' The leading side's score comes first, followed by its item 27. A tie gets no
                 ' label.
                 If vscore > hscore Then
-                    currentScore = vscore.ToString + "-" + hscore.ToString + " " + vraw.Item(27)
+                    currentScore = vscore.ToString + "-" + hscore.ToString + " " + vraw(27)
                 ElseIf vscore < hscore Then
-                    currentScore = hscore.ToString + "-" + vscore.ToString + " " + hraw.Item(27)
+                    currentScore = hscore.ToString + "-" + vscore.ToString + " " + hraw(27)
                 Else
                     currentScore = vscore.ToString + "-" + hscore.ToString
                 End If
                 ' After a visitor miss the header names the home side's item 0, the same side the
                 ' takeover text names. The home-miss branch mirrors this with vraw.
-                Gamesummary.AppendText(Environment.NewLine + "--- " + hraw.Item(0) + " @ " + timetosumm + " (" + qtr.ToString + "Q) " + currentScore + " ---")
+                Gamesummary.AppendText(Environment.NewLine + "--- " + hraw(0) + " @ " + timetosumm + " (" + qtr.ToString + "Q) " + currentScore + " ---")
                 Gamesummary.Refresh()
                 pbp.Refresh()
             Else
                 If AttLength < 30 Then
                     Select Case FGchooser.SelectedItem
-                        Case hraw.Item(223)
+                        Case hraw(223)
                             hK1shortatt += 1
-                        Case hraw.Item(232)
+                        Case hraw(232)
                             hK2shortatt += 1
-                        Case hraw.Item(241)
+                        Case hraw(241)
                             hK3shortatt += 1
-                        Case hraw.Item(250)
+                        Case hraw(250)
                             hK4shortatt += 1
-                        Case hraw.Item(259)
+                        Case hraw(259)
                             hK5shortatt += 1
                     End Select
                 ElseIf AttLength > 49 Then
                     Select Case FGchooser.SelectedItem
-                        Case hraw.Item(223)
+                        Case hraw(223)
                             hK1longatt += 1
-                        Case hraw.Item(232)
+                        Case hraw(232)
                             hK2longatt += 1
-                        Case hraw.Item(241)
+                        Case hraw(241)
                             hK3longatt += 1
-                        Case hraw.Item(250)
+                        Case hraw(250)
                             hK4longatt += 1
-                        Case hraw.Item(259)
+                        Case hraw(259)
                             hK5longatt += 1
                     End Select
                 Else
                     Select Case FGchooser.SelectedItem
-                        Case hraw.Item(223)
+                        Case hraw(223)
                             hK1midatt += 1
-                        Case hraw.Item(232)
+                        Case hraw(232)
                             hK2midatt += 1
-                        Case hraw.Item(241)
+                        Case hraw(241)
                             hK3midatt += 1
-                        Case hraw.Item(250)
+                        Case hraw(250)
                             hK4midatt += 1
-                        Case hraw.Item(259)
+                        Case hraw(259)
                             hK5midatt += 1
                     End Select
                 End If
@@ -691,27 +691,27 @@ Partial Public Class InGame
                     If hKdata.Item(0, I).Value = FGchooser.SelectedItem Or hKdata.Item(0, I).Value = "" Then
                         hKdata.Item(0, I).Value = FGchooser.SelectedItem
                         Select Case FGchooser.SelectedItem
-                            Case hraw.Item(223)
+                            Case hraw(223)
                                 hKdata.Item(1, I).Value = hK1shortmade & "/" & hK1shortatt
                                 hKdata.Item(2, I).Value = hK1midmade & "/" & hK1midatt
                                 hKdata.Item(3, I).Value = hK1longmade & "/" & hK1longatt
                                 hKdata.Item(4, I).Value = hK1long
-                            Case hraw.Item(232)
+                            Case hraw(232)
                                 hKdata.Item(1, I).Value = hK2shortmade & "/" & hK2shortatt
                                 hKdata.Item(2, I).Value = hK2midmade & "/" & hK2midatt
                                 hKdata.Item(3, I).Value = hK2longmade & "/" & hK2longatt
                                 hKdata.Item(4, I).Value = hK2long
-                            Case hraw.Item(241)
+                            Case hraw(241)
                                 hKdata.Item(1, I).Value = hK3shortmade & "/" & hK3shortatt
                                 hKdata.Item(2, I).Value = hK3midmade & "/" & hK3midatt
                                 hKdata.Item(3, I).Value = hK3longmade & "/" & hK3longatt
                                 hKdata.Item(4, I).Value = hK3long
-                            Case hraw.Item(250)
+                            Case hraw(250)
                                 hKdata.Item(1, I).Value = hK4shortmade & "/" & hK4shortatt
                                 hKdata.Item(2, I).Value = hK4midmade & "/" & hK4midatt
                                 hKdata.Item(3, I).Value = hK4longmade & "/" & hK4longatt
                                 hKdata.Item(4, I).Value = hK4long
-                            Case hraw.Item(259)
+                            Case hraw(259)
                                 hKdata.Item(1, I).Value = hK5shortmade & "/" & hK5shortatt
                                 hKdata.Item(2, I).Value = hK5midmade & "/" & hK5midatt
                                 hKdata.Item(3, I).Value = hK5longmade & "/" & hK5longatt
@@ -725,19 +725,19 @@ Partial Public Class InGame
                 If ballOnsb.Text = "50" Then
                     Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ 50     " & KickerName & " " & FGlength & " yard field goal is no good")
                 ElseIf ballonvsb.Visible Then
-                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & vraw.Item(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is no good")
+                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & vraw(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is no good")
                 Else
-                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & hraw.Item(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is no good")
+                    Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & hraw(27) & " " & BallOn & " " & KickerName & " " & FGlength & " yard field goal is no good")
                 End If
                 Timeforsum()
                 If vscore > hscore Then
-                    currentScore = vscore.ToString + "-" + hscore.ToString + " " + vraw.Item(27)
+                    currentScore = vscore.ToString + "-" + hscore.ToString + " " + vraw(27)
                 ElseIf vscore < hscore Then
-                    currentScore = hscore.ToString + "-" + vscore.ToString + " " + hraw.Item(27)
+                    currentScore = hscore.ToString + "-" + vscore.ToString + " " + hraw(27)
                 Else
                     currentScore = vscore.ToString + "-" + hscore.ToString
                 End If
-                Gamesummary.AppendText(Environment.NewLine + "--- " + vraw.Item(0) + " @ " + timetosumm + " (" + qtr.ToString + "Q) " + currentScore + " ---")
+                Gamesummary.AppendText(Environment.NewLine + "--- " + vraw(0) + " @ " + timetosumm + " (" + qtr.ToString + "Q) " + currentScore + " ---")
                 Gamesummary.Refresh()
                 pbp.Refresh()
             End If

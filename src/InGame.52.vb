@@ -6,12 +6,12 @@ Partial Public Class InGame
         ToolTip1.Active = True
     End Sub
 
-    Private Sub playerChooser_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles playerchooser.Click
+    Private Sub playerChooser_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles playerchooser.Click, hQBCombobox1.Click, vQBComboBox1.Click, hRBComboBox1.Click, vRBComboBox1.Click
         ' Tips go off when the player list is clicked open, so they cannot cover it.
         ToolTip1.Active = False
     End Sub
 
-    Private Sub playerChooser_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles playerchooser.DropDownClosed
+    Private Sub playerChooser_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles playerchooser.DropDownClosed, hQBCombobox1.DropDownClosed, vQBComboBox1.DropDownClosed, hRBComboBox1.DropDownClosed, vRBComboBox1.DropDownClosed
         ToolTip1.Active = True
     End Sub
 
