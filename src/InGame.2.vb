@@ -13,7 +13,7 @@ Partial Public Class InGame
     ''' arrive through the message loop after this handler returns, so flags set in a block are
     ''' already in place when the tick runs, whatever their order next to Timer3.Start().
     ''' </summary>
-    Private Sub Form3_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Form3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress
         'These keys will start the clock.
         If kbprompt.Visible = False Then
             ' KBtimeout is tested before Defenseselect. When both are visible, keys are taken as

@@ -8,7 +8,7 @@ Partial Public Class InGame
     ''' controls. Several later steps read values set earlier, such as colours, the abbreviation in
     ''' entry 27 and the attendance figures, so the order of the blocks matters.
     ''' </summary>
-    Private Sub Form3_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form3_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         unotes.Text = ""
         userthoughts = ""
         ' This placeholder is replaced by BallOn further down, once the rest of the scoreboard is
@@ -2169,7 +2169,7 @@ Partial Public Class InGame
         ' value it already held, so those slots are not reset to zero. CInt rounds halves to even:
         ' "12.5" becomes 12 and "13.5" becomes 14. Text that IsNumeric accepts but that exceeds
         ' the Integer range, such as "3000000000", makes CInt throw OverflowException.
-        For location = 29 To 405
+        For location As Integer = 29 To 405
             ' This copy runs before the empty-entry defaults near the end of this method. A
             ' default written later into vraw or hraw at 224 to 265 therefore never reaches
             ' vinitial or hinitial during this load.
