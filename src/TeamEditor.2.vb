@@ -9,7 +9,7 @@ Partial Public Class TeamEditor
     ''' entries (indices 0 to 515). A shorter record stops the load with an IndexOutOfRangeException
     ''' partway through, after some controls are already filled.
     ''' </summary>
-    Private Sub Teameditor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Teameditor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' youcanrun stays False while presetplacelist is cleared and refilled, and is set True
         ' only once the list is complete.

@@ -13,7 +13,7 @@ Partial Public Class TeamEditor
     ''' Picks the banner text color. The three nameforeactive fields hold the channels that every
     ''' later rebuild of this color reads.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' The dialog result is not checked. On Cancel, ColorDialog.Color keeps its previous value,
         ' so the channels are set again to the last picked color.
         ColorDialog1.ShowDialog()
@@ -39,7 +39,7 @@ Partial Public Class TeamEditor
     ''' Same steps as the text color, but for the banner background, using ColorDialog2 and the
     ''' nameback fields.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles namebackchange.Click
         ColorDialog2.ShowDialog()
         namebackactiver = ColorDialog2.Color.R
         namebackactiveg = ColorDialog2.Color.G
@@ -61,7 +61,7 @@ Partial Public Class TeamEditor
     ''' character 0 and is marked handled, so it is not inserted and a typed value can never be
     ''' negative.
     ''' </summary>
-    Private Sub nameforeR_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub nameforeR_KeyPress(sender As Object, e As KeyPressEventArgs) Handles nameforeR.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -102,7 +102,7 @@ Partial Public Class TeamEditor
     ''' <summary>
     ''' An empty box counts as channel 0, so CInt never sees an empty string.
     ''' </summary>
-    Private Sub nameforeR_TextChanged(sender As Object, e As EventArgs)
+    Private Sub nameforeR_TextChanged(sender As Object, e As EventArgs) Handles nameforeR.TextChanged
         If nameforeR.Text = "" Then
             nameforeactiver = 0
         Else
@@ -124,7 +124,7 @@ Partial Public Class TeamEditor
 
     End Sub
 
-    Private Sub namebackR_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub namebackR_KeyPress(sender As Object, e As KeyPressEventArgs) Handles namebackR.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -136,7 +136,7 @@ Partial Public Class TeamEditor
     ''' <summary>
     ''' Same empty and clamp rules as the red text box, applied to the banner background.
     ''' </summary>
-    Private Sub namebackR_TextChanged(sender As Object, e As EventArgs)
+    Private Sub namebackR_TextChanged(sender As Object, e As EventArgs) Handles namebackR.TextChanged
         If namebackR.Text = "" Then
             namebackactiver = 0
         Else
@@ -152,7 +152,7 @@ Partial Public Class TeamEditor
 
     End Sub
 
-    Private Sub namebackG_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub namebackG_KeyPress(sender As Object, e As KeyPressEventArgs) Handles namebackG.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -161,7 +161,7 @@ Partial Public Class TeamEditor
         End If
     End Sub
 
-    Private Sub namebackG_TextChanged(sender As Object, e As EventArgs)
+    Private Sub namebackG_TextChanged(sender As Object, e As EventArgs) Handles namebackG.TextChanged
         If namebackG.Text = "" Then
             namebackactiveg = 0
         Else
@@ -178,7 +178,7 @@ Partial Public Class TeamEditor
 
     End Sub
 
-    Private Sub namebackB_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub namebackB_KeyPress(sender As Object, e As KeyPressEventArgs) Handles namebackB.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -187,7 +187,7 @@ Partial Public Class TeamEditor
         End If
     End Sub
 
-    Private Sub namebackB_TextChanged(sender As Object, e As EventArgs)
+    Private Sub namebackB_TextChanged(sender As Object, e As EventArgs) Handles namebackB.TextChanged
         If namebackB.Text = "" Then
             namebackactiveb = 0
         Else
@@ -203,7 +203,7 @@ Partial Public Class TeamEditor
 
     End Sub
 
-    Private Sub nameforeG_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub nameforeG_KeyPress(sender As Object, e As KeyPressEventArgs) Handles nameforeG.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -212,7 +212,7 @@ Partial Public Class TeamEditor
         End If
     End Sub
 
-    Private Sub nameforeG_TextChanged(sender As Object, e As EventArgs)
+    Private Sub nameforeG_TextChanged(sender As Object, e As EventArgs) Handles nameforeG.TextChanged
         If nameforeG.Text = "" Then
             nameforeactiveg = 0
         Else
@@ -227,7 +227,7 @@ Partial Public Class TeamEditor
         nameSTARTERS.ForeColor = teamcolors.ForeColor
     End Sub
 
-    Private Sub nameforeB_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub nameforeB_KeyPress(sender As Object, e As KeyPressEventArgs) Handles nameforeB.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -236,7 +236,7 @@ Partial Public Class TeamEditor
         End If
     End Sub
 
-    Private Sub nameforeB_TextChanged(sender As Object, e As EventArgs)
+    Private Sub nameforeB_TextChanged(sender As Object, e As EventArgs) Handles nameforeB.TextChanged
         If nameforeB.Text = "" Then
             nameforeactiveb = 0
         Else
@@ -299,14 +299,14 @@ Partial Public Class TeamEditor
         TransferToDepth()
     End Sub
 
-    Private Sub TextBox59_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox59_Click(sender As Object, e As EventArgs) Handles TextBox59.Click
         TextBox59.Text = ""
     End Sub
 
     ''' <summary>
     ''' Same filter as the team name: backspace, space and ASCII letters only.
     ''' </summary>
-    Private Sub TextBox59_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TextBox59_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox59.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) = Keys.Space Then
 
@@ -319,7 +319,7 @@ Partial Public Class TeamEditor
         End If
     End Sub
 
-    Private Sub TextBox59_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox59_TextChanged(sender As Object, e As EventArgs) Handles TextBox59.TextChanged
         ' Chr(34) is a double quote. With "X" typed in, the label reads: Ex: "Caught at the X
         ' 40..."
         Label20.Text = "Ex: " & Chr(34) & "Caught at the " & TextBox59.Text & " 40..." & Chr(34)
@@ -334,7 +334,7 @@ Partial Public Class TeamEditor
     ''' Picks the road uniform text color. The same cancel and alpha rules apply as for the banner
     ''' picker.
     ''' </summary>
-    Private Sub roadiefore_Click(sender As Object, e As EventArgs)
+    Private Sub roadiefore_Click(sender As Object, e As EventArgs) Handles Roadiefore.Click
         ColorDialog3.ShowDialog()
         roadforeactiver = ColorDialog3.Color.R
         roadforeactiveg = ColorDialog3.Color.G
@@ -348,7 +348,7 @@ Partial Public Class TeamEditor
         Cleardepth()
     End Sub
 
-    Private Sub roadforer_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub roadforer_KeyPress(sender As Object, e As KeyPressEventArgs) Handles roadforer.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -360,7 +360,7 @@ Partial Public Class TeamEditor
     ''' <summary>
     ''' Same empty and clamp rules as the banner boxes, feeding the road uniform text color.
     ''' </summary>
-    Private Sub roadforer_TextChanged(sender As Object, e As EventArgs)
+    Private Sub roadforer_TextChanged(sender As Object, e As EventArgs) Handles roadforer.TextChanged
         If roadforer.Text = "" Then
             roadforeactiver = 0
         Else
@@ -377,7 +377,7 @@ Partial Public Class TeamEditor
 
     End Sub
 
-    Private Sub roadforeg_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub roadforeg_KeyPress(sender As Object, e As KeyPressEventArgs) Handles roadforeg.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -386,7 +386,7 @@ Partial Public Class TeamEditor
         End If
     End Sub
 
-    Private Sub roadforeg_TextChanged(sender As Object, e As EventArgs)
+    Private Sub roadforeg_TextChanged(sender As Object, e As EventArgs) Handles roadforeg.TextChanged
         If roadforeg.Text = "" Then
             roadforeactiveg = 0
         Else
@@ -401,7 +401,7 @@ Partial Public Class TeamEditor
         Cleardepth()
     End Sub
 
-    Private Sub roadforeb_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub roadforeb_KeyPress(sender As Object, e As KeyPressEventArgs) Handles roadforeb.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -411,7 +411,7 @@ Partial Public Class TeamEditor
 
     End Sub
 
-    Private Sub roadforeb_TextChanged(sender As Object, e As EventArgs)
+    Private Sub roadforeb_TextChanged(sender As Object, e As EventArgs) Handles roadforeb.TextChanged
         If roadforeb.Text = "" Then
             roadforeactiveb = 0
         Else
@@ -426,7 +426,7 @@ Partial Public Class TeamEditor
         Cleardepth()
     End Sub
 
-    Private Sub roadbackb_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub roadbackb_KeyPress(sender As Object, e As KeyPressEventArgs) Handles roadbackb.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -439,7 +439,7 @@ Partial Public Class TeamEditor
     ''' Road uniform background, blue channel. An empty box gives 0, and values above 255 are cut
     ''' back to 255.
     ''' </summary>
-    Private Sub roadbackb_TextChanged(sender As Object, e As EventArgs)
+    Private Sub roadbackb_TextChanged(sender As Object, e As EventArgs) Handles roadbackb.TextChanged
         If roadbackb.Text = "" Then
             roadbackactiveb = 0
         Else
@@ -455,7 +455,7 @@ Partial Public Class TeamEditor
         Cleardepth()
     End Sub
 
-    Private Sub roadbackg_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub roadbackg_KeyPress(sender As Object, e As KeyPressEventArgs) Handles roadbackg.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -464,7 +464,7 @@ Partial Public Class TeamEditor
         End If
     End Sub
 
-    Private Sub roadbackg_TextChanged(sender As Object, e As EventArgs)
+    Private Sub roadbackg_TextChanged(sender As Object, e As EventArgs) Handles roadbackg.TextChanged
         If roadbackg.Text = "" Then
             roadbackactiveg = 0
         Else
@@ -479,7 +479,7 @@ Partial Public Class TeamEditor
         Cleardepth()
     End Sub
 
-    Private Sub roadbackr_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub roadbackr_KeyPress(sender As Object, e As KeyPressEventArgs) Handles roadbackr.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -488,7 +488,7 @@ Partial Public Class TeamEditor
         End If
     End Sub
 
-    Private Sub roadbackr_TextChanged(sender As Object, e As EventArgs)
+    Private Sub roadbackr_TextChanged(sender As Object, e As EventArgs) Handles roadbackr.TextChanged
         If roadbackr.Text = "" Then
             roadbackactiver = 0
         Else
@@ -507,7 +507,7 @@ Partial Public Class TeamEditor
     ''' Picks the home uniform text color through ColorDialog5. Writing the three boxes shows the
     ''' picked channels.
     ''' </summary>
-    Private Sub Homiefore_Click(sender As Object, e As EventArgs)
+    Private Sub Homiefore_Click(sender As Object, e As EventArgs) Handles Homiefore.Click
         ColorDialog5.ShowDialog()
         homeforeactiver = ColorDialog5.Color.R
         homeforeactiveg = ColorDialog5.Color.G
@@ -521,7 +521,7 @@ Partial Public Class TeamEditor
         Cleardepth()
     End Sub
 
-    Private Sub Homeforer_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Homeforer_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Homeforer.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -533,7 +533,7 @@ Partial Public Class TeamEditor
     ''' <summary>
     ''' Same empty and clamp rules, feeding the home uniform text color.
     ''' </summary>
-    Private Sub Homeforer_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Homeforer_TextChanged(sender As Object, e As EventArgs) Handles Homeforer.TextChanged
         If Homeforer.Text = "" Then
             homeforeactiver = 0
         Else
@@ -548,7 +548,7 @@ Partial Public Class TeamEditor
         Cleardepth()
     End Sub
 
-    Private Sub Homeforeg_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Homeforeg_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Homeforeg.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -557,7 +557,7 @@ Partial Public Class TeamEditor
         End If
     End Sub
 
-    Private Sub Homeforeg_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Homeforeg_TextChanged(sender As Object, e As EventArgs) Handles Homeforeg.TextChanged
         If Homeforeg.Text = "" Then
             homeforeactiveg = 0
         Else
@@ -572,7 +572,7 @@ Partial Public Class TeamEditor
         Cleardepth()
     End Sub
 
-    Private Sub Homeforeb_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Homeforeb_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Homeforeb.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -581,7 +581,7 @@ Partial Public Class TeamEditor
         End If
     End Sub
 
-    Private Sub Homeforeb_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Homeforeb_TextChanged(sender As Object, e As EventArgs) Handles Homeforeb.TextChanged
         If Homeforeb.Text = "" Then
             homeforeactiveb = 0
         Else
@@ -596,7 +596,7 @@ Partial Public Class TeamEditor
         Cleardepth()
     End Sub
 
-    Private Sub Homebackr_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Homebackr_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Homebackr.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -608,7 +608,7 @@ Partial Public Class TeamEditor
     ''' <summary>
     ''' Home uniform background, red channel, with the same rules as the other boxes.
     ''' </summary>
-    Private Sub Homebackr_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Homebackr_TextChanged(sender As Object, e As EventArgs) Handles Homebackr.TextChanged
         If Homebackr.Text = "" Then
             homebackactiver = 0
         Else
@@ -624,7 +624,7 @@ Partial Public Class TeamEditor
         Cleardepth()
     End Sub
 
-    Private Sub Homebackg_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Homebackg_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Homebackg.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -633,7 +633,7 @@ Partial Public Class TeamEditor
         End If
     End Sub
 
-    Private Sub Homebackg_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Homebackg_TextChanged(sender As Object, e As EventArgs) Handles Homebackg.TextChanged
         If Homebackg.Text = "" Then
             homebackactiveg = 0
         Else
@@ -647,7 +647,7 @@ Partial Public Class TeamEditor
         Cleardepth()
     End Sub
 
-    Private Sub Homebackb_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Homebackb_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Homebackb.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ChrW(0)
@@ -656,7 +656,7 @@ Partial Public Class TeamEditor
         End If
     End Sub
 
-    Private Sub Homebackb_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Homebackb_TextChanged(sender As Object, e As EventArgs) Handles Homebackb.TextChanged
         If Homebackb.Text = "" Then
             homebackactiveb = 0
         Else
@@ -676,7 +676,7 @@ Partial Public Class TeamEditor
     ''' Picks the home uniform background through ColorDialog6. On Cancel, the last color chosen in
     ''' that dialog is applied again.
     ''' </summary>
-    Private Sub Homieback_Click(sender As Object, e As EventArgs)
+    Private Sub Homieback_Click(sender As Object, e As EventArgs) Handles Homieback.Click
         ColorDialog6.ShowDialog()
         homebackactiver = ColorDialog6.Color.R
         homebackactiveg = ColorDialog6.Color.G

@@ -5,7 +5,7 @@ Partial Public Class TeamEditor
     ''' The dialog result is not checked. On cancel, ColorDialog4.Color still holds its last colour,
     ''' so the fields and preview are set to that colour again.
     ''' </summary>
-    Private Sub Roadieback_Click(sender As Object, e As EventArgs)
+    Private Sub Roadieback_Click(sender As Object, e As EventArgs) Handles Roadieback.Click
 
 
         ColorDialog4.ShowDialog()

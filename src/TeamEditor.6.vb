@@ -506,7 +506,14 @@ Partial Public Class TeamEditor
     End Sub
 
     'Passing Experience
-    Private Sub QB1exp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QB1exp.KeyPress
+    Private Sub QB1exp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QB1exp.KeyPress, DB1exp.KeyPress, DB2exp.KeyPress, DB3exp.KeyPress, DB4exp.KeyPress, DB5exp.KeyPress, DB6exp.KeyPress,
+        DL1exp.KeyPress, DL2exp.KeyPress, DL3exp.KeyPress, DL4exp.KeyPress, DL5exp.KeyPress, DL6exp.KeyPress,
+        K1exp.KeyPress, K2exp.KeyPress, K3exp.KeyPress, K4exp.KeyPress, K5exp.KeyPress, KR1exp.KeyPress,
+        KR2exp.KeyPress, KR3exp.KeyPress, KR4exp.KeyPress, LB1exp.KeyPress, LB2exp.KeyPress, LB3exp.KeyPress,
+        LB4exp.KeyPress, LB5exp.KeyPress, LB6exp.KeyPress, OL1exp.KeyPress, OL2exp.KeyPress, OL3exp.KeyPress,
+        OL4exp.KeyPress, OL5exp.KeyPress, OL6exp.KeyPress, OL7exp.KeyPress, OL8exp.KeyPress, RB1exp.KeyPress,
+        RB2exp.KeyPress, RB3exp.KeyPress, RB4exp.KeyPress, RB5exp.KeyPress, WR1exp.KeyPress, WR2exp.KeyPress,
+        WR3exp.KeyPress, WR4exp.KeyPress, WR5exp.KeyPress, WR6exp.KeyPress, WR7exp.KeyPress, WR8exp.KeyPress
         ' Experience uses the same digit-only rule as the passing stats, so it too holds a
         ' non-negative whole number or nothing.
         If (Asc(e.KeyChar) <> 8) Then
@@ -542,7 +549,8 @@ Partial Public Class TeamEditor
     End Sub
 
     'Rush
-    Private Sub QB1car_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QB1car.KeyPress
+    Private Sub QB1car_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QB1car.KeyPress, WR1car.KeyPress, WR2car.KeyPress, WR3car.KeyPress, WR4car.KeyPress, WR5car.KeyPress, WR6car.KeyPress,
+        WR7car.KeyPress, WR8car.KeyPress
         ' Carry fields for the QB and RB slots share the digit-only rule, so a carry count can
         ' never be entered as negative.
         If (Asc(e.KeyChar) <> 8) Then
@@ -710,7 +718,8 @@ Partial Public Class TeamEditor
     ''' <summary>
     ''' Same digit-only filter; the field holds a non-negative whole number or nothing.
     ''' </summary>
-    Private Sub RB1fml_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RB1fml.KeyPress
+    Private Sub RB1fml_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RB1fml.KeyPress, RB2fml.KeyPress, RB3fml.KeyPress, RB4fml.KeyPress, RB5fml.KeyPress, WR1fml.KeyPress, WR2fml.KeyPress,
+        WR3fml.KeyPress, WR4fml.KeyPress, WR5fml.KeyPress, WR6fml.KeyPress, WR7fml.KeyPress, WR8fml.KeyPress
         If (Asc(e.KeyChar) <> 8) Then
             If Not ((Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57)) Then
                 e.KeyChar = Chr(0)
@@ -722,7 +731,10 @@ Partial Public Class TeamEditor
     ''' <summary>
     ''' Same digit-only filter; the field holds a non-negative whole number or nothing.
     ''' </summary>
-    Private Sub RB1rec_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RB1rec.KeyPress
+    Private Sub RB1rec_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RB1rec.KeyPress, DB1tkl.KeyPress, DB2tkl.KeyPress, DB3tkl.KeyPress, DB4tkl.KeyPress, DB5tkl.KeyPress, DB6tkl.KeyPress,
+        DL1tkl.KeyPress, DL2TKL.KeyPress, DL3tkl.KeyPress, DL4tkl.KeyPress, DL5tkl.KeyPress, DL6tkl.KeyPress,
+        LB1tkl.KeyPress, LB2tkl.KeyPress, LB3tkl.KeyPress, LB4tkl.KeyPress, LB5tkl.KeyPress, LB6tkl.KeyPress,
+        RB2rec.KeyPress, RB3rec.KeyPress, RB4rec.KeyPress, RB5rec.KeyPress
         If (Asc(e.KeyChar) <> 8) Then
             If Not ((Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57)) Then
                 e.KeyChar = Chr(0)

@@ -8,7 +8,7 @@ Partial Public Class TeamEditor
     ''' only. Text assigned from code, or pasted from the right-click menu, never raises KeyPress
     ''' and is not checked here.
     ''' </summary>
-    Private Sub K2lg_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles K2lg.KeyPress
+    Private Sub K2lg_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles K2lg.KeyPress, K1lg.KeyPress
 
         ' Asc 8 is backspace. It gets past the outer test on purpose, so a value can still be
         ' erased. That also means the box can be left completely empty.
