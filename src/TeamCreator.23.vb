@@ -267,7 +267,7 @@ Partial Public Class TeamCreator
         End If
     End Sub
 
-    Private Sub DB1tkl_TextChanged(sender As Object, e As EventArgs)
+    Private Sub DB1tkl_TextChanged(sender As Object, e As EventArgs) Handles DB1tkl.TextChanged
         ' The other stats are refreshed only when the tackle box holds text and the chosen season
         ' length is below 9. Clearing the box leaves the other stats as they were. And does not
         ' short-circuit, so SeasonLength.SelectedItem is read even when the box is empty.
@@ -280,7 +280,7 @@ Partial Public Class TeamCreator
         End If
     End Sub
 
-    Private Sub LB1tkl_TextChanged(sender As Object, e As EventArgs)
+    Private Sub LB1tkl_TextChanged(sender As Object, e As EventArgs) Handles LB1tkl.TextChanged
         If LB1tkl.Text <> "" And SeasonLength.SelectedItem < 9 Then
             LB1tfl_TextChanged(Nothing, Nothing)
             LB1SK_TextChanged(Nothing, Nothing)
@@ -297,7 +297,7 @@ Partial Public Class TeamCreator
             DL1INT_TextChanged(Nothing, Nothing)
         End If
     End Sub
-    Private Sub DB2tkl_TextChanged(sender As Object, e As EventArgs)
+    Private Sub DB2tkl_TextChanged(sender As Object, e As EventArgs) Handles DB2tkl.TextChanged
         If DB2tkl.Text <> "" And SeasonLength.SelectedItem < 9 Then
             DB2tfl_TextChanged(Nothing, Nothing)
             DB2SK_TextChanged(Nothing, Nothing)
@@ -305,7 +305,7 @@ Partial Public Class TeamCreator
         End If
     End Sub
 
-    Private Sub LB2tkl_TextChanged(sender As Object, e As EventArgs)
+    Private Sub LB2tkl_TextChanged(sender As Object, e As EventArgs) Handles LB2tkl.TextChanged
         If LB2tkl.Text <> "" And SeasonLength.SelectedItem < 9 Then
             LB2tfl_TextChanged(Nothing, Nothing)
             LB2SK_TextChanged(Nothing, Nothing)
@@ -320,7 +320,7 @@ Partial Public Class TeamCreator
             DL2INT_TextChanged(Nothing, Nothing)
         End If
     End Sub
-    Private Sub DB3tkl_TextChanged(sender As Object, e As EventArgs)
+    Private Sub DB3tkl_TextChanged(sender As Object, e As EventArgs) Handles DB3tkl.TextChanged
         If DB3tkl.Text <> "" And SeasonLength.SelectedItem < 9 Then
             DB3tfl_TextChanged(Nothing, Nothing)
             DB3SK_TextChanged(Nothing, Nothing)
@@ -328,7 +328,7 @@ Partial Public Class TeamCreator
         End If
     End Sub
 
-    Private Sub LB3tkl_TextChanged(sender As Object, e As EventArgs)
+    Private Sub LB3tkl_TextChanged(sender As Object, e As EventArgs) Handles LB3tkl.TextChanged
         If LB3tkl.Text <> "" And SeasonLength.SelectedItem < 9 Then
             LB3tfl_TextChanged(Nothing, Nothing)
             LB3SK_TextChanged(Nothing, Nothing)
@@ -343,7 +343,7 @@ Partial Public Class TeamCreator
             DL3INT_TextChanged(Nothing, Nothing)
         End If
     End Sub
-    Private Sub DB4tkl_TextChanged(sender As Object, e As EventArgs)
+    Private Sub DB4tkl_TextChanged(sender As Object, e As EventArgs) Handles DB4tkl.TextChanged
         If DB4tkl.Text <> "" And SeasonLength.SelectedItem < 9 Then
             DB4tfl_TextChanged(Nothing, Nothing)
             DB4SK_TextChanged(Nothing, Nothing)

@@ -27,7 +27,7 @@ Partial Public Class TeamCreator
         thirdplayer.Refresh()
 
     End Sub
-    Private Sub ThirdbackB_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ThirdbackB_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThirdbackB.TextChanged
 
         If ThirdbackB.Text = "" Then
             thirdbackactiveB = 0
@@ -47,7 +47,11 @@ Partial Public Class TeamCreator
     End Sub
 
 
-    Private Sub thirdforeR_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles thirdforer.KeyPress
+    Private Sub thirdforeR_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles thirdforer.KeyPress, Homebackb.KeyPress, Homebackg.KeyPress, Homebackr.KeyPress,
+            Homeforeb.KeyPress, Homeforeg.KeyPress, Homeforer.KeyPress, accentB.KeyPress,
+            accentG.KeyPress, accentR.KeyPress, namebackR.KeyPress, roadbackb.KeyPress,
+            roadbackg.KeyPress, roadbackr.KeyPress, roadforeb.KeyPress, roadforeg.KeyPress,
+            roadforer.KeyPress
 
         ' Code 8 is Backspace. It is let through so the user can still delete digits.
         If Not Asc(e.KeyChar) = 8 Then
@@ -108,7 +112,7 @@ Partial Public Class TeamCreator
         End If
 
     End Sub
-    Private Sub thirdbackB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub thirdbackB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ThirdbackB.KeyPress
 
         If Not Asc(e.KeyChar) = 8 Then
             'Any numeric keypads
@@ -122,7 +126,7 @@ Partial Public Class TeamCreator
     End Sub
 
 
-    Private Sub Check3rd_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Check3rd_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check3rd.CheckedChanged
         If Check3rd.Checked Then
             ' Index 3 makes this the fourth tab. TabControl2 must already hold at least three
             ' pages, or Insert throws.

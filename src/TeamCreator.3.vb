@@ -267,10 +267,7 @@ Partial Public Class TeamCreator
         End If
     End Sub
     
-    ''' <summary>
-    ''' Has no Handles clause, so it runs only where it is attached with AddHandler.
-    ''' </summary>
-    Private Sub Capacity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Capacity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Capacity.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ""
@@ -278,10 +275,7 @@ Partial Public Class TeamCreator
             End If
         End If
     End Sub
-    ''' <summary>
-    ''' Has no Handles clause, so it runs only where it is attached with AddHandler.
-    ''' </summary>
-    Private Sub Attendance_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Attendance_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Attendance.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.KeyChar = ""

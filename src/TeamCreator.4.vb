@@ -189,28 +189,28 @@ Partial Public Class TeamCreator
         End If
     End Sub
 
-    Private Sub DB1name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub DB1name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DB1name.KeyPress
         If Asc(e.KeyChar) = 44 Then
             e.KeyChar = ChrW(0)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub DB2name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub DB2name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DB2name.KeyPress
         If Asc(e.KeyChar) = 44 Then
             e.KeyChar = ChrW(0)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub DB3name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub DB3name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DB3name.KeyPress
         If Asc(e.KeyChar) = 44 Then
             e.KeyChar = ChrW(0)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub DB4name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub DB4name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DB4name.KeyPress
         If Asc(e.KeyChar) = 44 Then
             e.KeyChar = ChrW(0)
             e.Handled = True
@@ -235,21 +235,21 @@ Partial Public Class TeamCreator
         End If
     End Sub
 
-    Private Sub LB1name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub LB1name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LB1name.KeyPress
         If Asc(e.KeyChar) = 44 Then
             e.KeyChar = ChrW(0)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub LB2name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub LB2name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LB2name.KeyPress
         If Asc(e.KeyChar) = 44 Then
             e.KeyChar = ChrW(0)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub LB3name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub LB3name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LB3name.KeyPress
         If Asc(e.KeyChar) = 44 Then
             e.KeyChar = ChrW(0)
             e.Handled = True
@@ -401,11 +401,21 @@ Partial Public Class TeamCreator
         End If
     End Sub
     ''' <summary>
-    ''' Digit-only filter for QB1comp. A key is kept only if it is backspace (code 8) or a digit 0
+    ''' Digit-only filter for QB1comp and the kicker boxes listed with it. A key is kept only if it is backspace (code 8) or a digit 0
     ''' to 9 (codes 48 to 57). Typing "-12.5" leaves "125", so the box can only hold an unsigned
     ''' whole number or be empty.
     ''' </summary>
-    Private Sub QB1comp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QB1comp.KeyPress
+    Private Sub QB1comp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QB1comp.KeyPress, K1lg.KeyPress, K1lgatt.KeyPress, K1lgmade.KeyPress, K1midatt.KeyPress,
+            K1midmade.KeyPress, K1p.KeyPress, K1pyds.KeyPress, K1shatt.KeyPress, K1shmade.KeyPress,
+            K1tb.KeyPress, K2lg.KeyPress, K2lgatt.KeyPress, K2lgmade.KeyPress, K2midatt.KeyPress,
+            K2midmade.KeyPress, K2p.KeyPress, K2pyds.KeyPress, K2shatt.KeyPress, K2shmade.KeyPress,
+            K2tb.KeyPress, K3lg.KeyPress, K3lgatt.KeyPress, K3lgmade.KeyPress, K3midatt.KeyPress,
+            K3midmade.KeyPress, K3p.KeyPress, K3pyds.KeyPress, K3shatt.KeyPress, K3shmade.KeyPress,
+            K3tb.KeyPress, K4lg.KeyPress, K4lgatt.KeyPress, K4lgmade.KeyPress, K4midatt.KeyPress,
+            K4midmade.KeyPress, K4p.KeyPress, K4pyds.KeyPress, K4shatt.KeyPress, K4shmade.KeyPress,
+            K4tb.KeyPress, K5lg.KeyPress, K5lgatt.KeyPress, K5lgmade.KeyPress, K5midatt.KeyPress,
+            K5midmade.KeyPress, K5p.KeyPress, K5pyds.KeyPress, K5shatt.KeyPress, K5shmade.KeyPress,
+            K5tb.KeyPress
         ' Backspace is tested first because its code, 8, lies below 48. Without this check the
         ' range test would drop it, and a typed digit could not be erased from the keyboard.
         If Asc(e.KeyChar) <> 8 Then
@@ -562,10 +572,19 @@ Partial Public Class TeamCreator
         End If
     End Sub
     ''' <summary>
-    ''' QB1exp through QB4exp are digit-only as well. An empty box passes the filter, since
+    ''' QB1exp through QB4exp, and the experience boxes of every other position, are digit-only as well. An empty box passes the filter, since
     ''' backspace may clear every digit.
     ''' </summary>
-    Private Sub QB1exp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QB1exp.KeyPress
+    Private Sub QB1exp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles QB1exp.KeyPress, DB1exp.KeyPress, DB2exp.KeyPress, DB3exp.KeyPress, DB4exp.KeyPress,
+            DB5exp.KeyPress, DB6exp.KeyPress, DL1exp.KeyPress, DL2exp.KeyPress, DL3exp.KeyPress,
+            DL4exp.KeyPress, DL5exp.KeyPress, DL6exp.KeyPress, K1exp.KeyPress, K2exp.KeyPress,
+            K3exp.KeyPress, K4exp.KeyPress, K5exp.KeyPress, KR1exp.KeyPress, KR2exp.KeyPress,
+            KR3exp.KeyPress, KR4exp.KeyPress, LB1exp.KeyPress, LB2exp.KeyPress, LB3exp.KeyPress,
+            LB4exp.KeyPress, LB5exp.KeyPress, LB6exp.KeyPress, OL1exp.KeyPress, OL2exp.KeyPress,
+            OL3exp.KeyPress, OL4exp.KeyPress, OL5exp.KeyPress, OL6exp.KeyPress, OL7exp.KeyPress,
+            OL8exp.KeyPress, RB1exp.KeyPress, RB2exp.KeyPress, RB3exp.KeyPress, RB4exp.KeyPress,
+            RB5exp.KeyPress, WR1exp.KeyPress, WR2exp.KeyPress, WR3exp.KeyPress, WR4exp.KeyPress,
+            WR5exp.KeyPress, WR6exp.KeyPress, WR7exp.KeyPress, WR8exp.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If (Asc(e.KeyChar) < 48) Or (Asc(e.KeyChar) > 57) Then
                 e.KeyChar = ChrW(0)
@@ -766,9 +785,19 @@ Partial Public Class TeamCreator
         End If
     End Sub
     ''' <summary>
-    ''' RB1fml accepts digits and backspace only.
+    ''' RB1fml and the running back and receiver boxes listed with it accept digits and backspace only.
     ''' </summary>
-    Private Sub RB1fml_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RB1fml.KeyPress
+    Private Sub RB1fml_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RB1fml.KeyPress, RB2fml.KeyPress, RB2rec.KeyPress, RB2ryds.KeyPress, RB3fml.KeyPress,
+            RB3rec.KeyPress, RB3ryds.KeyPress, RB4fml.KeyPress, RB4rec.KeyPress, RB4ryds.KeyPress,
+            RB5fml.KeyPress, RB5rec.KeyPress, RB5ryds.KeyPress, WR1car.KeyPress, WR1caryds.KeyPress,
+            WR1fml.KeyPress, WR1rec.KeyPress, WR1yds.KeyPress, WR2car.KeyPress, WR2caryds.KeyPress,
+            WR2fml.KeyPress, WR2rec.KeyPress, WR2yds.KeyPress, WR3car.KeyPress, WR3caryds.KeyPress,
+            WR3fml.KeyPress, WR3rec.KeyPress, WR3yds.KeyPress, WR4car.KeyPress, WR4caryds.KeyPress,
+            WR4fml.KeyPress, WR4rec.KeyPress, WR4yds.KeyPress, WR5car.KeyPress, WR5caryds.KeyPress,
+            WR5fml.KeyPress, WR5rec.KeyPress, WR5yds.KeyPress, WR6car.KeyPress, WR6caryds.KeyPress,
+            WR6fml.KeyPress, WR6rec.KeyPress, WR6yds.KeyPress, WR7car.KeyPress, WR7caryds.KeyPress,
+            WR7fml.KeyPress, WR7rec.KeyPress, WR7yds.KeyPress, WR8car.KeyPress, WR8caryds.KeyPress,
+            WR8fml.KeyPress, WR8rec.KeyPress, WR8yds.KeyPress
         If Asc(e.KeyChar) <> 8 Then
             If (Asc(e.KeyChar) < 48) Or (Asc(e.KeyChar) > 57) Then
                 e.KeyChar = ChrW(0)

@@ -2,10 +2,26 @@ Partial Public Class TeamCreator
     Inherits Form
 
     ''' <summary>
-    ''' Digit filter for LB6gp. Every statistic handler below carries its own copy of this rule, so
-    ''' a change to which keys are accepted must be made in each copy.
+    ''' Digit filter for LB6gp and the defensive statistic boxes listed with it. The handlers below
+    ''' carry their own copies of this rule, so a change to which keys are accepted must be made in
+    ''' each copy.
     ''' </summary>
-    Private Sub LB6gp_KeyPress(sender As Object, e As KeyPressEventArgs) Handles LB6gp.KeyPress
+    Private Sub LB6gp_KeyPress(sender As Object, e As KeyPressEventArgs) Handles LB6gp.KeyPress, DB1gp.KeyPress, DB1int.KeyPress, DB1sk.KeyPress, DB1tfl.KeyPress,
+            DB2gp.KeyPress, DB2int.KeyPress, DB2sk.KeyPress, DB2tfl.KeyPress, DB3gp.KeyPress,
+            DB3int.KeyPress, DB3sk.KeyPress, DB3tfl.KeyPress, DB4gp.KeyPress, DB4int.KeyPress,
+            DB4sk.KeyPress, DB4tfl.KeyPress, DB5gp.KeyPress, DB5int.KeyPress, DB5sk.KeyPress,
+            DB5tfl.KeyPress, DB5tkl.KeyPress, DB6gp.KeyPress, DB6int.KeyPress, DB6sk.KeyPress,
+            DB6tfl.KeyPress, DB6tkl.KeyPress, DL1int.KeyPress, DL1sk.KeyPress, DL1tfl.KeyPress,
+            DL1tkl.KeyPress, DL2TKL.KeyPress, DL2int.KeyPress, DL2sk.KeyPress, DL2tfl.KeyPress,
+            DL3int.KeyPress, DL3sk.KeyPress, DL3tfl.KeyPress, DL3tkl.KeyPress, DL4int.KeyPress,
+            DL4sk.KeyPress, DL4tfl.KeyPress, DL4tkl.KeyPress, DL5int.KeyPress, DL5sk.KeyPress,
+            DL5tfl.KeyPress, DL5tkl.KeyPress, DL6int.KeyPress, DL6sk.KeyPress, DL6tfl.KeyPress,
+            DL6tkl.KeyPress, LB1gp.KeyPress, LB1int.KeyPress, LB1sk.KeyPress, LB1tfl.KeyPress,
+            LB2gp.KeyPress, LB2int.KeyPress, LB2sk.KeyPress, LB2tfl.KeyPress, LB3gp.KeyPress,
+            LB3int.KeyPress, LB3sk.KeyPress, LB3tfl.KeyPress, LB4gp.KeyPress, LB4int.KeyPress,
+            LB4sk.KeyPress, LB4tfl.KeyPress, LB4tkl.KeyPress, LB5gp.KeyPress, LB5int.KeyPress,
+            LB5sk.KeyPress, LB5tfl.KeyPress, LB5tkl.KeyPress, LB6int.KeyPress, LB6sk.KeyPress,
+            LB6tfl.KeyPress, LB6tkl.KeyPress
         ' Code 8 is backspace. It is let through so a typed digit can be removed, which also means
         ' the box can be emptied down to no text at all.
         If Not Asc(e.KeyChar) = 8 Then
@@ -102,9 +118,19 @@ Partial Public Class TeamCreator
     End Sub
     ''' <summary>
     ''' The DB1 to DB6 boxes ending in kr, kryds, pr and pryds each get their own copy of the digit
-    ''' filter, four per number.
+    ''' filter, four per number. DB1kr's copy also serves the running back and receiver return boxes.
     ''' </summary>
-    Private Sub DB1kr_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DB1kr.KeyPress
+    Private Sub DB1kr_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DB1kr.KeyPress, RB1kr.KeyPress, RB1kryds.KeyPress, RB1pr.KeyPress, RB1pryds.KeyPress,
+            RB2kr.KeyPress, RB2kryds.KeyPress, RB2pr.KeyPress, RB2pryds.KeyPress, RB3kr.KeyPress,
+            RB3kryds.KeyPress, RB3pr.KeyPress, RB3pryds.KeyPress, RB4kr.KeyPress, RB4kryds.KeyPress,
+            RB4pr.KeyPress, RB4pryds.KeyPress, RB5kr.KeyPress, RB5kryds.KeyPress, RB5pr.KeyPress,
+            RB5pryds.KeyPress, WR1kr.KeyPress, WR1kryds.KeyPress, WR1pr.KeyPress, WR1pryds.KeyPress,
+            WR2kr.KeyPress, WR2kryds.KeyPress, WR2pr.KeyPress, WR2pryds.KeyPress, WR3kr.KeyPress,
+            WR3kryds.KeyPress, WR3pr.KeyPress, WR3pryds.KeyPress, WR4kr.KeyPress, WR4kryds.KeyPress,
+            WR4pr.KeyPress, WR4pryds.KeyPress, WR5kr.KeyPress, WR5kryds.KeyPress, WR5pr.KeyPress,
+            WR5pryds.KeyPress, WR6kr.KeyPress, WR6kryds.KeyPress, WR6pr.KeyPress, WR6pryds.KeyPress,
+            WR7kr.KeyPress, WR7kryds.KeyPress, WR7pr.KeyPress, WR7pryds.KeyPress, WR8kr.KeyPress,
+            WR8kryds.KeyPress, WR8pr.KeyPress, WR8pryds.KeyPress
         If Not Asc(e.KeyChar) = 8 Then
             ' Check to verify entering number.
             If Not (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57) Then

@@ -39,7 +39,7 @@ Partial Public Class TeamCreator
     ''' six DB boxes only. The kick and punt returners are compared with the wider returner pool,
     ''' because a DB can also be a returner.
     ''' </summary>
-    Private Sub DB1name_TextChanged(sender As Object, e As EventArgs)
+    Private Sub DB1name_TextChanged(sender As Object, e As EventArgs) Handles DB1name.TextChanged
         If DBstarter1.Text <> DB1name.Text And DBstarter1.Text <> DB2name.Text And DBstarter1.Text <> DB3name.Text And DBstarter1.Text <> DB4name.Text And DBstarter1.Text <> DB5name.Text And DBstarter1.Text <> DB6name.Text Then DBstarter1.Text = "(none)"
         If DBstarter2.Text <> DB1name.Text And DBstarter2.Text <> DB2name.Text And DBstarter2.Text <> DB3name.Text And DBstarter2.Text <> DB4name.Text And DBstarter2.Text <> DB5name.Text And DBstarter2.Text <> DB6name.Text Then DBstarter2.Text = "(none)"
         If DBstarter3.Text <> DB1name.Text And DBstarter3.Text <> DB2name.Text And DBstarter3.Text <> DB3name.Text And DBstarter3.Text <> DB4name.Text And DBstarter3.Text <> DB5name.Text And DBstarter3.Text <> DB6name.Text Then DBstarter3.Text = "(none)"

@@ -7,7 +7,7 @@ Partial Public Class TeamCreator
     ''' Starters that still match are left alone, even if their name belongs to a different box than
     ''' before.
     ''' </summary>
-    Private Sub DB2name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DB2name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DB2name.TextChanged
 
         ' A defensive back starter must match one of the six DB boxes. If two boxes share a name,
         ' renaming one still leaves the starter valid through the other. A starter that is already

@@ -5,7 +5,7 @@ Partial Public Class TeamCreator
     ''' Runs on every change to DB3's name, so typing even one character clears any starter that
     ''' held the old name. Retyping the name afterwards does not bring the starter back.
     ''' </summary>
-    Private Sub DB3name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DB3name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DB3name.TextChanged
         ' A defensive-back starter stays only if its label text exactly equals one of the six DB
         ' name boxes. Running backs, receivers and returners never count here.
         If DBstarter1.Text <> DB1name.Text And DBstarter1.Text <> DB2name.Text And DBstarter1.Text <> DB3name.Text And DBstarter1.Text <> DB4name.Text And DBstarter1.Text <> DB5name.Text And DBstarter1.Text <> DB6name.Text Then DBstarter1.Text = "(none)"

@@ -8,7 +8,7 @@ Partial Public Class TeamCreator
     ''' DB, kick return and punt return slot is checked against the current boxes. A renamed
     ''' player's slot is cleared rather than following the new name, so it has to be picked again.
     ''' </summary>
-    Private Sub DB4name_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub DB4name_TextChanged(sender As System.Object, e As System.EventArgs) Handles DB4name.TextChanged
 
         ' A slot survives if its text equals any one DB box. When two boxes hold the same name,
         ' clearing one of them keeps the slot. A blank label also survives while any DB box is
@@ -263,7 +263,7 @@ Partial Public Class TeamCreator
     ''' Linebacker slots are checked against the six LB boxes alone. LB names are in no return pool,
     ''' so only the four LB slots can change here.
     ''' </summary>
-    Private Sub LB1name_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub LB1name_TextChanged(sender As System.Object, e As System.EventArgs) Handles LB1name.TextChanged
 
         If LBstarter1.Text <> LB1name.Text And
             LBstarter1.Text <> LB2name.Text And
@@ -307,7 +307,7 @@ Partial Public Class TeamCreator
     ''' Same linebacker checks as the LB1name handler: any of the four LB slots whose name is no
     ''' longer in an LB box becomes "(none)" before ratings are recalculated.
     ''' </summary>
-    Private Sub LB2name_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub LB2name_TextChanged(sender As System.Object, e As System.EventArgs) Handles LB2name.TextChanged
 
         If LBstarter1.Text <> LB1name.Text And
             LBstarter1.Text <> LB2name.Text And

@@ -5,7 +5,7 @@ Partial Public Class TeamCreator
     ''' Keeps the four linebacker starter slots consistent with the six linebacker name boxes, then
     ''' refreshes ratings. Defensive line names are never consulted here.
     ''' </summary>
-    Private Sub LB3name_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub LB3name_TextChanged(sender As System.Object, e As System.EventArgs) Handles LB3name.TextChanged
         ' A slot survives if it equals any one of the six names. "And" evaluates all six
         ' comparisons, and the test is exact text equality under the file's Option Compare
         ' setting, with no trimming. An empty starter label matches any empty name box, so it is

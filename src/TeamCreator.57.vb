@@ -31,7 +31,7 @@ Partial Public Class TeamCreator
         CalcRatings()
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         ' On .NET Framework, Process.Start with a URL goes through the shell and opens the default
         ' browser.
         System.Diagnostics.Process.Start("https://www.weatherbase.com")

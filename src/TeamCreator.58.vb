@@ -10,7 +10,7 @@ Partial Public Class TeamCreator
     ''' at least 516 comma-separated values (indexes 0 to 515). A shorter file throws
     ''' IndexOutOfRangeException partway through, leaving the form half filled.
     ''' </summary>
-    Private Sub framework_Click(sender As Object, e As EventArgs)
+    Private Sub framework_Click(sender As Object, e As EventArgs) Handles framework.Click
         Dim bulktexthold As String = ""
         OpenFileDialog1.Title = "Please Select a Team"
         OpenFileDialog1.FileName = ""
