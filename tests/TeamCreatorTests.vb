@@ -1,0 +1,106 @@
+Imports System.Reflection
+
+<Collection("forms")>
+Public Class TeamCreatorTests
+
+    ' Answers the save dialog that Button1 opens: types the path into its file name box and
+    ' presses its Save button.
+    Private Shared Sub AnswerSaveDialog(path As String)
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If TypeOf f Is TeamCreator Then Continue For
+                                   Dim all = Descendants(f).ToList()
+                                   Dim name = all.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList)
+                                   Dim save = all.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Save")
+                                   If name Is Nothing Or save Is Nothing Then Continue For
+                                   t.Stop()
+                                   name.Text = path
+                                   save.PerformClick()
+                                   Exit For
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    Private Shared Iterator Function Descendants(c As Control) As IEnumerable(Of Control)
+        For Each child As Control In c.Controls
+            Yield child
+            For Each d In Descendants(child)
+                Yield d
+            Next
+        Next
+    End Function
+
+    Private Shared Sub Press(box As TextBox, key As Char, ByRef handled As Boolean)
+        Dim e As New KeyPressEventArgs(key)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {e})
+        handled = e.Handled
+    End Sub
+
+    <Fact>
+    Public Sub SavedTeamReadsBackByIndex()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "tc_test.pelnorix")
+        If IO.File.Exists(path) Then IO.File.Delete(path)
+        Dim f As New TeamCreator()
+        f.Show()
+        Assert.Equal(6, f.TabControl1.TabCount)
+        Assert.True(f.K2name.Top > f.K1name.Top And f.TabPage6.Controls.Contains(f.Button8))
+        f.SeasonLength.SelectedItem = "16"
+        f.Level.SelectedIndex = 1
+        f.Teamname.Text = "Test Town"
+        f.Teamabb.Text = "TT"
+        f.namebackR.Text = "12"
+        f.Homebackr.Text = "200"
+        f.QB1name.Text = "Quinn Back"
+        f.QB1att.Text = "100"
+        f.QB1comp.Text = "65"
+        f.RB1name.Text = "Ron Runner"
+        f.K1name.Text = "Kai Kicker"
+        f.K1shatt.Text = "10"
+        f.K1shmade.Text = "9"
+        f.DL1name.Text = "Dan Line"
+        f.OL1name.Text = "Ollie Guard"
+        f.OL1run.SelectedIndex = 0
+        f.citynameload.Text = "Springfield"
+        f.Stadiumnameload.Text = "Big Field"
+        f.Attendance.Text = "50000"
+        AnswerSaveDialog(path)
+        f.Button1.PerformClick()
+        f.Close()
+
+        Dim raw = String.Concat(IO.File.ReadAllLines(path)).Split(","c)
+        Assert.Equal("Test Town", raw(0))
+        Assert.Equal("12", raw(1))
+        Assert.Equal("200", raw(13))
+        Assert.Equal("TT", raw(27))
+        Assert.Equal("Quinn Back", raw(28))
+        Assert.Equal("90", raw(29))            ' 65% completions rates 90
+        Assert.Equal("Ron Runner", raw(60))
+        Assert.Equal("", raw(71))              ' empty RB2 row keeps its place
+        Assert.Equal("Kai Kicker", raw(223))
+        Assert.Equal("85", raw(225))           ' 9 of 10 short field goals
+        Assert.Equal("Dan Line", raw(364))
+        Assert.Equal("Springfield", raw(434))
+        Assert.Equal("Big Field", raw(435))
+        Assert.Equal("50000", raw(436))
+        Assert.Equal("Ollie Guard", raw(469))
+        Assert.Equal("1", raw(470))            ' run "Positive"
+        Assert.Equal("1", raw(514))
+        Assert.Equal("16", raw(515))
+    End Sub
+
+    <Fact>
+    Public Sub NumberBoxRefusesALetter()
+        Dim f As New TeamCreator()
+        Dim handled As Boolean
+        Press(f.DB1gp, "a"c, handled)
+        Assert.True(handled)
+        Press(f.K2shatt, "x"c, handled)
+        Assert.True(handled)
+        Press(f.DB1gp, "7"c, handled)
+        Assert.False(handled)
+        f.Dispose()
+    End Sub
+
+End Class
