@@ -381,7 +381,7 @@ Partial Public Class Draftclassmaker
     ''' Opens the edit panel only when exactly one row is selected, and hides it otherwise. The grid
     ''' handlers below follow the same pattern.
     ''' </summary>
-    Private Sub QBclass_CellClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub QBclass_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles QBclass.CellClick
         If QBclass.SelectedRows.Count = 1 Then
             ' The panel is shown before the fields are filled. Each field's change handler
             ' therefore fires and writes the loaded value back into the same cell.
@@ -539,7 +539,7 @@ Partial Public Class Draftclassmaker
             LBeditPanel.Visible = 0
         End If
     End Sub
-    Private Sub DLclass_CellClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DLclass_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DLclass.CellClick
         If DLclass.SelectedRows.Count = 1 Then
             DLeditPanel.Visible = 1
             Dim index As Integer = DLclass.CurrentRow.Index
@@ -555,7 +555,7 @@ Partial Public Class Draftclassmaker
             DLeditPanel.Visible = 0
         End If
     End Sub
-    Private Sub QBnamefield_TextChanged(sender As Object, e As EventArgs)
+    Private Sub QBnamefield_TextChanged(sender As Object, e As EventArgs) Handles QBnamefield.TextChanged
         ' Writes the name into the row being edited, but only while the panel is visible. The
         ' panel is hidden after each class is generated.
         If Not QBclass.CurrentRow.Index = -1 And QBeditPanel.Visible Then
@@ -626,7 +626,7 @@ Partial Public Class Draftclassmaker
         Else
         End If
     End Sub
-    Private Sub DLnamefield_TextChanged(sender As Object, e As EventArgs)
+    Private Sub DLnamefield_TextChanged(sender As Object, e As EventArgs) Handles DLnameField.TextChanged
         If Not DLclass.CurrentRow.Index = -1 And DLeditPanel.Visible Then
             Dim index As Integer = DLclass.CurrentRow.Index
 
@@ -638,7 +638,7 @@ Partial Public Class Draftclassmaker
     ''' Character code 44 is a comma. Blocking it keeps a name from adding a separator when the
     ''' lists are saved.
     ''' </summary>
-    Private Sub QBnamefield_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub QBnamefield_KeyPress(sender As Object, e As KeyPressEventArgs) Handles QBnamefield.KeyPress
         If Asc(e.KeyChar) = 44 Then
             e.KeyChar = ""
             ' Handled stops the key from reaching the text box.
@@ -687,7 +687,7 @@ Partial Public Class Draftclassmaker
             e.Handled = True
         End If
     End Sub
-    Private Sub DLnamefield_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub DLnamefield_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DLnameField.KeyPress
         If Asc(e.KeyChar) = 44 Then
             e.KeyChar = ""
             e.Handled = True
@@ -696,13 +696,13 @@ Partial Public Class Draftclassmaker
     ''' <summary>
     ''' The class name follows the same no-comma rule as player names.
     ''' </summary>
-    Private Sub DraftClassName_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub DraftClassName_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DraftClassName.KeyPress
         If Asc(e.KeyChar) = 44 Then
             e.KeyChar = ""
             e.Handled = True
         End If
     End Sub
-    Private Sub QBchangePass_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub QBchangePass_SelectedIndexChanged(sender As Object, e As EventArgs) Handles QBchangePass.SelectedIndexChanged
         ' Only a visible panel writes back, so loading the combo from a hidden state leaves the
         ' grid alone.
         If Not QBclass.CurrentRow.Index = -1 And QBeditPanel.Visible Then

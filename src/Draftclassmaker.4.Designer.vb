@@ -1,0 +1,748 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class Draftclassmaker
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.DraftClassName = New TextBox()
+        Me.QBclass = New DataGridView()
+        Me.QB_count = New ComboBox()
+        Me.QBeditPanel = New Panel()
+        Me.QBnamefield = New TextBox()
+        Me.QBchangePass = New ComboBox()
+        Me.QBchangeAUD = New ComboBox()
+        Me.QBchangeRun = New ComboBox()
+        Me.QBchangeMobile = New ComboBox()
+        Me.RBclass = New DataGridView()
+        Me.DataGridViewTextBoxColumn1 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn2 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn3 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn4 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn5 = New DataGridViewTextBoxColumn()
+        Me.PR = New DataGridViewTextBoxColumn()
+        Me.RB_count = New ComboBox()
+        Me.RBeditPanel = New Panel()
+        Me.RBnameField = New TextBox()
+        Me.RBPallReroll = New Button()
+        Me.RBPnameReroll = New Button()
+        Me.RBPratingReroll = New Button()
+        Me.RBchangeRun = New ComboBox()
+        Me.RBchangeREC = New ComboBox()
+        Me.RBchangeStyle = New ComboBox()
+        Me.RBchangeKR = New ComboBox()
+        Me.RBchangePR = New ComboBox()
+        Me.WRclass = New DataGridView()
+        Me.DataGridViewTextBoxColumn6 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn7 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn8 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn9 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn10 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn11 = New DataGridViewTextBoxColumn()
+        Me.WR_count = New ComboBox()
+        Me.WRallReroll = New Button()
+        Me.WRnameReroll = New Button()
+        Me.WRratingReroll = New Button()
+        Me.WReditPanel = New Panel()
+        Me.WRnameField = New TextBox()
+        Me.WRPallReroll = New Button()
+        Me.WRPnameReroll = New Button()
+        Me.WRPratingReroll = New Button()
+        Me.WRchangeRec = New ComboBox()
+        Me.WRchangeRun = New ComboBox()
+        Me.WRchangeStyle = New ComboBox()
+        Me.WRchangeKR = New ComboBox()
+        Me.WRchangePR = New ComboBox()
+        Me.OLclass = New DataGridView()
+        Me.DataGridViewTextBoxColumn12 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn13 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn14 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn15 = New DataGridViewTextBoxColumn()
+        Me.OL_count = New ComboBox()
+        Me.OLallReroll = New Button()
+        Me.OLnameReroll = New Button()
+        Me.OLratingReroll = New Button()
+        Me.OLeditPanel = New Panel()
+        Me.OLnameField = New TextBox()
+        Me.OLPallReroll = New Button()
+        Me.OLPnameReroll = New Button()
+        Me.OLPratingReroll = New Button()
+        Me.OLchangeRun = New ComboBox()
+        Me.OLchangePass = New ComboBox()
+        Me.KRPRclass = New DataGridView()
+        Me.DataGridViewTextBoxColumn16 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn17 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn18 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn19 = New DataGridViewTextBoxColumn()
+        Me.KRPR_count = New ComboBox()
+        Me.KRPRallReroll = New Button()
+        Me.KRPRnameReroll = New Button()
+        Me.KRPRratingReroll = New Button()
+        Me.KRPReditPanel = New Panel()
+        Me.KRPRnameField = New TextBox()
+        Me.KRPRPallReroll = New Button()
+        Me.KRPRPnameReroll = New Button()
+        Me.KRPRPratingReroll = New Button()
+        Me.KRPRchangeKR = New ComboBox()
+        Me.KRPRchangePR = New ComboBox()
+        Me.KPclass = New DataGridView()
+        Me.DataGridViewTextBoxColumn20 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn21 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn22 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn23 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn24 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn25 = New DataGridViewTextBoxColumn()
+        Me.TB = New DataGridViewTextBoxColumn()
+        Me.KP_count = New ComboBox()
+        Me.KPallReroll = New Button()
+        Me.KPnameReroll = New Button()
+        Me.KPratingReroll = New Button()
+        Me.KPeditPanel = New Panel()
+        Me.KPnameField = New TextBox()
+        Me.KPPallReroll = New Button()
+        Me.KPPnameReroll = New Button()
+        Me.KPPratingReroll = New Button()
+        Me.KPchangePunt = New ComboBox()
+        Me.KPchangeShort = New ComboBox()
+        Me.KPchangeMid = New ComboBox()
+        Me.KPchangeLong = New ComboBox()
+        Me.KPchangeMax = New ComboBox()
+        Me.KPchangeTB = New ComboBox()
+        Me.DLclass = New DataGridView()
+        Me.DL_count = New ComboBox()
+        Me.DLallReroll = New Button()
+        Me.DLnameReroll = New Button()
+        Me.DLratingReroll = New Button()
+        Me.DLeditPanel = New Panel()
+        Me.DLnameField = New TextBox()
+        Me.DLPallReroll = New Button()
+        Me.DLPnameReroll = New Button()
+        Me.DLPratingReroll = New Button()
+        Me.DLchangePass = New ComboBox()
+        Me.DLchangeRun = New ComboBox()
+        Me.DLchangeBlitz = New ComboBox()
+        Me.LBclass = New DataGridView()
+        Me.DataGridViewTextBoxColumn32 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn33 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn34 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn35 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn36 = New DataGridViewTextBoxColumn()
+        Me.LB_count = New ComboBox()
+        Me.LBallReroll = New Button()
+        Me.LBnameReroll = New Button()
+        Me.LBratingReroll = New Button()
+        Me.LBeditPanel = New Panel()
+        Me.LBnameField = New TextBox()
+        Me.LBPallReroll = New Button()
+        Me.LBPnameReroll = New Button()
+        Me.LBPratingReroll = New Button()
+        Me.LBchangePass = New ComboBox()
+        Me.LBchangeRun = New ComboBox()
+        Me.LBchangeBlitz = New ComboBox()
+        Me.DBclass = New DataGridView()
+        Me.DataGridViewTextBoxColumn26 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn27 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn28 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn29 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn30 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn31 = New DataGridViewTextBoxColumn()
+        Me.DB_count = New ComboBox()
+        Me.DBallReroll = New Button()
+        Me.DBnameReroll = New Button()
+        Me.DBratingReroll = New Button()
+        Me.DBeditPanel = New Panel()
+        Me.DBnameField = New TextBox()
+        Me.DBPallReroll = New Button()
+        Me.DBPnameReroll = New Button()
+        Me.DBPratingReroll = New Button()
+        Me.DBchangePass = New ComboBox()
+        Me.DBchangeRun = New ComboBox()
+        Me.DBchangeBlitz = New ComboBox()
+        Me.DBchangeKR = New ComboBox()
+        Me.DBchangePR = New ComboBox()
+        CType(Me.QBclass, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RBclass, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.WRclass, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.OLclass, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.KRPRclass, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.KPclass, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DLclass, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LBclass, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DBclass, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        Me.DraftClassName.Location = New Point(10, 8)
+        Me.DraftClassName.Name = "DraftClassName"
+        Me.DraftClassName.Size = New Size(250, 20)
+        Me.QBclass.AllowUserToAddRows = False
+        Me.QBclass.Location = New Point(10, 35)
+        Me.QBclass.MultiSelect = False
+        Me.QBclass.Name = "QBclass"
+        Me.QBclass.ReadOnly = True
+        Me.QBclass.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.QBclass.Size = New Size(430, 180)
+        Me.QBclass.Columns.Add("Name", "Name")
+        Me.QBclass.Columns.Add("Pass", "Pass")
+        Me.QBclass.Columns.Add("AUD", "AUD")
+        Me.QBclass.Columns.Add("Run", "Run")
+        Me.QBclass.Columns.Add("Mobile", "Mobile")
+        Me.QB_count.Items.AddRange(New Object() {"5", "10", "15", "20", "25", "30"})
+        Me.QB_count.Location = New Point(10, 220)
+        Me.QB_count.Name = "QB_count"
+        Me.QB_count.Size = New Size(60, 21)
+        Me.QBnamefield.Location = New Point(3, 3)
+        Me.QBnamefield.Name = "QBnamefield"
+        Me.QBnamefield.Size = New Size(180, 20)
+        Me.QBnamefield.Tag = "0"
+        Me.QBchangePass.Items.AddRange(New Object() {"100", "97", "94", "91", "88", "85", "82", "79", "76", "73", "70"})
+        Me.QBchangePass.Location = New Point(3, 30)
+        Me.QBchangePass.Name = "QBchangePass"
+        Me.QBchangePass.Tag = "1"
+        Me.QBchangeAUD.Items.AddRange(New Object() {"A", "B", "C"})
+        Me.QBchangeAUD.Location = New Point(128, 30)
+        Me.QBchangeAUD.Name = "QBchangeAUD"
+        Me.QBchangeAUD.Tag = "2"
+        Me.QBchangeRun.Items.AddRange(New Object() {"100", "95", "90", "86", "82", "78", "74", "70"})
+        Me.QBchangeRun.Location = New Point(253, 30)
+        Me.QBchangeRun.Name = "QBchangeRun"
+        Me.QBchangeRun.Tag = "3"
+        Me.QBchangeMobile.Items.AddRange(New Object() {"1", "0"})
+        Me.QBchangeMobile.Location = New Point(3, 55)
+        Me.QBchangeMobile.Name = "QBchangeMobile"
+        Me.QBchangeMobile.Tag = "4"
+        Me.QBeditPanel.Controls.AddRange(New Control() {Me.QBnamefield, Me.QBchangePass, Me.QBchangeAUD, Me.QBchangeRun, Me.QBchangeMobile})
+        Me.QBeditPanel.Location = New Point(10, 247)
+        Me.QBeditPanel.Name = "QBeditPanel"
+        Me.QBeditPanel.Size = New Size(430, 80)
+        Me.QBeditPanel.Visible = False
+        Me.RBclass.AllowUserToAddRows = False
+        Me.RBclass.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.PR})
+        Me.RBclass.Location = New Point(450, 35)
+        Me.RBclass.MultiSelect = False
+        Me.RBclass.Name = "RBclass"
+        Me.RBclass.ReadOnly = True
+        Me.RBclass.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.RBclass.Size = New Size(430, 180)
+        Me.DataGridViewTextBoxColumn1.HeaderText = "Name"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "Run"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "Rec"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "Style"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "KR"
+        Me.PR.HeaderText = "PR"
+        Me.RB_count.Items.AddRange(New Object() {"5", "10", "15", "20", "25", "30"})
+        Me.RB_count.Location = New Point(450, 220)
+        Me.RB_count.Name = "RB_count"
+        Me.RB_count.Size = New Size(60, 21)
+        Me.RBnameField.Location = New Point(3, 3)
+        Me.RBnameField.Name = "RBnameField"
+        Me.RBnameField.Size = New Size(180, 20)
+        Me.RBnameField.Tag = "0"
+        Me.RBPallReroll.Location = New Point(190, 2)
+        Me.RBPallReroll.Name = "RBPallReroll"
+        Me.RBPallReroll.Text = "Reroll"
+        Me.RBPnameReroll.Location = New Point(270, 2)
+        Me.RBPnameReroll.Name = "RBPnameReroll"
+        Me.RBPnameReroll.Text = "Name"
+        Me.RBPratingReroll.Location = New Point(350, 2)
+        Me.RBPratingReroll.Name = "RBPratingReroll"
+        Me.RBPratingReroll.Text = "Ratings"
+        Me.RBchangeRun.Items.AddRange(New Object() {"100", "97", "94", "91", "88", "85", "82", "79", "76", "73", "70"})
+        Me.RBchangeRun.Location = New Point(3, 30)
+        Me.RBchangeRun.Name = "RBchangeRun"
+        Me.RBchangeRun.Tag = "1"
+        Me.RBchangeREC.Items.AddRange(New Object() {"100", "95", "90", "85", "80", "75", "70"})
+        Me.RBchangeREC.Location = New Point(128, 30)
+        Me.RBchangeREC.Name = "RBchangeREC"
+        Me.RBchangeREC.Tag = "2"
+        Me.RBchangeStyle.Items.AddRange(New Object() {"Balanced", "Agile", "Power", "Speed"})
+        Me.RBchangeStyle.Location = New Point(253, 30)
+        Me.RBchangeStyle.Name = "RBchangeStyle"
+        Me.RBchangeStyle.Tag = "3"
+        Me.RBchangeKR.Items.AddRange(New Object() {"100", "90", "85", "80", "70"})
+        Me.RBchangeKR.Location = New Point(3, 55)
+        Me.RBchangeKR.Name = "RBchangeKR"
+        Me.RBchangeKR.Tag = "4"
+        Me.RBchangePR.Items.AddRange(New Object() {"100", "90", "85", "80", "70"})
+        Me.RBchangePR.Location = New Point(128, 55)
+        Me.RBchangePR.Name = "RBchangePR"
+        Me.RBchangePR.Tag = "5"
+        Me.RBeditPanel.Controls.AddRange(New Control() {Me.RBnameField, Me.RBPallReroll, Me.RBPnameReroll, Me.RBPratingReroll, Me.RBchangeRun, Me.RBchangeREC, Me.RBchangeStyle, Me.RBchangeKR, Me.RBchangePR})
+        Me.RBeditPanel.Location = New Point(450, 247)
+        Me.RBeditPanel.Name = "RBeditPanel"
+        Me.RBeditPanel.Size = New Size(430, 80)
+        Me.RBeditPanel.Visible = False
+        Me.WRclass.AllowUserToAddRows = False
+        Me.WRclass.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11})
+        Me.WRclass.Location = New Point(890, 35)
+        Me.WRclass.MultiSelect = False
+        Me.WRclass.Name = "WRclass"
+        Me.WRclass.ReadOnly = True
+        Me.WRclass.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.WRclass.Size = New Size(430, 180)
+        Me.DataGridViewTextBoxColumn6.HeaderText = "Name"
+        Me.DataGridViewTextBoxColumn7.HeaderText = "Rec"
+        Me.DataGridViewTextBoxColumn8.HeaderText = "Run"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "Style"
+        Me.DataGridViewTextBoxColumn10.HeaderText = "KR"
+        Me.DataGridViewTextBoxColumn11.HeaderText = "PR"
+        Me.WR_count.Items.AddRange(New Object() {"5", "10", "15", "20", "25", "30"})
+        Me.WR_count.Location = New Point(890, 220)
+        Me.WR_count.Name = "WR_count"
+        Me.WR_count.Size = New Size(60, 21)
+        Me.WRallReroll.Location = New Point(960, 219)
+        Me.WRallReroll.Name = "WRallReroll"
+        Me.WRallReroll.Text = "New class"
+        Me.WRnameReroll.Location = New Point(1040, 219)
+        Me.WRnameReroll.Name = "WRnameReroll"
+        Me.WRnameReroll.Text = "Names"
+        Me.WRratingReroll.Location = New Point(1120, 219)
+        Me.WRratingReroll.Name = "WRratingReroll"
+        Me.WRratingReroll.Text = "Ratings"
+        Me.WRnameField.Location = New Point(3, 3)
+        Me.WRnameField.Name = "WRnameField"
+        Me.WRnameField.Size = New Size(180, 20)
+        Me.WRnameField.Tag = "0"
+        Me.WRPallReroll.Location = New Point(190, 2)
+        Me.WRPallReroll.Name = "WRPallReroll"
+        Me.WRPallReroll.Text = "Reroll"
+        Me.WRPnameReroll.Location = New Point(270, 2)
+        Me.WRPnameReroll.Name = "WRPnameReroll"
+        Me.WRPnameReroll.Text = "Name"
+        Me.WRPratingReroll.Location = New Point(350, 2)
+        Me.WRPratingReroll.Name = "WRPratingReroll"
+        Me.WRPratingReroll.Text = "Ratings"
+        Me.WRchangeRec.Items.AddRange(New Object() {"100", "95", "90", "85", "80", "75", "70"})
+        Me.WRchangeRec.Location = New Point(3, 30)
+        Me.WRchangeRec.Name = "WRchangeRec"
+        Me.WRchangeRec.Tag = "1"
+        Me.WRchangeRun.Items.AddRange(New Object() {"100", "95", "90", "86", "82", "78", "74", "70"})
+        Me.WRchangeRun.Location = New Point(128, 30)
+        Me.WRchangeRun.Name = "WRchangeRun"
+        Me.WRchangeRun.Tag = "2"
+        Me.WRchangeStyle.Items.AddRange(New Object() {"Average", "Agile", "Possession", "Speed", "Vertical"})
+        Me.WRchangeStyle.Location = New Point(253, 30)
+        Me.WRchangeStyle.Name = "WRchangeStyle"
+        Me.WRchangeStyle.Tag = "3"
+        Me.WRchangeKR.Items.AddRange(New Object() {"100", "90", "85", "80", "70"})
+        Me.WRchangeKR.Location = New Point(3, 55)
+        Me.WRchangeKR.Name = "WRchangeKR"
+        Me.WRchangeKR.Tag = "4"
+        Me.WRchangePR.Items.AddRange(New Object() {"100", "90", "85", "80", "70"})
+        Me.WRchangePR.Location = New Point(128, 55)
+        Me.WRchangePR.Name = "WRchangePR"
+        Me.WRchangePR.Tag = "5"
+        Me.WReditPanel.Controls.AddRange(New Control() {Me.WRnameField, Me.WRPallReroll, Me.WRPnameReroll, Me.WRPratingReroll, Me.WRchangeRec, Me.WRchangeRun, Me.WRchangeStyle, Me.WRchangeKR, Me.WRchangePR})
+        Me.WReditPanel.Location = New Point(890, 247)
+        Me.WReditPanel.Name = "WReditPanel"
+        Me.WReditPanel.Size = New Size(430, 80)
+        Me.WReditPanel.Visible = False
+        Me.OLclass.AllowUserToAddRows = False
+        Me.OLclass.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15})
+        Me.OLclass.Location = New Point(10, 345)
+        Me.OLclass.MultiSelect = False
+        Me.OLclass.Name = "OLclass"
+        Me.OLclass.ReadOnly = True
+        Me.OLclass.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.OLclass.Size = New Size(430, 180)
+        Me.DataGridViewTextBoxColumn12.HeaderText = "Name"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "Run"
+        Me.DataGridViewTextBoxColumn14.HeaderText = "Pass"
+        Me.DataGridViewTextBoxColumn15.HeaderText = "Total"
+        Me.OL_count.Items.AddRange(New Object() {"5", "10", "15", "20", "25", "30"})
+        Me.OL_count.Location = New Point(10, 530)
+        Me.OL_count.Name = "OL_count"
+        Me.OL_count.Size = New Size(60, 21)
+        Me.OLallReroll.Location = New Point(80, 529)
+        Me.OLallReroll.Name = "OLallReroll"
+        Me.OLallReroll.Text = "New class"
+        Me.OLnameReroll.Location = New Point(160, 529)
+        Me.OLnameReroll.Name = "OLnameReroll"
+        Me.OLnameReroll.Text = "Names"
+        Me.OLratingReroll.Location = New Point(240, 529)
+        Me.OLratingReroll.Name = "OLratingReroll"
+        Me.OLratingReroll.Text = "Ratings"
+        Me.OLnameField.Location = New Point(3, 3)
+        Me.OLnameField.Name = "OLnameField"
+        Me.OLnameField.Size = New Size(180, 20)
+        Me.OLnameField.Tag = "0"
+        Me.OLPallReroll.Location = New Point(190, 2)
+        Me.OLPallReroll.Name = "OLPallReroll"
+        Me.OLPallReroll.Text = "Reroll"
+        Me.OLPnameReroll.Location = New Point(270, 2)
+        Me.OLPnameReroll.Name = "OLPnameReroll"
+        Me.OLPnameReroll.Text = "Name"
+        Me.OLPratingReroll.Location = New Point(350, 2)
+        Me.OLPratingReroll.Name = "OLPratingReroll"
+        Me.OLPratingReroll.Text = "Ratings"
+        Me.OLchangeRun.Items.AddRange(New Object() {"100", "97", "94", "91", "88", "85", "82", "79", "76", "73", "70"})
+        Me.OLchangeRun.Location = New Point(3, 30)
+        Me.OLchangeRun.Name = "OLchangeRun"
+        Me.OLchangeRun.Tag = "1"
+        Me.OLchangePass.Items.AddRange(New Object() {"100", "97", "94", "91", "88", "85", "82", "79", "76", "73", "70"})
+        Me.OLchangePass.Location = New Point(128, 30)
+        Me.OLchangePass.Name = "OLchangePass"
+        Me.OLchangePass.Tag = "2"
+        Me.OLeditPanel.Controls.AddRange(New Control() {Me.OLnameField, Me.OLPallReroll, Me.OLPnameReroll, Me.OLPratingReroll, Me.OLchangeRun, Me.OLchangePass})
+        Me.OLeditPanel.Location = New Point(10, 557)
+        Me.OLeditPanel.Name = "OLeditPanel"
+        Me.OLeditPanel.Size = New Size(430, 80)
+        Me.OLeditPanel.Visible = False
+        Me.KRPRclass.AllowUserToAddRows = False
+        Me.KRPRclass.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19})
+        Me.KRPRclass.Location = New Point(450, 345)
+        Me.KRPRclass.MultiSelect = False
+        Me.KRPRclass.Name = "KRPRclass"
+        Me.KRPRclass.ReadOnly = True
+        Me.KRPRclass.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.KRPRclass.Size = New Size(430, 180)
+        Me.DataGridViewTextBoxColumn16.HeaderText = "Name"
+        Me.DataGridViewTextBoxColumn17.HeaderText = "KR"
+        Me.DataGridViewTextBoxColumn18.HeaderText = "PR"
+        Me.DataGridViewTextBoxColumn19.HeaderText = "Total"
+        Me.KRPR_count.Items.AddRange(New Object() {"5", "10", "15", "20", "25", "30"})
+        Me.KRPR_count.Location = New Point(450, 530)
+        Me.KRPR_count.Name = "KRPR_count"
+        Me.KRPR_count.Size = New Size(60, 21)
+        Me.KRPRallReroll.Location = New Point(520, 529)
+        Me.KRPRallReroll.Name = "KRPRallReroll"
+        Me.KRPRallReroll.Text = "New class"
+        Me.KRPRnameReroll.Location = New Point(600, 529)
+        Me.KRPRnameReroll.Name = "KRPRnameReroll"
+        Me.KRPRnameReroll.Text = "Names"
+        Me.KRPRratingReroll.Location = New Point(680, 529)
+        Me.KRPRratingReroll.Name = "KRPRratingReroll"
+        Me.KRPRratingReroll.Text = "Ratings"
+        Me.KRPRnameField.Location = New Point(3, 3)
+        Me.KRPRnameField.Name = "KRPRnameField"
+        Me.KRPRnameField.Size = New Size(180, 20)
+        Me.KRPRnameField.Tag = "0"
+        Me.KRPRPallReroll.Location = New Point(190, 2)
+        Me.KRPRPallReroll.Name = "KRPRPallReroll"
+        Me.KRPRPallReroll.Text = "Reroll"
+        Me.KRPRPnameReroll.Location = New Point(270, 2)
+        Me.KRPRPnameReroll.Name = "KRPRPnameReroll"
+        Me.KRPRPnameReroll.Text = "Name"
+        Me.KRPRPratingReroll.Location = New Point(350, 2)
+        Me.KRPRPratingReroll.Name = "KRPRPratingReroll"
+        Me.KRPRPratingReroll.Text = "Ratings"
+        Me.KRPRchangeKR.Items.AddRange(New Object() {"100", "90", "85", "80", "70"})
+        Me.KRPRchangeKR.Location = New Point(3, 30)
+        Me.KRPRchangeKR.Name = "KRPRchangeKR"
+        Me.KRPRchangeKR.Tag = "1"
+        Me.KRPRchangePR.Items.AddRange(New Object() {"100", "90", "85", "80", "70"})
+        Me.KRPRchangePR.Location = New Point(128, 30)
+        Me.KRPRchangePR.Name = "KRPRchangePR"
+        Me.KRPRchangePR.Tag = "2"
+        Me.KRPReditPanel.Controls.AddRange(New Control() {Me.KRPRnameField, Me.KRPRPallReroll, Me.KRPRPnameReroll, Me.KRPRPratingReroll, Me.KRPRchangeKR, Me.KRPRchangePR})
+        Me.KRPReditPanel.Location = New Point(450, 557)
+        Me.KRPReditPanel.Name = "KRPReditPanel"
+        Me.KRPReditPanel.Size = New Size(430, 80)
+        Me.KRPReditPanel.Visible = False
+        Me.KPclass.AllowUserToAddRows = False
+        Me.KPclass.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.TB})
+        Me.KPclass.Location = New Point(890, 345)
+        Me.KPclass.MultiSelect = False
+        Me.KPclass.Name = "KPclass"
+        Me.KPclass.ReadOnly = True
+        Me.KPclass.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.KPclass.Size = New Size(430, 180)
+        Me.DataGridViewTextBoxColumn20.HeaderText = "Name"
+        Me.DataGridViewTextBoxColumn21.HeaderText = "Punt"
+        Me.DataGridViewTextBoxColumn22.HeaderText = "Short"
+        Me.DataGridViewTextBoxColumn23.HeaderText = "Mid"
+        Me.DataGridViewTextBoxColumn24.HeaderText = "Long"
+        Me.DataGridViewTextBoxColumn25.HeaderText = "Max"
+        Me.TB.HeaderText = "TB"
+        Me.KP_count.Items.AddRange(New Object() {"5", "10", "15", "20", "25", "30"})
+        Me.KP_count.Location = New Point(890, 530)
+        Me.KP_count.Name = "KP_count"
+        Me.KP_count.Size = New Size(60, 21)
+        Me.KPallReroll.Location = New Point(960, 529)
+        Me.KPallReroll.Name = "KPallReroll"
+        Me.KPallReroll.Text = "New class"
+        Me.KPnameReroll.Location = New Point(1040, 529)
+        Me.KPnameReroll.Name = "KPnameReroll"
+        Me.KPnameReroll.Text = "Names"
+        Me.KPratingReroll.Location = New Point(1120, 529)
+        Me.KPratingReroll.Name = "KPratingReroll"
+        Me.KPratingReroll.Text = "Ratings"
+        Me.KPnameField.Location = New Point(3, 3)
+        Me.KPnameField.Name = "KPnameField"
+        Me.KPnameField.Size = New Size(180, 20)
+        Me.KPnameField.Tag = "0"
+        Me.KPPallReroll.Location = New Point(190, 2)
+        Me.KPPallReroll.Name = "KPPallReroll"
+        Me.KPPallReroll.Text = "Reroll"
+        Me.KPPnameReroll.Location = New Point(270, 2)
+        Me.KPPnameReroll.Name = "KPPnameReroll"
+        Me.KPPnameReroll.Text = "Name"
+        Me.KPPratingReroll.Location = New Point(350, 2)
+        Me.KPPratingReroll.Name = "KPPratingReroll"
+        Me.KPPratingReroll.Text = "Ratings"
+        Me.KPchangePunt.Items.AddRange(New Object() {"100", "90", "85", "80", "70"})
+        Me.KPchangePunt.Location = New Point(3, 30)
+        Me.KPchangePunt.Name = "KPchangePunt"
+        Me.KPchangePunt.Tag = "1"
+        Me.KPchangeShort.Items.AddRange(New Object() {"95", "90", "85", "80"})
+        Me.KPchangeShort.Location = New Point(128, 30)
+        Me.KPchangeShort.Name = "KPchangeShort"
+        Me.KPchangeShort.Tag = "2"
+        Me.KPchangeMid.Items.AddRange(New Object() {"80", "75", "70", "65"})
+        Me.KPchangeMid.Location = New Point(253, 30)
+        Me.KPchangeMid.Name = "KPchangeMid"
+        Me.KPchangeMid.Tag = "3"
+        Me.KPchangeLong.Items.AddRange(New Object() {"60", "55", "50", "40"})
+        Me.KPchangeLong.Location = New Point(3, 55)
+        Me.KPchangeLong.Name = "KPchangeLong"
+        Me.KPchangeLong.Tag = "4"
+        Me.KPchangeMax.Items.AddRange(New Object() {"58", "55", "53", "50"})
+        Me.KPchangeMax.Location = New Point(128, 55)
+        Me.KPchangeMax.Name = "KPchangeMax"
+        Me.KPchangeMax.Tag = "5"
+        Me.KPchangeTB.Items.AddRange(New Object() {"40", "30", "20", "10"})
+        Me.KPchangeTB.Location = New Point(253, 55)
+        Me.KPchangeTB.Name = "KPchangeTB"
+        Me.KPchangeTB.Tag = "6"
+        Me.KPeditPanel.Controls.AddRange(New Control() {Me.KPnameField, Me.KPPallReroll, Me.KPPnameReroll, Me.KPPratingReroll, Me.KPchangePunt, Me.KPchangeShort, Me.KPchangeMid, Me.KPchangeLong, Me.KPchangeMax, Me.KPchangeTB})
+        Me.KPeditPanel.Location = New Point(890, 557)
+        Me.KPeditPanel.Name = "KPeditPanel"
+        Me.KPeditPanel.Size = New Size(430, 80)
+        Me.KPeditPanel.Visible = False
+        Me.DLclass.AllowUserToAddRows = False
+        Me.DLclass.Location = New Point(10, 655)
+        Me.DLclass.MultiSelect = False
+        Me.DLclass.Name = "DLclass"
+        Me.DLclass.ReadOnly = True
+        Me.DLclass.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.DLclass.Size = New Size(430, 180)
+        Me.DLclass.Columns.Add("Name", "Name")
+        Me.DLclass.Columns.Add("Pass", "Pass")
+        Me.DLclass.Columns.Add("Run", "Run")
+        Me.DLclass.Columns.Add("Blitz", "Blitz")
+        Me.DLclass.Columns.Add("Total", "Total")
+        Me.DL_count.Items.AddRange(New Object() {"5", "10", "15", "20", "25", "30"})
+        Me.DL_count.Location = New Point(10, 840)
+        Me.DL_count.Name = "DL_count"
+        Me.DL_count.Size = New Size(60, 21)
+        Me.DLallReroll.Location = New Point(80, 839)
+        Me.DLallReroll.Name = "DLallReroll"
+        Me.DLallReroll.Text = "New class"
+        Me.DLnameReroll.Location = New Point(160, 839)
+        Me.DLnameReroll.Name = "DLnameReroll"
+        Me.DLnameReroll.Text = "Names"
+        Me.DLratingReroll.Location = New Point(240, 839)
+        Me.DLratingReroll.Name = "DLratingReroll"
+        Me.DLratingReroll.Text = "Ratings"
+        Me.DLnameField.Location = New Point(3, 3)
+        Me.DLnameField.Name = "DLnameField"
+        Me.DLnameField.Size = New Size(180, 20)
+        Me.DLnameField.Tag = "0"
+        Me.DLPallReroll.Location = New Point(190, 2)
+        Me.DLPallReroll.Name = "DLPallReroll"
+        Me.DLPallReroll.Text = "Reroll"
+        Me.DLPnameReroll.Location = New Point(270, 2)
+        Me.DLPnameReroll.Name = "DLPnameReroll"
+        Me.DLPnameReroll.Text = "Name"
+        Me.DLPratingReroll.Location = New Point(350, 2)
+        Me.DLPratingReroll.Name = "DLPratingReroll"
+        Me.DLPratingReroll.Text = "Ratings"
+        Me.DLchangePass.Items.AddRange(New Object() {"100", "97", "94", "91", "88", "85", "82", "79", "76", "73", "70"})
+        Me.DLchangePass.Location = New Point(3, 30)
+        Me.DLchangePass.Name = "DLchangePass"
+        Me.DLchangePass.Tag = "1"
+        Me.DLchangeRun.Items.AddRange(New Object() {"100", "95", "90", "86", "82", "78", "74", "70"})
+        Me.DLchangeRun.Location = New Point(128, 30)
+        Me.DLchangeRun.Name = "DLchangeRun"
+        Me.DLchangeRun.Tag = "2"
+        Me.DLchangeBlitz.Items.AddRange(New Object() {"100", "95", "90", "84", "82", "80", "78", "74", "70"})
+        Me.DLchangeBlitz.Location = New Point(253, 30)
+        Me.DLchangeBlitz.Name = "DLchangeBlitz"
+        Me.DLchangeBlitz.Tag = "3"
+        Me.DLeditPanel.Controls.AddRange(New Control() {Me.DLnameField, Me.DLPallReroll, Me.DLPnameReroll, Me.DLPratingReroll, Me.DLchangePass, Me.DLchangeRun, Me.DLchangeBlitz})
+        Me.DLeditPanel.Location = New Point(10, 867)
+        Me.DLeditPanel.Name = "DLeditPanel"
+        Me.DLeditPanel.Size = New Size(430, 80)
+        Me.DLeditPanel.Visible = False
+        Me.LBclass.AllowUserToAddRows = False
+        Me.LBclass.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn32, Me.DataGridViewTextBoxColumn33, Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35, Me.DataGridViewTextBoxColumn36})
+        Me.LBclass.Location = New Point(450, 655)
+        Me.LBclass.MultiSelect = False
+        Me.LBclass.Name = "LBclass"
+        Me.LBclass.ReadOnly = True
+        Me.LBclass.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.LBclass.Size = New Size(430, 180)
+        Me.DataGridViewTextBoxColumn32.HeaderText = "Name"
+        Me.DataGridViewTextBoxColumn33.HeaderText = "Pass"
+        Me.DataGridViewTextBoxColumn34.HeaderText = "Run"
+        Me.DataGridViewTextBoxColumn35.HeaderText = "Blitz"
+        Me.DataGridViewTextBoxColumn36.HeaderText = "Total"
+        Me.LB_count.Items.AddRange(New Object() {"5", "10", "15", "20", "25", "30"})
+        Me.LB_count.Location = New Point(450, 840)
+        Me.LB_count.Name = "LB_count"
+        Me.LB_count.Size = New Size(60, 21)
+        Me.LBallReroll.Location = New Point(520, 839)
+        Me.LBallReroll.Name = "LBallReroll"
+        Me.LBallReroll.Text = "New class"
+        Me.LBnameReroll.Location = New Point(600, 839)
+        Me.LBnameReroll.Name = "LBnameReroll"
+        Me.LBnameReroll.Text = "Names"
+        Me.LBratingReroll.Location = New Point(680, 839)
+        Me.LBratingReroll.Name = "LBratingReroll"
+        Me.LBratingReroll.Text = "Ratings"
+        Me.LBnameField.Location = New Point(3, 3)
+        Me.LBnameField.Name = "LBnameField"
+        Me.LBnameField.Size = New Size(180, 20)
+        Me.LBnameField.Tag = "0"
+        Me.LBPallReroll.Location = New Point(190, 2)
+        Me.LBPallReroll.Name = "LBPallReroll"
+        Me.LBPallReroll.Text = "Reroll"
+        Me.LBPnameReroll.Location = New Point(270, 2)
+        Me.LBPnameReroll.Name = "LBPnameReroll"
+        Me.LBPnameReroll.Text = "Name"
+        Me.LBPratingReroll.Location = New Point(350, 2)
+        Me.LBPratingReroll.Name = "LBPratingReroll"
+        Me.LBPratingReroll.Text = "Ratings"
+        Me.LBchangePass.Items.AddRange(New Object() {"100", "97", "94", "91", "88", "85", "82", "79", "76", "73", "70"})
+        Me.LBchangePass.Location = New Point(3, 30)
+        Me.LBchangePass.Name = "LBchangePass"
+        Me.LBchangePass.Tag = "1"
+        Me.LBchangeRun.Items.AddRange(New Object() {"100", "95", "90", "86", "82", "78", "74", "70"})
+        Me.LBchangeRun.Location = New Point(128, 30)
+        Me.LBchangeRun.Name = "LBchangeRun"
+        Me.LBchangeRun.Tag = "2"
+        Me.LBchangeBlitz.Items.AddRange(New Object() {"100", "95", "90", "84", "82", "80", "78", "74", "70"})
+        Me.LBchangeBlitz.Location = New Point(253, 30)
+        Me.LBchangeBlitz.Name = "LBchangeBlitz"
+        Me.LBchangeBlitz.Tag = "3"
+        Me.LBeditPanel.Controls.AddRange(New Control() {Me.LBnameField, Me.LBPallReroll, Me.LBPnameReroll, Me.LBPratingReroll, Me.LBchangePass, Me.LBchangeRun, Me.LBchangeBlitz})
+        Me.LBeditPanel.Location = New Point(450, 867)
+        Me.LBeditPanel.Name = "LBeditPanel"
+        Me.LBeditPanel.Size = New Size(430, 80)
+        Me.LBeditPanel.Visible = False
+        Me.DBclass.AllowUserToAddRows = False
+        Me.DBclass.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn31})
+        Me.DBclass.Location = New Point(890, 655)
+        Me.DBclass.MultiSelect = False
+        Me.DBclass.Name = "DBclass"
+        Me.DBclass.ReadOnly = True
+        Me.DBclass.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.DBclass.Size = New Size(430, 180)
+        Me.DataGridViewTextBoxColumn26.HeaderText = "Name"
+        Me.DataGridViewTextBoxColumn27.HeaderText = "Pass"
+        Me.DataGridViewTextBoxColumn28.HeaderText = "Run"
+        Me.DataGridViewTextBoxColumn29.HeaderText = "Blitz"
+        Me.DataGridViewTextBoxColumn30.HeaderText = "KR"
+        Me.DataGridViewTextBoxColumn31.HeaderText = "PR"
+        Me.DB_count.Items.AddRange(New Object() {"5", "10", "15", "20", "25", "30"})
+        Me.DB_count.Location = New Point(890, 840)
+        Me.DB_count.Name = "DB_count"
+        Me.DB_count.Size = New Size(60, 21)
+        Me.DBallReroll.Location = New Point(960, 839)
+        Me.DBallReroll.Name = "DBallReroll"
+        Me.DBallReroll.Text = "New class"
+        Me.DBnameReroll.Location = New Point(1040, 839)
+        Me.DBnameReroll.Name = "DBnameReroll"
+        Me.DBnameReroll.Text = "Names"
+        Me.DBratingReroll.Location = New Point(1120, 839)
+        Me.DBratingReroll.Name = "DBratingReroll"
+        Me.DBratingReroll.Text = "Ratings"
+        Me.DBnameField.Location = New Point(3, 3)
+        Me.DBnameField.Name = "DBnameField"
+        Me.DBnameField.Size = New Size(180, 20)
+        Me.DBnameField.Tag = "0"
+        Me.DBPallReroll.Location = New Point(190, 2)
+        Me.DBPallReroll.Name = "DBPallReroll"
+        Me.DBPallReroll.Text = "Reroll"
+        Me.DBPnameReroll.Location = New Point(270, 2)
+        Me.DBPnameReroll.Name = "DBPnameReroll"
+        Me.DBPnameReroll.Text = "Name"
+        Me.DBPratingReroll.Location = New Point(350, 2)
+        Me.DBPratingReroll.Name = "DBPratingReroll"
+        Me.DBPratingReroll.Text = "Ratings"
+        Me.DBchangePass.Items.AddRange(New Object() {"100", "97", "94", "91", "88", "85", "82", "79", "76", "73", "70"})
+        Me.DBchangePass.Location = New Point(3, 30)
+        Me.DBchangePass.Name = "DBchangePass"
+        Me.DBchangePass.Tag = "1"
+        Me.DBchangeRun.Items.AddRange(New Object() {"100", "95", "90", "86", "82", "78", "74", "70"})
+        Me.DBchangeRun.Location = New Point(128, 30)
+        Me.DBchangeRun.Name = "DBchangeRun"
+        Me.DBchangeRun.Tag = "2"
+        Me.DBchangeBlitz.Items.AddRange(New Object() {"100", "95", "90", "84", "82", "80", "78", "74", "70"})
+        Me.DBchangeBlitz.Location = New Point(253, 30)
+        Me.DBchangeBlitz.Name = "DBchangeBlitz"
+        Me.DBchangeBlitz.Tag = "3"
+        Me.DBchangeKR.Items.AddRange(New Object() {"100", "90", "85", "80", "70"})
+        Me.DBchangeKR.Location = New Point(3, 55)
+        Me.DBchangeKR.Name = "DBchangeKR"
+        Me.DBchangeKR.Tag = "4"
+        Me.DBchangePR.Items.AddRange(New Object() {"100", "90", "85", "80", "70"})
+        Me.DBchangePR.Location = New Point(128, 55)
+        Me.DBchangePR.Name = "DBchangePR"
+        Me.DBchangePR.Tag = "5"
+        Me.DBeditPanel.Controls.AddRange(New Control() {Me.DBnameField, Me.DBPallReroll, Me.DBPnameReroll, Me.DBPratingReroll, Me.DBchangePass, Me.DBchangeRun, Me.DBchangeBlitz, Me.DBchangeKR, Me.DBchangePR})
+        Me.DBeditPanel.Location = New Point(890, 867)
+        Me.DBeditPanel.Name = "DBeditPanel"
+        Me.DBeditPanel.Size = New Size(430, 80)
+        Me.DBeditPanel.Visible = False
+        '
+        'Draftclassmaker
+        '
+        Me.AutoScroll = True
+        Me.ClientSize = New System.Drawing.Size(1330, 960)
+        Me.Controls.AddRange(New Control() {Me.DraftClassName, Me.QBclass, Me.QB_count, Me.QBeditPanel, Me.RBclass, Me.RB_count, Me.RBeditPanel, Me.WRclass, Me.WR_count, Me.WRallReroll, Me.WRnameReroll, Me.WRratingReroll, Me.WReditPanel, Me.OLclass, Me.OL_count, Me.OLallReroll, Me.OLnameReroll, Me.OLratingReroll, Me.OLeditPanel, Me.KRPRclass, Me.KRPR_count, Me.KRPRallReroll, Me.KRPRnameReroll, Me.KRPRratingReroll, Me.KRPReditPanel, Me.KPclass, Me.KP_count, Me.KPallReroll, Me.KPnameReroll, Me.KPratingReroll, Me.KPeditPanel, Me.DLclass, Me.DL_count, Me.DLallReroll, Me.DLnameReroll, Me.DLratingReroll, Me.DLeditPanel, Me.LBclass, Me.LB_count, Me.LBallReroll, Me.LBnameReroll, Me.LBratingReroll, Me.LBeditPanel, Me.DBclass, Me.DB_count, Me.DBallReroll, Me.DBnameReroll, Me.DBratingReroll, Me.DBeditPanel})
+        Me.Name = "Draftclassmaker"
+        Me.Text = "Draft Class Creator"
+        CType(Me.QBclass, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RBclass, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.WRclass, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.OLclass, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.KRPRclass, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.KPclass, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DLclass, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LBclass, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DBclass, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents DraftClassName As TextBox
+    Friend WithEvents QBclass As DataGridView
+    Friend WithEvents QB_count As ComboBox
+    Friend WithEvents QBeditPanel As Panel
+    Friend WithEvents QBnamefield As TextBox
+    Friend WithEvents QBchangePass As ComboBox
+    Friend WithEvents QBchangeAUD As ComboBox
+    Friend WithEvents QBchangeRun As ComboBox
+    Friend WithEvents QBchangeMobile As ComboBox
+    Friend WithEvents RB_count As ComboBox
+    Friend WithEvents RBeditPanel As Panel
+    Friend WithEvents RBchangePR As ComboBox
+    Friend WithEvents WR_count As ComboBox
+    Friend WithEvents OL_count As ComboBox
+    Friend WithEvents KRPR_count As ComboBox
+    Friend WithEvents KP_count As ComboBox
+    Friend WithEvents DL_count As ComboBox
+    Friend WithEvents DLnameField As TextBox
+    Friend WithEvents DLchangePass As ComboBox
+    Friend WithEvents DLchangeRun As ComboBox
+    Friend WithEvents DLchangeBlitz As ComboBox
+    Friend WithEvents LB_count As ComboBox
+    Friend WithEvents DB_count As ComboBox
+End Class
