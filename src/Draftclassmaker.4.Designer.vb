@@ -191,6 +191,7 @@ Partial Class Draftclassmaker
         Me.DraftClassName.Name = "DraftClassName"
         Me.DraftClassName.Size = New Size(250, 20)
         Me.QBclass.AllowUserToAddRows = False
+        Me.QBclass.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.QBclass.Location = New Point(10, 35)
         Me.QBclass.MultiSelect = False
         Me.QBclass.Name = "QBclass"
@@ -232,6 +233,7 @@ Partial Class Draftclassmaker
         Me.QBeditPanel.Size = New Size(430, 80)
         Me.QBeditPanel.Visible = False
         Me.RBclass.AllowUserToAddRows = False
+        Me.RBclass.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.RBclass.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.PR})
         Me.RBclass.Location = New Point(450, 35)
         Me.RBclass.MultiSelect = False
@@ -288,6 +290,7 @@ Partial Class Draftclassmaker
         Me.RBeditPanel.Size = New Size(430, 80)
         Me.RBeditPanel.Visible = False
         Me.WRclass.AllowUserToAddRows = False
+        Me.WRclass.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.WRclass.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11})
         Me.WRclass.Location = New Point(890, 35)
         Me.WRclass.MultiSelect = False
@@ -353,6 +356,7 @@ Partial Class Draftclassmaker
         Me.WReditPanel.Size = New Size(430, 80)
         Me.WReditPanel.Visible = False
         Me.OLclass.AllowUserToAddRows = False
+        Me.OLclass.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.OLclass.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15})
         Me.OLclass.Location = New Point(10, 345)
         Me.OLclass.MultiSelect = False
@@ -404,6 +408,7 @@ Partial Class Draftclassmaker
         Me.OLeditPanel.Size = New Size(430, 80)
         Me.OLeditPanel.Visible = False
         Me.KRPRclass.AllowUserToAddRows = False
+        Me.KRPRclass.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.KRPRclass.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19})
         Me.KRPRclass.Location = New Point(450, 345)
         Me.KRPRclass.MultiSelect = False
@@ -455,6 +460,7 @@ Partial Class Draftclassmaker
         Me.KRPReditPanel.Size = New Size(430, 80)
         Me.KRPReditPanel.Visible = False
         Me.KPclass.AllowUserToAddRows = False
+        Me.KPclass.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.KPclass.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.TB})
         Me.KPclass.Location = New Point(890, 345)
         Me.KPclass.MultiSelect = False
@@ -525,6 +531,7 @@ Partial Class Draftclassmaker
         Me.KPeditPanel.Size = New Size(430, 80)
         Me.KPeditPanel.Visible = False
         Me.DLclass.AllowUserToAddRows = False
+        Me.DLclass.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.DLclass.Location = New Point(10, 655)
         Me.DLclass.MultiSelect = False
         Me.DLclass.Name = "DLclass"
@@ -580,6 +587,7 @@ Partial Class Draftclassmaker
         Me.DLeditPanel.Size = New Size(430, 80)
         Me.DLeditPanel.Visible = False
         Me.LBclass.AllowUserToAddRows = False
+        Me.LBclass.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.LBclass.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn32, Me.DataGridViewTextBoxColumn33, Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35, Me.DataGridViewTextBoxColumn36})
         Me.LBclass.Location = New Point(450, 655)
         Me.LBclass.MultiSelect = False
@@ -636,6 +644,7 @@ Partial Class Draftclassmaker
         Me.LBeditPanel.Size = New Size(430, 80)
         Me.LBeditPanel.Visible = False
         Me.DBclass.AllowUserToAddRows = False
+        Me.DBclass.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.DBclass.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn31})
         Me.DBclass.Location = New Point(890, 655)
         Me.DBclass.MultiSelect = False

@@ -148,13 +148,14 @@ Partial Public Class Draftclassmaker
     End Sub
 
     ''' <summary>
-    ''' The name lists are filled as TeamEditor's load fills them, unless a screen opened earlier did.
+    ''' The name lists are filled as TeamEditor's load fills them (split on CR LF, the resources' line
+    ''' ends), unless a screen opened earlier did.
     ''' </summary>
     Private Sub Draftclassmaker_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If firstname Is Nothing Then
-            firstname = My.Resources.malefirstnames.Split({Environment.NewLine}, StringSplitOptions.None)
+            firstname = My.Resources.malefirstnames.Split({vbCrLf}, StringSplitOptions.None)
             jcrew = firstname.Length
-            lastname = My.Resources.Lastnames.Split({Environment.NewLine}, StringSplitOptions.None)
+            lastname = My.Resources.Lastnames.Split({vbCrLf}, StringSplitOptions.None)
             LN = lastname.Length
         End If
     End Sub
