@@ -5,7 +5,7 @@ Partial Public Class TeamDeveloper
     ''' Fills every control from hraw by fixed slot numbers, with nothing found by name. Moving a
     ''' field in the stored data means changing every later slot number here.
     ''' </summary>
-    Private Sub Form5_Load(sender As Object, e As EventArgs)
+    Private Sub Form5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' hraw(1) to hraw(3) are red, green and blue for the title background, and hraw(4) to
         ' hraw(6) are the same for its text. Each must convert with CInt and lie in 0–255, or the
         ' load stops at that line.

@@ -1,0 +1,101 @@
+Imports System.Reflection
+
+' Drives the Mono message boxes and file dialogs that a handler opens: a timer answers Yes/OK,
+' and fills a file dialog's name box with the given path before pressing Open/Save.
+Public Module DialogDriver
+    Public Sub Drive(act As Action, Optional path As String = Nothing)
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.GetType().Namespace = "WindowsApplication1" Then Continue For
+                                   Dim all = AllControls(f)
+                                   If path IsNot Nothing Then
+                                       For Each c In all.OfType(Of ComboBox)().Where(Function(x) x.GetType() Is GetType(ComboBox) AndAlso x.DropDownStyle = ComboBoxStyle.DropDown)
+                                           c.Text = path
+                                       Next
+                                   End If
+                                   Dim b = all.OfType(Of Button)().FirstOrDefault(Function(x) {"Yes", "OK", "Open", "Save"}.Contains(x.Text.Replace("&", "")))
+                                   If b IsNot Nothing Then f.BeginInvoke(New Action(AddressOf b.PerformClick))
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            act()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+    End Sub
+
+    Private Function AllControls(c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each x As Control In c.Controls
+            l.Add(x)
+            l.AddRange(AllControls(x))
+        Next
+        Return l
+    End Function
+End Module
+
+<Collection("forms")>
+Public Class TeamDeveloperTests
+    ' A team file of 528 fields with one kick returner (slots 203-207) and a 16-game season.
+    Private Function TeamFile() As String
+        Dim f(527) As String
+        For i = 0 To 527 : f(i) = "" : Next
+        f(0) = "Testers" : f(1) = "10" : f(2) = "20" : f(3) = "30" : f(4) = "40" : f(5) = "50" : f(6) = "60"
+        f(203) = "Joe Returner" : f(204) = "70" : f(205) = "80" : f(207) = "2"
+        f(465) = "Test Team" : f(515) = "16"
+        Dim p = Path.Combine(Path.GetTempPath(), "devtest.pelnorix")
+        File.WriteAllText(p, String.Join(",", f))
+        ' As MainMenu.Button5_Click: lines joined, then split on commas.
+        Module1.hraw = String.Join("", File.ReadAllLines(p)).Split(","c)
+        Return p
+    End Function
+
+    <Fact>
+    Public Sub OpensTeamFileIntoFields()
+        TeamFile()
+        Using f As New TeamDeveloper()
+            f.Show()
+            Assert.Equal("Test Team", f.teamtitle.Text)
+            Assert.Equal("Joe Returner", f.KR1name.Text)
+            Assert.Equal("70", f.KR1KRrating.Text)
+            Assert.Equal("16", f.SeasonLength.SelectedItem)
+            Assert.Same(f.KR1name.Parent, f.K4pyds.Parent)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DevelopRaisesReturnerAndSaveWritesIt()
+        Dim p = TeamFile()
+        Using f As New TeamDeveloper()
+            f.Show()
+            ' 90 yards on 3 returns is 30.0, over 25.5, so a 70 returner rises to 80.
+            f.KR1kr.Text = "3"
+            f.KR1kryds.Text = "90"
+            Drive(Sub() f.developbutton.PerformClick())
+            Assert.Equal("80", f.KR1KRrating.Text)
+            Assert.Equal("3", f.KR1exp.Text)
+            Assert.False(f.developbutton.Enabled)
+            Drive(Sub() f.savebutton.PerformClick(), p)
+        End Using
+        Dim saved = String.Join("", File.ReadAllLines(p)).Split(","c)
+        Assert.Equal("Joe Returner", saved(203))
+        Assert.Equal("80", saved(204))
+        Assert.Equal("3", saved(207))
+    End Sub
+
+    <Fact>
+    Public Sub NumberBoxRefusesLetter()
+        TeamFile()
+        Using f As New TeamDeveloper()
+            Dim press = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Dim letter As New KeyPressEventArgs("a"c), digit As New KeyPressEventArgs("7"c)
+            press.Invoke(f.QB1att, {letter})
+            press.Invoke(f.QB1att, {digit})
+            Assert.True(letter.Handled)
+            Assert.False(digit.Handled)
+        End Using
+    End Sub
+End Class
