@@ -1,15 +1,71 @@
 Partial Public Class StadiumEditor
     Inherits System.Windows.Forms.Form
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    ''' <summary>
+    ''' Fills the wind list, then the preset list with the first field (the city) of each
+    ''' 28-field stadium in stadiums.txt beside the program, as the Team Editor does.
+    ''' </summary>
+    Private Sub StadiumEditor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        windSpeedBox.Items.Clear()
+        windSpeedBox.Items.AddRange(New Object() {"Calm", "Windy"})
+        presetplacelist.Items.Clear()
+        Dim readBACKTEXT As New System.IO.StreamReader(Application.StartupPath + "\stadiums.txt")
+        Dim backtextTEMP As String = ""
+        Do While readBACKTEXT.Peek <> -1
+            backtextTEMP = backtextTEMP + readBACKTEXT.ReadLine()
+        Loop
+        readBACKTEXT.Close()
+        wraw = backtextTEMP.Split(",")
+        Dim dd As Integer
+        For dd = 0 To UBound(wraw) Step 28
+            presetplacelist.Items.Add(wraw(dd))
+        Next
+        ' The last piece is the empty text after the final comma, not a stadium.
+        presetplacelist.Items.RemoveAt(presetplacelist.Items.Count - 1)
+    End Sub
+
+    ''' <summary>
+    ''' Fills the boxes from the chosen stadium's 28 fields: 0 city, 1 stadium, 2 to 13 January to
+    ''' December temperature (January also carries the roof: 1000 a dome, 2000 plus the
+    ''' temperature a retractable roof), 14 to 25 rainfall, 26 wind, 27 capacity.
+    ''' </summary>
+    Private Sub presetplacelist_SelectedIndexChanged(sender As Object, e As EventArgs) Handles presetplacelist.SelectedIndexChanged
+        If presetplacelist.SelectedIndex > -1 Then
+            Dim i As Integer = presetplacelist.SelectedIndex * 28
+            citynameload.Text = wraw(i)
+            Stadiumnameload.Text = wraw(i + 1)
+            capacityload.Text = wraw(i + 27)
+            Dim weather() As TextBox = {JANTedit, FEBTedit, MARTedit, APRTedit, MAYTedit, JUNTedit, JULTedit, AUGTedit, SEPTedit, OCTTedit, NOVTedit, DECTedit, _
+                                        JANRedit, FEBRedit, MARRedit, APRRedit, MAYRedit, JUNRedit, JULRedit, AUGRedit, SEPRedit, OCTRedit, NOVRedit, DECRedit}
+            Dim m As Integer
+            For m = 0 To 23
+                weather(m).Text = wraw(i + 2 + m)
+            Next
+            Dim sunk As Integer = CInt(wraw(i + 2))
+            isretractable.Checked = sunk > 1000
+            isadome.Checked = sunk = 1000
+            If sunk > 1000 Then
+                JANTedit.Text = sunk - 2000
+            ElseIf sunk = 1000 Then
+                JANTedit.Text = "0"
+            End If
+            If CInt(wraw(i + 26)) = 0 Then
+                windSpeedBox.SelectedIndex = 0
+            Else
+                windSpeedBox.SelectedIndex = 1
+            End If
+        End If
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Process.Start("https://www.weatherbase.com")
     End Sub
 
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.Click
 
     End Sub
 
-    Private Sub LoadFromTeam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadFromTeam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadFromTeam.Click
 
         Dim AddFile As String = ""
         AddFile = MsgBox("You should only do this if you want to add a team's stadium to the " & _

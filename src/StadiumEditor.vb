@@ -6,7 +6,7 @@ Partial Public Class StadiumEditor
     ''' file. Only the city, stadium name, capacity, monthly weather and wind fields change; every
     ''' other field is copied back from the file at the same index.
     ''' </summary>
-    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
 
         Dim result As Integer
         Dim firststop As Boolean = True

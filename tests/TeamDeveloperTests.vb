@@ -39,10 +39,10 @@ End Module
 
 <Collection("forms")>
 Public Class TeamDeveloperTests
-    ' A team file of 528 fields with one kick returner (slots 203-207) and a 16-game season.
+    ' A team file of 527 fields (as the program writes it) with one kick returner (slots 203-207) and a 16-game season.
     Private Function TeamFile() As String
-        Dim f(527) As String
-        For i = 0 To 527 : f(i) = "" : Next
+        Dim f(526) As String
+        For i = 0 To 526 : f(i) = "" : Next
         f(0) = "Testers" : f(1) = "10" : f(2) = "20" : f(3) = "30" : f(4) = "40" : f(5) = "50" : f(6) = "60"
         f(203) = "Joe Returner" : f(204) = "70" : f(205) = "80" : f(207) = "2"
         f(465) = "Test Team" : f(515) = "16"
