@@ -3197,7 +3197,7 @@ Partial Class PlayerTrader
         Me.hplayernotes.DefaultCellStyle = DataGridViewCellStyle55
         Me.hplayernotes.HeaderText = "NOTES"
         Me.hplayernotes.MinimumWidth = 6
-        Me.hplayernotes.Name = "hplayernotes"
+        Me.hplayernotes.Name = "hplayerNotes"
         Me.hplayernotes.ReadOnly = True
         Me.hplayernotes.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.hplayernotes.Width = 185

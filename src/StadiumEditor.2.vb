@@ -173,4 +173,29 @@ Partial Public Class StadiumEditor
 
 
     End Sub
+    ''' <summary>
+    ''' Adds the boxes to stadiums.txt as a new preset, the neutral sites that LoadFromTeam's
+    ''' prompt speaks of, in the field order presetplacelist reads, then reloads the list.
+    ''' </summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Dim jan As String = JANTedit.Text
+        If isadome.Checked Then
+            jan = "1000"
+        ElseIf isretractable.Checked Then
+            jan = CStr(2000 + CInt(JANTedit.Text))
+        End If
+        Dim weather() As TextBox = {FEBTedit, MARTedit, APRTedit, MAYTedit, JUNTedit, JULTedit, AUGTedit, SEPTedit, OCTTedit, NOVTedit, DECTedit, _
+                                    JANRedit, FEBRedit, MARRedit, APRRedit, MAYRedit, JUNRedit, JULRedit, AUGRedit, SEPRedit, OCTRedit, NOVRedit, DECRedit}
+        Dim line As String = citynameload.Text & "," & Stadiumnameload.Text & "," & jan
+        For Each box In weather
+            line = line & "," & box.Text
+        Next
+        System.IO.File.AppendAllText(Application.StartupPath + "\stadiums.txt", line & "," & windSpeedBox.SelectedIndex & "," & capacityload.Text & "," & vbCrLf)
+        StadiumEditor_Load(Nothing, Nothing)
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        My.Forms.MainMenu.Visible = True
+        Me.Dispose()
+    End Sub
 End Class

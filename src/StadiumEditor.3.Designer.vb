@@ -290,11 +290,12 @@ Partial Public Class StadiumEditor
         Me.Button1.Size = New System.Drawing.Size(100, 25)
         Me.Button1.TabIndex = 45
         Me.Button1.Text = "SAVE CHANGES"
+        Me.Button1.Visible = False
         Me.Button2.Location = New System.Drawing.Point(416, 270)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(100, 25)
         Me.Button2.TabIndex = 46
-        Me.Button2.Text = "SAVE AS NEW"
+        Me.Button2.Text = "ADD TO LIST"
         Me.Button3.Location = New System.Drawing.Point(524, 270)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(108, 25)

@@ -45,10 +45,10 @@ Partial Public Class TeamEditor
 
         Dim firstHOLD As String = My.Resources.malefirstnames
         jcrew = 0
-        ' Splits on Environment.NewLine only, so the resource needs CR LF line ends.
+        ' Splits on CR LF, the resource's line ends, whatever the platform's own new line is.
         ' StringSplitOptions.None keeps blank lines, including an empty last entry after a
         ' trailing line break.
-        firstname = firstHOLD.Split({Environment.NewLine}, StringSplitOptions.None)
+        firstname = firstHOLD.Split({vbCrLf}, StringSplitOptions.None)
         ' Leaves jcrew one past the last index, which equals the number of entries: three names
         ' give jcrew = 3.
         For jcrew = 0 To UBound(firstname)
@@ -56,7 +56,7 @@ Partial Public Class TeamEditor
         Next
         Dim lastHOLD As String = My.Resources.Lastnames
         LN = 0
-        lastname = lastHOLD.Split({Environment.NewLine}, StringSplitOptions.None)
+        lastname = lastHOLD.Split({vbCrLf}, StringSplitOptions.None)
         ' Leaves LN at the count of last names in the same way.
         For LN = 0 To UBound(lastname)
 

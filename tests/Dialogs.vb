@@ -1,26 +1,38 @@
 ''' <summary>
-''' Answers the next file dialog that the code under test opens: a timer ticking inside the
-''' dialog's modal loop types the path into its file name box and presses Save or Open.
+''' Runs an action that opens dialogs and answers them from a timer ticking inside their modal
+''' loop: a file dialog gets the path typed into its name box, then Yes, OK, Open or Save is pressed.
 ''' </summary>
-Friend Module Dialogs
-    Friend Sub AnswerFileDialog(path As String)
-        Dim t As New Timer With {.Interval = 200}
+Public Module DialogDriver
+    Public Sub Drive(act As Action, Optional path As String = Nothing)
+        Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   Dim all = AllControls(f).ToList()
-                                   Dim name = all.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                                   Dim ok = all.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Save" Or b.Text = "Open")
-                                   If Not f.Modal Or name Is Nothing Or ok Is Nothing Then Continue For
-                                   t.Stop()
-                                   name.Text = path
-                                   ok.PerformClick()
-                                   Exit Sub
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.GetType().Namespace = "WindowsApplication1" Then Continue For
+                                   Dim all = AllControls(f)
+                                   If path IsNot Nothing Then
+                                       For Each c In all.OfType(Of ComboBox)().Where(Function(x) x.GetType() Is GetType(ComboBox) AndAlso x.DropDownStyle = ComboBoxStyle.DropDown)
+                                           c.Text = path
+                                       Next
+                                   End If
+                                   Dim b = all.OfType(Of Button)().FirstOrDefault(Function(x) {"Yes", "OK", "Open", "Save"}.Contains(x.Text.Replace("&", "")))
+                                   If b IsNot Nothing Then f.BeginInvoke(New Action(AddressOf b.PerformClick))
                                Next
                            End Sub
         t.Start()
+        Try
+            act()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
     End Sub
 
-    Private Function AllControls(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    Private Function AllControls(c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each x As Control In c.Controls
+            l.Add(x)
+            l.AddRange(AllControls(x))
+        Next
+        Return l
     End Function
 End Module

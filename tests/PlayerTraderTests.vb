@@ -1,0 +1,58 @@
+Imports System.Reflection
+
+<Collection("forms")>
+Public Class PlayerTraderTests
+    Private Shared Sub Run(f As Form, name As String, ParamArray args() As Object)
+        f.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
+    End Sub
+
+    ' Loads a team file into one side through its load button and the file dialog.
+    Private Shared Sub Load(f As PlayerTrader, side As String, team As String)
+        Dim p = TestTeams.WriteTeamFile(team, Path.Combine(Path.GetTempPath(), team.Replace(" ", "") + ".pelnorix"))
+        DialogDriver.Drive(Sub() Run(f, side + "_Click", Nothing, EventArgs.Empty), p)
+    End Sub
+
+    <Fact>
+    Public Sub TradeOneQuarterbackEachWayAndSaveBoth()
+        Using f As New PlayerTrader()
+            f.Show()
+            Load(f, "vLoad", "Road Owls")
+            Load(f, "hload", "Home Bears")
+            Dim before = hraw.ToArray()
+            ' double-click the first QB on each side: it joins the other side's queue
+            f.vDatagrid.CurrentCell = f.vDatagrid(0, 0)
+            Run(f, "vDatagrid_CellContentDoubleClick", f.vDatagrid, New DataGridViewCellEventArgs(0, 0))
+            f.hdatagrid.CurrentCell = f.hdatagrid(0, 0)
+            Run(f, "hDatagrid_CellContentDoubleClick", f.hdatagrid, New DataGridViewCellEventArgs(0, 0))
+            Assert.True(f.trade.Enabled)
+            f.trade.PerformClick()
+            Assert.Equal("Road Owls QB1", hraw(28))
+            Assert.Equal("Home Bears QB1", vraw(28))
+            Assert.False(f.trade.Enabled)
+            ' save the home side through the starter panel and read the file back
+            Dim saved = Path.Combine(Path.GetTempPath(), "TradedBears.pelnorix")
+            File.Delete(saved)
+            f.hSave.PerformClick()
+            Assert.True(f.Starterpanel.Visible)
+            DialogDriver.Drive(AddressOf f.Button4.PerformClick, saved)
+            Dim back = String.Concat(File.ReadAllLines(saved)).Split(","c)
+            Assert.Equal("Road Owls QB1", back(28))
+            For i = 0 To 407
+                If i < 28 Or i > 35 Then Assert.Equal(before(i), back(i))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TradeWithNothingQueuedChangesNothing()
+        Using f As New PlayerTrader()
+            f.Show()
+            Load(f, "vLoad", "Road Owls")
+            Load(f, "hload", "Home Bears")
+            Dim v = vraw.ToArray(), h = hraw.ToArray()
+            Run(f, "trade_Click", f.trade, EventArgs.Empty)
+            Assert.Equal(v, vraw)
+            Assert.Equal(h, hraw)
+        End Using
+    End Sub
+End Class
