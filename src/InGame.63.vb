@@ -699,7 +699,7 @@ Partial Class InGame
 
     ''' <summary>
     ''' Readies the next snap: a human offense sees its QB box (VQBpicker/HQBpicker then bring up
-    ''' the defense call), a CPU offense first weighs a timeout or spike.
+    ''' the defense call), a CPU offense first weighs a timeout or spike while the clock runs.
     ''' </summary>
     Sub DisplayQBdeclare()
         downsb.Text = Down
@@ -707,15 +707,19 @@ Partial Class InGame
             If vocontrol = True Then
                 vQBComboBox1.Visible = True
                 VQBpicker()
-            Else
+            ElseIf clockRunning Then
                 Vcpuotimespike()
+            Else
+                VQBpicker()
             End If
         Else
             If hocontrol = True Then
                 hQBCombobox1.Visible = True
                 HQBpicker()
-            Else
+            ElseIf clockRunning Then
                 Hcpuotimespike()
+            Else
+                HQBpicker()
             End If
         End If
     End Sub
@@ -738,9 +742,9 @@ Partial Class InGame
     End Sub
 
     Sub VQBpicker()
-        ' The visitors have the ball: an injured or empty QB choice falls back to the first QB
-        ' listed, then the home defense is called, by the CPU or by keys 1-6.
-        If vQBComboBox1.SelectedIndex < 0 And vQBComboBox1.Items.Count > 0 Then vQBComboBox1.SelectedIndex = 0
+        ' The visitors have the ball: the QB box lists the healthy QBs (an injured choice falls
+        ' back to the starter), then the home defense is called, by the CPU or by keys 1-6.
+        QBlist(vQBComboBox1, vraw, {vQB1injured, vQB2injured, vQB3injured, vQB4injured})
         If hdcontrol = True Then
             Defenseselect.Visible = True
             Timer3.Stop()
@@ -751,7 +755,7 @@ Partial Class InGame
     End Sub
 
     Sub HQBpicker()
-        If hQBCombobox1.SelectedIndex < 0 And hQBCombobox1.Items.Count > 0 Then hQBCombobox1.SelectedIndex = 0
+        QBlist(hQBCombobox1, hraw, {hQB1injured, hQB2injured, hQB3injured, hQB4injured})
         If vdcontrol = True Then
             Defenseselect.Visible = True
             Timer3.Stop()
@@ -759,6 +763,19 @@ Partial Class InGame
             slowtheCPU = True
             Timer3.Start()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Lists the side's healthy QBs (28, 36, 44, 52) and keeps the one chosen, else the starter
+    ''' (entry 410), else the first listed.
+    ''' </summary>
+    Sub QBlist(box As ComboBox, raw() As String, hurt() As Boolean)
+        Dim chosen As Object = If(box.SelectedItem, raw(410))
+        box.Items.Clear()
+        For q As Integer = 0 To 3
+            If Not hurt(q) And Len(raw(28 + 8 * q)) > 1 Then box.Items.Add(raw(28 + 8 * q))
+        Next
+        If box.Items.Contains(chosen) Then box.SelectedItem = chosen Else If box.Items.Count > 0 Then box.SelectedIndex = 0
     End Sub
 
     Private Sub RBComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles hRBComboBox1.SelectedIndexChanged, vRBComboBox1.SelectedIndexChanged
