@@ -737,6 +737,7 @@ Partial Class InGame
         End If
         downsb.Text = Down
         If vposssb.Visible = True Then vQBComboBox1.Visible = vocontrol Else hQBCombobox1.Visible = hocontrol
+        If vposssb.Visible = True Then QBlist(vQBComboBox1, vraw, {vQB1injured, vQB2injured, vQB3injured, vQB4injured}) Else QBlist(hQBCombobox1, hraw, {hQB1injured, hQB2injured, hQB3injured, hQB4injured})
         KBtimeout.Visible = True
         Timer3.Stop()
     End Sub

@@ -23,6 +23,8 @@ Partial Public Class InGame
         Timesb.Refresh()
         If Time = "0:00" And qtr = 2 Then halfover = 1 Else halfover = 0
         If Time = "0:00" And qtr >= 4 And Not (qtr = 5 And OTends) Then gameover = -1 Else gameover = 0
+        ' The defense keys raise game_is_over without starting Timer3, so the timer runs on here.
+        If gameover = -1 Then Timer3.Start()
         ' The period being played takes whatever was scored since the earlier periods.
         Select Case qtr
             Case 1
@@ -77,7 +79,8 @@ Partial Public Class InGame
                 nextPlayQBpicker = True
             End If
         Else
-            nextPlayQBpicker = True
+            ' A human defense with timeouts left gets the prompt that also offers key 7.
+            displayQBdeclareTOoption = True
         End If
         vcpuotimecheck = False
         Timer3.Start()
