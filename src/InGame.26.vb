@@ -1158,6 +1158,8 @@ Partial Public Class InGame
             DefensivePIaction()
         ElseIf displayQBdeclareTOoption = True Then
             displayQBdeclareTOoption = False
+            ' A step that also raised nextPlayQBpicker is answered by this same prompt.
+            nextPlayQBpicker = False
             DisplayQBdeclareTO()
         ElseIf nextPlayQBpicker = True Then
             nextPlayQBpicker = False

@@ -75,7 +75,7 @@ Partial Public Class InGame
     End Sub
 
     Sub FakePuntRunSuccess()
-        fakeLength = Distance + Dice.Next(0, 6)
+        fakeLength = If(Distance = -1, If(vposssb.Visible, 100 - yardline, yardline), Distance) + Dice.Next(0, 6)
         If Dice.Next(1, 6) = 1 Then fakeLength = fakeLength + Dice.Next(10, 50)
         soundrunning()
         pbp.Text = fakePuntRunner & " gets outside... he has the first down!"
@@ -114,7 +114,7 @@ Partial Public Class InGame
     End Sub
 
     Sub FakePuntPassSuccess()
-        fakeLength = Distance + Dice.Next(0, 8)
+        fakeLength = If(Distance = -1, If(vposssb.Visible, 100 - yardline, yardline), Distance) + Dice.Next(0, 8)
         If Dice.Next(1, 5) = 1 Then fakeLength = fakeLength + Dice.Next(10, 45)
         soundcatch()
         pbp.Text = passer & " throws for " & receivername & "... CAUGHT!"
@@ -234,8 +234,9 @@ Partial Public Class InGame
             Kicklog(playtext & " (" & fakeTackleMan & ")", If(vposssb.Visible, vraw(0), hraw(0)))
             Down = Down + 1
             downsb.Text = Down
-            Distance = Distance - fakeLength
-            Distancesb.Text = Distance
+            ' Goal to go (-1) stays goal to go.
+            If Distance <> -1 Then Distance = Distance - fakeLength
+            If Distance <> -1 Then Distancesb.Text = Distance
             Yardlinetoballon()
             Timer3.Interval = speeed * 3
             Clock()
