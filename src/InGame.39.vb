@@ -8,10 +8,10 @@ Partial Public Class InGame
         ' Checked before possession switches, so it still shows the team that missed; that decides
         ' which way the ball moves.
         If vposssb.Visible = True Then
-            yardline -= 7
+            yardline = Math.Max(yardline - 7, 1)
             BalltoHometeam()
         Else
-            yardline += 7
+            yardline = Math.Min(yardline + 7, 99)
             BalltoVisteam()
         End If
 
@@ -25,8 +25,9 @@ Partial Public Class InGame
         timeoutallow = 0
 
         Clock()
+        ' The ball has changed hands: the visitors now holding it means the home side missed.
         If vposssb.Visible = True Then
-            Otcheckvposs()
+            Otcheckhposs()
         Else
             Otcheckvposs()
         End If

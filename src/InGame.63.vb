@@ -639,7 +639,8 @@ Partial Class InGame
             downsb.Text = Down
             If vposssb.Visible = True Then Vis1stand10orG() Else Home1stand10orG()
         Else
-            If onOffense Then Distance = Distance + yds Else Distance = Distance - yds
+            ' Goal to go (-1) stays goal to go.
+            If Distance <> -1 Then Distance = Distance + If(onOffense, yds, -yds)
             If Distancesb.Text <> "G" Then Distancesb.Text = Distance
         End If
         If speeed = 1990 Then Timer3.Interval = speeed * 2.5 Else Timer3.Interval = speeed * 3
