@@ -13,6 +13,11 @@ Public Class InGame1Tests
         vraw(322) = "Vee Backer" : hraw(322) = "Aitch Backer"
         WindowsApplication1.My.MyProject.Forms.TeamSelect.InjuryBOX.Text = "OFF" : WindowsApplication1.My.MyProject.Forms.TeamSelect.PenaltyBOX.Text = "OFF"
         speeed = 500 : vkickoffcontrol = False : hkickoffcontrol = False
+        ' Steps left raised by an earlier game in this run would take the first ticks.
+        For Each f In GetType(InGame).Assembly.GetType("WindowsApplication1.Module1").GetFields(BindingFlags.NonPublic Or BindingFlags.Static).Where(Function(x) x.FieldType Is GetType(Boolean))
+            f.SetValue(Nothing, False)
+        Next
+        qtr = 1 : Time = "15:00" : gameover = 0 : halfover = 0
         Dim g As New InGame()
         g.Show()
         For Each grid In {g.vKRData, g.hKRdata, g.vSpecialist, g.hSpecialist, g.vDefense, g.hDefense}
@@ -46,7 +51,7 @@ Public Class InGame1Tests
         g.Hkickoff()
         hprekickoff1 = False
         GetType(InGame).GetMethod("Onsideskick_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {Nothing, Nothing})
-        Run(g, 3)
+        Run(g, 1)
         Assert.Contains("onside kick", g.Gamesummary.Text)
         Assert.Equal(65 - kickoffdistance, yardline)
         g.Close()

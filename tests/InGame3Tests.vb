@@ -1,25 +1,29 @@
 <Collection("forms")>
 Public Class InGame3Tests
-    ' A game form with both rosters filled with placeholder entries and the visitors on offense
-    ' at their own 40, first and ten.
+    ' A game between two test teams read through TeamSelect, both coached by hand, with the
+    ' visitors on offense at their own 40, first and ten.
     Private Function NewGame() As InGame
-        Module1.vraw = Enumerable.Range(0, 600).Select(Function(i) "V" & i).ToArray()
-        Module1.hraw = Enumerable.Range(0, 600).Select(Function(i) "H" & i).ToArray()
+        Dim ts = WindowsApplication1.My.MyProject.Forms.TeamSelect
+        ts.ReadTeam(TestTeams.WriteTeamFile("Road Owls", Path.Combine(Path.GetTempPath(), "RoadOwls.pelnorix")), False)
+        ts.ReadTeam(TestTeams.WriteTeamFile("Home Bears", Path.Combine(Path.GetTempPath(), "HomeBears.pelnorix")), True)
+        ts.InjuryBOX.Text = "OFF" : ts.PenaltyBOX.Text = "OFF"
+        Module1.vocontrol = True : Module1.vdcontrol = True : Module1.hocontrol = True : Module1.hdcontrol = True
         Dim g As New InGame()
+        g.Show()
         g.vposssb.Visible = True
         g.hposssb.Visible = False
         Module1.yardline = 40
         Module1.Down = 1
         Module1.Distance = 10
-        Module1.speeed = 100
+        Module1.speeed = 10
         Return g
     End Function
 
     <Fact>
     Public Sub InterceptionGivesTheBallToTheDefense()
         Dim g As InGame = NewGame()
-        Module1.passer = "V28"
-        Module1.intid = "H268"
+        Module1.passer = Module1.vraw(28)
+        Module1.intid = Module1.hraw(268)
         Module1.caughtat = 10
         g.InterceptionAction()
         g.INTreturnAction()
