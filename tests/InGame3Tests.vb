@@ -1,7 +1,7 @@
 <Collection("forms")>
 Public Class InGame3Tests
     ' A game between two test teams read through TeamSelect, both coached by hand, with the
-    ' visitors on offense at their own 40, first and ten.
+    ' visitors on offense at their own 40, first and ten, the game under way.
     Private Function NewGame() As InGame
         Dim ts = WindowsApplication1.My.MyProject.Forms.TeamSelect
         ts.ReadTeam(TestTeams.WriteTeamFile("Road Owls", Path.Combine(Path.GetTempPath(), "RoadOwls.pelnorix")), False)
@@ -10,12 +10,14 @@ Public Class InGame3Tests
         Module1.vocontrol = True : Module1.vdcontrol = True : Module1.hocontrol = True : Module1.hdcontrol = True
         Dim g As New InGame()
         g.Show()
+        g.RecalculateDefenses()
         g.vposssb.Visible = True
         g.hposssb.Visible = False
         Module1.yardline = 40
         Module1.Down = 1
         Module1.Distance = 10
         Module1.speeed = 10
+        Module1.freetoadvance = True
         Return g
     End Function
 
@@ -40,5 +42,73 @@ Public Class InGame3Tests
         Assert.Equal(55, Module1.yardline)
         Assert.Equal(pens + 1, Module1.hpens)
         Assert.Equal(1, Module1.Down)
+    End Sub
+    ' Runs Timer3's steps until the chain waits for the next call.
+    Private Sub Play(g As InGame)
+        Dim tick = GetType(InGame).GetMethod("Timer3_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For i = 1 To 100
+            If Not g.Timer3.Enabled Then Exit For
+            tick.Invoke(g, {Nothing, EventArgs.Empty})
+        Next
+    End Sub
+
+    ' The next snap: the QB box and the defense menu, answered from the keyboard (key 1), which
+    ' brings up the play buttons.
+    Private Sub CallDefense(g As InGame)
+        g.DisplayQBdeclare()
+        GetType(Form).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New KeyPressEventArgs("1"c)})
+    End Sub
+
+    ' The row of name in a stat grid, as the columns after the name.
+    Private Function Stats(grid As DataGridView, name As String) As String
+        Dim r = grid.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells(0).Value) = name)
+        Return String.Join(",", r.Cells.Cast(Of DataGridViewCell)().Skip(1).Take(2).Select(Function(c) CStr(c.Value)))
+    End Function
+
+    ' After a gain from the 40: the down, distance and spot as the scoreboard shows them.
+    Private Sub AssertChains(g As InGame, gained As Integer)
+        Assert.Equal(40 + gained, Module1.yardline)
+        Assert.Equal(If(gained >= 10, "1", "2"), g.downsb.Text)
+        Assert.Equal(If(gained >= 10, "10", CStr(10 - gained)), g.Distancesb.Text)
+        Assert.Equal(CStr(If(Module1.yardline > 50, 100 - Module1.yardline, Module1.yardline)), g.ballOnsb.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RunPlayMovesTheBallAndCreditsTheRunner()
+        Dim g As InGame = NewGame()
+        Module1.Dice = New Random(4)
+        CallDefense(g)
+        g.Run.PerformClick()
+        g.vr1.PerformClick()
+        Play(g)
+        Assert.True(g.vposssb.Visible)
+        AssertChains(g, Module1.Runyards)
+        Assert.Equal("1," & Module1.Runyards, Stats(g.vRBData, Module1.ballcarrier))
+    End Sub
+
+    <Fact>
+    Public Sub PassPlayMovesTheBallAndCreditsThePasser()
+        Dim g As InGame = NewGame()
+        Module1.Dice = New Random(4)
+        CallDefense(g)
+        g.PASS.PerformClick()
+        g.passit.PerformClick()
+        Play(g)
+        Assert.True(g.vposssb.Visible)
+        AssertChains(g, Module1.receiveryards)
+        Assert.Equal("1," & Module1.receiveryards, Stats(g.vWRdata, Module1.receivername))
+        Assert.Equal("1,1", Stats(g.vQBData, Module1.vraw(28)))
+    End Sub
+
+    <Fact>
+    Public Sub LostFumbleGivesTheBallToTheDefense()
+        Dim g As InGame = NewGame()
+        Module1.ballcarrier = Module1.vraw(60)
+        Module1.Runyards = 3
+        Module1.yardline = 43
+        g.RunfumLOSTaction()
+        Play(g)
+        Assert.True(g.hposssb.Visible Or Module1.postTD)
+        Assert.Equal("1,3", Stats(g.vRBData, Module1.vraw(60)))
     End Sub
 End Class
