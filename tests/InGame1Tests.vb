@@ -30,6 +30,8 @@ Public Class InGame1Tests
     Private Sub Run(g As InGame, ticks As Integer)
         For i = 1 To ticks
             g.Actionroll()
+            ' A drive header ends the kick; the CPU's next play needs a full roster.
+            If g.Gamesummary.Lines.Last().StartsWith("--- ") Then Exit For
         Next
     End Sub
 

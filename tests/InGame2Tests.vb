@@ -52,4 +52,34 @@ Public Class InGame2Tests
         Assert.True(Module1.preFG1point1)
     End Sub
 
+    ' A punt or a fake on fourth and ten, called with the human buttons in a game between the test
+    ' teams (InGame3Tests), the return team answering the keyboard prompt with key 1.
+    Private Function FourthDownPunt(choice As String, seed As Integer) As InGame
+        Dim g = InGame3Tests.NewGame()
+        Module1.Down = 4
+        Module1.Dice = New Random(seed)
+        InGame3Tests.CallDefense(g)
+        g.SPECIAL.PerformClick()
+        g.PUNT.PerformClick()
+        InGame3Tests.Play(g)
+        CType(g.Controls.Find(choice, True)(0), Button).PerformClick()
+        InGame3Tests.Key(g, "1"c)
+        InGame3Tests.Play(g)
+        Return g
+    End Function
+
+    <Fact>
+    Public Sub PuntGivesTheBallToTheReturnTeam()
+        Dim g = FourthDownPunt("puntaway", 4)
+        Assert.True(g.hposssb.Visible)
+        Assert.Contains(Module1.vraw(223) & " punts", g.Gamesummary.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FakePuntRunReachesItsResult()
+        Dim g = FourthDownPunt("puntFakeRun", 4)
+        Assert.Contains("fake punt run", g.Gamesummary.Text)
+        Assert.Equal(1, Module1.Down)
+        Assert.Equal(Module1.yardline >= 50, g.vposssb.Visible)
+    End Sub
 End Class

@@ -2,11 +2,16 @@
 Public Class InGame3Tests
     ' A game between two test teams read through TeamSelect, both coached by hand, with the
     ' visitors on offense at their own 40, first and ten, the game under way.
-    Private Function NewGame() As InGame
+    Friend Shared Function NewGame() As InGame
         Dim ts = WindowsApplication1.My.MyProject.Forms.TeamSelect
         ts.ReadTeam(TestTeams.WriteTeamFile("Road Owls", Path.Combine(Path.GetTempPath(), "RoadOwls.pelnorix")), False)
         ts.ReadTeam(TestTeams.WriteTeamFile("Home Bears", Path.Combine(Path.GetTempPath(), "HomeBears.pelnorix")), True)
         ts.InjuryBOX.Text = "OFF" : ts.PenaltyBOX.Text = "OFF"
+        ' Steps left raised by an earlier game in this run would take the first ticks.
+        For Each f In GetType(InGame).Assembly.GetType("WindowsApplication1.Module1").GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Where(Function(x) x.FieldType Is GetType(Boolean))
+            f.SetValue(Nothing, False)
+        Next
+        Module1.qtr = 1 : Module1.Time = "15:00" : Module1.gameover = 0 : Module1.halfover = 0
         Module1.vocontrol = True : Module1.vdcontrol = True : Module1.hocontrol = True : Module1.hdcontrol = True
         Dim g As New InGame()
         g.Show()
@@ -44,7 +49,7 @@ Public Class InGame3Tests
         Assert.Equal(1, Module1.Down)
     End Sub
     ' Runs Timer3's steps until the chain waits for the next call.
-    Private Sub Play(g As InGame)
+    Friend Shared Sub Play(g As InGame)
         Dim tick = GetType(InGame).GetMethod("Timer3_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         For i = 1 To 100
             If Not g.Timer3.Enabled Then Exit For
@@ -54,9 +59,13 @@ Public Class InGame3Tests
 
     ' The next snap: the QB box and the defense menu, answered from the keyboard (key 1), which
     ' brings up the play buttons.
-    Private Sub CallDefense(g As InGame)
+    Friend Shared Sub CallDefense(g As InGame)
         g.DisplayQBdeclare()
-        GetType(Form).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New KeyPressEventArgs("1"c)})
+        Key(g, "1"c)
+    End Sub
+
+    Friend Shared Sub Key(g As InGame, k As Char)
+        GetType(Form).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New KeyPressEventArgs(k)})
     End Sub
 
     ' The row of name in a stat grid, as the columns after the name.
