@@ -114,8 +114,8 @@ Partial Public Class InGame
         End If
         'set the distance to the new penalty distance. 
 
-        Distance = Distance + penaltyloss
-        ' In goal-to-go the label keeps "G", but Distance still changes.
+        ' In goal-to-go (-1) the label keeps "G" and Distance stays -1.
+        If Distance <> -1 Then Distance = Distance + penaltyloss
         If Distancesb.Text <> "G" Then
             Distancesb.Text = Distance
         End If
@@ -223,7 +223,7 @@ Partial Public Class InGame
             End If
         End If
 
-        Distance = Distance - penaltyloss
+        If Distance <> -1 Then Distance = Distance - penaltyloss
         ' Yardlinetoballon runs after yardline is final and before the first-down check.
         Yardlinetoballon()
 
