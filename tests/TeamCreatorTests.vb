@@ -3,40 +3,6 @@ Imports System.Reflection
 <Collection("forms")>
 Public Class TeamCreatorTests
 
-    ' Answers the save dialog that Button1 opens: types the path into its file name box and
-    ' presses its Save button.
-    Private Shared Sub AnswerSaveDialog(path As String)
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms
-                                   If TypeOf f Is TeamCreator Then Continue For
-                                   Dim all = Descendants(f).ToList()
-                                   Dim name = all.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList)
-                                   Dim save = all.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Save")
-                                   If name Is Nothing Or save Is Nothing Then Continue For
-                                   t.Stop()
-                                   name.Text = path
-                                   save.PerformClick()
-                                   Exit For
-                               Next
-                           End Sub
-        t.Start()
-    End Sub
-
-    Private Shared Iterator Function Descendants(c As Control) As IEnumerable(Of Control)
-        For Each child As Control In c.Controls
-            Yield child
-            For Each d In Descendants(child)
-                Yield d
-            Next
-        Next
-    End Function
-
-    Private Shared Sub Press(box As TextBox, key As Char, ByRef handled As Boolean)
-        Dim e As New KeyPressEventArgs(key)
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {e})
-        handled = e.Handled
-    End Sub
 
     <Fact>
     Public Sub SavedTeamReadsBackByIndex()
@@ -65,8 +31,7 @@ Public Class TeamCreatorTests
         f.citynameload.Text = "Springfield"
         f.Stadiumnameload.Text = "Big Field"
         f.Attendance.Text = "50000"
-        AnswerSaveDialog(path)
-        f.Button1.PerformClick()
+        DialogDriver.Drive(AddressOf f.Button1.PerformClick, path)
         f.Close()
 
         Dim raw = String.Concat(IO.File.ReadAllLines(path)).Split(","c)
@@ -93,13 +58,9 @@ Public Class TeamCreatorTests
     <Fact>
     Public Sub NumberBoxRefusesALetter()
         Dim f As New TeamCreator()
-        Dim handled As Boolean
-        Press(f.DB1gp, "a"c, handled)
-        Assert.True(handled)
-        Press(f.K2shatt, "x"c, handled)
-        Assert.True(handled)
-        Press(f.DB1gp, "7"c, handled)
-        Assert.False(handled)
+        Assert.True(Press(f.DB1gp, "a"c))
+        Assert.True(Press(f.K2shatt, "x"c))
+        Assert.False(Press(f.DB1gp, "7"c))
         f.Dispose()
     End Sub
 

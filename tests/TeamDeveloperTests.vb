@@ -53,12 +53,8 @@ Public Class TeamDeveloperTests
     Public Sub NumberBoxRefusesLetter()
         TeamFile()
         Using f As New TeamDeveloper()
-            Dim press = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
-            Dim letter As New KeyPressEventArgs("a"c), digit As New KeyPressEventArgs("7"c)
-            press.Invoke(f.QB1att, {letter})
-            press.Invoke(f.QB1att, {digit})
-            Assert.True(letter.Handled)
-            Assert.False(digit.Handled)
+            Assert.True(Press(f.QB1att, "a"c))
+            Assert.False(Press(f.QB1att, "7"c))
         End Using
     End Sub
 End Class

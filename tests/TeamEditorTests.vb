@@ -77,8 +77,7 @@ Public Class TeamEditorTests
             te.editNAME1.SelectedItem = "Back4 [88P R B ]"
             Assert.Equal("Back4", te.DBstarter1.Text)
 
-            AnswerSaveDialog(te.SaveFileDialog1, path)
-            te.Button1.PerformClick()
+            DialogDriver.Drive(AddressOf te.Button1.PerformClick, path)
             Dim saved = IO.File.ReadAllText(path).Split(","c)
             Assert.Equal(517, saved.Length)
             Assert.Equal("Renamed", saved(36))
@@ -97,25 +96,9 @@ Public Class TeamEditorTests
     Public Sub TackleBoxRefusesLetters()
         Dim te = OpenEditor(TeamFields())
         Try
-            Dim args As New KeyPressEventArgs("x"c)
-            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(te.DB1tkl, {args})
-            Assert.True(args.Handled)
+            Assert.True(Press(te.DB1tkl, "x"c))
         Finally
             te.Dispose()
         End Try
-    End Sub
-
-    ' Fills the Mono save dialog's file name box with the path and presses its Save button.
-    Private Shared Sub AnswerSaveDialog(dlg As FileDialog, path As String)
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               Dim fl = BindingFlags.NonPublic Or BindingFlags.Instance
-                               Dim ok = CType(GetType(FileDialog).GetField("openSaveButton", fl).GetValue(dlg), Button)
-                               If ok Is Nothing OrElse Not ok.Visible Then Return
-                               t.Stop()
-                               CType(GetType(FileDialog).GetField("fileNameComboBox", fl).GetValue(dlg), ComboBox).Text = path
-                               ok.PerformClick()
-                           End Sub
-        t.Start()
     End Sub
 End Class
