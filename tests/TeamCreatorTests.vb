@@ -53,6 +53,12 @@ Public Class TeamCreatorTests
         Assert.Equal("1", raw(470))            ' run "Positive"
         Assert.Equal("1", raw(514))
         Assert.Equal("16", raw(515))
+        ' the game's setup screen reads the saved file back
+        Using ts As New TeamSelect()
+            ts.ReadTeam(path, True)
+            Assert.Equal("Test Town", ts.Label4.Text)
+            Assert.Equal("Quinn Back", ts.hQBdata(1, 0).Value)
+        End Using
     End Sub
 
     <Fact>
