@@ -767,7 +767,7 @@ Partial Class InGame
 
     ''' <summary>
     ''' Lists the side's healthy QBs (28, 36, 44, 52) and keeps the one chosen, else the starter
-    ''' (entry 410), else the first listed.
+    ''' (entry 410), else the first listed; the carrier list's QB follows.
     ''' </summary>
     Sub QBlist(box As ComboBox, raw() As String, hurt() As Boolean)
         Dim chosen As Object = If(box.SelectedItem, raw(410))
@@ -776,6 +776,11 @@ Partial Class InGame
             If Not hurt(q) And Len(raw(28 + 8 * q)) > 1 Then box.Items.Add(raw(28 + 8 * q))
         Next
         If box.Items.Contains(chosen) Then box.SelectedItem = chosen Else If box.Items.Count > 0 Then box.SelectedIndex = 0
+        ' The carrier list holds one QB (entry 410 at the load): the one now under centre.
+        Dim rb As ComboBox = If(box Is vQBComboBox1, vRBComboBox1, hRBComboBox1)
+        For i As Integer = 0 To rb.Items.Count - 1
+            If Array.IndexOf({raw(28), raw(36), raw(44), raw(52)}, rb.Items(i)) >= 0 And box.SelectedIndex >= 0 Then rb.Items(i) = box.SelectedItem
+        Next
     End Sub
 
     Private Sub RBComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles hRBComboBox1.SelectedIndexChanged, vRBComboBox1.SelectedIndexChanged
