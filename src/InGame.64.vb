@@ -93,6 +93,7 @@ Partial Public Class InGame
         If qtr > 4 And vscore <> hscore And ((votposs = 1 And hotposs = 1) Or overtimeselection <> 2) Then
             game_is_overPOSTSCORE = True
         ElseIf (vposssb.Visible And vocontrol = False) Or (hposssb.Visible And hocontrol = False) Then
+            Fillkickers()
             PATsnap = True
         Else
             kickPAT.Visible = True
