@@ -5,6 +5,12 @@
 Public Class GameTests
     <Fact>
     Public Sub CpuGameRunsToFinalScore()
+        ' A fresh program: the play-by-play flags other tests may have left raised are lowered, and
+        ' with freetoadvance down the timers of their game screens stop at their next tick.
+        For Each f In GetType(Module1).GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
+            If f.FieldType Is GetType(Boolean) And Not {"saveisV", "crowdnoise", "initialboxload", "vcoordinateability", "hcoordinateability", "vPreloadhelmet", "hPreloadhelmet"}.Contains(f.Name) Then f.SetValue(Nothing, False)
+        Next
+        Pump(Function() False, 2.5)
         Dim ts = WindowsApplication1.My.MyProject.Forms.TeamSelect
         ts.Show()
         For Each t In {"Road Owls", "Home Bears"}
@@ -13,7 +19,7 @@ Public Class GameTests
         For Each b In {ts.voffbutton, ts.vdefbutton, ts.hoffbutton, ts.hdefbutton}
             b.Text = "CPU"
         Next
-        ts.QLengthBOX.SelectedItem = "5:00"
+        ts.QLengthBOX.SelectedItem = "15:00"
         ts.PXPspeedBOX.SelectedItem = "100x"
         ts.Button7.PerformClick()
         ts.Button2.PerformClick()
@@ -25,19 +31,28 @@ Public Class GameTests
                                           Console.WriteLine($"Q{qtr} {Time} {g.downsb.Text}&{g.Distancesb.Text} @{yardline} {If(g.vposssb.Visible, "V", "H")} {vscore}-{hscore} | {last}")
                                       End Sub
         g.startgame.PerformClick()
-        Dim watch = Stopwatch.StartNew()
         Dim scores As New List(Of Integer)
-        While Not g.Gamesummary.Text.Contains("Game Over") And watch.Elapsed.TotalSeconds < 55
-            Application.DoEvents()
-            Threading.Thread.Sleep(1)
-            If scores.Count = 0 OrElse scores.Last() <> vscore + hscore Then scores.Add(vscore + hscore)
-        End While
+        Pump(Function()
+                 If scores.Count = 0 OrElse scores.Last() <> vscore + hscore Then scores.Add(vscore + hscore)
+                 Return g.Gamesummary.Text.Contains("Game Over")
+             End Function, 55)
         Console.WriteLine(g.Gamesummary.Text)
         Assert.Contains("Game Over", g.Gamesummary.Text)
         Assert.NotEqual(vscore, hscore)
         Assert.True(qtr >= 4)
-        Assert.All(scores.Zip(scores.Skip(1), Function(a, b) b - a), Sub(d) Assert.Contains(d, {1, 2, 3, 6, 7, 8}))
+        Assert.Contains("HALFTIME", g.Gamesummary.Text)
+        Assert.Equal(CStr(vscore) & "-" & CStr(hscore), g.vscoresb.Text & "-" & g.hscoresb.Text)
+        ' A touchdown (6) and its try (1 or 2) show as two steps; a field goal 3, a safety 2.
+        Assert.All(scores.Zip(scores.Skip(1), Function(a, b) b - a), Sub(d) Assert.Contains(d, {1, 2, 3, 6}))
         g.Close()
         ts.Close()
+    End Sub
+
+    Private Sub Pump(done As Func(Of Boolean), seconds As Double)
+        Dim watch = Stopwatch.StartNew()
+        While Not done() And watch.Elapsed.TotalSeconds < seconds
+            Application.DoEvents()
+            Threading.Thread.Sleep(1)
+        End While
     End Sub
 End Class
