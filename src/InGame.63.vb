@@ -404,12 +404,8 @@ Partial Class InGame
     End Function
 
     ' The injury flags are Module1 fields named side, unit, slot and "injured" (vDB1injured).
-    Private Function InjuryField(name As String) As Reflection.FieldInfo
-        Return GetType(Module1).GetField(name & "injured", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static)
-    End Function
-
     Private Function IsInjured(slot As String) As Boolean
-        Return CBool(InjuryField(slot).GetValue(Nothing))
+        Return CBool(ModField(slot & "injured").GetValue(Nothing))
     End Function
 
     ' Marks the named player of side "v" or "h" hurt and lowers that unit's active count.
@@ -419,8 +415,8 @@ Partial Class InGame
             Dim p() As String = u.Split(","c)
             For k As Integer = 0 To CInt(p(3)) - 1
                 If r(CInt(p(1)) + k * CInt(p(2))) = name And Not IsInjured(side & p(0) & (k + 1)) Then
-                    InjuryField(side & p(0) & (k + 1)).SetValue(Nothing, True)
-                    Dim active As Reflection.FieldInfo = GetType(Module1).GetField(side & p(0) & "active", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static)
+                    ModField(side & p(0) & (k + 1) & "injured").SetValue(Nothing, True)
+                    Dim active As Reflection.FieldInfo = ModField(side & p(0) & "active")
                     active.SetValue(Nothing, CInt(active.GetValue(Nothing)) - 1)
                     Exit Sub
                 End If

@@ -96,8 +96,15 @@ Partial Public Class InGame
         If qtr > 4 And vscore <> hscore And ((votposs = 1 And hotposs = 1) Or overtimeselection <> 2) Then
             game_is_overPOSTSCORE = True
         ElseIf (vposssb.Visible And vocontrol = False) Or (hposssb.Visible And hocontrol = False) Then
-            Fillkickers()
-            PATsnap = True
+            ' In the fourth quarter the CPU goes for two when the try can tie the game or put it
+            ' three points ahead; otherwise it kicks.
+            Dim lead As Integer = If(vposssb.Visible, vscore - hscore, hscore - vscore)
+            If qtr = 4 And (lead = -2 Or lead = 1) Then
+                Gofor2_Click(Nothing, Nothing)
+            Else
+                Fillkickers()
+                PATsnap = True
+            End If
         Else
             kickPAT.Visible = True
             gofor2.Visible = True

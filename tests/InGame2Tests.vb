@@ -82,4 +82,16 @@ Public Class InGame2Tests
         Assert.Equal(1, Module1.Down)
         Assert.Equal(Module1.yardline >= 50, g.vposssb.Visible)
     End Sub
+    <Fact>
+    Public Sub CpuTrailingByTwoAfterALateTouchdownGoesForTwo()
+        Dim g = InGame3Tests.NewGame()
+        Module1.vocontrol = False : Module1.hdcontrol = False
+        Module1.qtr = 4 : Module1.vscore = 12 : Module1.hscore = 14
+        GetType(InGame).GetMethod("CheckotTD", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, Nothing)
+        Assert.Equal("They're going for two!", g.pbp.Text)
+        InGame3Tests.Play(g)
+        Console.WriteLine(g.Gamesummary.Text & "|" & g.pbp.Text)
+        Assert.Contains(Module1.vscore, {12, 14})
+        Assert.False(Module1.PATsnap)
+    End Sub
 End Class
