@@ -1,5 +1,3 @@
-Imports System.IO
-
 Partial Public Class TeamEditor
     Inherits System.Windows.Forms.Form
 
@@ -117,14 +115,14 @@ Partial Public Class TeamEditor
         ElseIf vPreloadhelmet Then
             f.Add("My.Resources." & VhelmetPL.SelectedItem.ToString().Replace(" ", ""))
         Else
-            f.Add(Path.GetFileName(vhelmetload))
+            f.Add(IO.Path.GetFileName(vhelmetload))
         End If
         If Flipper.SelectedIndex = 0 Then
             f.Add("flip")
         ElseIf hPreloadhelmet Then
             f.Add("My.Resources." & HhelmetPL.SelectedItem.ToString().Replace(" ", "") & "R")
         Else
-            f.Add(Path.GetFileName(hhelmetload))
+            f.Add(IO.Path.GetFileName(hhelmetload))
         End If
         f.Add(Teamabb.Text)
         For Each q In {New Object() {QB1name, QB1pass, QB1Aud, QB1run, QB1car, QB1mob, QB1notes, QB1exp},
@@ -207,6 +205,6 @@ Partial Public Class TeamEditor
         Next
         f.AddRange({OLstarter1.Text, OLstarter2.Text, OLstarter3.Text, OLstarter4.Text, OLstarter5.Text, CStr(Level.SelectedIndex), SeasonLength.SelectedItem & ""})
 
-        File.WriteAllText(SaveFileDialog1.FileName, String.Join(",", f) & ",")
+        IO.File.WriteAllText(SaveFileDialog1.FileName, String.Join(",", f) & ",")
     End Sub
 End Class

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Collection("forms")>
 Public Class DraftclassmakerTests
     ' Opens the form (its Load fills the name lists) and picks a count for the group.

@@ -1,4 +1,3 @@
-Imports System.Reflection
 ' Issue 4 (InGame group 1): kickoff, onside kick and safety free kick chains, driven through
 ' Actionroll. NewGame shows InGame with two minimal teams; once Form3_Load is joined it may need
 ' the lead's test-team fixture instead.

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Collection("forms")>
 Public Class InGame4Tests
     Private Function NewGame() As InGame

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Collection("forms")>
 Public Class PlayerTraderTests
     Private Shared Sub Run(f As Form, name As String, ParamArray args() As Object)

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Collection("forms")>
 Public Class ReadmeTests
     <Fact>

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Collection("forms")>
 Public Class StadiumEditorTests
     ' A team file of 527 fields (as the program writes it) whose stadium block (434-462) is set: a retractable roof (2045).

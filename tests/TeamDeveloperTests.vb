@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Collection("forms")>
 Public Class TeamDeveloperTests
     ' A team file of 527 fields (as the program writes it) with one kick returner (slots 203-207) and a 16-game season.
