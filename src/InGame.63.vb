@@ -408,16 +408,17 @@ Partial Class InGame
         Return CBool(ModField(slot & "injured").GetValue(Nothing))
     End Function
 
-    ' Marks the named player of side "v" or "h" hurt and lowers that unit's active count.
-    Private Sub MarkInjured(side As String, name As String)
+    ' Marks the named player of side "v" or "h" hurt and lowers that unit's active count, or with
+    ' hurt False puts a returning player back and raises it.
+    Private Sub MarkInjured(side As String, name As String, Optional hurt As Boolean = True)
         Dim r() As String = If(side = "v", vraw, hraw)
         For Each u As String In {"QB,28,8,4", "RB,60,11,5", "WR,115,11,8", "OL,469,5,8", "DB,268,9,6", "LB,322,7,6", "DL,364,7,6"}
             Dim p() As String = u.Split(","c)
             For k As Integer = 0 To CInt(p(3)) - 1
-                If r(CInt(p(1)) + k * CInt(p(2))) = name And Not IsInjured(side & p(0) & (k + 1)) Then
-                    ModField(side & p(0) & (k + 1) & "injured").SetValue(Nothing, True)
+                If r(CInt(p(1)) + k * CInt(p(2))) = name And IsInjured(side & p(0) & (k + 1)) <> hurt Then
+                    ModField(side & p(0) & (k + 1) & "injured").SetValue(Nothing, hurt)
                     Dim active As Reflection.FieldInfo = ModField(side & p(0) & "active")
-                    active.SetValue(Nothing, CInt(active.GetValue(Nothing)) - 1)
+                    active.SetValue(Nothing, CInt(active.GetValue(Nothing)) + If(hurt, -1, 1))
                     Exit Sub
                 End If
             Next

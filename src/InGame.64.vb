@@ -398,8 +398,8 @@ Partial Public Class InGame
     ''' </summary>
     Private Sub QInjuryUpdate()
         For i As Integer = 0 To 9
-            If vQinjury(i) <> "" Then InjuryUpdateBox.AppendText(Environment.NewLine & vraw(27) & " " & vQinjury(i) & " - returns")
-            If hQinjury(i) <> "" Then InjuryUpdateBox.AppendText(Environment.NewLine & hraw(27) & " " & hQinjury(i) & " - returns")
+            If vQinjury(i) <> "" Then InjuryUpdateBox.AppendText(Environment.NewLine & vraw(27) & " " & vQinjury(i) & " - returns") : MarkInjured("v", vQinjury(i), False)
+            If hQinjury(i) <> "" Then InjuryUpdateBox.AppendText(Environment.NewLine & hraw(27) & " " & hQinjury(i) & " - returns") : MarkInjured("h", hQinjury(i), False)
             vQinjury(i) = ""
             hQinjury(i) = ""
         Next
@@ -407,8 +407,8 @@ Partial Public Class InGame
 
     Private Sub HInjuryUpdate()
         For i As Integer = 0 To 9
-            If vHinjury(i) <> "" Then InjuryUpdateBox.AppendText(Environment.NewLine & vraw(27) & " " & vHinjury(i) & " - returns")
-            If hHinjury(i) <> "" Then InjuryUpdateBox.AppendText(Environment.NewLine & hraw(27) & " " & hHinjury(i) & " - returns")
+            If vHinjury(i) <> "" Then InjuryUpdateBox.AppendText(Environment.NewLine & vraw(27) & " " & vHinjury(i) & " - returns") : MarkInjured("v", vHinjury(i), False)
+            If hHinjury(i) <> "" Then InjuryUpdateBox.AppendText(Environment.NewLine & hraw(27) & " " & hHinjury(i) & " - returns") : MarkInjured("h", hHinjury(i), False)
             vHinjury(i) = ""
             hHinjury(i) = ""
         Next
@@ -457,7 +457,7 @@ Partial Public Class InGame
         For Each g As DataGridView In {vQBData, vRBData, vWRdata, vKRData, vPRdata, vKdata, vPuntdata, vDefense, vSpecialist, OLbox, hQBdata, hRBdata, hWRData, hKRdata, hPRdata, hKdata, hpuntdata, hDefense, hSpecialist, OLhbox}
             csvtext.AppendLine(g.Name & "," & String.Join(",", g.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText)))
             For Each r As DataGridViewRow In g.Rows
-                If Not r.IsNewRow Then csvtext.AppendLine(g.Name & "," & String.Join(",", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value))))
+                If Not r.IsNewRow AndAlso CStr(r.Cells(0).Value) <> "" Then csvtext.AppendLine(g.Name & "," & String.Join(",", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value))))
             Next
         Next
         IO.File.WriteAllText(path, csvtext.ToString())

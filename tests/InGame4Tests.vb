@@ -59,4 +59,14 @@ Public Class InGame4Tests
         Assert.Contains("vQBData,Joe Passer,12", File.ReadAllText(path))
         File.Delete(path)
     End Sub
+    <Fact>
+    Public Sub PlayerOutForTheQuarterReturnsAtItsEnd()
+        Dim g = NewGame()
+        vraw(71) = "Bo Back" : vRB2injured = True : vRBactive = 4
+        vQinjury(0) = "Bo Back"
+        CallPrivate(g, "QInjuryUpdate")
+        Assert.False(vRB2injured)
+        Assert.Equal(5, vRBactive)
+        Assert.Contains("Bo Back - returns", g.InjuryUpdateBox.Text)
+    End Sub
 End Class
