@@ -701,6 +701,21 @@ Partial Class InGame
     ''' </summary>
     Sub DisplayQBdeclare()
         downsb.Text = Down
+        If (vposssb.Visible And vocontrol Or hposssb.Visible And hocontrol) And clockRunning And Not nextdisplay Then
+            ' With the clock running a human offense may stop it first: NEXT PLAY, a timeout
+            ' while it has one left, or a spike.
+            nextdisplay = True
+            NEXTPLAY.Visible = True
+            NEXTPLAY.Enabled = True
+            VTIMEOUT.Visible = vposssb.Visible And vTOL > 0
+            HTIMEOUT.Visible = hposssb.Visible And hTOL > 0
+            VTIMEOUT.Enabled = True
+            HTIMEOUT.Enabled = True
+            SPIKE.Visible = True
+            SPIKE.Enabled = True
+            Timer3.Stop()
+            Exit Sub
+        End If
         If vposssb.Visible = True Then
             If vocontrol = True Then
                 vQBComboBox1.Visible = True

@@ -257,32 +257,16 @@ Partial Public Class InGame
     End Sub
 
     ''' <summary>
-    ''' Starts the next play: hides the between-play buttons, runs the clock if it is running and
-    ''' hands the play to the CPU or to the user's play buttons.
+    ''' The human offense lets the clock run: the between-play buttons go and the next play is
+    ''' set up as after any other play.
     ''' </summary>
     Private Sub NEXTPLAY_Click(sender As Object, e As System.EventArgs) Handles NEXTPLAY.Click
         NEXTPLAY.Visible = False
         VTIMEOUT.Visible = False
         HTIMEOUT.Visible = False
         SPIKE.Visible = False
-        KBtimeout.Visible = False
-        promptstatus = "none"
-        vQBComboBox1.Visible = False
-        hQBCombobox1.Visible = False
-        If clockRunning Then Clock()
-        If clockRunning And (halfover = 1 Or gameover = -1 Or Time = "0:00" Or (Time = "2:00" And qtr Mod 2 = 0)) Or safetykick = 1 Then
-            Checkendhalfgame()
-        ElseIf (vposssb.Visible And vocontrol = False) Or (hposssb.Visible And hocontrol = False) Then
-            vcpuotimecheck = False
-            startthecpu = True
-            Timer3.Start()
-        Else
-            Run.Visible = True
-            PASS.Visible = True
-            SPECIAL.Visible = True
-            QBKNEEL.Visible = True
-            QBKNEEL.Enabled = Not ((yardline < 2 And vposssb.Visible) Or (yardline > 98 And hposssb.Visible))
-        End If
+        DisplayQBdeclare()
+        nextdisplay = False
     End Sub
 
     Private Sub VTIMEOUT_Click(sender As Object, e As System.EventArgs) Handles VTIMEOUT.Click

@@ -48,6 +48,21 @@ Public Class InGame3Tests
         Assert.Equal(pens + 1, Module1.hpens)
         Assert.Equal(1, Module1.Down)
     End Sub
+    <Fact>
+    Public Sub HumanOffenseMayStopTheRunningClockBeforeTheSnap()
+        Dim g As InGame = NewGame()
+        Module1.clockRunning = True : Module1.vTOL = 3
+        g.DisplayQBdeclare()
+        Assert.True(g.NEXTPLAY.Visible And g.VTIMEOUT.Visible And g.SPIKE.Visible)
+        Assert.False(g.Defenseselect.Visible)
+        g.VTIMEOUT.PerformClick()
+        Assert.Equal(2, Module1.vTOL)
+        Assert.False(Module1.clockRunning)
+        Play(g)
+        Assert.True(g.Defenseselect.Visible)
+        Assert.False(g.NEXTPLAY.Visible)
+    End Sub
+
     ' Runs Timer3's steps until the chain waits for the next call.
     Friend Shared Sub Play(g As InGame)
         Dim tick = GetType(InGame).GetMethod("Timer3_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
