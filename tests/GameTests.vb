@@ -19,7 +19,7 @@ Public Class GameTests
         For Each b In {ts.voffbutton, ts.vdefbutton, ts.hoffbutton, ts.hdefbutton}
             b.Text = "CPU"
         Next
-        ts.QLengthBOX.SelectedItem = "15:00"
+        ts.QLengthBOX.SelectedItem = "5:00"
         ts.PXPspeedBOX.SelectedItem = "100x"
         ts.Button7.PerformClick()
         ts.Button2.PerformClick()
