@@ -4,6 +4,10 @@
 ''' </summary>
 Public Module DialogDriver
     Public Sub Drive(act As Action, Optional path As String = Nothing)
+        ' Mono's file dialog opens in the folder it last used; one since removed leaves it in a
+        ' virtual folder where a typed path is not taken, so it starts in the temp folder.
+        Dim config = GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig")
+        If config IsNot Nothing Then config.GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", IO.Path.GetTempPath()})
         Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
