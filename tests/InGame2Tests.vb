@@ -90,7 +90,6 @@ Public Class InGame2Tests
         GetType(InGame).GetMethod("CheckotTD", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, Nothing)
         Assert.Equal("They're going for two!", g.pbp.Text)
         InGame3Tests.Play(g)
-        Console.WriteLine(g.Gamesummary.Text & "|" & g.pbp.Text)
         Assert.Contains(Module1.vscore, {12, 14})
         Assert.False(Module1.PATsnap)
     End Sub
