@@ -215,4 +215,13 @@ Partial Public Class Draftclassmaker
             SetTotal(g, index)
         End If
     End Sub
+
+    ''' <summary>
+    ''' The screen has no main menu button, so closing it brings the hidden main menu back.
+    ''' </summary>
+    Private Sub Draftclassmaker_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        For Each f As Form In Application.OpenForms
+            If TypeOf f Is MainMenu Then f.Visible = True
+        Next
+    End Sub
 End Class
