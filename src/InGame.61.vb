@@ -179,14 +179,7 @@ Partial Public Class InGame
         pbp.Refresh()
         KRcount("v", "krn", -1)
         Gamesummary.AppendText(Environment.NewLine & "- & -- @ " & hraw(27) & " " & TeamSelect.KOfromBOX.SelectedItem & " " & playerchooser.SelectedItem & " kickoff " & (100 - KOspot()) & " yards to " & kickreturner & " for touchback")
-        If vscore > hscore Then
-            currentScore = vscore & "-" & hscore & " " & vraw(27)
-        ElseIf vscore < hscore Then
-            currentScore = hscore & "-" & vscore & " " & hraw(27)
-        Else
-            currentScore = vscore & "-" & hscore
-        End If
-        Gamesummary.AppendText(Environment.NewLine & "--- " & vraw(0) & " @ " & Time & " (" & qtr & "Q) " & currentScore & " ---")
+        Gamesummary.AppendText(Environment.NewLine & ScoreHeader(vraw(0)))
         Gamesummary.Refresh()
         Down = 1
         downsb.Text = Down

@@ -176,15 +176,7 @@ Partial Public Class InGame
         Else
             Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & priorside & " " & prioryardline & " " & playtext)
         End If
-        Timeforsum()
-        If vscore > hscore Then
-            currentScore = vscore & "-" & hscore & " " & vraw(27)
-        ElseIf vscore < hscore Then
-            currentScore = hscore & "-" & vscore & " " & hraw(27)
-        Else
-            currentScore = vscore & "-" & hscore
-        End If
-        Gamesummary.AppendText(Environment.NewLine & "--- " & header & " @ " & timetosumm & " (" & qtr & "Q) " & currentScore & " ---")
+        Gamesummary.AppendText(Environment.NewLine & ScoreHeader(header))
         Gamesummary.Refresh()
     End Sub
 

@@ -164,15 +164,7 @@ Partial Public Class InGame
                 Vis1stand10orG()
             End If
             pbp.Refresh()
-            Timeforsum()
-            If vscore > hscore Then
-                currentScore = vscore & "-" & hscore & " " & vraw(27)
-            ElseIf vscore < hscore Then
-                currentScore = hscore & "-" & vscore & " " & hraw(27)
-            Else
-                currentScore = vscore & "-" & hscore
-            End If
-            Gamesummary.AppendText(Environment.NewLine & "--- " & If(vposssb.Visible, vraw(0), hraw(0)) & " @ " & timetosumm & " (" & qtr & "Q) " & currentScore & " ---")
+            Gamesummary.AppendText(Environment.NewLine & ScoreHeader(If(vposssb.Visible, vraw(0), hraw(0))))
             Gamesummary.Refresh()
             If vposssb.Visible Then Otcheckhposs() Else Otcheckvposs()
         Else
