@@ -1,126 +1,12 @@
 Partial Public Class TeamCreator
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Gives each checked quarterback, running back and receiver a random name from the name lists.
-    ''' </summary>
     Private Sub ONames_Click(sender As Object, e As EventArgs) Handles ONames.Click
-        If QBcheck1.Checked = True Then
-            QB1name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            ' Next's upper bound is exclusive, so this draws 1 to 50, and "Jr" is appended about
-            ' once in 50 names.
-            If Dice.Next(1, 51) = 25 Then QB1name.Text = QB1name.Text & " " & "Jr"
-        End If
-        If QBcheck2.Checked = True Then
-            QB2name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then QB2name.Text = QB2name.Text & " " & "Jr"
-        End If
-        If QBcheck3.Checked = True Then
-            QB3name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then QB3name.Text = QB3name.Text & " " & "Jr"
-        End If
-        If QBcheck4.Checked = True Then
-            QB4name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then QB4name.Text = QB4name.Text & " " & "Jr"
-        End If
-        If RBcheck1.Checked = True Then
-            RB1name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then RB1name.Text = RB1name.Text & " " & "Jr"
-        End If
-        If RBcheck2.Checked = True Then
-            RB2name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then RB2name.Text = RB2name.Text & " " & "Jr"
-        End If
-        If RBcheck3.Checked = True Then
-            RB3name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then RB3name.Text = RB3name.Text & " " & "Jr"
-        End If
-        If RBcheck4.Checked = True Then
-            RB4name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then RB4name.Text = RB4name.Text & " " & "Jr"
-        End If
-        If RBcheck5.Checked = True Then
-            RB5name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then RB5name.Text = RB5name.Text & " " & "Jr"
-        End If
-        If WRcheck1.Checked = True Then
-            WR1name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then WR1name.Text = WR1name.Text & " " & "Jr"
-        End If
-        If WRcheck2.Checked = True Then
-            WR2name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then WR2name.Text = WR2name.Text & " " & "Jr"
-        End If
-        If WRcheck3.Checked = True Then
-            WR3name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then WR3name.Text = WR3name.Text & " " & "Jr"
-        End If
-        If WRcheck4.Checked = True Then
-            WR4name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then WR4name.Text = WR4name.Text & " " & "Jr"
-        End If
-        If WRcheck5.Checked = True Then
-            WR5name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then WR5name.Text = WR5name.Text & " " & "Jr"
-        End If
-        If WRcheck6.Checked = True Then
-            WR6name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then WR6name.Text = WR6name.Text & " " & "Jr"
-        End If
-        If WRcheck7.Checked = True Then
-            WR7name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then WR7name.Text = WR7name.Text & " " & "Jr"
-        End If
-        If WRcheck8.Checked = True Then
-            WR8name.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
-            If Dice.Next(1, 51) = 25 Then WR8name.Text = WR8name.Text & " " & "Jr"
-        End If
+        RandomNames(Me)
     End Sub
 
     Private Sub Label109_Click(sender As Object, e As EventArgs) Handles Label109.Click
-        ' The direction comes from Ocreatechecked, not from the boxes themselves. If some boxes
-        ' were ticked by hand, the first click still ticks all 17, and the next click clears all
-        ' 17.
-        If Ocreatechecked = False Then
-            Ocreatechecked = True
-            QBcheck1.Checked = True
-            QBcheck2.Checked = True
-            QBcheck3.Checked = True
-            QBcheck4.Checked = True
-            RBcheck1.Checked = True
-            RBcheck2.Checked = True
-            RBcheck3.Checked = True
-            RBcheck4.Checked = True
-            RBcheck5.Checked = True
-            WRcheck1.Checked = True
-            WRcheck2.Checked = True
-            WRcheck3.Checked = True
-            WRcheck4.Checked = True
-            WRcheck5.Checked = True
-            WRcheck6.Checked = True
-            WRcheck7.Checked = True
-            WRcheck8.Checked = True
-        Else
-            Ocreatechecked = False
-            QBcheck1.Checked = False
-            QBcheck2.Checked = False
-            QBcheck3.Checked = False
-            QBcheck4.Checked = False
-            RBcheck1.Checked = False
-            RBcheck2.Checked = False
-            RBcheck3.Checked = False
-            RBcheck4.Checked = False
-            RBcheck5.Checked = False
-            WRcheck1.Checked = False
-            WRcheck2.Checked = False
-            WRcheck3.Checked = False
-            WRcheck4.Checked = False
-            WRcheck5.Checked = False
-            WRcheck6.Checked = False
-            WRcheck7.Checked = False
-            WRcheck8.Checked = False
-
-        End If
+        CheckAllOffense(Me)
     End Sub
 
     ''' <summary>
