@@ -302,15 +302,7 @@ Partial Public Class InGame
     Sub KickInjury(ByVal side As String)
         hurtTeam = If(side = "v", vraw(27), hraw(27))
         hurtName = kickreturner
-        PostInjury()
-        If severity = "low" Then
-            pbp.Text = "He needs help getting off the field. They'll work on " & hurtName & " on the sideline and try to get him back in."
-        ElseIf severity = "mid" Then
-            pbp.Text = "He needs help getting off the field. " & hurtName & " is done for the day. [Check stats for details]"
-        Else
-            pbp.Text = "They'll have to bring the cart out for " & hurtName & ". He's done for the day and will be out for some time. [Check stats for details]"
-        End If
-        pbp.Refresh()
+        PostInjuryNews()
         KRcount(side, "kry", kickreturn)
         Gamesummary.AppendText(Environment.NewLine & KickLine() & " (" & kickreturner & " injured)")
         Gamesummary.AppendText(Environment.NewLine & ScoreHeader(If(side = "v", vraw(0), hraw(0))))

@@ -584,15 +584,7 @@ Partial Class InGame
             End If
         End If
         hurtName = name
-        PostInjury()
-        If severity = "low" Then
-            pbp.Text = "He needs help getting off the field. They'll work on " & hurtName & " on the sideline and try to get him back in."
-        ElseIf severity = "mid" Then
-            pbp.Text = "He needs help getting off the field. " & hurtName & " is done for the day. [Check stats for details]"
-        Else
-            pbp.Text = "They'll have to bring the cart out for " & hurtName & ". He's done for the day and will be out for some time. [Check stats for details]"
-        End If
-        pbp.Refresh()
+        PostInjuryNews()
         MarkInjured(If(vHurt, "v", "h"), hurtName)
         Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & priorside & " " & prioryardline & " INJURY - " & hurtName & " (" & hurtTeam & ")")
         Gamesummary.Refresh()

@@ -412,6 +412,21 @@ Partial Public Class InGame
     End Sub
 
     ''' <summary>
+    ''' PostInjury for hurtName, then the play-by-play line for how bad the injury is.
+    ''' </summary>
+    Private Sub PostInjuryNews()
+        PostInjury()
+        If severity = "low" Then
+            pbp.Text = "He needs help getting off the field. They'll work on " & hurtName & " on the sideline and try to get him back in."
+        ElseIf severity = "mid" Then
+            pbp.Text = "He needs help getting off the field. " & hurtName & " is done for the day. [Check stats for details]"
+        Else
+            pbp.Text = "They'll have to bring the cart out for " & hurtName & ". He's done for the day and will be out for some time. [Check stats for details]"
+        End If
+        pbp.Refresh()
+    End Sub
+
+    ''' <summary>
     ''' Leaves the play's options and shows the four play choices again.
     ''' </summary>
     Private Sub BACK_Click(sender As Object, e As System.EventArgs) Handles BACK.Click
