@@ -310,6 +310,14 @@ Partial Public Class TeamCreator
     End Sub
 
     ''' <summary>
+    ''' Fills the preset stadium list and the name lists, as TeamEditor's load does.
+    ''' </summary>
+    Private Sub TeamCreator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        FillStadiums(presetplacelist)
+        FillNames()
+    End Sub
+
+    ''' <summary>
     ''' CheckBox1 picks a preset stadium from presetplacelist; CheckBox2 lets the city, stadium,
     ''' roof and monthly weather be typed. Each clears the other.
     ''' </summary>

@@ -1,6 +1,13 @@
 <Collection("forms")>
 Public Class TeamCreatorTests
+    Implements IDisposable
 
+    ' The load reads stadiums.txt beside the program; TeamEditorTests puts it there for the run.
+    Private ReadOnly stadiums As New TeamEditorTests()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        stadiums.Dispose()
+    End Sub
 
     <Fact>
     Public Sub SavedTeamReadsBackByIndex()
@@ -66,6 +73,31 @@ Public Class TeamCreatorTests
         Assert.True(Press(f.K2shatt, "x"c))
         Assert.False(Press(f.DB1gp, "7"c))
         f.Dispose()
+    End Sub
+
+    ' Opened straight from the main menu, before any screen that fills the name lists.
+    <Fact>
+    Public Sub LoadFillsNameListsAndStadiums()
+        Module1.firstname = Nothing : Module1.lastname = Nothing : Module1.jcrew = 0 : Module1.LN = 0
+        Using f As New TeamCreator()
+            f.Show()
+            f.TabControl1.SelectedTab = f.TabPage2
+            f.ONames.PerformClick()
+            Assert.Contains(f.QB1name.Text.Split(" "c)(0), Module1.firstname)
+            f.TabControl1.SelectedTab = f.TabPage3
+            f.DBcheck1.Checked = True
+            f.Dnames.PerformClick()
+            Assert.NotEqual("", f.DB1name.Text)
+            f.TabControl1.SelectedTab = f.TabPage1
+            f.Button9.PerformClick()
+            Assert.NotEqual("", f.Coachname.Text)
+            f.CheckBox2.Checked = True
+            f.CheckBox1.Checked = True
+            Assert.Equal(3, f.presetplacelist.Items.Count)
+            f.presetplacelist.SelectedIndex = 1
+            Assert.Equal("Lakeside", f.citynameload.Text)
+            Assert.Equal("Lakeside Dome", f.Stadiumnameload.Text)
+        End Using
     End Sub
 
 End Class
