@@ -97,16 +97,16 @@ Partial Public Class TeamEditor
         ' and nothing loads.
         OpenFileDialog2.FileName = ""
         OpenFileDialog2.InitialDirectory = "C:\IAFL\"
-        OpenFileDialog2.Filter = "XEG Team Files (.xeg) | *.xeg"
+        OpenFileDialog2.Filter = "PELNORIX Team Files (.pelnorix) | *.pelnorix"
         OpenFileDialog2.ShowDialog()
         Dim sRVR As String = OpenFileDialog2.FileName 'Filename
         If File.Exists(sRVR) Then
             Dim extension As String
             extension = Path.GetExtension(sRVR)
 
-            ' Exact, case-sensitive match, so a file ending in ".XEG" is skipped without a
+            ' Exact, case-sensitive match, so a file ending in ".PELNORIX" is skipped without a
             ' message.
-            If extension = ".xeg" Then
+            If extension = ".pelnorix" Then
 
                 Dim objReader As New System.IO.StreamReader(sRVR)
                 If System.IO.File.Exists(sRVR) Then

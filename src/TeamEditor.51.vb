@@ -101,7 +101,7 @@ Partial Public Class TeamEditor
     ''' the picture's file name beside the team file.
     ''' </summary>
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        SaveFileDialog1.Filter = "XEG Team Files (.xeg) | *.xeg"
+        SaveFileDialog1.Filter = "PELNORIX Team files (*.pelnorix)|*.pelnorix"
         SaveFileDialog1.FileName = Teamname.Text
         If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 

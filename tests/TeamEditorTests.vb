@@ -66,7 +66,8 @@ Public Class TeamEditorTests
     Public Sub EditsSurviveSaveAndReload()
         Dim orig = TeamFields()
         Dim te = OpenEditor(orig)
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "te_" & Guid.NewGuid().ToString("N") & ".xeg")
+        ' Saved under the name the dialog offers, in the folder the driver opens it in.
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "Test Town.pelnorix")
         Try
             te.QB2name.Text = "Renamed"
             te.QB2pass.SelectedItem = "95"
@@ -75,7 +76,7 @@ Public Class TeamEditorTests
             te.editNAME1.SelectedItem = "Back4 [88P R B ]"
             Assert.Equal("Back4", te.DBstarter1.Text)
 
-            DialogDriver.Drive(AddressOf te.Button1.PerformClick, path)
+            DialogDriver.Drive(AddressOf te.Button1.PerformClick)
             Dim saved = IO.File.ReadAllText(path).Split(","c)
             Assert.Equal(517, saved.Length)
             Assert.Equal("Renamed", saved(36))
@@ -84,6 +85,10 @@ Public Class TeamEditorTests
             For i = 0 To 515
                 If i <> 36 AndAlso i <> 37 AndAlso i <> 423 Then Assert.True(orig(i) = saved(i), "field " & i & ": " & orig(i) & " <> " & saved(i))
             Next
+            ' The editor's own LOAD opens the saved file again.
+            DialogDriver.Drive(AddressOf te.Button4.PerformClick, path)
+            Assert.Equal("Renamed", Module1.hraw(36))
+            Assert.Equal("Back4", te.DBstarter1.Text)
         Finally
             te.Dispose()
             IO.File.Delete(path)
