@@ -5,7 +5,8 @@ Partial Public Class PlayerTrader
     ''' Moves the queued players. The h slots hold visitor players going to the home file and the v
     ''' slots home players going to the visitor file. Every player leaves his team before any
     ''' arrives, so an incoming player takes the first free slot of his position, which is the one
-    ''' a traded player left when the roster was full.
+    ''' a traded player left when the roster was full. The moves are made on copies of both files,
+    ''' kept only when every player finds a slot; otherwise nobody moves and the queue stays.
     ''' </summary>
     Private Sub trade_Click(sender As Object, e As EventArgs) Handles trade.Click
         Dim hplayer() As Label = {h1player, h2player, h3player, h4player}
@@ -17,16 +18,18 @@ Partial Public Class PlayerTrader
         Dim tohome As New List(Of String())
         Dim tovisitor As New List(Of String())
         Dim i As Integer
+        Dim h() As String = hraw.Clone(), v() As String = vraw.Clone()
         For i = 0 To 3
-            If hpos(i).Visible = True Then tohome.Add(TakePlayer(vraw, hpos(i).Text, hplayer(i).Text, hnotes(i).Text))
-            If vpos(i).Visible = True Then tovisitor.Add(TakePlayer(hraw, vpos(i).Text, vplayer(i).Text, vnotes(i).Text))
+            If hpos(i).Visible = True Then tohome.Add(TakePlayer(v, hpos(i).Text, hplayer(i).Text, hnotes(i).Text))
+            If vpos(i).Visible = True Then tovisitor.Add(TakePlayer(h, vpos(i).Text, vplayer(i).Text, vnotes(i).Text))
         Next
         For Each p In tohome
-            PutPlayer(hraw, p)
+            If Not PutPlayer(h, p) Then Exit Sub
         Next
         For Each p In tovisitor
-            PutPlayer(vraw, p)
+            If Not PutPlayer(v, p) Then Exit Sub
         Next
+        hraw = h : vraw = v
         For i = 0 To 3
             hplayer(i).Text = "" : hplayer(i).Visible = False
             hpos(i).Text = "" : hpos(i).Visible = False
@@ -93,10 +96,11 @@ Partial Public Class PlayerTrader
 
     ''' <summary>
     ''' Puts a record from TakePlayer into the first free slot of its position in a team file, or
-    ''' at the end of its section in a free-agent file. A full team position takes no one.
+    ''' at the end of its section in a free-agent file. A full team position takes no one and
+    ''' returns False.
     ''' </summary>
-    Private Sub PutPlayer(ByRef raw() As String, rec() As String)
-        If rec Is Nothing Then Exit Sub
+    Private Function PutPlayer(ByRef raw() As String, rec() As String) As Boolean
+        If rec Is Nothing Then Return True
         Dim lay() As Integer = TradeLayout(rec(0))
         Dim j As Integer = FirstRecord(raw, rec(0))
         If raw(1) = "F~A~F" Then
@@ -110,13 +114,15 @@ Partial Public Class PlayerTrader
             While j < lay(0) + lay(1) * lay(2)
                 If raw(j) = "" Then
                     Array.Copy(rec, 1, raw, j, lay(1))
-                    Exit Sub
+                    Return True
                 End If
                 j = j + lay(1)
             End While
             MsgBox("There is no free " & rec(0) & " slot for " & rec(1) & ".")
+            Return False
         End If
-    End Sub
+        Return True
+    End Function
 
     Private Function FirstRecord(raw() As String, pos As String) As Integer
         If raw(1) = "F~A~F" Then Return Array.IndexOf(raw, "--" & pos & "--") + 1

@@ -342,10 +342,10 @@ Partial Public Class PlayerTrader
     End Sub
 
 
-    Private Sub vDatagrid_CellContentDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles vDatagrid.CellContentDoubleClick
+    Private Sub vDatagrid_CellContentDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles vDatagrid.CellDoubleClick
         ' Picks from vDatagrid fill the h slots, the mirror of the hdatagrid handler. Nothing is
-        ' queued unless vnotifier shows exactly this prompt.
-        If vnotifier.Text = "Double-click a player name to add that player to the trade queue" And vDatagrid.RowCount > 0 Then
+        ' queued unless vnotifier shows exactly this prompt, nor from the header row.
+        If vnotifier.Text = "Double-click a player name to add that player to the trade queue" And vDatagrid.RowCount > 0 And e.RowIndex >= 0 Then
             Dim currentrow As Integer
             currentrow = vDatagrid.CurrentRow.Index
             'Remove depth chart entries if double-clicked a second time OR 4 player per team at 1 time restriction
@@ -443,10 +443,10 @@ Partial Public Class PlayerTrader
         End If
     End Sub
 
-    Private Sub hDatagrid_CellContentDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles hdatagrid.CellContentDoubleClick
+    Private Sub hDatagrid_CellContentDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles hdatagrid.CellDoubleClick
         ' Picks from hdatagrid fill the v slots and take their position from hpositions. Otherwise
         ' this mirrors the vDatagrid handler.
-        If hnotifier.Text = "Double-click a player name to add that player to the trade queue" And hdatagrid.RowCount > 0 Then
+        If hnotifier.Text = "Double-click a player name to add that player to the trade queue" And hdatagrid.RowCount > 0 And e.RowIndex >= 0 Then
             Dim currentrow As Integer
             currentrow = hdatagrid.CurrentRow.Index
             'Remove depth chart entries if double-clicked a second time OR 4 player per team at 1 time restriction

@@ -10,6 +10,12 @@ Public Class PlayerTraderTests
         DialogDriver.Drive(Sub() Run(f, side + "_Click", Nothing, EventArgs.Empty), p)
     End Sub
 
+    ' Double-clicks a row as the grid raises it: the click makes it current, then CellDoubleClick.
+    Private Shared Sub DoubleClick(g As DataGridView, row As Integer)
+        g.CurrentCell = g(0, row)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
     <Fact>
     Public Sub TradeOneQuarterbackEachWayAndSaveBoth()
         Using f As New PlayerTrader()
@@ -18,10 +24,8 @@ Public Class PlayerTraderTests
             Load(f, "hload", "Home Bears")
             Dim before = hraw.ToArray()
             ' double-click the first QB on each side: it joins the other side's queue
-            f.vDatagrid.CurrentCell = f.vDatagrid(0, 0)
-            Run(f, "vDatagrid_CellContentDoubleClick", f.vDatagrid, New DataGridViewCellEventArgs(0, 0))
-            f.hdatagrid.CurrentCell = f.hdatagrid(0, 0)
-            Run(f, "hDatagrid_CellContentDoubleClick", f.hdatagrid, New DataGridViewCellEventArgs(0, 0))
+            DoubleClick(f.vDatagrid, 0)
+            DoubleClick(f.hdatagrid, 0)
             Assert.True(f.trade.Enabled)
             f.trade.PerformClick()
             Assert.Equal("Road Owls QB1", hraw(28))
@@ -38,6 +42,21 @@ Public Class PlayerTraderTests
             For i = 0 To 407
                 If i < 28 Or i > 35 Then Assert.Equal(before(i), back(i))
             Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TradeIntoFullPositionMovesNobody()
+        Using f As New PlayerTrader()
+            f.Show()
+            Load(f, "vLoad", "Road Owls")
+            Load(f, "hload", "Home Bears")
+            Dim v = vraw.ToArray(), h = hraw.ToArray()
+            ' a QB goes to the home side, whose four QB slots are full, and nobody comes back
+            DoubleClick(f.vDatagrid, 0)
+            DialogDriver.Drive(AddressOf f.trade.PerformClick)
+            Assert.Equal(v, vraw)
+            Assert.Equal(h, hraw)
         End Using
     End Sub
 
