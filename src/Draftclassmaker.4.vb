@@ -148,16 +148,10 @@ Partial Public Class Draftclassmaker
     End Sub
 
     ''' <summary>
-    ''' The name lists are filled as TeamEditor's load fills them (split on CR LF, the resources' line
-    ''' ends), unless a screen opened earlier did.
+    ''' The name lists are filled as TeamEditor's load fills them, unless a screen opened earlier did.
     ''' </summary>
     Private Sub Draftclassmaker_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If firstname Is Nothing Then
-            firstname = My.Resources.malefirstnames.Split({vbCrLf}, StringSplitOptions.None)
-            jcrew = firstname.Length
-            lastname = My.Resources.Lastnames.Split({vbCrLf}, StringSplitOptions.None)
-            LN = lastname.Length
-        End If
+        If firstname Is Nothing Then FillNames()
     End Sub
 
     ' Picking a count makes the class, as the group's new class button does.
