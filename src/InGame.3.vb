@@ -603,9 +603,10 @@ Partial Public Class InGame
         hDL6injured = False
 
 
-        ' These counts start at the full number of rows checked below: six per defensive group and
-        ' five kickers. The injury checks then subtract from them, so these assignments must come
-        ' before those checks.
+        ' These counts start at the full number of rows checked below: four QBs, five RBs, eight
+        ' WRs and eight OL, six per defensive group and five kickers. The injury checks then
+        ' subtract from them, so these assignments must come before those checks. Both Noinjury
+        ' flags start down, whatever a previous game left raised.
         vDBactive = 6
         vLBactive = 6
         vDLactive = 6
@@ -614,6 +615,16 @@ Partial Public Class InGame
         hDLactive = 6
         vKactive = 5
         hKactive = 5
+        vQBactive = 4
+        vRBactive = 5
+        vWRactive = 8
+        vOLactive = 8
+        hQBactive = 4
+        hRBactive = 5
+        hWRactive = 8
+        hOLactive = 8
+        vNoinjury = 0
+        hNoinjury = 0
 
 
         ' A player counts as unavailable if the name cell is struck out or the rating cell is not
@@ -622,73 +633,81 @@ Partial Public Class InGame
         ' both tests always run. Each cell's own Style.Font must be set, because a cell style's
         ' Font is Nothing until assigned. IsNumeric returns False for an empty or Nothing value,
         ' so a blank rating also marks the player unavailable.
-        If TeamSelect.vQBData.Item(1, 0).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vQBData.Item(2, 0).Value) = False Then vQB1injured = True
-        If TeamSelect.vQBData.Item(1, 1).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vQBData.Item(2, 1).Value) = False Then vQB2injured = True
-        If TeamSelect.vQBData.Item(1, 2).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vQBData.Item(2, 2).Value) = False Then vQB3injured = True
-        If TeamSelect.vQBData.Item(1, 3).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vQBData.Item(2, 3).Value) = False Then vQB4injured = True
+        If TeamSelect.vQBData.Item(1, 0).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vQBData.Item(2, 0).Value) = False Then vQB1injured = True : vQBactive -= 1
+        If TeamSelect.vQBData.Item(1, 1).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vQBData.Item(2, 1).Value) = False Then vQB2injured = True : vQBactive -= 1
+        If TeamSelect.vQBData.Item(1, 2).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vQBData.Item(2, 2).Value) = False Then vQB3injured = True : vQBactive -= 1
+        If TeamSelect.vQBData.Item(1, 3).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vQBData.Item(2, 3).Value) = False Then vQB4injured = True : vQBactive -= 1
         ' Column pairs differ by grid and must follow the TeamSelect layouts. QB, OL, LB and DL
         ' use columns 1 and 2. RB and WR use 4 and 5. DB and K use 3 and 4. KR uses 2 and 3.
-        If TeamSelect.vRBData.Item(4, 0).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vRBData.Item(5, 0).Value) = False Then vRB1injured = True
-        If TeamSelect.vRBData.Item(4, 1).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vRBData.Item(5, 1).Value) = False Then vRB2injured = True
-        If TeamSelect.vRBData.Item(4, 2).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vRBData.Item(5, 2).Value) = False Then vRB3injured = True
-        If TeamSelect.vRBData.Item(4, 3).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vRBData.Item(5, 3).Value) = False Then vRB4injured = True
-        If TeamSelect.vRBData.Item(4, 4).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vRBData.Item(5, 4).Value) = False Then vRB5injured = True
-        If TeamSelect.vWRdata.Item(4, 0).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 0).Value) = False Then vWR1injured = True
-        If TeamSelect.vWRdata.Item(4, 1).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 1).Value) = False Then vWR2injured = True
-        If TeamSelect.vWRdata.Item(4, 2).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 2).Value) = False Then vWR3injured = True
-        If TeamSelect.vWRdata.Item(4, 3).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 3).Value) = False Then vWR4injured = True
-        If TeamSelect.vWRdata.Item(4, 4).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 4).Value) = False Then vWR5injured = True
-        If TeamSelect.vWRdata.Item(4, 5).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 5).Value) = False Then vWR6injured = True
-        If TeamSelect.vWRdata.Item(4, 6).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 6).Value) = False Then vWR7injured = True
-        If TeamSelect.vWRdata.Item(4, 7).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 7).Value) = False Then vWR8injured = True
+        If TeamSelect.vRBData.Item(4, 0).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vRBData.Item(5, 0).Value) = False Then vRB1injured = True : vRBactive -= 1
+        If TeamSelect.vRBData.Item(4, 1).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vRBData.Item(5, 1).Value) = False Then vRB2injured = True : vRBactive -= 1
+        If TeamSelect.vRBData.Item(4, 2).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vRBData.Item(5, 2).Value) = False Then vRB3injured = True : vRBactive -= 1
+        If TeamSelect.vRBData.Item(4, 3).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vRBData.Item(5, 3).Value) = False Then vRB4injured = True : vRBactive -= 1
+        If TeamSelect.vRBData.Item(4, 4).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vRBData.Item(5, 4).Value) = False Then vRB5injured = True : vRBactive -= 1
+        If TeamSelect.vWRdata.Item(4, 0).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 0).Value) = False Then vWR1injured = True : vWRactive -= 1
+        If TeamSelect.vWRdata.Item(4, 1).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 1).Value) = False Then vWR2injured = True : vWRactive -= 1
+        If TeamSelect.vWRdata.Item(4, 2).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 2).Value) = False Then vWR3injured = True : vWRactive -= 1
+        If TeamSelect.vWRdata.Item(4, 3).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 3).Value) = False Then vWR4injured = True : vWRactive -= 1
+        If TeamSelect.vWRdata.Item(4, 4).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 4).Value) = False Then vWR5injured = True : vWRactive -= 1
+        If TeamSelect.vWRdata.Item(4, 5).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 5).Value) = False Then vWR6injured = True : vWRactive -= 1
+        If TeamSelect.vWRdata.Item(4, 6).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 6).Value) = False Then vWR7injured = True : vWRactive -= 1
+        If TeamSelect.vWRdata.Item(4, 7).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vWRdata.Item(5, 7).Value) = False Then vWR8injured = True : vWRactive -= 1
         ' For linemen and the defensive groups, unavailability also blanks the games-played
         ' marker. Available players get "1", so every one of these markers is rewritten on each
         ' load, not carried over.
         If TeamSelect.vOLdata.Item(1, 0).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vOLdata.Item(2, 0).Value) = False Then
             vOL1injured = True
             vOL1gp = ""
+            vOLactive -= 1
         Else
             vOL1gp = "1"
         End If
         If TeamSelect.vOLdata.Item(1, 1).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vOLdata.Item(2, 1).Value) = False Then
             vOL2injured = True
             vOL2gp = ""
+            vOLactive -= 1
         Else
             vOL2gp = "1"
         End If
         If TeamSelect.vOLdata.Item(1, 2).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vOLdata.Item(2, 2).Value) = False Then
             vOL3injured = True
             vOL3gp = ""
+            vOLactive -= 1
         Else
             vOL3gp = "1"
         End If
         If TeamSelect.vOLdata.Item(1, 3).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vOLdata.Item(2, 3).Value) = False Then
             vOL4injured = True
             vOL4gp = ""
+            vOLactive -= 1
         Else
             vOL4gp = "1"
         End If
         If TeamSelect.vOLdata.Item(1, 4).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vOLdata.Item(2, 4).Value) = False Then
             vOL5injured = True
             vOL5gp = ""
+            vOLactive -= 1
         Else
             vOL5gp = "1"
         End If
         If TeamSelect.vOLdata.Item(1, 5).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vOLdata.Item(2, 5).Value) = False Then
             vOL6injured = True
             vOL6gp = ""
+            vOLactive -= 1
         Else
             vOL6gp = "1"
         End If
         If TeamSelect.vOLdata.Item(1, 6).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vOLdata.Item(2, 6).Value) = False Then
             vOL7injured = True
             vOL7gp = ""
+            vOLactive -= 1
         Else
             vOL7gp = "1"
         End If
         If TeamSelect.vOLdata.Item(1, 7).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vOLdata.Item(2, 7).Value) = False Then
             vOL8injured = True
             vOL8gp = ""
+            vOLactive -= 1
         Else
             vOL8gp = "1"
         End If
@@ -850,68 +869,76 @@ Partial Public Class InGame
         If TeamSelect.vKRdata.Item(2, 3).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.vKRdata.Item(3, 3).Value) = False Then vKR4injured = True
 
 
-        If TeamSelect.hQBdata.Item(1, 0).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hQBdata.Item(2, 0).Value) = False Then hQB1injured = True
-        If TeamSelect.hQBdata.Item(1, 1).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hQBdata.Item(2, 1).Value) = False Then hQB2injured = True
-        If TeamSelect.hQBdata.Item(1, 2).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hQBdata.Item(2, 2).Value) = False Then hQB3injured = True
-        If TeamSelect.hQBdata.Item(1, 3).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hQBdata.Item(2, 3).Value) = False Then hQB4injured = True
-        If TeamSelect.hRBdata.Item(4, 0).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hRBdata.Item(5, 0).Value) = False Then hRB1injured = True
-        If TeamSelect.hRBdata.Item(4, 1).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hRBdata.Item(5, 1).Value) = False Then hRB2injured = True
-        If TeamSelect.hRBdata.Item(4, 2).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hRBdata.Item(5, 2).Value) = False Then hRB3injured = True
-        If TeamSelect.hRBdata.Item(4, 3).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hRBdata.Item(5, 3).Value) = False Then hRB4injured = True
-        If TeamSelect.hRBdata.Item(4, 4).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hRBdata.Item(5, 4).Value) = False Then hRB5injured = True
-        If TeamSelect.hWRdata.Item(4, 0).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 0).Value) = False Then hWR1injured = True
-        If TeamSelect.hWRdata.Item(4, 1).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 1).Value) = False Then hWR2injured = True
-        If TeamSelect.hWRdata.Item(4, 2).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 2).Value) = False Then hWR3injured = True
-        If TeamSelect.hWRdata.Item(4, 3).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 3).Value) = False Then hWR4injured = True
-        If TeamSelect.hWRdata.Item(4, 4).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 4).Value) = False Then hWR5injured = True
-        If TeamSelect.hWRdata.Item(4, 5).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 5).Value) = False Then hWR6injured = True
-        If TeamSelect.hWRdata.Item(4, 6).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 6).Value) = False Then hWR7injured = True
-        If TeamSelect.hWRdata.Item(4, 7).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 7).Value) = False Then hWR8injured = True
+        If TeamSelect.hQBdata.Item(1, 0).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hQBdata.Item(2, 0).Value) = False Then hQB1injured = True : hQBactive -= 1
+        If TeamSelect.hQBdata.Item(1, 1).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hQBdata.Item(2, 1).Value) = False Then hQB2injured = True : hQBactive -= 1
+        If TeamSelect.hQBdata.Item(1, 2).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hQBdata.Item(2, 2).Value) = False Then hQB3injured = True : hQBactive -= 1
+        If TeamSelect.hQBdata.Item(1, 3).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hQBdata.Item(2, 3).Value) = False Then hQB4injured = True : hQBactive -= 1
+        If TeamSelect.hRBdata.Item(4, 0).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hRBdata.Item(5, 0).Value) = False Then hRB1injured = True : hRBactive -= 1
+        If TeamSelect.hRBdata.Item(4, 1).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hRBdata.Item(5, 1).Value) = False Then hRB2injured = True : hRBactive -= 1
+        If TeamSelect.hRBdata.Item(4, 2).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hRBdata.Item(5, 2).Value) = False Then hRB3injured = True : hRBactive -= 1
+        If TeamSelect.hRBdata.Item(4, 3).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hRBdata.Item(5, 3).Value) = False Then hRB4injured = True : hRBactive -= 1
+        If TeamSelect.hRBdata.Item(4, 4).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hRBdata.Item(5, 4).Value) = False Then hRB5injured = True : hRBactive -= 1
+        If TeamSelect.hWRdata.Item(4, 0).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 0).Value) = False Then hWR1injured = True : hWRactive -= 1
+        If TeamSelect.hWRdata.Item(4, 1).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 1).Value) = False Then hWR2injured = True : hWRactive -= 1
+        If TeamSelect.hWRdata.Item(4, 2).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 2).Value) = False Then hWR3injured = True : hWRactive -= 1
+        If TeamSelect.hWRdata.Item(4, 3).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 3).Value) = False Then hWR4injured = True : hWRactive -= 1
+        If TeamSelect.hWRdata.Item(4, 4).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 4).Value) = False Then hWR5injured = True : hWRactive -= 1
+        If TeamSelect.hWRdata.Item(4, 5).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 5).Value) = False Then hWR6injured = True : hWRactive -= 1
+        If TeamSelect.hWRdata.Item(4, 6).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 6).Value) = False Then hWR7injured = True : hWRactive -= 1
+        If TeamSelect.hWRdata.Item(4, 7).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hWRdata.Item(5, 7).Value) = False Then hWR8injured = True : hWRactive -= 1
         If TeamSelect.hOLdata.Item(1, 0).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hOLdata.Item(2, 0).Value) = False Then
             hOL1injured = True
             hOL1gp = ""
+            hOLactive -= 1
         Else
             hOL1gp = "1"
         End If
         If TeamSelect.hOLdata.Item(1, 1).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hOLdata.Item(2, 1).Value) = False Then
             hOL2injured = True
             hOL2gp = ""
+            hOLactive -= 1
         Else
             hOL2gp = "1"
         End If
         If TeamSelect.hOLdata.Item(1, 2).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hOLdata.Item(2, 2).Value) = False Then
             hOL3injured = True
             hOL3gp = ""
+            hOLactive -= 1
         Else
             hOL3gp = "1"
         End If
         If TeamSelect.hOLdata.Item(1, 3).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hOLdata.Item(2, 3).Value) = False Then
             hOL4injured = True
             hOL4gp = ""
+            hOLactive -= 1
         Else
             hOL4gp = "1"
         End If
         If TeamSelect.hOLdata.Item(1, 4).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hOLdata.Item(2, 4).Value) = False Then
             hOL5injured = True
             hOL5gp = ""
+            hOLactive -= 1
         Else
             hOL5gp = "1"
         End If
         If TeamSelect.hOLdata.Item(1, 5).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hOLdata.Item(2, 5).Value) = False Then
             hOL6injured = True
             hOL6gp = ""
+            hOLactive -= 1
         Else
             hOL6gp = "1"
         End If
         If TeamSelect.hOLdata.Item(1, 6).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hOLdata.Item(2, 6).Value) = False Then
             hOL7injured = True
             hOL7gp = ""
+            hOLactive -= 1
         Else
             hOL7gp = "1"
         End If
         If TeamSelect.hOLdata.Item(1, 7).Style.Font.Style = FontStyle.Strikeout Or IsNumeric(TeamSelect.hOLdata.Item(2, 7).Value) = False Then
             hOL8injured = True
             hOL8gp = ""
+            hOLactive -= 1
         Else
             hOL8gp = "1"
         End If

@@ -48,6 +48,25 @@ Public Class GameTests
         ts.Close()
     End Sub
 
+    <Fact>
+    Public Sub NextGameStartsWithInjuriesOnAndHealthyCounts()
+        ' A previous game left both Noinjury flags raised; the user strikes out the visitors' QB1.
+        vNoinjury = 1
+        hNoinjury = 1
+        Dim ts = WindowsApplication1.My.MyProject.Forms.TeamSelect
+        ts.Show()
+        For Each t In {"Road Owls", "Home Bears"}
+            ts.ReadTeam(TestTeams.WriteTeamFile(t, Path.Combine(Path.GetTempPath(), t.Replace(" ", "") + ".pelnorix")), t.StartsWith("Home"))
+        Next
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ts.vQBData, {New DataGridViewCellEventArgs(1, 0)})
+        ts.InjuryBOX.Text = "ON"
+        ts.Button7.PerformClick()
+        ts.Button2.PerformClick()
+        Assert.Equal({0, 0, 3, 5, 8, 8, 4, 5, 8, 8}, {vNoinjury, hNoinjury, vQBactive, vRBactive, vWRactive, vOLactive, hQBactive, hRBactive, hWRactive, hOLactive})
+        WindowsApplication1.My.MyProject.Forms.InGame.Close()
+        ts.Close()
+    End Sub
+
     Private Sub Pump(done As Func(Of Boolean), seconds As Double)
         Dim watch = Stopwatch.StartNew()
         While Not done() And watch.Elapsed.TotalSeconds < seconds
