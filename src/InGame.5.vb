@@ -16,26 +16,7 @@ Partial Public Class InGame
         clockRunning = False
 
 
-        prioryardline = ballOnsb.Text
-
-
-        ' Pads the yard line so summary lines align. 50 gets extra spaces because priorside is
-        ' empty there.
-        If prioryardline.Length = 1 Then
-            prioryardline = prioryardline & " "
-        ElseIf prioryardline = "50" Then
-            prioryardline = "50   "
-        End If
-
-        ' Below 50 the side label comes from vraw, above 50 from hraw, and at exactly 50 it is
-        ' empty.
-        If yardline < 50 Then
-            priorside = vraw(0 + 27)
-        ElseIf yardline > 50 Then
-            priorside = hraw(0 + 27)
-        Else
-            priorside = ""
-        End If
+        Priorspot()
 
         NEXTPLAY.Visible = False
         HTIMEOUT.Visible = False
@@ -96,6 +77,7 @@ Partial Public Class InGame
     Private Sub SPIKE_Click(sender As Object, e As System.EventArgs) Handles SPIKE.Click
 
         clockRunning = False
+        Priorspot()
 
         VTIMEOUT.Visible = False
         nextdisplay = False

@@ -337,11 +337,11 @@ Partial Class InGame
         downsb.Text = Down
         If vLost Then
             vturn = vturn + 1
-            Otcheckvposs()
+            If Not isTD Then Otcheckvposs() Else If qtr > 4 Then votposs = 1
             BalltoHometeam()
         Else
             hturn = hturn + 1
-            Otcheckhposs()
+            If Not isTD Then Otcheckhposs() Else If qtr > 4 Then hotposs = 1
             BalltoVisteam()
         End If
         If isTD Then

@@ -108,6 +108,7 @@ Partial Public Class InGame
         Else
             kickPAT.Visible = True
             gofor2.Visible = True
+            twoptkneel.Visible = True
         End If
         Timer3.Start()
     End Sub
@@ -261,9 +262,12 @@ Partial Public Class InGame
         nextdisplay = False
     End Sub
 
-    Private Sub VTIMEOUT_Click(sender As Object, e As System.EventArgs) Handles VTIMEOUT.Click
-        NEXTPLAY.Enabled = False
-        clockRunning = False
+    ''' <summary>
+    ''' The spot of the ball, as the summary line of a play called between plays names it: the
+    ''' yard line padded so the lines align (50 gets extra spaces because priorside is empty
+    ''' there), below 50 the visitors' label, above 50 the home label.
+    ''' </summary>
+    Private Sub Priorspot()
         prioryardline = ballOnsb.Text
         If prioryardline.Length = 1 Then
             prioryardline = prioryardline & " "
@@ -277,6 +281,12 @@ Partial Public Class InGame
         Else
             priorside = ""
         End If
+    End Sub
+
+    Private Sub VTIMEOUT_Click(sender As Object, e As System.EventArgs) Handles VTIMEOUT.Click
+        NEXTPLAY.Enabled = False
+        clockRunning = False
+        Priorspot()
         NEXTPLAY.Visible = False
         VTIMEOUT.Visible = False
         SPIKE.Visible = False

@@ -63,6 +63,25 @@ Public Class InGame3Tests
         Assert.False(g.NEXTPLAY.Visible)
     End Sub
 
+    <Fact>
+    Public Sub InterceptionReturnedForTouchdownLeadsToTheTryAlone()
+        Dim g As InGame = NewGame()
+        Module1.hkickoffcontrol = True
+        Module1.passer = Module1.vraw(28)
+        Module1.intid = Module1.hraw(268)
+        Module1.yardline = 1 : Module1.caughtat = 0 : Module1.Dice = New Random(4)
+        g.InterceptionAction()
+        g.Timer3.Start()
+        Play(g)
+        Assert.Contains("Interception Return", g.Summary.Text)
+        Assert.True(g.kickPAT.Visible And g.gofor2.Visible And g.twoptkneel.Visible)
+        Assert.False(g.Run.Visible Or g.PASS.Visible Or g.QBKNEEL.Visible Or g.KBtimeout.Visible Or g.Defenseselect.Visible)
+        g.kickPAT.PerformClick()
+        Play(g)
+        Assert.True(g.Normalkick.Visible)
+        Assert.False(g.twoptkneel.Visible Or g.Run.Visible Or g.PASS.Visible Or g.QBKNEEL.Visible Or g.KBtimeout.Visible Or g.Defenseselect.Visible)
+    End Sub
+
     ' Runs Timer3's steps until the chain waits for the next call.
     Friend Shared Sub Play(g As InGame)
         Dim tick = GetType(InGame).GetMethod("Timer3_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)

@@ -22,6 +22,16 @@ Public Class InGame4Tests
     End Sub
 
     <Fact>
+    Public Sub SpikeIsLoggedAtTheSpotOfTheBall()
+        Dim g = NewGame()
+        priorside = "HOM" : prioryardline = "44" : yardline = 22 : g.ballOnsb.Text = "22"
+        CallPrivate(g, "SPIKE_Click", Nothing, EventArgs.Empty)
+        g.Spike2action()
+        g.Timer3.Stop()
+        Assert.Contains("@ VIS 22 ", g.Gamesummary.Text)
+    End Sub
+
+    <Fact>
     Public Sub ClockEndsHalfAndGame()
         Dim g = NewGame()
         qtr = 2 : Time = "0:15"
