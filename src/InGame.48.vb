@@ -294,7 +294,7 @@ Partial Public Class InGame
                 Timeforsum()
                 Summary.AppendText(Environment.NewLine & qtr.ToString + "Q " + timetosumm.ToString().PadLeft(5, "0"c) + "  " & hraw(27).ToString.PadRight(4, " "c) & " " & (hscore.ToString + "-" + vscore.ToString).ToString.PadRight(7, " "c) & passer & " sacked by " & sackerid & ", " & injured_name & " recovers fumble for TD")
                 Clock()
-                Otcheckvposs()
+                If qtr > 4 Then votposs = 1
             Else
                 Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & priorside & " " & prioryardline & " " & passer & " sacked for " & Runyards & " by " & sackerid & ", " & "fumble rec'd by " & injured_name & " for TD " & "(vs " & Dchoice & ")")
                 Gamesummary.Refresh()
@@ -310,9 +310,8 @@ Partial Public Class InGame
                 End If
                 Timeforsum()
                 Summary.AppendText(Environment.NewLine & qtr.ToString + "Q " + timetosumm.ToString().PadLeft(5, "0"c) + "  " & vraw(27).ToString.PadRight(4, " "c) & " " & (vscore.ToString + "-" + hscore.ToString).ToString.PadRight(7, " "c) & passer & " sacked by " & sackerid & ", " & injured_name & " recovers fumble for TD")
-                safetykick = 1
                 Clock()
-                Otcheckhposs()
+                If qtr > 4 Then hotposs = 1
             End If
             ' The defense scored, so the offense is charged a turnover and the ball passes before
             ' the try is placed.
@@ -333,6 +332,7 @@ Partial Public Class InGame
                 yardline = TeamSelect.PATBOX.SelectedItem
                 BallOn = TeamSelect.PATBOX.SelectedItem
             End If
+            Yardlinetoballon()
             ' Raised only after the ball is placed for the try.
             postTD = True
         Else

@@ -348,6 +348,7 @@ Partial Class InGame
             xpallow = 1
             If vLost Then yardline = TeamSelect.PATBOX.SelectedItem Else yardline = 100 - CInt(TeamSelect.PATBOX.SelectedItem)
             BallOn = TeamSelect.PATBOX.SelectedItem
+            Yardlinetoballon()
             postTD = True
         Else
             Yardlinetoballon()

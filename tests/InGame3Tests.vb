@@ -6,7 +6,7 @@ Public Class InGame3Tests
         Dim ts = WindowsApplication1.My.MyProject.Forms.TeamSelect
         ts.ReadTeam(TestTeams.WriteTeamFile("Road Owls", Path.Combine(Path.GetTempPath(), "RoadOwls.pelnorix")), False)
         ts.ReadTeam(TestTeams.WriteTeamFile("Home Bears", Path.Combine(Path.GetTempPath(), "HomeBears.pelnorix")), True)
-        ts.InjuryBOX.Text = "OFF" : ts.PenaltyBOX.Text = "OFF"
+        ts.InjuryBOX.Text = "OFF" : ts.PenaltyBOX.Text = "OFF" : ts.PATBOX.SelectedIndex = 0
         ' Steps left raised by an earlier game in this run would take the first ticks.
         For Each f In GetType(InGame).Assembly.GetType("WindowsApplication1.Module1").GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Where(Function(x) x.FieldType Is GetType(Boolean))
             f.SetValue(Nothing, False)
@@ -75,11 +75,32 @@ Public Class InGame3Tests
         Play(g)
         Assert.Contains("Interception Return", g.Summary.Text)
         Assert.True(g.kickPAT.Visible And g.gofor2.Visible And g.twoptkneel.Visible)
+        Assert.Equal("2", g.ballOnsb.Text)
         Assert.False(g.Run.Visible Or g.PASS.Visible Or g.QBKNEEL.Visible Or g.KBtimeout.Visible Or g.Defenseselect.Visible)
         g.kickPAT.PerformClick()
         Play(g)
         Assert.True(g.Normalkick.Visible)
         Assert.False(g.twoptkneel.Visible Or g.Run.Visible Or g.PASS.Visible Or g.QBKNEEL.Visible Or g.KBtimeout.Visible Or g.Defenseselect.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub SackFumbleReturnedForTouchdownLeadsToTheTryAlone()
+        Dim g As InGame = NewGame()
+        g.vposssb.Visible = False : g.hposssb.Visible = True
+        Module1.vkickoffcontrol = True
+        Module1.passer = Module1.hraw(28) : Module1.sackerid = Module1.vraw(364)
+        Module1.yardline = 100 : Module1.safetykick = 0 : Module1.Dice = New Random(4)
+        g.SackFumLost()
+        g.Timer3.Start()
+        Play(g)
+        Assert.Contains("recovers fumble for TD", g.Summary.Text)
+        Assert.True(g.vposssb.Visible And g.kickPAT.Visible And g.gofor2.Visible And g.twoptkneel.Visible)
+        Assert.Equal("2", g.ballOnsb.Text)
+        Assert.False(g.Run.Visible Or g.PASS.Visible Or g.QBKNEEL.Visible Or g.KBtimeout.Visible Or g.Defenseselect.Visible)
+        g.kickPAT.PerformClick()
+        Play(g)
+        Assert.True(g.Normalkick.Visible)
+        Assert.Equal(0, Module1.safetykick)
     End Sub
 
     ' Runs Timer3's steps until the chain waits for the next call.
