@@ -347,7 +347,6 @@ Partial Class InGame
         If isTD Then
             xpallow = 1
             If vLost Then yardline = TeamSelect.PATBOX.SelectedItem Else yardline = 100 - CInt(TeamSelect.PATBOX.SelectedItem)
-            BallOn = TeamSelect.PATBOX.SelectedItem
             Yardlinetoballon()
             postTD = True
         Else
