@@ -172,6 +172,10 @@ Partial Public Class PlayerTrader
                     editNAME4.SelectedItem = "(none)"
                 End If
             End If
+            If editNAME1.SelectedIndex = -1 Then editNAME1.SelectedItem = "(none)"
+            If editNAME2.SelectedIndex = -1 Then editNAME2.SelectedItem = "(none)"
+            If editNAME3.SelectedIndex = -1 Then editNAME3.SelectedItem = "(none)"
+            If editNAME4.SelectedIndex = -1 Then editNAME4.SelectedItem = "(none)"
 
         Else
 
@@ -307,6 +311,10 @@ Partial Public Class PlayerTrader
                     editNAME4.SelectedItem = "(none)"
                 End If
             End If
+            If editNAME1.SelectedIndex = -1 Then editNAME1.SelectedItem = "(none)"
+            If editNAME2.SelectedIndex = -1 Then editNAME2.SelectedItem = "(none)"
+            If editNAME3.SelectedIndex = -1 Then editNAME3.SelectedItem = "(none)"
+            If editNAME4.SelectedIndex = -1 Then editNAME4.SelectedItem = "(none)"
 
         End If
 
