@@ -45,7 +45,7 @@ Partial Public Class Draftclassmaker
                     DBclass.Item(2, d).Value = 74
                 Case 84 To 91
                     DBclass.Item(2, d).Value = 78
-                Case 92 To 96
+                Case 92 To 94
                     DBclass.Item(2, d).Value = 82
                 Case 95 To 97
                     DBclass.Item(2, d).Value = 86
@@ -163,7 +163,7 @@ Partial Public Class Draftclassmaker
                     LBclass.Item(1, d).Value = 88
                 Case 94 To 95
                     LBclass.Item(1, d).Value = 91
-                Case 95 To 97
+                Case 96 To 97
                     LBclass.Item(1, d).Value = 94
                 Case 98 To 99
                     LBclass.Item(1, d).Value = 97
