@@ -128,7 +128,7 @@ Partial Public Class InGame
             ' intid is a shared field that the While test reads. Clearing it here keeps an id from
             ' an earlier call from ending the loop before any pick.
             intid = ""
-            While intid = ""
+            While intid = "" AndAlso cskvr > 1
                 ' The scan moves up from slot 0, and the first slot whose bound reaches the roll
                 ' takes it. Scanning in any other order would break the weighting, because each
                 ' bound includes all earlier weights.
@@ -358,7 +358,7 @@ Partial Public Class InGame
                 ' instead of slot 5.
                 cskvrf = Dice.Next(1, cskvr)
                 intid = ""
-                While intid = ""
+                While intid = "" AndAlso cskvr > 1
                     ' Same cumulative test as before. The slot-to-entry mapping continues at 9
                     ' entries per slot, with linebackers from vraw(322).
                     If cskvrf <= vrcsk(cskvrpos) Then
@@ -510,7 +510,7 @@ Partial Public Class InGame
                 ' unused linebacker slots.
                 cskvrf = Dice.Next(1, cskvr)
                 intid = ""
-                While intid = ""
+                While intid = "" AndAlso cskvr > 1
                     If cskvrf <= vrcsk(cskvrpos) Then
                         Select Case cskvrpos
                             Case 0
@@ -801,7 +801,7 @@ Partial Public Class InGame
             ' The roll covers all eighteen weights, and the scan below wraps after slot 17.
             cskvrf = Dice.Next(1, cskvr)
             intid = ""
-            While intid = ""
+            While intid = "" AndAlso cskvr > 1
                 If cskvrf <= vrcsk(cskvrpos) Then
                     Select Case cskvrpos
                         Case 0
@@ -1051,7 +1051,7 @@ Partial Public Class InGame
                 ' below.
                 cskvrf = Dice.Next(1, cskvr)
                 intid = ""
-                While intid = ""
+                While intid = "" AndAlso cskvr > 1
                     If cskvrf <= vrcsk(cskvrpos) Then
                         Select Case cskvrpos
                             Case 0
@@ -1197,7 +1197,7 @@ Partial Public Class InGame
                 ' The roll covers only the back weights, matching the wrap at 5 below.
                 cskvrf = Dice.Next(1, cskvr)
                 intid = ""
-                While intid = ""
+                While intid = "" AndAlso cskvr > 1
                     If cskvrf <= vrcsk(cskvrpos) Then
                         Select Case cskvrpos
                             Case 0
