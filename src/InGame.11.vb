@@ -151,7 +151,7 @@ Partial Public Class InGame
 				Case 5.7
 					hraw(v) = 9.6 - vrundavg
 				Case 6.0
-					hraw(v) = 12.0 - vrundavg
+					hraw(v) = 9.9 - vrundavg
 			End Select
 			v += 2
 		Next
@@ -174,23 +174,23 @@ Partial Public Class InGame
 		' Snaps to the 0.3 steps from 3.0 to 6.0; e.g. 4.5 plus 0.3 is 4.8.
 		If vrundavg <= 3.1 Then
 			vrundavg = 3
-		ElseIf vrundavg >= 3.2 And vrundavg <= 3.4 Then
+		ElseIf vrundavg > 3.1 And vrundavg <= 3.4 Then
 			vrundavg = 3.3
-		ElseIf vrundavg >= 3.5 And vrundavg <= 3.7 Then
+		ElseIf vrundavg > 3.4 And vrundavg <= 3.7 Then
 			vrundavg = 3.6
-		ElseIf vrundavg >= 3.8 And vrundavg <= 4 Then
+		ElseIf vrundavg > 3.7 And vrundavg <= 4 Then
 			vrundavg = 3.9
-		ElseIf vrundavg >= 4.1 And vrundavg <= 4.3 Then
+		ElseIf vrundavg > 4 And vrundavg <= 4.3 Then
 			vrundavg = 4.2
-		ElseIf vrundavg >= 4.4 And vrundavg <= 4.6 Then
+		ElseIf vrundavg > 4.3 And vrundavg <= 4.6 Then
 			vrundavg = 4.5
-		ElseIf vrundavg >= 4.7 And vrundavg <= 4.9 Then
+		ElseIf vrundavg > 4.6 And vrundavg <= 4.9 Then
 			vrundavg = 4.8
-		ElseIf vrundavg >= 5 And vrundavg <= 5.2 Then
+		ElseIf vrundavg > 4.9 And vrundavg <= 5.2 Then
 			vrundavg = 5.1
-		ElseIf vrundavg >= 5.3 And vrundavg <= 5.5 Then
+		ElseIf vrundavg > 5.2 And vrundavg <= 5.5 Then
 			vrundavg = 5.4
-		ElseIf vrundavg >= 5.6 And vrundavg <= 5.8 Then
+		ElseIf vrundavg > 5.5 And vrundavg <= 5.8 Then
 			vrundavg = 5.7
 		Else
 			vrundavg = 6
