@@ -172,23 +172,23 @@ Partial Public Class InGame
         ' 6.
         If hrundavg <= 3.1 Then
             hrundavg = 3
-        ElseIf hrundavg >= 3.2 And hrundavg <= 3.4 Then
+        ElseIf hrundavg > 3.1 And hrundavg <= 3.4 Then
             hrundavg = 3.3
-        ElseIf hrundavg >= 3.5 And hrundavg <= 3.7 Then
+        ElseIf hrundavg > 3.4 And hrundavg <= 3.7 Then
             hrundavg = 3.6
-        ElseIf hrundavg >= 3.8 And hrundavg <= 4 Then
+        ElseIf hrundavg > 3.7 And hrundavg <= 4 Then
             hrundavg = 3.9
-        ElseIf hrundavg >= 4.1 And hrundavg <= 4.3 Then
+        ElseIf hrundavg > 4 And hrundavg <= 4.3 Then
             hrundavg = 4.2
-        ElseIf hrundavg >= 4.4 And hrundavg <= 4.6 Then
+        ElseIf hrundavg > 4.3 And hrundavg <= 4.6 Then
             hrundavg = 4.5
-        ElseIf hrundavg >= 4.7 And hrundavg <= 4.9 Then
+        ElseIf hrundavg > 4.6 And hrundavg <= 4.9 Then
             hrundavg = 4.8
-        ElseIf hrundavg >= 5 And hrundavg <= 5.2 Then
+        ElseIf hrundavg > 4.9 And hrundavg <= 5.2 Then
             hrundavg = 5.1
-        ElseIf hrundavg >= 5.3 And hrundavg <= 5.5 Then
+        ElseIf hrundavg > 5.2 And hrundavg <= 5.5 Then
             hrundavg = 5.4
-        ElseIf hrundavg >= 5.6 And hrundavg <= 5.8 Then
+        ElseIf hrundavg > 5.5 And hrundavg <= 5.8 Then
             hrundavg = 5.7
         Else
             hrundavg = 6
@@ -253,7 +253,7 @@ Partial Public Class InGame
         vraw(29) = CDec(vraw(29))
 
         For i = 17 To 29 Step 3
-            ' Sums below 6 leave the slot as an empty string. Sums from 9.9 to 12 give 6.0.
+            ' Sums below 6 leave the slot as an empty string. Sums of 9.9 and above give 6.0.
             Select Case CDec(hrundavg + vraw(i))
                 Case 0 To 5.9
                     vraw(i) = ""
@@ -277,7 +277,7 @@ Partial Public Class InGame
                     vraw(i) = 5.4
                 Case 9.6
                     vraw(i) = 5.7
-                Case 9.9 To 12
+                Case Is >= 9.9
                     vraw(i) = 6.0
             End Select
         Next
