@@ -42,7 +42,7 @@ Partial Public Class InGame
                 ElseIf Timesb.Text = "0:30" And (Down < 3 Or Down = 3 And hTOL = 0) Then '1st/2nd downs
                     If yardline < 30 Then
                         defenseeffect = 1
-                    ElseIf yardline > 8 Then
+                    ElseIf yardline < 92 Then
                         hcpuDplaystyle = "C"
                     Else
                         hcpuDplaystyle = "NULL"
