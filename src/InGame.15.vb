@@ -1402,7 +1402,7 @@ Partial Public Class InGame
             ' with longestFG 35 punts. Yardline 37 or less always kicks, whatever longestFG
             ' is, unless the keep rule above matched.
             If qtr = 1 Then
-                If Distance = 1 And tempscorediff > 0 And yardline < 50 And yardline < 37 Then
+                If Distance = 1 And tempscorediff > 0 And yardline < 50 And yardline > 37 Then
                     'Keep the play called earlier
                 ElseIf yardline > 39 And longestFG > 32 Then
                     hcpuspecplaystyle = "FIELD GOAL"
@@ -1665,8 +1665,8 @@ Partial Public Class InGame
                 FGchooser.SelectedItem = hraw(417)
             Else
                 ' FGchooser holds only the healthy kickers copied from playerchooser. If all
-                ' five are injured the list is empty and setting SelectedIndex to 0 throws.
-                FGchooser.SelectedIndex = 0
+                ' five are injured the list is empty and no entry is selected.
+                If FGchooser.Items.Count > 0 Then FGchooser.SelectedIndex = 0
             End If
             PUNT_Click(Nothing, Nothing)
         ElseIf hcpuspecplaystyle = "FIELD GOAL" Then 'here we have a different routine altogether for a kicker being ready.
