@@ -633,7 +633,7 @@ Partial Public Class InGame
                     Else
                         currentScore = vscore & "-" & hscore
                     End If
-                    Gamesummary.AppendText(Environment.NewLine & "--- " & hraw(0) & " @ " & timetosumm & " (" & qtr & "Q) " & currentScore & " ---")
+                    Gamesummary.AppendText(Environment.NewLine & "--- " & vraw(0) & " @ " & timetosumm & " (" & qtr & "Q) " & currentScore & " ---")
                 Else
                     soundwhistle()
                     pbp.Text = "The " & hraw(0) & " recover the fumble. " & fumbleretainer & " fell on it."
