@@ -152,7 +152,7 @@ Partial Public Class InGame
 
     ''' <summary>
     ''' This follows GameOverAction but is used after a score. It always starts the timer with the
-    ''' longer pause. At qtr 4 it goes to overtime without checking overtimeselection. Later periods
+    ''' longer pause. At qtr 4 it goes to overtime unless overtimeselection is 5. Later periods
     ''' take their length from QLength instead of the overtime box.
     ''' </summary>
     Sub GameOverActionPOSTSCORE()
@@ -188,6 +188,7 @@ Partial Public Class InGame
                 Module1.cpustopit = 1
 
 
+                If Module1.overtimeselection <> 5 Then
                 pbp.Text = "Time runs out! We're going to OVERTIME here at " & Stadiumname.Text.Substring(0, Stadiumname.Text.IndexOf(" - ")) & "!"
                     pbp.Refresh()
                     Gamesummary.AppendText(Environment.NewLine & "--- END REGULATION ---")
@@ -204,6 +205,13 @@ Partial Public Class InGame
                     End If
                     Module1.startingupOT = True
                     Exit Sub
+                Else
+                    pbp.Text = "That's it!  We're out of time, and there is no overtime!  The game ends in a tie."
+                    Module1.cpustopit = 1
+                    pbp.Refresh()
+                    Timer3.Stop()
+                    Exit Sub
+                End If
 
             ElseIf Module1.overtimeselection = 1 Or Module1.overtimeselection = 4 Then 'Tie game/no overtime
 
