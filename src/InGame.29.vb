@@ -36,14 +36,22 @@ Partial Public Class InGame
                         vSpecialist.Rows.Add(row0)
                     End If
                 ElseIf vSpecialist.RowCount = 4 Then
-                    If vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                    If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                        vSpecialist(1, 2).Value = vK1TB & " / " & vK1KO
+                    ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
                         vSpecialist(1, 3).Value = vK1TB & " / " & vK1KO
                     Else
                         Dim row0 As String() = New String() {playerchooser.SelectedItem, vK1TB & " / " & vK1KO}
                         vSpecialist.Rows.Add(row0)
                     End If
                 Else
-                    vSpecialist(1, 4).Value = vK1TB & " / " & vK1KO
+                    If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                        vSpecialist(1, 2).Value = vK1TB & " / " & vK1KO
+                    ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                        vSpecialist(1, 3).Value = vK1TB & " / " & vK1KO
+                    Else
+                        vSpecialist(1, 4).Value = vK1TB & " / " & vK1KO
+                    End If
                 End If
             End If
         ElseIf playerchooser.SelectedItem = vraw(232) Then 'K2
@@ -66,14 +74,22 @@ Partial Public Class InGame
                         vSpecialist.Rows.Add(row0)
                     End If
                 ElseIf vSpecialist.RowCount = 4 Then
-                    If vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                    If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                        vSpecialist(1, 2).Value = vK2TB & " / " & vK2KO
+                    ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
                         vSpecialist(1, 3).Value = vK2TB & " / " & vK2KO
                     Else
                         Dim row0 As String() = New String() {playerchooser.SelectedItem, vK2TB & " / " & vK2KO}
                         vSpecialist.Rows.Add(row0)
                     End If
                 Else
-                    vSpecialist(1, 4).Value = vK2TB & " / " & vK2KO
+                    If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                        vSpecialist(1, 2).Value = vK2TB & " / " & vK2KO
+                    ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                        vSpecialist(1, 3).Value = vK2TB & " / " & vK2KO
+                    Else
+                        vSpecialist(1, 4).Value = vK2TB & " / " & vK2KO
+                    End If
                 End If
             End If
         ElseIf playerchooser.SelectedItem = vraw(241) Then 'K3
@@ -96,14 +112,22 @@ Partial Public Class InGame
                         vSpecialist.Rows.Add(row0)
                     End If
                 ElseIf vSpecialist.RowCount = 4 Then
-                    If vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                    If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                        vSpecialist(1, 2).Value = vK3TB & " / " & vK3KO
+                    ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
                         vSpecialist(1, 3).Value = vK3TB & " / " & vK3KO
                     Else
                         Dim row0 As String() = New String() {playerchooser.SelectedItem, vK3TB & " / " & vK3KO}
                         vSpecialist.Rows.Add(row0)
                     End If
                 Else
-                    vSpecialist(1, 4).Value = vK3TB & " / " & vK3KO
+                    If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                        vSpecialist(1, 2).Value = vK3TB & " / " & vK3KO
+                    ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                        vSpecialist(1, 3).Value = vK3TB & " / " & vK3KO
+                    Else
+                        vSpecialist(1, 4).Value = vK3TB & " / " & vK3KO
+                    End If
                 End If
             End If
         ElseIf playerchooser.SelectedItem = vraw(250) Then 'K4
@@ -126,14 +150,22 @@ Partial Public Class InGame
                         vSpecialist.Rows.Add(row0)
                     End If
                 ElseIf vSpecialist.RowCount = 4 Then
-                    If vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                    If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                        vSpecialist(1, 2).Value = vK4TB & " / " & vK4KO
+                    ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
                         vSpecialist(1, 3).Value = vK4TB & " / " & vK4KO
                     Else
                         Dim row0 As String() = New String() {playerchooser.SelectedItem, vK4TB & " / " & vK4KO}
                         vSpecialist.Rows.Add(row0)
                     End If
                 Else
-                    vSpecialist(1, 4).Value = vK4TB & " / " & vK4KO
+                    If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                        vSpecialist(1, 2).Value = vK4TB & " / " & vK4KO
+                    ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                        vSpecialist(1, 3).Value = vK4TB & " / " & vK4KO
+                    Else
+                        vSpecialist(1, 4).Value = vK4TB & " / " & vK4KO
+                    End If
                 End If
             End If
         Else 'K5
@@ -157,14 +189,22 @@ Partial Public Class InGame
                         vSpecialist.Rows.Add(row0)
                     End If
                 ElseIf vSpecialist.RowCount = 4 Then
-                    If vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                    If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                        vSpecialist(1, 2).Value = vK5TB & " / " & vK5KO
+                    ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
                         vSpecialist(1, 3).Value = vK5TB & " / " & vK5KO
                     Else
                         Dim row0 As String() = New String() {playerchooser.SelectedItem, vK5TB & " / " & vK5KO}
                         vSpecialist.Rows.Add(row0)
                     End If
                 Else
-                    vSpecialist(1, 4).Value = vK5TB & " / " & vK5KO
+                    If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                        vSpecialist(1, 2).Value = vK5TB & " / " & vK5KO
+                    ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                        vSpecialist(1, 3).Value = vK5TB & " / " & vK5KO
+                    Else
+                        vSpecialist(1, 4).Value = vK5TB & " / " & vK5KO
+                    End If
                 End If
             End If
         End If
