@@ -1551,6 +1551,7 @@ Partial Public Class InGame
         vDB6kry = 0
         vDB6krt = 0
         vDB6krf = 0
+        vRB1prn = 0
         vRB1pry = 0
         vRB1prt = 0
         vRB1prf = 0
@@ -2197,9 +2198,8 @@ Partial Public Class InGame
         ' "12.5" becomes 12 and "13.5" becomes 14. Text that IsNumeric accepts but that exceeds
         ' the Integer range, such as "3000000000", makes CInt throw OverflowException.
         For location As Integer = 29 To 405
-            ' This copy runs before the empty-entry defaults near the end of this method. A
-            ' default written later into vraw or hraw at 224 to 265 therefore never reaches
-            ' vinitial or hinitial during this load.
+            ' This copy runs before the empty-entry defaults near the end of this method, so
+            ' entries 224 to 265 are copied again once those defaults are written.
             If IsNumeric(vraw(location)) Then vinitial(location) = CInt(vraw(location))
             If IsNumeric(hraw(location)) Then hinitial(location) = CInt(hraw(location))
         Next
@@ -3017,6 +3017,11 @@ Partial Public Class InGame
         If hraw(263) = "" Then hraw(263) = 10
         If hraw(264) = "" Then hraw(264) = 10
         If hraw(265) = "" Then hraw(265) = 1
+
+        For location As Integer = 224 To 265
+            If IsNumeric(vraw(location)) Then vinitial(location) = CInt(vraw(location))
+            If IsNumeric(hraw(location)) Then hinitial(location) = CInt(hraw(location))
+        Next
 
         ' This runs last, after every field, grid and label above is already in place.
         Windload()
