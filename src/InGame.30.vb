@@ -125,7 +125,11 @@ Partial Public Class InGame
                         ' Only the ordinary stop appends the time and score footer after its play
                         ' line.
                         If hposssb.Visible = True Then
-                            Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & priorside & " " & prioryardline & " " & playerchooser.SelectedItem & " " & puntORsafety & " " & puntlength & " yards -- returned by " & kickreturner & " " & puntreturnyds & " yards (ob)")
+                            If puntORsafety = "sends the free kick" Then
+                                Gamesummary.AppendText(Environment.NewLine & "- & --" & YLspace & "@ " & priorside & " " & prioryardline & " " & playerchooser.SelectedItem & " " & puntORsafety & " " & puntlength & " yards -- returned by " & kickreturner & " " & puntreturnyds & " yards (ob)")
+                            Else
+                                Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & priorside & " " & prioryardline & " " & playerchooser.SelectedItem & " " & puntORsafety & " " & puntlength & " yards -- returned by " & kickreturner & " " & puntreturnyds & " yards (ob)")
+                            End If
                             ' Keep Timeforsum() ahead of the footer line, which reads timetosumm.
                             Timeforsum()
                             ' The leader's score comes first, followed by that team's vraw(27) or
