@@ -50,9 +50,8 @@ Partial Public Class InGame
             Else : passresult = -1
             End If
         End If
-        ' And binds tighter than Or, so -1 is cleared only for pass types 0 and 1, while -11 is
-        ' cleared for every pass type.
-        If (Passtype.SelectedIndex = 0 Or Passtype.SelectedIndex = 1) And passresult = -1 Or passresult = -11 Then
+        ' Both -1 and -11 are cleared only for pass types 0 and 1; other pass types keep them.
+        If (Passtype.SelectedIndex = 0 Or Passtype.SelectedIndex = 1) And (passresult = -1 Or passresult = -11) Then
             passresult = 0 'keep it to 1-on-1
         End If
         'BUILD THE VISITOR TEAM 2nd LEVEL RECEIVER NAMES & ARRAY
