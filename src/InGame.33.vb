@@ -47,14 +47,22 @@ Partial Public Class InGame
                                 vSpecialist.Rows.Add(row1)
                             End If
                         ElseIf vSpecialist.RowCount = 4 Then
-                            If vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                            If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                vSpecialist(1, 2).Value = vK1TB & " / " & vK1KO
+                            ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
                                 vSpecialist(1, 3).Value = vK1TB & " / " & vK1KO
                             Else
                                 Dim row1 As String() = New String() {playerchooser.SelectedItem, vK1TB & " / " & vK1KO}
                                 vSpecialist.Rows.Add(row1)
                             End If
                         Else
-                            vSpecialist(1, 4).Value = vK1TB & " / " & vK1KO
+                            If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                vSpecialist(1, 2).Value = vK1TB & " / " & vK1KO
+                            ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                                vSpecialist(1, 3).Value = vK1TB & " / " & vK1KO
+                            Else
+                                vSpecialist(1, 4).Value = vK1TB & " / " & vK1KO
+                            End If
                         End If
                     End If
 
@@ -78,14 +86,22 @@ Partial Public Class InGame
                                 vSpecialist.Rows.Add(row2)
                             End If
                         ElseIf vSpecialist.RowCount = 4 Then
-                            If vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                            If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                vSpecialist(1, 2).Value = vK2TB & " / " & vK2KO
+                            ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
                                 vSpecialist(1, 3).Value = vK2TB & " / " & vK2KO
                             Else
                                 Dim row2 As String() = New String() {playerchooser.SelectedItem, vK2TB & " / " & vK2KO}
                                 vSpecialist.Rows.Add(row2)
                             End If
                         Else
-                            vSpecialist(1, 4).Value = vK2TB & " / " & vK2KO
+                            If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                vSpecialist(1, 2).Value = vK2TB & " / " & vK2KO
+                            ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                                vSpecialist(1, 3).Value = vK2TB & " / " & vK2KO
+                            Else
+                                vSpecialist(1, 4).Value = vK2TB & " / " & vK2KO
+                            End If
                         End If
                     End If
 
@@ -109,14 +125,22 @@ Partial Public Class InGame
                                 vSpecialist.Rows.Add(row3)
                             End If
                         ElseIf vSpecialist.RowCount = 4 Then
-                            If vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                            If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                vSpecialist(1, 2).Value = vK3TB & " / " & vK3KO
+                            ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
                                 vSpecialist(1, 3).Value = vK3TB & " / " & vK3KO
                             Else
                                 Dim row3 As String() = New String() {playerchooser.SelectedItem, vK3TB & " / " & vK3KO}
                                 vSpecialist.Rows.Add(row3)
                             End If
                         Else
-                            vSpecialist(1, 4).Value = vK3TB & " / " & vK3KO
+                            If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                vSpecialist(1, 2).Value = vK3TB & " / " & vK3KO
+                            ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                                vSpecialist(1, 3).Value = vK3TB & " / " & vK3KO
+                            Else
+                                vSpecialist(1, 4).Value = vK3TB & " / " & vK3KO
+                            End If
                         End If
                     End If
 
@@ -140,14 +164,22 @@ Partial Public Class InGame
                                 vSpecialist.Rows.Add(row4)
                             End If
                         ElseIf vSpecialist.RowCount = 4 Then
-                            If vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                            If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                vSpecialist(1, 2).Value = vK4TB & " / " & vK4KO
+                            ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
                                 vSpecialist(1, 3).Value = vK4TB & " / " & vK4KO
                             Else
                                 Dim row4 As String() = New String() {playerchooser.SelectedItem, vK4TB & " / " & vK4KO}
                                 vSpecialist.Rows.Add(row4)
                             End If
                         Else
-                            vSpecialist(1, 4).Value = vK4TB & " / " & vK4KO
+                            If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                vSpecialist(1, 2).Value = vK4TB & " / " & vK4KO
+                            ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                                vSpecialist(1, 3).Value = vK4TB & " / " & vK4KO
+                            Else
+                                vSpecialist(1, 4).Value = vK4TB & " / " & vK4KO
+                            End If
                         End If
                     End If
 
@@ -171,14 +203,22 @@ Partial Public Class InGame
                                 vSpecialist.Rows.Add(row5)
                             End If
                         ElseIf vSpecialist.RowCount = 4 Then
-                            If vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                            If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                vSpecialist(1, 2).Value = vK5TB & " / " & vK5KO
+                            ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
                                 vSpecialist(1, 3).Value = vK5TB & " / " & vK5KO
                             Else
                                 Dim row5 As String() = New String() {playerchooser.SelectedItem, vK5TB & " / " & vK5KO}
                                 vSpecialist.Rows.Add(row5)
                             End If
                         Else
-                            vSpecialist(1, 4).Value = vK5TB & " / " & vK5KO
+                            If vSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                vSpecialist(1, 2).Value = vK5TB & " / " & vK5KO
+                            ElseIf vSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                                vSpecialist(1, 3).Value = vK5TB & " / " & vK5KO
+                            Else
+                                vSpecialist(1, 4).Value = vK5TB & " / " & vK5KO
+                            End If
                         End If
                     End If
 
@@ -232,14 +272,22 @@ Partial Public Class InGame
                                 hSpecialist.Rows.Add(row1)
                             End If
                         ElseIf hSpecialist.RowCount = 4 Then
-                            If hSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                            If hSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                hSpecialist(1, 2).Value = hK1TB & " / " & hK1KO
+                            ElseIf hSpecialist(0, 3).Value = playerchooser.SelectedItem Then
                                 hSpecialist(1, 3).Value = hK1TB & " / " & hK1KO
                             Else
                                 Dim row1 As String() = New String() {playerchooser.SelectedItem, hK1TB & " / " & hK1KO}
                                 hSpecialist.Rows.Add(row1)
                             End If
                         Else
-                            hSpecialist(1, 4).Value = hK1TB & " / " & hK1KO
+                            If hSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                hSpecialist(1, 2).Value = hK1TB & " / " & hK1KO
+                            ElseIf hSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                                hSpecialist(1, 3).Value = hK1TB & " / " & hK1KO
+                            Else
+                                hSpecialist(1, 4).Value = hK1TB & " / " & hK1KO
+                            End If
                         End If
                     End If
 
@@ -263,14 +311,22 @@ Partial Public Class InGame
                                 hSpecialist.Rows.Add(row2)
                             End If
                         ElseIf hSpecialist.RowCount = 4 Then
-                            If hSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                            If hSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                hSpecialist(1, 2).Value = hK2TB & " / " & hK2KO
+                            ElseIf hSpecialist(0, 3).Value = playerchooser.SelectedItem Then
                                 hSpecialist(1, 3).Value = hK2TB & " / " & hK2KO
                             Else
                                 Dim row2 As String() = New String() {playerchooser.SelectedItem, hK2TB & " / " & hK2KO}
                                 hSpecialist.Rows.Add(row2)
                             End If
                         Else
-                            hSpecialist(1, 4).Value = hK2TB & " / " & hK2KO
+                            If hSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                hSpecialist(1, 2).Value = hK2TB & " / " & hK2KO
+                            ElseIf hSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                                hSpecialist(1, 3).Value = hK2TB & " / " & hK2KO
+                            Else
+                                hSpecialist(1, 4).Value = hK2TB & " / " & hK2KO
+                            End If
                         End If
                     End If
 
@@ -294,14 +350,22 @@ Partial Public Class InGame
                                 hSpecialist.Rows.Add(row3)
                             End If
                         ElseIf hSpecialist.RowCount = 4 Then
-                            If hSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                            If hSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                hSpecialist(1, 2).Value = hK3TB & " / " & hK3KO
+                            ElseIf hSpecialist(0, 3).Value = playerchooser.SelectedItem Then
                                 hSpecialist(1, 3).Value = hK3TB & " / " & hK3KO
                             Else
                                 Dim row3 As String() = New String() {playerchooser.SelectedItem, hK3TB & " / " & hK3KO}
                                 hSpecialist.Rows.Add(row3)
                             End If
                         Else
-                            hSpecialist(1, 4).Value = hK3TB & " / " & hK3KO
+                            If hSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                hSpecialist(1, 2).Value = hK3TB & " / " & hK3KO
+                            ElseIf hSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                                hSpecialist(1, 3).Value = hK3TB & " / " & hK3KO
+                            Else
+                                hSpecialist(1, 4).Value = hK3TB & " / " & hK3KO
+                            End If
                         End If
                     End If
 
@@ -325,14 +389,22 @@ Partial Public Class InGame
                                 hSpecialist.Rows.Add(row4)
                             End If
                         ElseIf hSpecialist.RowCount = 4 Then
-                            If hSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                            If hSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                hSpecialist(1, 2).Value = hK4TB & " / " & hK4KO
+                            ElseIf hSpecialist(0, 3).Value = playerchooser.SelectedItem Then
                                 hSpecialist(1, 3).Value = hK4TB & " / " & hK4KO
                             Else
                                 Dim row4 As String() = New String() {playerchooser.SelectedItem, hK4TB & " / " & hK4KO}
                                 hSpecialist.Rows.Add(row4)
                             End If
                         Else
-                            hSpecialist(1, 4).Value = hK4TB & " / " & hK4KO
+                            If hSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                hSpecialist(1, 2).Value = hK4TB & " / " & hK4KO
+                            ElseIf hSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                                hSpecialist(1, 3).Value = hK4TB & " / " & hK4KO
+                            Else
+                                hSpecialist(1, 4).Value = hK4TB & " / " & hK4KO
+                            End If
                         End If
                     End If
 
@@ -356,44 +428,52 @@ Partial Public Class InGame
                                 hSpecialist.Rows.Add(row5)
                             End If
                         ElseIf hSpecialist.RowCount = 4 Then
-                            If hSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                            If hSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                hSpecialist(1, 2).Value = hK5TB & " / " & hK5KO
+                            ElseIf hSpecialist(0, 3).Value = playerchooser.SelectedItem Then
                                 hSpecialist(1, 3).Value = hK5TB & " / " & hK5KO
                             Else
                                 Dim row5 As String() = New String() {playerchooser.SelectedItem, hK5TB & " / " & hK5KO}
                                 hSpecialist.Rows.Add(row5)
                             End If
                         Else
-                            hSpecialist(1, 4).Value = hK5TB & " / " & hK5KO
+                            If hSpecialist(0, 2).Value = playerchooser.SelectedItem Then
+                                hSpecialist(1, 2).Value = hK5TB & " / " & hK5KO
+                            ElseIf hSpecialist(0, 3).Value = playerchooser.SelectedItem Then
+                                hSpecialist(1, 3).Value = hK5TB & " / " & hK5KO
+                            Else
+                                hSpecialist(1, 4).Value = hK5TB & " / " & hK5KO
+                            End If
                         End If
                     End If
 
                 End If
 
 
-                ' Same two-row placement rule as hKRdata. On this side columns 2 and 3 also
-                ' change.
+                ' Same two-row placement rule as hKRdata. Only the count in column 1
+                ' changes.
                 If kickreturner = vKRData(0, 0).Value Then
                     vKRData(1, 0).Value = vKRData(1, 0).Value + 1
-                    vKRData(2, 0).Value = vKRData(2, 0).Value + yardline
-                    vKRData(3, 0).Value = vKRData(3, 0).Value + 1
+                    vKRData(2, 0).Value = vKRData(2, 0).Value + 0
+                    vKRData(3, 0).Value = vKRData(3, 0).Value + 0
                     vKRData(4, 0).Value = vKRData(4, 0).Value + 0
                 ElseIf kickreturner = vKRData(0, 1).Value Then
                     vKRData(1, 1).Value = vKRData(1, 1).Value + 1
-                    vKRData(2, 1).Value = vKRData(2, 1).Value + yardline
-                    vKRData(3, 1).Value = vKRData(3, 1).Value + 1
+                    vKRData(2, 1).Value = vKRData(2, 1).Value + 0
+                    vKRData(3, 1).Value = vKRData(3, 1).Value + 0
                     vKRData(4, 1).Value = vKRData(4, 1).Value + 0
                 Else
                     If IsNumeric(vKRData(1, 0).Value) = False Then
                         vKRData(0, 0).Value = kickreturner
                         vKRData(1, 0).Value = 1
-                        vKRData(2, 0).Value = yardline
-                        vKRData(3, 0).Value = 1
+                        vKRData(2, 0).Value = 0
+                        vKRData(3, 0).Value = 0
                         vKRData(4, 0).Value = 0
                     Else
                         vKRData(0, 1).Value = kickreturner
                         vKRData(1, 1).Value = 1
-                        vKRData(2, 1).Value = yardline
-                        vKRData(3, 1).Value = 1
+                        vKRData(2, 1).Value = 0
+                        vKRData(3, 1).Value = 0
                         vKRData(4, 1).Value = 0
                     End If
                 End If
