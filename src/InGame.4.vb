@@ -40,9 +40,9 @@ Partial Public Class InGame
         Inbounds.Visible = False
 
         Dim Stop1, Go1 As Integer
-        ' Dice.Next excludes its upper bound: Stop1 is 1 to 100 and Go1 is 1 or 2.
+        ' Dice.Next excludes its upper bound: Stop1 is 1 to 100 and Go1 is -1 or 0.
         Stop1 = Dice.Next(1, 101)
-        Go1 = Dice.Next(1, 3)
+        Go1 = Dice.Next(-1, 1)
 
         ' Default pacing is twice speeed, and most branches below overwrite it. The timer is
         ' enabled here so it runs whichever branch is taken.
