@@ -684,9 +684,9 @@ Partial Public Class InGame
             soundwhistles()
             ' The wording depends on which six-slot id group the blocker matches. An id matching
             ' neither tested group falls through to the "came over the top" line.
-            If (vposssb.Visible = True And (sacknames = vraw(268) Or sacknames = vraw(277) Or sacknames = vraw(286) Or sacknames = vraw(295) Or sacknames = vraw(304) Or sacknames = vraw(313))) Or (hposssb.Visible = True And (sacknames = hraw(268) Or sacknames = hraw(277) Or sacknames = hraw(286) Or sacknames = hraw(295) Or sacknames = hraw(304) Or sacknames = hraw(313))) Then
+            If (vposssb.Visible = True And (sacknames = hraw(268) Or sacknames = hraw(277) Or sacknames = hraw(286) Or sacknames = hraw(295) Or sacknames = hraw(304) Or sacknames = hraw(313))) Or (hposssb.Visible = True And (sacknames = vraw(268) Or sacknames = vraw(277) Or sacknames = vraw(286) Or sacknames = vraw(295) Or sacknames = vraw(304) Or sacknames = vraw(313))) Then
                 pbp.Text = sacknames & " came flying in off the edge and blocked it!  " & kickerw & " will take over!"
-            ElseIf (vposssb.Visible = True And (sacknames = vraw(364) Or sacknames = vraw(371) Or sacknames = vraw(378) Or sacknames = vraw(385) Or sacknames = vraw(392) Or sacknames = vraw(399))) Or (hposssb.Visible = True And (sacknames = hraw(364) Or sacknames = hraw(371) Or sacknames = hraw(378) Or sacknames = hraw(385) Or sacknames = hraw(392) Or sacknames = hraw(399))) Then
+            ElseIf (vposssb.Visible = True And (sacknames = hraw(364) Or sacknames = hraw(371) Or sacknames = hraw(378) Or sacknames = hraw(385) Or sacknames = hraw(392) Or sacknames = hraw(399))) Or (hposssb.Visible = True And (sacknames = vraw(364) Or sacknames = vraw(371) Or sacknames = vraw(378) Or sacknames = vraw(385) Or sacknames = vraw(392) Or sacknames = vraw(399))) Then
                 pbp.Text = sacknames & " got a hand up and blocked it! " & kickerw & " will take over!"
             Else
                 pbp.Text = sacknames & " came over the top and blocked it!  " & kickerw & " will take over!"
@@ -760,11 +760,11 @@ Partial Public Class InGame
             Else
                 kickerw = vraw(465)
             End If
-            If (vposssb.Visible = True And (sacknames = vraw(268) Or sacknames = vraw(277) Or sacknames = vraw(286) Or sacknames = vraw(295) Or sacknames = vraw(304) Or sacknames = vraw(313))) Or (hposssb.Visible = True And (sacknames = hraw(268) Or sacknames = hraw(277) Or sacknames = hraw(286) Or sacknames = hraw(295) Or sacknames = hraw(304) Or sacknames = hraw(313))) Then
+            If (vposssb.Visible = True And (sacknames = hraw(268) Or sacknames = hraw(277) Or sacknames = hraw(286) Or sacknames = hraw(295) Or sacknames = hraw(304) Or sacknames = hraw(313))) Or (hposssb.Visible = True And (sacknames = vraw(268) Or sacknames = vraw(277) Or sacknames = vraw(286) Or sacknames = vraw(295) Or sacknames = vraw(304) Or sacknames = vraw(313))) Then
                 ' Same id-group wording as the takeover branch, but without the takeover clause.
                 ' The return logic continues the play.
                 pbp.Text = sacknames & " came flying in off the edge and blocked it! "
-            ElseIf (vposssb.Visible = True And (sacknames = vraw(364) Or sacknames = vraw(371) Or sacknames = vraw(378) Or sacknames = vraw(385) Or sacknames = vraw(392) Or sacknames = vraw(399))) Or (hposssb.Visible = True And (sacknames = hraw(364) Or sacknames = hraw(371) Or sacknames = hraw(378) Or sacknames = hraw(385) Or sacknames = hraw(392) Or sacknames = hraw(399))) Then
+            ElseIf (vposssb.Visible = True And (sacknames = hraw(364) Or sacknames = hraw(371) Or sacknames = hraw(378) Or sacknames = hraw(385) Or sacknames = hraw(392) Or sacknames = hraw(399))) Or (hposssb.Visible = True And (sacknames = vraw(364) Or sacknames = vraw(371) Or sacknames = vraw(378) Or sacknames = vraw(385) Or sacknames = vraw(392) Or sacknames = vraw(399))) Then
                 pbp.Text = sacknames & " got a hand up and blocked it! "
             Else
                 pbp.Text = sacknames & " came over the top and blocked it! "
