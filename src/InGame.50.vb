@@ -2952,7 +2952,7 @@ Partial Public Class InGame
                                 Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & priorside & " " & prioryardline & " " & passer & " " & Passtype.SelectedItem.ToLower & " for" & " " & receivername & " for " & receiveryards & " (vs " & Dchoice & ")")
                                 Gamesummary.Refresh()
                                 Clock()
-                                If stopclockonob = 1 Then clock_is_stopped = True
+                                If stopclockonob = 1 And obreceiver = 1 Then clock_is_stopped = True
                                 Runyards = receiveryards
                                 ballcarrier = receivername
                                 If vposssb.Visible = True Then 'the team without possession is on offense, so need to check on them. Whole thing subsequently is flipped.
