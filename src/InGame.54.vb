@@ -382,7 +382,7 @@ Partial Public Class InGame
                 hDefense.Refresh()
                 hDefense.Sort(hDefense.Columns(1), ListSortDirection.Descending)
             Else
-                Do Until lk = hDefense.RowCount
+                Do Until lk = vDefense.RowCount
                     If vDefense.Item(0, lk).Value = fakeTackleMan Then
                         vDefense.Item(1, lk).Value = CInt(vDefense.Item(1, lk).Value) + 1
                         vDefense.Item(1, lk).Style.ForeColor = Color.White
@@ -432,7 +432,7 @@ Partial Public Class InGame
                 hDefense.Refresh()
                 hDefense.Sort(hDefense.Columns(1), ListSortDirection.Descending)
             Else
-                Do Until lk = hDefense.RowCount
+                Do Until lk = vDefense.RowCount
                     If vDefense.Item(0, lk).Value = fakeTackleMan Then
                         vDefense.Item(1, lk).Value = CInt(vDefense.Item(1, lk).Value) + 1
                         vDefense.Item(3, lk).Value = CInt(vDefense.Item(3, lk).Value) + 1
@@ -653,6 +653,13 @@ Partial Public Class InGame
                             y = 8
                         End If
                 End Select
+                If puntFakeRun.Text <> "FAKE PUNT RUN" And receivername = Holder Then
+                    receivername = ""
+                    y = y - 1
+                    If y < -3 Then
+                        y = 8
+                    End If
+                End If
             Loop
         End If
     End Sub
