@@ -201,49 +201,49 @@ Partial Public Class InGame
                         End If
                     End If
                     If vOL2injured = False Then
-                        If vraw(474) = vraw(509) Or vraw(469) = vraw(510) Or vraw(469) = vraw(511) Or vraw(469) = vraw(512) Or vraw(469) = vraw(513) Then
+                        If vraw(474) = vraw(509) Or vraw(474) = vraw(510) Or vraw(474) = vraw(511) Or vraw(474) = vraw(512) Or vraw(474) = vraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If vOL3injured = False Then
-                        If vraw(479) = vraw(509) Or vraw(469) = vraw(510) Or vraw(469) = vraw(511) Or vraw(469) = vraw(512) Or vraw(469) = vraw(513) Then
+                        If vraw(479) = vraw(509) Or vraw(479) = vraw(510) Or vraw(479) = vraw(511) Or vraw(479) = vraw(512) Or vraw(479) = vraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If vOL4injured = False Then
-                        If vraw(484) = vraw(509) Or vraw(469) = vraw(510) Or vraw(469) = vraw(511) Or vraw(469) = vraw(512) Or vraw(469) = vraw(513) Then
+                        If vraw(484) = vraw(509) Or vraw(484) = vraw(510) Or vraw(484) = vraw(511) Or vraw(484) = vraw(512) Or vraw(484) = vraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If vOL5injured = False Then
-                        If vraw(489) = vraw(509) Or vraw(469) = vraw(510) Or vraw(469) = vraw(511) Or vraw(469) = vraw(512) Or vraw(469) = vraw(513) Then
+                        If vraw(489) = vraw(509) Or vraw(489) = vraw(510) Or vraw(489) = vraw(511) Or vraw(489) = vraw(512) Or vraw(489) = vraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If vOL6injured = False Then
-                        If vraw(494) = vraw(509) Or vraw(469) = vraw(510) Or vraw(469) = vraw(511) Or vraw(469) = vraw(512) Or vraw(469) = vraw(513) Then
+                        If vraw(494) = vraw(509) Or vraw(494) = vraw(510) Or vraw(494) = vraw(511) Or vraw(494) = vraw(512) Or vraw(494) = vraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If vOL7injured = False Then
-                        If vraw(499) = vraw(509) Or vraw(469) = vraw(510) Or vraw(469) = vraw(511) Or vraw(469) = vraw(512) Or vraw(469) = vraw(513) Then
+                        If vraw(499) = vraw(509) Or vraw(499) = vraw(510) Or vraw(499) = vraw(511) Or vraw(499) = vraw(512) Or vraw(499) = vraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If vOL8injured = False Then
-                        If vraw(504) = vraw(509) Or vraw(469) = vraw(510) Or vraw(469) = vraw(511) Or vraw(469) = vraw(512) Or vraw(469) = vraw(513) Then
+                        If vraw(504) = vraw(509) Or vraw(504) = vraw(510) Or vraw(504) = vraw(511) Or vraw(504) = vraw(512) Or vraw(504) = vraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
@@ -258,49 +258,49 @@ Partial Public Class InGame
                         End If
                     End If
                     If hOL2injured = False Then
-                        If hraw(474) = hraw(509) Or hraw(469) = hraw(510) Or hraw(469) = hraw(511) Or hraw(469) = hraw(512) Or hraw(469) = hraw(513) Then
+                        If hraw(474) = hraw(509) Or hraw(474) = hraw(510) Or hraw(474) = hraw(511) Or hraw(474) = hraw(512) Or hraw(474) = hraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If hOL3injured = False Then
-                        If hraw(479) = hraw(509) Or hraw(469) = hraw(510) Or hraw(469) = hraw(511) Or hraw(469) = hraw(512) Or hraw(469) = hraw(513) Then
+                        If hraw(479) = hraw(509) Or hraw(479) = hraw(510) Or hraw(479) = hraw(511) Or hraw(479) = hraw(512) Or hraw(479) = hraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If hOL4injured = False Then
-                        If hraw(484) = hraw(509) Or hraw(469) = hraw(510) Or hraw(469) = hraw(511) Or hraw(469) = hraw(512) Or hraw(469) = hraw(513) Then
+                        If hraw(484) = hraw(509) Or hraw(484) = hraw(510) Or hraw(484) = hraw(511) Or hraw(484) = hraw(512) Or hraw(484) = hraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If hOL5injured = False Then
-                        If hraw(489) = hraw(509) Or hraw(469) = hraw(510) Or hraw(469) = hraw(511) Or hraw(469) = hraw(512) Or hraw(469) = hraw(513) Then
+                        If hraw(489) = hraw(509) Or hraw(489) = hraw(510) Or hraw(489) = hraw(511) Or hraw(489) = hraw(512) Or hraw(489) = hraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If hOL6injured = False Then
-                        If hraw(494) = hraw(509) Or hraw(469) = hraw(510) Or hraw(469) = hraw(511) Or hraw(469) = hraw(512) Or hraw(469) = hraw(513) Then
+                        If hraw(494) = hraw(509) Or hraw(494) = hraw(510) Or hraw(494) = hraw(511) Or hraw(494) = hraw(512) Or hraw(494) = hraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If hOL7injured = False Then
-                        If hraw(499) = hraw(509) Or hraw(469) = hraw(510) Or hraw(469) = hraw(511) Or hraw(469) = hraw(512) Or hraw(469) = hraw(513) Then
+                        If hraw(499) = hraw(509) Or hraw(499) = hraw(510) Or hraw(499) = hraw(511) Or hraw(499) = hraw(512) Or hraw(499) = hraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If hOL8injured = False Then
-                        If hraw(504) = hraw(509) Or hraw(469) = hraw(510) Or hraw(469) = hraw(511) Or hraw(469) = hraw(512) Or hraw(469) = hraw(513) Then
+                        If hraw(504) = hraw(509) Or hraw(504) = hraw(510) Or hraw(504) = hraw(511) Or hraw(504) = hraw(512) Or hraw(504) = hraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
@@ -817,49 +817,49 @@ Partial Public Class InGame
                         End If
                     End If
                     If vOL2injured = False Then
-                        If vraw(474) = vraw(509) Or vraw(469) = vraw(510) Or vraw(469) = vraw(511) Or vraw(469) = vraw(512) Or vraw(469) = vraw(513) Then
+                        If vraw(474) = vraw(509) Or vraw(474) = vraw(510) Or vraw(474) = vraw(511) Or vraw(474) = vraw(512) Or vraw(474) = vraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If vOL3injured = False Then
-                        If vraw(479) = vraw(509) Or vraw(469) = vraw(510) Or vraw(469) = vraw(511) Or vraw(469) = vraw(512) Or vraw(469) = vraw(513) Then
+                        If vraw(479) = vraw(509) Or vraw(479) = vraw(510) Or vraw(479) = vraw(511) Or vraw(479) = vraw(512) Or vraw(479) = vraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If vOL4injured = False Then
-                        If vraw(484) = vraw(509) Or vraw(469) = vraw(510) Or vraw(469) = vraw(511) Or vraw(469) = vraw(512) Or vraw(469) = vraw(513) Then
+                        If vraw(484) = vraw(509) Or vraw(484) = vraw(510) Or vraw(484) = vraw(511) Or vraw(484) = vraw(512) Or vraw(484) = vraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If vOL5injured = False Then
-                        If vraw(489) = vraw(509) Or vraw(469) = vraw(510) Or vraw(469) = vraw(511) Or vraw(469) = vraw(512) Or vraw(469) = vraw(513) Then
+                        If vraw(489) = vraw(509) Or vraw(489) = vraw(510) Or vraw(489) = vraw(511) Or vraw(489) = vraw(512) Or vraw(489) = vraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If vOL6injured = False Then
-                        If vraw(494) = vraw(509) Or vraw(469) = vraw(510) Or vraw(469) = vraw(511) Or vraw(469) = vraw(512) Or vraw(469) = vraw(513) Then
+                        If vraw(494) = vraw(509) Or vraw(494) = vraw(510) Or vraw(494) = vraw(511) Or vraw(494) = vraw(512) Or vraw(494) = vraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If vOL7injured = False Then
-                        If vraw(499) = vraw(509) Or vraw(469) = vraw(510) Or vraw(469) = vraw(511) Or vraw(469) = vraw(512) Or vraw(469) = vraw(513) Then
+                        If vraw(499) = vraw(509) Or vraw(499) = vraw(510) Or vraw(499) = vraw(511) Or vraw(499) = vraw(512) Or vraw(499) = vraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If vOL8injured = False Then
-                        If vraw(504) = vraw(509) Or vraw(469) = vraw(510) Or vraw(469) = vraw(511) Or vraw(469) = vraw(512) Or vraw(469) = vraw(513) Then
+                        If vraw(504) = vraw(509) Or vraw(504) = vraw(510) Or vraw(504) = vraw(511) Or vraw(504) = vraw(512) Or vraw(504) = vraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
@@ -874,49 +874,49 @@ Partial Public Class InGame
                         End If
                     End If
                     If hOL2injured = False Then
-                        If hraw(474) = hraw(509) Or hraw(469) = hraw(510) Or hraw(469) = hraw(511) Or hraw(469) = hraw(512) Or hraw(469) = hraw(513) Then
+                        If hraw(474) = hraw(509) Or hraw(474) = hraw(510) Or hraw(474) = hraw(511) Or hraw(474) = hraw(512) Or hraw(474) = hraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If hOL3injured = False Then
-                        If hraw(479) = hraw(509) Or hraw(469) = hraw(510) Or hraw(469) = hraw(511) Or hraw(469) = hraw(512) Or hraw(469) = hraw(513) Then
+                        If hraw(479) = hraw(509) Or hraw(479) = hraw(510) Or hraw(479) = hraw(511) Or hraw(479) = hraw(512) Or hraw(479) = hraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If hOL4injured = False Then
-                        If hraw(484) = hraw(509) Or hraw(469) = hraw(510) Or hraw(469) = hraw(511) Or hraw(469) = hraw(512) Or hraw(469) = hraw(513) Then
+                        If hraw(484) = hraw(509) Or hraw(484) = hraw(510) Or hraw(484) = hraw(511) Or hraw(484) = hraw(512) Or hraw(484) = hraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If hOL5injured = False Then
-                        If hraw(489) = hraw(509) Or hraw(469) = hraw(510) Or hraw(469) = hraw(511) Or hraw(469) = hraw(512) Or hraw(469) = hraw(513) Then
+                        If hraw(489) = hraw(509) Or hraw(489) = hraw(510) Or hraw(489) = hraw(511) Or hraw(489) = hraw(512) Or hraw(489) = hraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If hOL6injured = False Then
-                        If hraw(494) = hraw(509) Or hraw(469) = hraw(510) Or hraw(469) = hraw(511) Or hraw(469) = hraw(512) Or hraw(469) = hraw(513) Then
+                        If hraw(494) = hraw(509) Or hraw(494) = hraw(510) Or hraw(494) = hraw(511) Or hraw(494) = hraw(512) Or hraw(494) = hraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If hOL7injured = False Then
-                        If hraw(499) = hraw(509) Or hraw(469) = hraw(510) Or hraw(469) = hraw(511) Or hraw(469) = hraw(512) Or hraw(469) = hraw(513) Then
+                        If hraw(499) = hraw(509) Or hraw(499) = hraw(510) Or hraw(499) = hraw(511) Or hraw(499) = hraw(512) Or hraw(499) = hraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
                         End If
                     End If
                     If hOL8injured = False Then
-                        If hraw(504) = hraw(509) Or hraw(469) = hraw(510) Or hraw(469) = hraw(511) Or hraw(469) = hraw(512) Or hraw(469) = hraw(513) Then
+                        If hraw(504) = hraw(509) Or hraw(504) = hraw(510) Or hraw(504) = hraw(511) Or hraw(504) = hraw(512) Or hraw(504) = hraw(513) Then
                             activeOL = activeOL + 1
                         Else
                             throw_FixOL = throw_FixOL + 1
@@ -2006,12 +2006,12 @@ Partial Public Class InGame
             If receiverrating < 70 Then receiverrating = 70
 
         ' Each short-pass tier rolls a base gain and, on its top value, rolls again into a higher
-        ' band. For 70 to 75 the base is 1 to 5. A 5 leads to 5 to 7, a 7 to 7 to 10, and a 10 to
+        ' band. For 70 to 79 the base is 1 to 5. A 5 leads to 5 to 7, a 7 to 7 to 10, and a 10 to
         ' 10 to 100. The long band is reached on 1 roll in 60 (1/5 × 1/3 × 1/4).
         If Passtype.SelectedIndex = 0 Or Passtype.SelectedIndex = 1 Then
             Select Case receiverrating
 
-                Case 70 To 75
+                Case 70 To 79
                     receiveryards = Dice.Next(1, 6)
                     If receiveryards = 5 Then
                         receiveryards = Dice.Next(5, 8)
@@ -2025,7 +2025,7 @@ Partial Public Class InGame
                         End If
                     Else
                     End If
-                Case 80 To 85
+                Case 80 To 89
                     receiveryards = Dice.Next(2, 6)
                     If receiveryards = 5 Then
                         receiveryards = Dice.Next(5, 8)
