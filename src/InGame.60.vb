@@ -301,7 +301,7 @@ Partial Public Class InGame
             IGoptionVDEF.Text = "DEFENSE: CPU"
             vdcontrol = False
             vstcontrol = False
-            If vkickoffcontrol = False Then
+            If vocontrol = False Then
                 vkickoffcontrol = False
             End If
         End If
@@ -333,7 +333,7 @@ Partial Public Class InGame
             IGoptionHDEF.Text = "DEFENSE: CPU"
             hdcontrol = False
             hstcontrol = False
-            If hkickoffcontrol = False Then
+            If hocontrol = False Then
                 hkickoffcontrol = False
             End If
         End If
