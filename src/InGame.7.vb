@@ -929,10 +929,10 @@ Partial Public Class InGame
                     If Module1.yardline + Module1.caughtat + Module1.remainingyards >= 100 Then
                         Module1.remainingyards = 100 - Module1.yardline - Module1.caughtat
                     End If
-                    ' Gains over 20 yards redraw intid from the six hraw names at indices 268 to
-                    ' 313 in steps of 9. Each of these is kept out while its matching flag,
-                    ' hDB1injured to hDB6injured, is True.
-                    If Module1.receiveryards > 20 And (Module1.intid <> Module1.hraw(268) Or Module1.intid <> Module1.hraw(277) Or Module1.intid <> Module1.hraw(286) Or Module1.intid <> Module1.hraw(295) Or Module1.intid <> Module1.hraw(304) Or Module1.intid <> Module1.hraw(313)) Then
+                    ' Gains over 20 yards redraw intid, unless it is already one of them or none
+                    ' is available, from the six hraw names at indices 268 to 313 in steps of 9.
+                    ' Each is kept out while its matching flag, hDB1injured to hDB6injured, is True.
+                    If Module1.receiveryards > 20 And Module1.hDBactive > 0 And (Module1.intid <> Module1.hraw(268) And Module1.intid <> Module1.hraw(277) And Module1.intid <> Module1.hraw(286) And Module1.intid <> Module1.hraw(295) And Module1.intid <> Module1.hraw(304) And Module1.intid <> Module1.hraw(313)) Then
 
                         Module1.intid = ""
                         ' intid is cleared first so the loop runs at least once. The loop ends
@@ -968,7 +968,7 @@ Partial Public Class InGame
                             End Select
                         End While
 
-                    ElseIf Module1.receiveryards > 5 And (Module1.intid = Module1.hraw(364) Or Module1.intid = Module1.hraw(371) Or Module1.intid = Module1.hraw(378) Or Module1.intid = Module1.hraw(385) Or Module1.intid = Module1.hraw(392) Or Module1.intid = Module1.hraw(399)) Then
+                    ElseIf Module1.receiveryards > 5 And Module1.hDBactive + Module1.hLBactive > 0 And (Module1.intid = Module1.hraw(364) Or Module1.intid = Module1.hraw(371) Or Module1.intid = Module1.hraw(378) Or Module1.intid = Module1.hraw(385) Or Module1.intid = Module1.hraw(392) Or Module1.intid = Module1.hraw(399)) Then
 
                         ' Reached only when the test above fails. It needs a gain over 5 yards and
                         ' an intid equal to one of the hraw slots 364 to 399 in steps of 7. The
@@ -1040,7 +1040,7 @@ Partial Public Class InGame
                     End If
                     ' Mirror of the draw above. It uses vraw and the v injury flags because here
                     ' the h side has the ball.
-                    If Module1.receiveryards > 20 And (Module1.intid <> Module1.vraw(268) Or Module1.intid <> Module1.vraw(277) Or Module1.intid <> Module1.vraw(286) Or Module1.intid <> Module1.vraw(295) Or Module1.intid <> Module1.vraw(304) Or Module1.intid <> Module1.vraw(313)) Then
+                    If Module1.receiveryards > 20 And Module1.vDBactive > 0 And (Module1.intid <> Module1.vraw(268) And Module1.intid <> Module1.vraw(277) And Module1.intid <> Module1.vraw(286) And Module1.intid <> Module1.vraw(295) And Module1.intid <> Module1.vraw(304) And Module1.intid <> Module1.vraw(313)) Then
 
                         Module1.intid = ""
                         While Module1.intid = ""
@@ -1072,7 +1072,7 @@ Partial Public Class InGame
                             End Select
                         End While
 
-                    ElseIf Module1.receiveryards > 5 And (Module1.intid = Module1.vraw(364) Or Module1.intid = Module1.vraw(371) Or Module1.intid = Module1.vraw(378) Or Module1.intid = Module1.vraw(385) Or Module1.intid = Module1.vraw(392) Or Module1.intid = Module1.vraw(399)) Then
+                    ElseIf Module1.receiveryards > 5 And Module1.vDBactive + Module1.vLBactive > 0 And (Module1.intid = Module1.vraw(364) Or Module1.intid = Module1.vraw(371) Or Module1.intid = Module1.vraw(378) Or Module1.intid = Module1.vraw(385) Or Module1.intid = Module1.vraw(392) Or Module1.intid = Module1.vraw(399)) Then
 
                         ' Same twelve-name widening as for the v side, over the vraw slots and the
                         ' vDB and vLB flags.
