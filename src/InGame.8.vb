@@ -453,35 +453,35 @@ Partial Public Class InGame
         ' The grid is rebuilt from an empty state, and only linemen whose tested sum is nonzero
         ' get a row. Active linemen therefore sit at the top with no gaps. Names come from vraw at
         ' 469, 474 and so on up to 504. Cell order must match the RB+ PB+ RB- PB- header.
-        If vOL1PBg + vOL1PBb + vOL1RBb + vOL1PBb <> 0 Then
+        If vOL1RBg + vOL1PBg + vOL1RBb + vOL1PBb <> 0 Then
             Dim rowa3 As String() = New String() {vraw(469), vOL1RBg, vOL1PBg, vOL1RBb, vOL1PBb}
             OLbox.Rows.Add(rowa3)
         End If
-        If vOL2PBg + vOL2PBb + vOL2RBb + vOL2PBb <> 0 Then
+        If vOL2RBg + vOL2PBg + vOL2RBb + vOL2PBb <> 0 Then
             Dim rowa3 As String() = New String() {vraw(474), vOL2RBg, vOL2PBg, vOL2RBb, vOL2PBb}
             OLbox.Rows.Add(rowa3)
         End If
-        If vOL3PBg + vOL3PBb + vOL3RBb + vOL3PBb <> 0 Then
+        If vOL3RBg + vOL3PBg + vOL3RBb + vOL3PBb <> 0 Then
             Dim rowa3 As String() = New String() {vraw(479), vOL3RBg, vOL3PBg, vOL3RBb, vOL3PBb}
             OLbox.Rows.Add(rowa3)
         End If
-        If vOL4PBg + vOL4PBb + vOL4RBb + vOL4PBb <> 0 Then
+        If vOL4RBg + vOL4PBg + vOL4RBb + vOL4PBb <> 0 Then
             Dim rowa3 As String() = New String() {vraw(484), vOL4RBg, vOL4PBg, vOL4RBb, vOL4PBb}
             OLbox.Rows.Add(rowa3)
         End If
-        If vOL5PBg + vOL5PBb + vOL5RBb + vOL5PBb <> 0 Then
+        If vOL5RBg + vOL5PBg + vOL5RBb + vOL5PBb <> 0 Then
             Dim rowa3 As String() = New String() {vraw(489), vOL5RBg, vOL5PBg, vOL5RBb, vOL5PBb}
             OLbox.Rows.Add(rowa3)
         End If
-        If vOL6PBg + vOL6PBb + vOL6RBb + vOL6PBb <> 0 Then
+        If vOL6RBg + vOL6PBg + vOL6RBb + vOL6PBb <> 0 Then
             Dim rowa3 As String() = New String() {vraw(494), vOL6RBg, vOL6PBg, vOL6RBb, vOL6PBb}
             OLbox.Rows.Add(rowa3)
         End If
-        If vOL7PBg + vOL7PBb + vOL7RBb + vOL7PBb <> 0 Then
+        If vOL7RBg + vOL7PBg + vOL7RBb + vOL7PBb <> 0 Then
             Dim rowa3 As String() = New String() {vraw(499), vOL7RBg, vOL7PBg, vOL7RBb, vOL7PBb}
             OLbox.Rows.Add(rowa3)
         End If
-        If vOL8PBg + vOL8PBb + vOL8RBb + vOL8PBb <> 0 Then
+        If vOL8RBg + vOL8PBg + vOL8RBb + vOL8PBb <> 0 Then
             Dim rowa3 As String() = New String() {vraw(504), vOL8RBg, vOL8PBg, vOL8RBb, vOL8PBb}
             OLbox.Rows.Add(rowa3)
         End If
@@ -499,35 +499,35 @@ Partial Public Class InGame
         OLhbox.Rows.Clear()
         ' The home line repeats the visitor steps with hraw and the hOL fields. Its grid is padded
         ' to 8 rows for the same reason.
-        If hOL1PBg + hOL1PBb + hOL1RBb + hOL1PBb <> 0 Then
+        If hOL1RBg + hOL1PBg + hOL1RBb + hOL1PBb <> 0 Then
             Dim rowa3 As String() = New String() {hraw(469), hOL1RBg, hOL1PBg, hOL1RBb, hOL1PBb}
             OLhbox.Rows.Add(rowa3)
         End If
-        If hOL2PBg + hOL2PBb + hOL2RBb + hOL2PBb <> 0 Then
+        If hOL2RBg + hOL2PBg + hOL2RBb + hOL2PBb <> 0 Then
             Dim rowa3 As String() = New String() {hraw(474), hOL2RBg, hOL2PBg, hOL2RBb, hOL2PBb}
             OLhbox.Rows.Add(rowa3)
         End If
-        If hOL3PBg + hOL3PBb + hOL3RBb + hOL3PBb <> 0 Then
+        If hOL3RBg + hOL3PBg + hOL3RBb + hOL3PBb <> 0 Then
             Dim rowa3 As String() = New String() {hraw(479), hOL3RBg, hOL3PBg, hOL3RBb, hOL3PBb}
             OLhbox.Rows.Add(rowa3)
         End If
-        If hOL4PBg + hOL4PBb + hOL4RBb + hOL4PBb <> 0 Then
+        If hOL4RBg + hOL4PBg + hOL4RBb + hOL4PBb <> 0 Then
             Dim rowa3 As String() = New String() {hraw(484), hOL4RBg, hOL4PBg, hOL4RBb, hOL4PBb}
             OLhbox.Rows.Add(rowa3)
         End If
-        If hOL5PBg + hOL5PBb + hOL5RBb + hOL5PBb <> 0 Then
+        If hOL5RBg + hOL5PBg + hOL5RBb + hOL5PBb <> 0 Then
             Dim rowa3 As String() = New String() {hraw(489), hOL5RBg, hOL5PBg, hOL5RBb, hOL5PBb}
             OLhbox.Rows.Add(rowa3)
         End If
-        If hOL6PBg + hOL6PBb + hOL6RBb + hOL6PBb <> 0 Then
+        If hOL6RBg + hOL6PBg + hOL6RBb + hOL6PBb <> 0 Then
             Dim rowa3 As String() = New String() {hraw(494), hOL6RBg, hOL6PBg, hOL6RBb, hOL6PBb}
             OLhbox.Rows.Add(rowa3)
         End If
-        If hOL7PBg + hOL7PBb + hOL7RBb + hOL7PBb <> 0 Then
+        If hOL7RBg + hOL7PBg + hOL7RBb + hOL7PBb <> 0 Then
             Dim rowa3 As String() = New String() {hraw(499), hOL7RBg, hOL7PBg, hOL7RBb, hOL7PBb}
             OLhbox.Rows.Add(rowa3)
         End If
-        If hOL8PBg + hOL8PBb + hOL8RBb + hOL8PBb <> 0 Then
+        If hOL8RBg + hOL8PBg + hOL8RBb + hOL8PBb <> 0 Then
             Dim rowa3 As String() = New String() {hraw(504), hOL8RBg, hOL8PBg, hOL8RBb, hOL8PBb}
             OLhbox.Rows.Add(rowa3)
         End If
