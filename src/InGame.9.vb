@@ -128,9 +128,10 @@ Partial Public Class InGame
             hdefensecount = Dice.Next(1, defense1)
             intid = ""
 
-            ' The loop ends only when a slot with a non-empty id is picked. At least one slot in
-            ' the scanned range needs a band wider than the slots before it and a non-empty id.
-            While intid = ""
+            ' The loop ends when a slot with a non-empty id is picked, and is skipped when the
+            ' weight total is not above zero. At least one slot in the scanned range needs a band
+            ' wider than the slots before it and a non-empty id.
+            While intid = "" And defense1 > 1
                 ' Scans from slot 0 upward. Since the entries are running totals, the first slot
                 ' whose total reaches the roll is the one whose band holds it.
                 If hdefensecount <= hped(playercount) Then
@@ -353,7 +354,7 @@ Partial Public Class InGame
                 hdefensecount = Dice.Next(1, defense1)
                 intid = ""
 
-                While intid = ""
+                While intid = "" And defense1 > 1
                     ' Slots 0 to 11 are all filled in this branch, so no stale entry is read.
                     If hdefensecount <= hped(playercount) Then
                         Select Case playercount
@@ -486,7 +487,7 @@ Partial Public Class InGame
                 hdefensecount = Dice.Next(1, defense1)
                 intid = ""
 
-                While intid = ""
+                While intid = "" And defense1 > 1
                     If hdefensecount <= hped(playercount) Then
                         Select Case playercount
                             Case = 0
@@ -780,7 +781,7 @@ Partial Public Class InGame
             hdefensecount = Dice.Next(1, defense1)
             intid = ""
 
-            While intid = ""
+            While intid = "" And defense1 > 1
                 ' Slot order here is DB, then LB, then DL, matching the order the totals were
                 ' built in.
                 If hdefensecount <= hped(playercount) Then
@@ -1014,7 +1015,7 @@ Partial Public Class InGame
                 hdefensecount = Dice.Next(1, defense1)
                 intid = ""
 
-                While intid = ""
+                While intid = "" And defense1 > 1
                     If hdefensecount <= hped(playercount) Then
                         Select Case playercount
                             Case = 0
@@ -1148,7 +1149,7 @@ Partial Public Class InGame
                 hdefensecount = Dice.Next(1, defense1)
                 intid = ""
 
-                While intid = ""
+                While intid = "" And defense1 > 1
                     If hdefensecount <= hped(playercount) Then
                         Select Case playercount
                             Case = 0
