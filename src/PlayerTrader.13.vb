@@ -168,7 +168,9 @@ Partial Public Class PlayerTrader
             ' The slot text is compared with the bare name, not the listed "name [value]" text.
             ' The first match wins, in the order 115 to 170, then 181 and 192, then 60 to 104.
             ' When two entries share a name, the earlier one in this order is selected.
-            If WRstarter1.Text = hBWR1 Then
+            If WRstarter1.Text = "" Then
+                editNAME1.SelectedItem = "(none)"
+            ElseIf WRstarter1.Text = hBWR1 Then
                 editNAME1.SelectedItem = vraw(115) & " [" & vraw(120) & "]"
             ElseIf WRstarter1.Text = hBWR2 Then
                 editNAME1.SelectedItem = vraw(126) & " [" & vraw(131) & "]"
@@ -195,14 +197,15 @@ Partial Public Class PlayerTrader
             ElseIf WRstarter1.Text = hBRBT Then
                 editNAME1.SelectedItem = vraw(104) & " [" & vraw(109) & " RB]"
             Else
-                ' Reached when the slot's text matches none of the thirteen names, including an
-                ' empty slot.
+                ' Reached when the slot's text matches none of the thirteen names.
                 If editNAME1.Items.Count > 0 Then
                     editNAME1.SelectedItem = "(none)"
                 End If
             End If
             '-----set pos2
-            If WRstarter2.Text = hBWR1 Then
+            If WRstarter2.Text = "" Then
+                editNAME2.SelectedItem = "(none)"
+            ElseIf WRstarter2.Text = hBWR1 Then
                 editNAME2.SelectedItem = vraw(115) & " [" & vraw(120) & "]"
             ElseIf WRstarter2.Text = hBWR2 Then
                 editNAME2.SelectedItem = vraw(126) & " [" & vraw(131) & "]"
@@ -234,7 +237,9 @@ Partial Public Class PlayerTrader
                 End If
             End If
             '-----set pos3
-            If WRstarter3.Text = hBWR1 Then
+            If WRstarter3.Text = "" Then
+                editNAME3.SelectedItem = "(none)"
+            ElseIf WRstarter3.Text = hBWR1 Then
                 editNAME3.SelectedItem = vraw(115) & " [" & vraw(120) & "]"
             ElseIf WRstarter3.Text = hBWR2 Then
                 editNAME3.SelectedItem = vraw(126) & " [" & vraw(131) & "]"
@@ -397,7 +402,9 @@ Partial Public Class PlayerTrader
             editNAME2.Items.Add("(none)")
             editNAME3.Items.Add("(none)")
 
-            If WRstarter1.Text = hBWR1 Then
+            If WRstarter1.Text = "" Then
+                editNAME1.SelectedItem = "(none)"
+            ElseIf WRstarter1.Text = hBWR1 Then
                 editNAME1.SelectedItem = hraw(115) & " [" & hraw(120) & "]"
             ElseIf WRstarter1.Text = hBWR2 Then
                 editNAME1.SelectedItem = hraw(126) & " [" & hraw(131) & "]"
@@ -429,7 +436,9 @@ Partial Public Class PlayerTrader
                 End If
             End If
             '-----set pos2
-            If WRstarter2.Text = hBWR1 Then
+            If WRstarter2.Text = "" Then
+                editNAME2.SelectedItem = "(none)"
+            ElseIf WRstarter2.Text = hBWR1 Then
                 editNAME2.SelectedItem = hraw(115) & " [" & hraw(120) & "]"
             ElseIf WRstarter2.Text = hBWR2 Then
                 editNAME2.SelectedItem = hraw(126) & " [" & hraw(131) & "]"
@@ -461,7 +470,9 @@ Partial Public Class PlayerTrader
                 End If
             End If
             '-----set pos3
-            If WRstarter3.Text = hBWR1 Then
+            If WRstarter3.Text = "" Then
+                editNAME3.SelectedItem = "(none)"
+            ElseIf WRstarter3.Text = hBWR1 Then
                 editNAME3.SelectedItem = hraw(115) & " [" & hraw(120) & "]"
             ElseIf WRstarter3.Text = hBWR2 Then
                 editNAME3.SelectedItem = hraw(126) & " [" & hraw(131) & "]"
