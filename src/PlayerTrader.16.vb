@@ -206,17 +206,17 @@ Partial Public Class PlayerTrader
             ElseIf KRstarter1.Text = kr13 Then
                 editNAME1.SelectedItem = vraw(192) + " [" + vraw(199) + " WR]"
             ElseIf KRstarter1.Text = kr1saki Then
-                editNAME1.SelectedItem = vraw(268) + " [" + vraw(273) + " DB]"
+                editNAME1.SelectedItem = vraw(268) + " [" + vraw(273) + "]"
             ElseIf KRstarter1.Text = kr2saki Then
-                editNAME1.SelectedItem = vraw(277) + " [" + vraw(282) + " DB]"
+                editNAME1.SelectedItem = vraw(277) + " [" + vraw(282) + "]"
             ElseIf KRstarter1.Text = kr3saki Then
-                editNAME1.SelectedItem = vraw(286) + " [" + vraw(291) + " DB]"
+                editNAME1.SelectedItem = vraw(286) + " [" + vraw(291) + "]"
             ElseIf KRstarter1.Text = kr4saki Then
-                editNAME1.SelectedItem = vraw(295) + " [" + vraw(300) + " DB]"
+                editNAME1.SelectedItem = vraw(295) + " [" + vraw(300) + "]"
             ElseIf KRstarter1.Text = kr5saki Then
-                editNAME1.SelectedItem = vraw(304) + " [" + vraw(309) + " DB]"
+                editNAME1.SelectedItem = vraw(304) + " [" + vraw(309) + "]"
             ElseIf KRstarter1.Text = kr6saki Then
-                editNAME1.SelectedItem = vraw(313) + " [" + vraw(318) + " DB]"
+                editNAME1.SelectedItem = vraw(313) + " [" + vraw(318) + "]"
             ElseIf KRstarter1.Text = kr7saki Then
                 editNAME1.SelectedItem = vraw(203) + " [" + vraw(204) + "]"
             ElseIf KRstarter1.Text = kr8saki Then
@@ -259,17 +259,17 @@ Partial Public Class PlayerTrader
             ElseIf KRstarter2.Text = kr13 Then
                 editNAME2.SelectedItem = vraw(192) + " [" + vraw(199) + " WR]"
             ElseIf KRstarter2.Text = kr1saki Then
-                editNAME2.SelectedItem = vraw(268) + " [" + vraw(273) + " DB]"
+                editNAME2.SelectedItem = vraw(268) + " [" + vraw(273) + "]"
             ElseIf KRstarter2.Text = kr2saki Then
-                editNAME2.SelectedItem = vraw(277) + " [" + vraw(282) + " DB]"
+                editNAME2.SelectedItem = vraw(277) + " [" + vraw(282) + "]"
             ElseIf KRstarter2.Text = kr3saki Then
-                editNAME2.SelectedItem = vraw(286) + " [" + vraw(291) + " DB]"
+                editNAME2.SelectedItem = vraw(286) + " [" + vraw(291) + "]"
             ElseIf KRstarter2.Text = kr4saki Then
-                editNAME2.SelectedItem = vraw(295) + " [" + vraw(300) + " DB]"
+                editNAME2.SelectedItem = vraw(295) + " [" + vraw(300) + "]"
             ElseIf KRstarter2.Text = kr5saki Then
-                editNAME2.SelectedItem = vraw(304) + " [" + vraw(309) + " DB]"
+                editNAME2.SelectedItem = vraw(304) + " [" + vraw(309) + "]"
             ElseIf KRstarter2.Text = kr6saki Then
-                editNAME2.SelectedItem = vraw(313) + " [" + vraw(318) + " DB]"
+                editNAME2.SelectedItem = vraw(313) + " [" + vraw(318) + "]"
             ElseIf KRstarter2.Text = kr7saki Then
                 editNAME2.SelectedItem = vraw(203) + " [" + vraw(204) + "]"
             ElseIf KRstarter2.Text = kr8saki Then
@@ -443,17 +443,17 @@ Partial Public Class PlayerTrader
             ElseIf KRstarter1.Text = kr13 Then
                 editNAME1.SelectedItem = hraw(192) + " [" + hraw(199) + " WR]"
             ElseIf KRstarter1.Text = kr1saki Then
-                editNAME1.SelectedItem = hraw(268) + " [" + hraw(273) + " DB]"
+                editNAME1.SelectedItem = hraw(268) + " [" + hraw(273) + "]"
             ElseIf KRstarter1.Text = kr2saki Then
-                editNAME1.SelectedItem = hraw(277) + " [" + hraw(282) + " DB]"
+                editNAME1.SelectedItem = hraw(277) + " [" + hraw(282) + "]"
             ElseIf KRstarter1.Text = kr3saki Then
-                editNAME1.SelectedItem = hraw(286) + " [" + hraw(291) + " DB]"
+                editNAME1.SelectedItem = hraw(286) + " [" + hraw(291) + "]"
             ElseIf KRstarter1.Text = kr4saki Then
-                editNAME1.SelectedItem = hraw(295) + " [" + hraw(300) + " DB]"
+                editNAME1.SelectedItem = hraw(295) + " [" + hraw(300) + "]"
             ElseIf KRstarter1.Text = kr5saki Then
-                editNAME1.SelectedItem = hraw(304) + " [" + hraw(309) + " DB]"
+                editNAME1.SelectedItem = hraw(304) + " [" + hraw(309) + "]"
             ElseIf KRstarter1.Text = kr6saki Then
-                editNAME1.SelectedItem = hraw(313) + " [" + hraw(318) + " DB]"
+                editNAME1.SelectedItem = hraw(313) + " [" + hraw(318) + "]"
             ElseIf KRstarter1.Text = kr7saki Then
                 editNAME1.SelectedItem = hraw(203) + " [" + hraw(204) + "]"
             ElseIf KRstarter1.Text = kr8saki Then
@@ -496,17 +496,17 @@ Partial Public Class PlayerTrader
             ElseIf KRstarter2.Text = kr13 Then
                 editNAME2.SelectedItem = hraw(192) + " [" + hraw(199) + " WR]"
             ElseIf KRstarter2.Text = kr1saki Then
-                editNAME2.SelectedItem = hraw(268) + " [" + hraw(273) + " DB]"
+                editNAME2.SelectedItem = hraw(268) + " [" + hraw(273) + "]"
             ElseIf KRstarter2.Text = kr2saki Then
-                editNAME2.SelectedItem = hraw(277) + " [" + hraw(282) + " DB]"
+                editNAME2.SelectedItem = hraw(277) + " [" + hraw(282) + "]"
             ElseIf KRstarter2.Text = kr3saki Then
-                editNAME2.SelectedItem = hraw(286) + " [" + hraw(291) + " DB]"
+                editNAME2.SelectedItem = hraw(286) + " [" + hraw(291) + "]"
             ElseIf KRstarter2.Text = kr4saki Then
-                editNAME2.SelectedItem = hraw(295) + " [" + hraw(300) + " DB]"
+                editNAME2.SelectedItem = hraw(295) + " [" + hraw(300) + "]"
             ElseIf KRstarter2.Text = kr5saki Then
-                editNAME2.SelectedItem = hraw(304) + " [" + hraw(309) + " DB]"
+                editNAME2.SelectedItem = hraw(304) + " [" + hraw(309) + "]"
             ElseIf KRstarter2.Text = kr6saki Then
-                editNAME2.SelectedItem = hraw(313) + " [" + hraw(318) + " DB]"
+                editNAME2.SelectedItem = hraw(313) + " [" + hraw(318) + "]"
             ElseIf KRstarter2.Text = kr7saki Then
                 editNAME2.SelectedItem = hraw(203) + " [" + hraw(204) + "]"
             ElseIf KRstarter2.Text = kr8saki Then
@@ -521,6 +521,9 @@ Partial Public Class PlayerTrader
                 End If
             End If
         End If
+        ' A label that matched a name left out of the list selects nothing; fall back as the Else does.
+        If editNAME1.SelectedIndex = -1 Then editNAME1.SelectedItem = "(none)"
+        If editNAME2.SelectedIndex = -1 Then editNAME2.SelectedItem = "(none)"
         ' The pickers and their labels are shown only after both lists are filled and both
         ' selections are set.
         editNAME1.Visible = True
