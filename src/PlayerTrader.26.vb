@@ -95,7 +95,7 @@ Partial Public Class PlayerTrader
 			' unchanged. The starter values gathered above are then discarded.
 			If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
 				'SAVE TEAM (aka WRITE TO FILE)
-				Dim oWrite As New System.IO.StreamWriter(SaveFileDialog1.FileName)
+				Using oWrite As New System.IO.StreamWriter(SaveFileDialog1.FileName)
 				' The visiting array must hold at least 516 entries (indexes 0 to 515), or
 				' building a line throws IndexOutOfRangeException. Each line ends in a comma, so
 				' after the reload joins and splits them the numbering runs on. This line holds
@@ -186,14 +186,14 @@ Partial Public Class PlayerTrader
 				oWrite.WriteLine(vraw(514) + "," + vraw(515) + ",,,,,,,,,,,")
 				' The writer is closed before the file is reopened, so the read sees every line
 				' that was written.
-				oWrite.Close()
+				End Using
 				'CLEAN
 				Starterpanel.Visible = False
 				'REOPEN AND POPULATE cards
 				'RE-OPEN FILE
 				Dim loadedtext = ""
 				If IO.File.Exists(SaveFileDialog1.FileName) Then
-					Dim extension As String = System.IO.Path.GetExtension(SaveFileDialog1.FileName)
+					Dim extension As String = System.IO.Path.GetExtension(SaveFileDialog1.FileName).ToLowerInvariant()
 					' Only .pelnorix and .xegf files are read back. Any other extension leaves the
 					' screen as it was, though the saved message below still shows.
 					If extension = ".pelnorix" Or extension = ".xegf" Then
@@ -374,7 +374,7 @@ Partial Public Class PlayerTrader
 
 			If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
 				'SAVE TEAM (aka WRITE TO FILE)
-				Dim oWrite As New System.IO.StreamWriter(SaveFileDialog1.FileName)
+				Using oWrite As New System.IO.StreamWriter(SaveFileDialog1.FileName)
 				' Same layout as the visiting write. The home array must hold at least 516
 				' entries, and every line keeps its trailing comma so indexes run on after the
 				' reload.
@@ -447,7 +447,7 @@ Partial Public Class PlayerTrader
 				oWrite.WriteLine(hraw(504) + "," + hraw(505) + "," + hraw(506) + "," + hraw(507) + "," + hraw(508) + ",")
 				oWrite.WriteLine(mOL1 + "," + mOL2 + "," + mOL3 + "," + mOL4 + "," + mOL5 + ",")
 				oWrite.WriteLine(hraw(514) + "," + hraw(515) + ",,,,,,,,,,,")
-				oWrite.Close()
+				End Using
 				'CLEAN SECTION (ending with the reopening the completed file and assigning it to the roster)
 				Starterpanel.Visible = False
 				'REOPEN AND POPULATE cards
