@@ -18,7 +18,7 @@ Partial Public Class PlayerTrader
         '1. filename must exist. 
         If System.IO.File.Exists(fileName) = True Then
             Dim vlen As String = System.IO.Path.GetExtension(fileName)
-            Select Case vlen
+            Select Case vlen.ToLowerInvariant()
                 Case ".pelnorix", ".xegf"
                 Case Else
                     Exit Sub
@@ -41,6 +41,9 @@ Partial Public Class PlayerTrader
                 MsgBox("File Does Not Exist")
             End If
             Dim vcheck = vtextfile
+            ' The earlier array is kept, so a file that cannot be read leaves this side's players
+            ' as they were.
+            Dim keepraw() As String = vraw
             vraw = vtextfile.Split(",")
 
             For i = 0 To UBound(vraw)
@@ -48,6 +51,7 @@ Partial Public Class PlayerTrader
             ' A second field of "F~A~F" marks a free-agent file, which has no colours of its own
             ' and gets a fixed black, white and dark-grey scheme. Any other value is read as a
             ' team file.
+            Try
             If vraw(1) = "F~A~F" Then
                 vteam.Text = vraw(0)
                 vteam.BackColor = Color.Black
@@ -102,6 +106,11 @@ Partial Public Class PlayerTrader
 
 
             End If
+            Catch ex As Exception
+                vraw = keepraw
+                MsgBox("This file could not be read.")
+                Exit Sub
+            End Try
 
 
             ' The header labels take their colours from vteam, and the queue labels take theirs
@@ -142,8 +151,8 @@ Partial Public Class PlayerTrader
             v4pos.BackColor = vDatagrid.BackgroundColor
 
 
-            ' Loading a file empties and hides the h queue slots and hides every remove label, so
-            ' no queued player from an earlier file stays in the trade.
+            ' Loading a file empties and hides the h queue slots and their remove labels, so no
+            ' queued player from an earlier file stays in the trade.
             h1player.Text = ""
             h1pos.Text = ""
             h1notes.Text = ""
@@ -174,10 +183,10 @@ Partial Public Class PlayerTrader
             hposlabel.Visible = False
             hnoteslabel.Visible = False
 
-            v1remove.Visible = False
-            v2remove.Visible = False
-            v3remove.Visible = False
-            v4remove.Visible = False
+            v1remove.Visible = v1pos.Visible
+            v2remove.Visible = v2pos.Visible
+            v3remove.Visible = v3pos.Visible
+            v4remove.Visible = v4pos.Visible
             h1remove.Visible = False
             h2remove.Visible = False
             h3remove.Visible = False
@@ -263,7 +272,9 @@ Partial Public Class PlayerTrader
         dlg.FileName = vFAFname.Text
         dlg.Filter = "Free Agency Files (*.xegf)|*.xegf"
         dlg.Title = "Save"
-        dlg.ShowDialog()
+        If dlg.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
         Try
             Dim sw As New StreamWriter(dlg.FileName)
             ' The header line holds the name, the free-agent marker and the level index. Every
@@ -281,7 +292,8 @@ Partial Public Class PlayerTrader
             sw.WriteLine("--END--,")
             sw.Close()
         Catch ex As Exception
-
+            MsgBox("The file could not be saved: " & ex.Message)
+            Exit Sub
         End Try
         ' This string matches the file content as the loader would join it, so the panel looks the
         ' same as it would after reopening the file. For example, name "Pool" at level 2 gives
@@ -289,8 +301,8 @@ Partial Public Class PlayerTrader
         ' empty last element.
         Dim check = vFAFname.Text & "," & "F~A~F," & vFAFLevel.SelectedIndex & ",--QB--,--RB--,--WR--,--OL--,--K/P--,--KR/PR--,--DB--,--LB--,--DL--,--END--,"
 
-        ' The panel is built from this in-memory copy, so it is filled whether or not the write
-        ' above succeeded.
+        ' The panel is built from this in-memory copy, and is only filled once the write above
+        ' has succeeded.
         vraw = check.Split(",")
 
 
