@@ -584,7 +584,7 @@ Partial Public Class PlayerTrader
 
                 End Select
             Else
-                orp = orp + 70 * 2
+                orp = orp + 70 * 4
                 wrrat = wrrat + 2
             End If
             ' The second RB box reads the same field as the first at half the weight, ×2. Together
@@ -1495,7 +1495,7 @@ Partial Public Class PlayerTrader
 
                 End Select
             Else
-                orp = orp + 70 * 2
+                orp = orp + 70 * 4
                 wrrat = wrrat + 2
             End If
             If RBstarter2.Text <> "(none)" And RBstarter2.Text <> "" Then
