@@ -442,7 +442,7 @@ Partial Public Class PlayerTrader
                 hplayerfml.Visible = False : hplayerstyle.Visible = False
                 hdatagrid.Rows.Clear() : hdatagrid.Columns("hplayerNotes").Width = 336
                 If hteam.Text <> "" Then
-                    For i = 470 To 506 Step 5
+                    For i = 470 To 506 Step 4
                         If hraw(i) = "1" Or hraw(i) = "Positive" Then : hraw(i) = "Positive"
                         ElseIf hraw(i) = "0" Or hraw(i) = "Neutral" Then : hraw(i) = "Neutral"
                         ElseIf hraw(i) = "-1" Or hraw(i) = "Negative" Then : hraw(i) = "Negative"
@@ -475,7 +475,7 @@ Partial Public Class PlayerTrader
                         hdatagrid.Columns(i).DefaultCellStyle.BackColor = hdatagrid.BackgroundColor : hdatagrid.Columns(i).DefaultCellStyle.ForeColor = hdatagrid.ForeColor : hdatagrid.Columns(i).DefaultCellStyle.SelectionBackColor = hdatagrid.BackgroundColor : hdatagrid.Columns(i).DefaultCellStyle.SelectionForeColor = hdatagrid.ForeColor
                     Next
 
-                    For i = 470 To 506 Step 5
+                    For i = 470 To 506 Step 4
                         If hraw(i) = "1" Or hraw(i) = "Positive" Then : hraw(i) = 1
                         ElseIf hraw(i) = "0" Or hraw(i) = "Neutral" Then : hraw(i) = 0
                         ElseIf hraw(i) = "-1" Or hraw(i) = "Negative" Then : hraw(i) = -1
