@@ -16,7 +16,7 @@ Partial Public Class PlayerTrader
         hTraderNotSafeName = OpenFileDialog1.FileName
         hTraderSafeName = OpenFileDialog1.SafeFileName
         If System.IO.File.Exists(filename) Then 'Doesn't if the user presses cancel, so this avoids an error
-            Dim extension As String = System.IO.Path.GetExtension(filename)
+            Dim extension As String = System.IO.Path.GetExtension(filename).ToLowerInvariant()
             If (extension = ".pelnorix" Or extension = ".xegf") Then
                 Dim fwrite As StreamReader = New StreamReader(filename)
                 If System.IO.File.Exists(filename) = True Then
@@ -35,6 +35,9 @@ Partial Public Class PlayerTrader
                 ' is at index 2. A team file instead keeps RGB triples at 1-3, 4-6, 13-15, 16-18
                 ' and 466-468, a label at 465 and the level at 514, so it needs at least 515
                 ' fields.
+                ' The earlier array is kept, so a file that cannot be read leaves this side's players
+                ' as they were.
+                Dim keepraw() As String = hraw
                 hraw = feed.Split(",")
                 Dim n As Integer = 0
                 For n = 0 To UBound(hraw)
@@ -42,6 +45,7 @@ Partial Public Class PlayerTrader
                 Next n
 
                 ' This needs at least two fields, since a file with no comma yields only index 0.
+                Try
                 If hraw(1) = "F~A~F" Then 'Creating team
                     hteam.Text = hraw(0)
                     hteam.BackColor = Color.Black
@@ -84,6 +88,11 @@ Partial Public Class PlayerTrader
                     hdatagrid.BackgroundColor = Color.FromArgb(hraw(13), hraw(14), hraw(15))
                     hdatagrid.ForeColor = Color.FromArgb(hraw(16), hraw(17), hraw(18))
                 End If
+                Catch ex As Exception
+                    hraw = keepraw
+                    MsgBox("This file could not be read.")
+                    Exit Sub
+                End Try
                 ' Both branches leave hteam and hdatagrid coloured, and everything below copies
                 ' from them. The shared styling therefore works for team and free agent files
                 ' alike.
@@ -150,10 +159,10 @@ Partial Public Class PlayerTrader
                 v2remove.Visible = False
                 v3remove.Visible = False
                 v4remove.Visible = False
-                h1remove.Visible = False
-                h2remove.Visible = False
-                h3remove.Visible = False
-                h4remove.Visible = False
+                h1remove.Visible = h1pos.Visible
+                h2remove.Visible = h2pos.Visible
+                h3remove.Visible = h3pos.Visible
+                h4remove.Visible = h4pos.Visible
                 ' This is called directly because assigning the index the list already holds
                 ' raises no SelectedIndexChanged event, and the grid was just cleared.
                 hpositions_SelectedIndexChanged(Nothing, Nothing)
@@ -216,13 +225,15 @@ Partial Public Class PlayerTrader
         save.Filter = "Free Agency Files (*.xegf)|*.xegf" 'Sets the filetype
         save.Title = "Sahe" 'Sets the save dialog title
 
-        save.ShowDialog() 'Initializes save window
+        If save.ShowDialog() <> DialogResult.OK Then 'Initializes save window
+            Exit Sub
+        End If
 
         'Write the new FAF
 
         Dim file As StreamWriter
-        ' The form below is built from string1, not from the saved file, so it loads whether or
-        ' not the write succeeded.
+        ' The form below is built from string1, not from the saved file, and loads only once the
+        ' write succeeded.
         Try
             file = New StreamWriter(save.FileName)
             ' The header fields are the name, the F~A~F marker and the level index. A comma in the
@@ -240,6 +251,8 @@ Partial Public Class PlayerTrader
             file.WriteLine("--END--,")
             file.Close()
         Catch ex As Exception
+            MsgBox("The free agent file could not be saved.")
+            Exit Sub
         End Try
         ' This must equal the file contents as the loader joins them. For the name "Pool" and
         ' level 2, the split gives 14 fields: "Pool", "F~A~F", "2", the ten section markers from
