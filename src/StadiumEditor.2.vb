@@ -89,8 +89,8 @@ Partial Public Class StadiumEditor
 
         If System.IO.File.Exists(mydocs) Then
             Dim testextension As String = System.IO.Path.GetExtension(mydocs)
-            ' This comparison is case-sensitive, so ".PELNORIX" is not loaded.
-            If testextension = ".pelnorix" Then
+            ' This comparison ignores case, so ".PELNORIX" is loaded as well.
+            If String.Equals(testextension, ".pelnorix", System.StringComparison.OrdinalIgnoreCase) Then
 
                 Dim objReader As New System.IO.StreamReader(mydocs)
                 If System.IO.File.Exists(mydocs) = True Then
@@ -178,6 +178,10 @@ Partial Public Class StadiumEditor
     ''' prompt speaks of, in the field order presetplacelist reads, then reloads the list.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If citynameload.Text.Contains(",") Or Stadiumnameload.Text.Contains(",") Then
+            MsgBox("The city and stadium names cannot contain a comma.", , "PELNORIX Football")
+            Exit Sub
+        End If
         Dim jan As String = JANTedit.Text
         If isadome.Checked Then
             jan = "1000"
