@@ -96,6 +96,9 @@ Partial Public Class StadiumEditor
         ElseIf citynameload.Text = "" Or citynameload.Text = " " Or citynameload.Text = "  " Then
             result = MsgBox("The city name is blank.", , "PELNORIX Football")
             Exit Sub
+        ElseIf citynameload.Text.Contains(",") Or Stadiumnameload.Text.Contains(",") Then
+            result = MsgBox("The city and stadium names cannot contain a comma.", , "PELNORIX Football")
+            Exit Sub
         End If
 
         ' CInt rounds a decimal entry before the comparison. The clamped value is written back
@@ -240,8 +243,8 @@ Partial Public Class StadiumEditor
 
             If System.IO.File.Exists(readEntireFile) Then
                 Dim Extension As String = System.IO.Path.GetExtension(readEntireFile)
-                ' The extension comparison is case-sensitive.
-                If (Extension = ".pelnorix") Then
+                ' The extension comparison ignores case.
+                If String.Equals(Extension, ".pelnorix", StringComparison.OrdinalIgnoreCase) Then
 
                     Dim sr As New System.IO.StreamReader(readEntireFile)
                     If System.IO.File.Exists(readEntireFile) Then
