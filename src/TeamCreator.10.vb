@@ -229,22 +229,23 @@ Partial Public Class TeamCreator
         ' For example, 45 yards over 10 returns gives 4.5. That is just past the 70 band's top of
         ' 4.44444444, so it rates 80.
         ppp = QBratingYDS / QBratingCAR
-        ' Yards per return picks the tier, and each range includes both of its ends. For example,
+        ' Yards per return picks the tier, and each band runs from just above the previous band's
+        ' top up to and including its own top; the first band also takes negative values. For example,
         ' 30 yards on 4 returns gives 7.5, which lands in the third band and rates 85 in SeaGreen.
         Select Case ppp
-            Case 0 To 4.44444444
+            Case Is <= 4.44444444
                 QBrunratingRAT = "70"
                 TempLabel.BackColor = Color.Crimson
-            Case 4.44444445 To 7.44444444
+            Case Is <= 7.44444444
                 QBrunratingRAT = "80"
                 TempLabel.BackColor = Color.DarkGoldenrod
-            Case 7.44444445 To 10.4444444
+            Case Is <= 10.4444444
                 QBrunratingRAT = "85"
                 TempLabel.BackColor = Color.SeaGreen
-            Case 10.4444445 To 13.4444444
+            Case Is <= 13.4444444
                 QBrunratingRAT = "90"
                 TempLabel.BackColor = Color.DarkGreen
-            Case 13.4444445 To 111
+            Case Is <= 111
                 QBrunratingRAT = "100"
                 TempLabel.BackColor = Color.Purple
             Case Else
