@@ -351,10 +351,10 @@ Partial Public Class TeamCreator
                 Case 0.424445 To 0.694444
                     QBrunratingRAT = "86"
                     TempLabel.BackColor = System.Drawing.Color.SeaGreen
-                Case 0.694445 To 0.844444
+                Case 0.694445 To 0.8444449999
                     QBrunratingRAT = "90"
                     TempLabel.BackColor = System.Drawing.Color.DarkGreen
-                Case 0.844445 To 0.944444
+                Case 0.844445 To 0.9444449999
                     QBrunratingRAT = "95"
                     TempLabel.BackColor = System.Drawing.Color.Blue
                 Case 0.944445 To 1000
