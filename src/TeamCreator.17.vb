@@ -80,7 +80,7 @@ Partial Public Class TeamCreator
                 ' Zero receptions shows "0" in the reception box. The return boxes below are
                 ' blanked instead of zeroed.
                 RB1rec.Text = "0"
-                RB1ryds.Text = "0"
+                RB1ryds.Text = ""
             End If
             If createPR Then
                 RB1pr.Text = createPR
