@@ -47,7 +47,7 @@ Partial Public Class TeamCreator
                     createTFL = createTACKLE * 0.32
                 Case 2
                     createTFL = createTACKLE * 0.4
-                Case 5
+                Case 3 To 5
                     createTFL = createTACKLE * 0.3
                 Case 6
                     createTFL = createTACKLE * 0.28
@@ -95,7 +95,7 @@ Partial Public Class TeamCreator
                     createSACK = createTACKLE * 0.27
                 Case 6
                     createSACK = createTACKLE * 0.25
-                Case 10 To 11
+                Case 7 To 11
                     createSACK = createTACKLE * 0.23
                 Case 12 To 13
                     createSACK = createTACKLE * 0.21
@@ -145,7 +145,7 @@ Partial Public Class TeamCreator
             Select Case Dice.Next(1, 101)
                 Case 1
                     createTFL = (SeasonLength.SelectedItem) * 1
-                Case 3
+                Case 2 To 3
                     createTFL = (SeasonLength.SelectedItem) * 0.94
                 Case 4 To 5
                     createTFL = (SeasonLength.SelectedItem) * 0.82
@@ -168,7 +168,7 @@ Partial Public Class TeamCreator
             End Select
             ' Rolls above 80 give no sacks.
             Select Case Dice.Next(1, 101)
-                Case 4
+                Case 1 To 4
                     createSACK = (SeasonLength.SelectedItem) * 1
                 Case 5
                     createSACK = (SeasonLength.SelectedItem) * 0.94
