@@ -17,7 +17,7 @@ Partial Public Class TeamCreator
                 createTACKLE = 5 * SeasonLength.SelectedItem
             Case 6 To 20
                 createTACKLE = 4 * SeasonLength.SelectedItem
-            Case 23 To 56
+            Case 21 To 56
                 createTACKLE = 3 * SeasonLength.SelectedItem
             Case Else
                 createTACKLE = 2 * SeasonLength.SelectedItem
@@ -35,7 +35,7 @@ Partial Public Class TeamCreator
             ' Tackles for loss as a share of tackles. For example, 20 tackles with roll 5 gives 20
             ' * 0.43 = 8.6. Any roll not listed gives zero.
             Select Case i
-                Case 5
+                Case 1 To 5
                     createTFL = createTACKLE * 0.43
                 Case 6
                     createTFL = createTACKLE * 0.4
@@ -45,7 +45,7 @@ Partial Public Class TeamCreator
                     createTFL = createTACKLE * 0.34
                 Case 9
                     createTFL = createTACKLE * 0.31
-                Case 12 To 15
+                Case 10 To 15
                     createTFL = createTACKLE * 0.28
                 Case 16 To 20
                     createTFL = createTACKLE * 0.25
@@ -84,7 +84,7 @@ Partial Public Class TeamCreator
                     createSACK = createTACKLE * 0.27
                 Case 6
                     createSACK = createTACKLE * 0.25
-                Case 10 To 11
+                Case 7 To 11
                     createSACK = createTACKLE * 0.23
                 Case 12 To 13
                     createSACK = createTACKLE * 0.21
@@ -149,7 +149,7 @@ Partial Public Class TeamCreator
             ' Per-game sack rate. For a 12-game season, roll 30 gives 12 * 0.19 = 2.28. Any roll
             ' not listed gives zero.
             Select Case i
-                Case 4
+                Case 1 To 4
                     createSACK = SeasonLength.SelectedItem * 1
                 Case 5
                     createSACK = SeasonLength.SelectedItem * 0.94
