@@ -43,9 +43,8 @@ Partial Public Class TeamCreator
     End Sub
 
     Private Sub AccentButton_Click(sender As Object, e As EventArgs) Handles AccentButton.Click
-        ' The dialog result is not checked. On Cancel, ColorDialog.Color keeps its last value, so
-        ' the previous colour is applied again.
-        ColorDialog7.ShowDialog()
+        ' On Cancel the colour is left as it is.
+        If ColorDialog7.ShowDialog() <> DialogResult.OK Then Exit Sub
         namebackaccentR = ColorDialog7.Color.R
         namebackaccentG = ColorDialog7.Color.G
         namebackaccentB = ColorDialog7.Color.B
@@ -131,12 +130,15 @@ Partial Public Class TeamCreator
     Private Sub accentR_TextChanged(sender As Object, e As EventArgs) Handles accentR.TextChanged
         If accentR.Text = "" Then
             namebackaccentR = 0
+        ElseIf Not IsNumeric(accentR.Text) Then
+            namebackaccentR = 0
         Else
             ' Writing 255 back to the box raises this handler again before the next line runs. The
             ' nested call sees 255, which passes this check, so the recursion stops after one
-            ' level. Typing 300 leaves the box at "255" and the red channel at 255.
+            ' level. Typing 300 leaves the box at "255" and the red channel at 255. A pasted
+            ' negative number is stored as 0.
             If CInt(accentR.Text) > 255 Then accentR.Text = CStr(255)
-            namebackaccentR = CInt(accentR.Text)
+            namebackaccentR = Math.Max(0, CInt(accentR.Text))
         End If
         Accent.BackColor = Color.FromArgb(namebackaccentR, namebackaccentG, namebackaccentB)
         accentSTARTERS.BackColor = Accent.BackColor
