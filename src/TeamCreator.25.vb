@@ -250,17 +250,25 @@ Partial Public Class TeamCreator
             namebackaccentG = 0
 
         Else
-            ' CInt accepts only numeric text. An empty box is handled above.
-            If CInt(accentG.Text) > 255 Then
+            ' CInt accepts only numeric text. An empty box is handled above. Text that is not a
+            ' whole number leaves the stored component as it was.
+            Dim parsed As Integer
+            If Integer.TryParse(accentG.Text, parsed) Then
+                If parsed > 255 Then
 
-                ' Assigning 255 turns into the text "255". Because the text changes, this handler
-                ' runs again and stores 255. Only values above 255 are clamped here, while
-                ' Color.FromArgb accepts only 0 to 255 for each component.
-                accentG.Text = 255
+                    ' Assigning 255 turns into the text "255". Because the text changes, this handler
+                    ' runs again and stores 255. Values outside 0 to 255 are clamped here, because
+                    ' Color.FromArgb accepts only 0 to 255 for each component.
+                    accentG.Text = 255
 
+                ElseIf parsed < 0 Then
+
+                    accentG.Text = 0
+
+                End If
+
+                namebackaccentG = CInt(accentG.Text)
             End If
-
-            namebackaccentG = CInt(accentG.Text)
         End If
 
         Accent.BackColor = Color.FromArgb(namebackaccentR, namebackaccentG, namebackaccentB)
@@ -275,13 +283,13 @@ Partial Public Class TeamCreator
             namebackaccentB = 0
 
         Else
-            If CInt(accentB.Text) > 255 Then
+            If Val(accentB.Text) > 255 Then
 
                 accentB.Text = 255
 
             End If
 
-            namebackaccentB = CInt(accentB.Text)
+            namebackaccentB = CInt(Math.Max(0, Val(accentB.Text)))
         End If
 
         Accent.BackColor = Color.FromArgb(namebackaccentR, namebackaccentG, namebackaccentB)
@@ -313,9 +321,8 @@ Partial Public Class TeamCreator
     End Sub
 
     Private Sub ThirdFore_Click(sender As Object, e As EventArgs) Handles ThirdFore.Click
-        ' The dialog result is not checked. On Cancel, Color keeps its previous value and that
-        ' colour is applied again.
-        ColorDialog8.ShowDialog()
+        ' On Cancel the colour is left as it is.
+        If ColorDialog8.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' The stored R, G and B values are set before the boxes are written. Each box's
         ' TextChanged handler rebuilds the colour from all three, so it must see the new values
@@ -333,7 +340,7 @@ Partial Public Class TeamCreator
     End Sub
 
     Private Sub ThirdBack_Click(sender As Object, e As EventArgs) Handles ThirdBack.Click
-        ColorDialog9.ShowDialog()
+        If ColorDialog9.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         thirdbackactiveR = ColorDialog9.Color.R
         thirdbackactiveG = ColorDialog9.Color.G
@@ -352,13 +359,20 @@ Partial Public Class TeamCreator
             thirdforeactiver = 0
 
         Else
-            If CInt(thirdforer.Text) > 255 Then
+            Dim parsed As Integer
+            If Integer.TryParse(thirdforer.Text, parsed) Then
+                If parsed > 255 Then
 
-                thirdforer.Text = 255
+                    thirdforer.Text = 255
 
+                ElseIf parsed < 0 Then
+
+                    thirdforer.Text = 0
+
+                End If
+
+                thirdforeactiver = CInt(thirdforer.Text)
             End If
-
-            thirdforeactiver = CInt(thirdforer.Text)
         End If
         ' Writing the values back makes the text match the stored number. "007" becomes "7", which
         ' raises TextChanged once more. A second pass finds the text unchanged, so the recursion
@@ -374,13 +388,13 @@ Partial Public Class TeamCreator
             thirdforeactiveg = 0
 
         Else
-            If CInt(thirdforeG.Text) > 255 Then
+            If Val(thirdforeG.Text) > 255 Then
 
                 thirdforeG.Text = 255
 
             End If
 
-            thirdforeactiveg = CInt(thirdforeG.Text)
+            thirdforeactiveg = CInt(Math.Max(0, Val(thirdforeG.Text)))
         End If
         ' The sibling fields are rewritten from their stored values too, so all three boxes always
         ' show exactly what the colour is built from.
@@ -395,13 +409,13 @@ Partial Public Class TeamCreator
             thirdforeactiveb = 0
 
         Else
-            If CInt(ThirdforeB.Text) > 255 Then
+            If Val(ThirdforeB.Text) > 255 Then
 
                 ThirdforeB.Text = 255
 
             End If
 
-            thirdforeactiveb = CInt(ThirdforeB.Text)
+            thirdforeactiveb = CInt(Math.Max(0, Val(ThirdforeB.Text)))
         End If
         thirdforer.Text = thirdforeactiver
         thirdforeG.Text = thirdforeactiveg
@@ -415,13 +429,13 @@ Partial Public Class TeamCreator
             thirdbackactiveR = 0
 
         Else
-            If CInt(ThirdbackR.Text) > 255 Then
+            If Val(ThirdbackR.Text) > 255 Then
 
                 ThirdbackR.Text = 255
 
             End If
 
-            thirdbackactiveR = CInt(ThirdbackR.Text)
+            thirdbackactiveR = CInt(Math.Max(0, Val(ThirdbackR.Text)))
         End If
 
         ThirdbackR.Text = thirdbackactiveR
