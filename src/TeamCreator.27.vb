@@ -56,7 +56,9 @@ Partial Public Class TeamCreator
                         ' Reloads the home file instead of reusing PictureBox2.Image, because
                         ' RotateFlip changes an image in place and would otherwise mirror the home
                         ' picture as well.
+                        Dim oldPic1 As Image = PictureBox1.Image
                         PictureBox1.Image = Image.FromFile(hhelmetload)
+                        If oldPic1 IsNot Nothing Then oldPic1.Dispose()
                         PictureBox1.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
                         ' Marks the visitor image as mirrored from file, so the check in the other
                         ' branch refuses to mirror it back onto the home side.
@@ -78,7 +80,9 @@ Partial Public Class TeamCreator
                         HhelmetPL.SelectedIndex = VhelmetPL.SelectedIndex
                     Else
                         Dim myvar6 As Image = PictureBox1.Image
+                        Dim oldPic2 As Image = PictureBox2.Image
                         PictureBox2.Image = Image.FromFile(vhelmetload)
+                        If oldPic2 IsNot Nothing Then oldPic2.Dispose()
                         PictureBox2.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
                         CreatorHflip = True
                         CreatorHfromfile = True
