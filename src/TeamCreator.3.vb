@@ -49,6 +49,7 @@ Partial Public Class TeamCreator
             tempI = wraw(q + 2)
             If tempI > 1000 Then
                 retractable = 1
+                Domey = 0
                 ' Setting these boxes raises their CheckedChanged handlers, which keep at most one
                 ' of the two checked. Clearing the other box first leaves those handlers nothing
                 ' to undo.
@@ -57,6 +58,7 @@ Partial Public Class TeamCreator
                 tempI -= 2000
             ElseIf tempI = 1000 Then
                 Domey = 1
+                retractable = 0
                 isadome.Checked = True
                 isretractable.Checked = False
                 tempI -= 1000
