@@ -83,6 +83,7 @@ Partial Public Class TeamCreator
         Else If LBstarter1.Text = x5 Then editNAME1.SelectedItem = LB5name.Text + " [" + LB5INTrating.Text + "P " + LB5TFLrating.Text + "R " + LB5SKrating.Text + "B ]" _
         Else If LBstarter1.Text = x6 Then editNAME1.SelectedItem = LB6name.Text + " [" + LB6INTrating.Text + "P " + LB6TFLrating.Text + "R " + LB6SKrating.Text + "B ]" _
         Else If editNAME1.Items.Count > 0 Then editNAME1.SelectedItem = "(none)"
+        If editNAME1.SelectedIndex = -1 Then editNAME1.SelectedItem = "(none)"
         If LBstarter2.Text = x1 Then editNAME2.SelectedItem = LB1name.Text + " [" + LB1INTrating.Text + "P " + LB1TFLrating.Text + "R " + LB1SKrating.Text + "B ]" _
         Else If LBstarter2.Text = x2 Then editNAME2.SelectedItem = LB2name.Text + " [" + LB2INTrating.Text + "P " + LB2TFLrating.Text + "R " + LB2SKrating.Text + "B ]" _
         Else If LBstarter2.Text = x3 Then editNAME2.SelectedItem = LB3name.Text + " [" + LB3INTrating.Text + "P " + LB3TFLrating.Text + "R " + LB3SKrating.Text + "B ]" _
@@ -90,6 +91,7 @@ Partial Public Class TeamCreator
         Else If LBstarter2.Text = x5 Then editNAME2.SelectedItem = LB5name.Text + " [" + LB5INTrating.Text + "P " + LB5TFLrating.Text + "R " + LB5SKrating.Text + "B ]" _
         Else If LBstarter2.Text = x6 Then editNAME2.SelectedItem = LB6name.Text + " [" + LB6INTrating.Text + "P " + LB6TFLrating.Text + "R " + LB6SKrating.Text + "B ]" _
         Else If editNAME2.Items.Count > 0 Then editNAME2.SelectedItem = "(none)"
+        If editNAME2.SelectedIndex = -1 Then editNAME2.SelectedItem = "(none)"
         If LBstarter3.Text = x1 Then editNAME3.SelectedItem = LB1name.Text + " [" + LB1INTrating.Text + "P " + LB1TFLrating.Text + "R " + LB1SKrating.Text + "B ]" _
         Else If LBstarter3.Text = x2 Then editNAME3.SelectedItem = LB2name.Text + " [" + LB2INTrating.Text + "P " + LB2TFLrating.Text + "R " + LB2SKrating.Text + "B ]" _
         Else If LBstarter3.Text = x3 Then editNAME3.SelectedItem = LB3name.Text + " [" + LB3INTrating.Text + "P " + LB3TFLrating.Text + "R " + LB3SKrating.Text + "B ]" _
@@ -97,6 +99,7 @@ Partial Public Class TeamCreator
         Else If LBstarter3.Text = x5 Then editNAME3.SelectedItem = LB5name.Text + " [" + LB5INTrating.Text + "P " + LB5TFLrating.Text + "R " + LB5SKrating.Text + "B ]" _
         Else If LBstarter3.Text = x6 Then editNAME3.SelectedItem = LB6name.Text + " [" + LB6INTrating.Text + "P " + LB6TFLrating.Text + "R " + LB6SKrating.Text + "B ]" _
         Else If editNAME3.Items.Count > 0 Then editNAME3.SelectedItem = "(none)"
+        If editNAME3.SelectedIndex = -1 Then editNAME3.SelectedItem = "(none)"
         If LBstarter4.Text = x1 Then editNAME4.SelectedItem = LB1name.Text + " [" + LB1INTrating.Text + "P " + LB1TFLrating.Text + "R " + LB1SKrating.Text + "B ]" _
         Else If LBstarter4.Text = x2 Then editNAME4.SelectedItem = LB2name.Text + " [" + LB2INTrating.Text + "P " + LB2TFLrating.Text + "R " + LB2SKrating.Text + "B ]" _
         Else If LBstarter4.Text = x3 Then editNAME4.SelectedItem = LB3name.Text + " [" + LB3INTrating.Text + "P " + LB3TFLrating.Text + "R " + LB3SKrating.Text + "B ]" _
@@ -104,6 +107,7 @@ Partial Public Class TeamCreator
         Else If LBstarter4.Text = x5 Then editNAME4.SelectedItem = LB5name.Text + " [" + LB5INTrating.Text + "P " + LB5TFLrating.Text + "R " + LB5SKrating.Text + "B ]" _
         Else If LBstarter4.Text = x6 Then editNAME4.SelectedItem = LB6name.Text + " [" + LB6INTrating.Text + "P " + LB6TFLrating.Text + "R " + LB6SKrating.Text + "B ]" _
         Else If editNAME4.Items.Count > 0 Then editNAME4.SelectedItem = "(none)"
+        If editNAME4.SelectedIndex = -1 Then editNAME4.SelectedItem = "(none)"
         ' The first three pickers and their position labels are always shown.
         editNAME1.Visible = True : editPOS1.Visible = True : editNAME2.Visible = True : editPOS2.Visible = True : editNAME3.Visible = True : editPOS3.Visible = True
         ' In a single-line If, every colon-separated statement after Then belongs to the
@@ -195,6 +199,7 @@ Partial Public Class TeamCreator
         Else If DLstarter1.Text = x5 Then editNAME1.SelectedItem = DL5name.Text + " [" + DL5INTrating.Text + "P " + DL5TFLrating.Text + "R " + DL5SKrating.Text + "B ]" _
         Else If DLstarter1.Text = x6 Then editNAME1.SelectedItem = DL6name.Text + " [" + DL6INTrating.Text + "P " + DL6TFLrating.Text + "R " + DL6SKrating.Text + "B ]" _
         Else If editNAME1.Items.Count > 0 Then editNAME1.SelectedItem = "(none)"
+        If editNAME1.SelectedIndex = -1 Then editNAME1.SelectedItem = "(none)"
         If DLstarter2.Text = x1 Then editNAME2.SelectedItem = DL1name.Text + " [" + DL1INTrating.Text + "P " + DL1TFLrating.Text + "R " + DL1SKrating.Text + "B ]" _
         Else If DLstarter2.Text = x2 Then editNAME2.SelectedItem = DL2name.Text + " [" + DL2INTrating.Text + "P " + DL2TFLrating.Text + "R " + DL2SKrating.Text + "B ]" _
         Else If DLstarter2.Text = x3 Then editNAME2.SelectedItem = DL3name.Text + " [" + DL3INTrating.Text + "P " + DL3TFLrating.Text + "R " + DL3SKrating.Text + "B ]" _
@@ -202,6 +207,7 @@ Partial Public Class TeamCreator
         Else If DLstarter2.Text = x5 Then editNAME2.SelectedItem = DL5name.Text + " [" + DL5INTrating.Text + "P " + DL5TFLrating.Text + "R " + DL5SKrating.Text + "B ]" _
         Else If DLstarter2.Text = x6 Then editNAME2.SelectedItem = DL6name.Text + " [" + DL6INTrating.Text + "P " + DL6TFLrating.Text + "R " + DL6SKrating.Text + "B ]" _
         Else If editNAME2.Items.Count > 0 Then editNAME2.SelectedItem = "(none)"
+        If editNAME2.SelectedIndex = -1 Then editNAME2.SelectedItem = "(none)"
         If DLstarter3.Text = x1 Then editNAME3.SelectedItem = DL1name.Text + " [" + DL1INTrating.Text + "P " + DL1TFLrating.Text + "R " + DL1SKrating.Text + "B ]" _
         Else If DLstarter3.Text = x2 Then editNAME3.SelectedItem = DL2name.Text + " [" + DL2INTrating.Text + "P " + DL2TFLrating.Text + "R " + DL2SKrating.Text + "B ]" _
         Else If DLstarter3.Text = x3 Then editNAME3.SelectedItem = DL3name.Text + " [" + DL3INTrating.Text + "P " + DL3TFLrating.Text + "R " + DL3SKrating.Text + "B ]" _
@@ -209,6 +215,7 @@ Partial Public Class TeamCreator
         Else If DLstarter3.Text = x5 Then editNAME3.SelectedItem = DL5name.Text + " [" + DL5INTrating.Text + "P " + DL5TFLrating.Text + "R " + DL5SKrating.Text + "B ]" _
         Else If DLstarter3.Text = x6 Then editNAME3.SelectedItem = DL6name.Text + " [" + DL6INTrating.Text + "P " + DL6TFLrating.Text + "R " + DL6SKrating.Text + "B ]" _
         Else If editNAME3.Items.Count > 0 Then editNAME3.SelectedItem = "(none)"
+        If editNAME3.SelectedIndex = -1 Then editNAME3.SelectedItem = "(none)"
         If DLstarter4.Text = x1 Then editNAME4.SelectedItem = DL1name.Text + " [" + DL1INTrating.Text + "P " + DL1TFLrating.Text + "R " + DL1SKrating.Text + "B ]" _
         Else If DLstarter4.Text = x2 Then editNAME4.SelectedItem = DL2name.Text + " [" + DL2INTrating.Text + "P " + DL2TFLrating.Text + "R " + DL2SKrating.Text + "B ]" _
         Else If DLstarter4.Text = x3 Then editNAME4.SelectedItem = DL3name.Text + " [" + DL3INTrating.Text + "P " + DL3TFLrating.Text + "R " + DL3SKrating.Text + "B ]" _
@@ -216,6 +223,7 @@ Partial Public Class TeamCreator
         Else If DLstarter4.Text = x5 Then editNAME4.SelectedItem = DL5name.Text + " [" + DL5INTrating.Text + "P " + DL5TFLrating.Text + "R " + DL5SKrating.Text + "B ]" _
         Else If DLstarter4.Text = x6 Then editNAME4.SelectedItem = DL6name.Text + " [" + DL6INTrating.Text + "P " + DL6TFLrating.Text + "R " + DL6SKrating.Text + "B ]" _
         Else If editNAME4.Items.Count > 0 Then editNAME4.SelectedItem = "(none)"
+        If editNAME4.SelectedIndex = -1 Then editNAME4.SelectedItem = "(none)"
         editNAME1.Visible = True : editPOS1.Visible = True : editNAME2.Visible = True : editPOS2.Visible = True : editNAME3.Visible = True : editPOS3.Visible = True
         ' Both statements belong to the single-line If, so the fourth DL picker and its label
         ' appear only with the fourth starter.
