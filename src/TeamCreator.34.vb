@@ -543,7 +543,7 @@ Partial Public Class TeamCreator
                     RBC += 2
             End Select
         Else
-            OBRUN += 140
+            OBRUN += 280
             RBC += 2
         End If
         If RBstarter2.Text <> "(none)" Then
