@@ -253,9 +253,9 @@ Partial Public Class TeamCreator
         SortMachine.Sort(SortMachine.Columns(1), System.ComponentModel.ListSortDirection.Descending)
         If SortMachine.Item(0, 0).Value = "" Then
             SortMachine.Item(0, 0).Value = "(none)"
-            SortMachine.Rows.Add("(none)", 0.0)
-            SortMachine.Rows.Add("(none)", 0.0)
         End If
+        SortMachine.Rows.Add("(none)", 0.0)
+        SortMachine.Rows.Add("(none)", 0.0)
         WRstarter1.Text = SortMachine.Item(0, 0).Value
         WRstarter2.Text = SortMachine.Item(0, 1).Value
         WRstarter3.Text = SortMachine.Item(0, 2).Value
@@ -303,10 +303,10 @@ Partial Public Class TeamCreator
         ' Four DBs are read, so three filler rows follow the renamed first cell.
         If SortMachine.Item(0, 0).Value = "" Then
             SortMachine.Item(0, 0).Value = "(none)"
-            SortMachine.Rows.Add("(none)", 0.0)
-            SortMachine.Rows.Add("(none)", 0.0)
-            SortMachine.Rows.Add("(none)", 0.0)
         End If
+        SortMachine.Rows.Add("(none)", 0.0)
+        SortMachine.Rows.Add("(none)", 0.0)
+        SortMachine.Rows.Add("(none)", 0.0)
         DBstarter1.Text = SortMachine.Item(0, 0).Value
         DBstarter2.Text = SortMachine.Item(0, 1).Value
         DBstarter3.Text = SortMachine.Item(0, 2).Value
@@ -411,10 +411,10 @@ Partial Public Class TeamCreator
         SortMachine.Sort(SortMachine.Columns(1), System.ComponentModel.ListSortDirection.Descending)
         If SortMachine.Item(0, 0).Value = "" Then
             SortMachine.Item(0, 0).Value = "(none)"
-            SortMachine.Rows.Add("(none)", 0.0)
-            SortMachine.Rows.Add("(none)", 0.0)
-            SortMachine.Rows.Add("(none)", 0.0)
         End If
+        SortMachine.Rows.Add("(none)", 0.0)
+        SortMachine.Rows.Add("(none)", 0.0)
+        SortMachine.Rows.Add("(none)", 0.0)
         DLstarter1.Text = SortMachine.Item(0, 0).Value
         DLstarter2.Text = SortMachine.Item(0, 1).Value
         DLstarter3.Text = SortMachine.Item(0, 2).Value
@@ -461,10 +461,10 @@ Partial Public Class TeamCreator
         SortMachine.Sort(SortMachine.Columns(1), System.ComponentModel.ListSortDirection.Descending)
         If SortMachine.Item(0, 0).Value = "" Then
             SortMachine.Item(0, 0).Value = "(none)"
-            SortMachine.Rows.Add("(none)", 0.0)
-            SortMachine.Rows.Add("(none)", 0.0)
-            SortMachine.Rows.Add("(none)", 0.0)
         End If
+        SortMachine.Rows.Add("(none)", 0.0)
+        SortMachine.Rows.Add("(none)", 0.0)
+        SortMachine.Rows.Add("(none)", 0.0)
 
         LBstarter1.Text = SortMachine.Item(0, 0).Value
         LBstarter2.Text = SortMachine.Item(0, 1).Value
@@ -990,11 +990,11 @@ Partial Public Class TeamCreator
         SortMachine.Sort(SortMachine.Columns(1), System.ComponentModel.ListSortDirection.Descending)
         If SortMachine.Item(0, 0).Value = "" Then
             SortMachine.Item(0, 0).Value = "(none)"
-            SortMachine.Rows.Add("(none)", 0.0)
-            SortMachine.Rows.Add("(none)", 0.0)
-            SortMachine.Rows.Add("(none)", 0.0)
-            SortMachine.Rows.Add("(none)", 0.0)
         End If
+        SortMachine.Rows.Add("(none)", 0.0)
+        SortMachine.Rows.Add("(none)", 0.0)
+        SortMachine.Rows.Add("(none)", 0.0)
+        SortMachine.Rows.Add("(none)", 0.0)
         OLstarter1.Text = SortMachine.Item(0, 0).Value
         OLstarter2.Text = SortMachine.Item(0, 1).Value
         OLstarter3.Text = SortMachine.Item(0, 2).Value
