@@ -3,10 +3,11 @@ Partial Public Class TeamCreator
 
     ''' <summary>
     ''' Runs on every keystroke in RB5name, not just when editing ends. Suppose RBstarter1 shows
-    ''' "Smith" and RB5name goes from "Smith" to "Smit", with no other slot holding "Smith".
-    ''' RBstarter1 becomes "(none)", and typing the "h" back does not restore it.
+    ''' "Smith" and RB5name goes from "Smith" to "Smit". RBstarter1 follows the edit and becomes
+    ''' "Smit", and typing the "h" back makes it "Smith" again.
     ''' </summary>
     Private Sub RB5name_TextChanged(sender As Object, e As EventArgs) Handles RB5name.TextChanged
+        FollowRename(RB5name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A starter keeps its name if it matches any single roster box, so a running back starter
         ' may be any RB or WR name. VB's And does not short-circuit, so every comparison runs. The
         ' test is an exact string match, which means a change in spacing alone counts as a
