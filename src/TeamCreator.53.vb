@@ -6,9 +6,10 @@ Partial Public Class TeamCreator
     ''' <summary>
     ''' A name change can leave a depth-chart slot naming a player who is no longer listed, so every
     ''' DB, kick return and punt return slot is checked against the current boxes. A renamed
-    ''' player's slot is cleared rather than following the new name, so it has to be picked again.
+    ''' player's slot follows the new name first, so it stays picked.
     ''' </summary>
     Private Sub DB4name_TextChanged(sender As System.Object, e As System.EventArgs) Handles DB4name.TextChanged
+        FollowRename(DB4name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
 
         ' A slot survives if its text equals any one DB box. When two boxes hold the same name,
         ' clearing one of them keeps the slot. A blank label also survives while any DB box is
@@ -172,10 +173,11 @@ Partial Public Class TeamCreator
     End Sub
 
     ''' <summary>
-    ''' This rechecks only the four DB starter slots against the six DB boxes, then recalculates
-    ''' ratings.
+    ''' This rechecks the four DB starter slots against the six DB boxes, then runs the DB4name
+    ''' checks, which also cover the kick and punt return slots, and recalculates ratings.
     ''' </summary>
     Private Sub DB5name_TextChanged(sender As System.Object, e As System.EventArgs) Handles DB5name.TextChanged
+        FollowRename(DB5name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
 
         If DBstarter1.Text <> DB1name.Text And
             DBstarter1.Text <> DB2name.Text And
@@ -213,6 +215,7 @@ Partial Public Class TeamCreator
             DBstarter4.Text = "(none)"
         End If
 
+        DB4name_TextChanged(sender, e)
         CalcRatings()
     End Sub
 
@@ -220,6 +223,7 @@ Partial Public Class TeamCreator
     ''' Same DB slot checks as the DB5name handler, run when DB6name changes.
     ''' </summary>
     Private Sub DB6name_TextChanged(sender As System.Object, e As System.EventArgs) Handles DB6name.TextChanged
+        FollowRename(DB6name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
 
         If DBstarter1.Text <> DB1name.Text And
             DBstarter1.Text <> DB2name.Text And
@@ -256,6 +260,7 @@ Partial Public Class TeamCreator
            DBstarter4.Text <> DB6name.Text Then
             DBstarter4.Text = "(none)"
         End If
+        DB4name_TextChanged(sender, e)
         CalcRatings()
     End Sub
 
@@ -264,6 +269,7 @@ Partial Public Class TeamCreator
     ''' so only the four LB slots can change here.
     ''' </summary>
     Private Sub LB1name_TextChanged(sender As System.Object, e As System.EventArgs) Handles LB1name.TextChanged
+        FollowRename(LB1name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
 
         If LBstarter1.Text <> LB1name.Text And
             LBstarter1.Text <> LB2name.Text And
@@ -308,6 +314,7 @@ Partial Public Class TeamCreator
     ''' longer in an LB box becomes "(none)" before ratings are recalculated.
     ''' </summary>
     Private Sub LB2name_TextChanged(sender As System.Object, e As System.EventArgs) Handles LB2name.TextChanged
+        FollowRename(LB2name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
 
         If LBstarter1.Text <> LB1name.Text And
             LBstarter1.Text <> LB2name.Text And
