@@ -26,7 +26,7 @@ Partial Public Class TeamCreator
         If System.IO.File.Exists(filew) Then
             Dim extension As String
             extension = Path.GetExtension(filew)
-            Select Case extension
+            Select Case extension.ToLowerInvariant()
                 Case ".pelnorix"
                     Dim objReaderr As New System.IO.StreamReader(filew)
 
