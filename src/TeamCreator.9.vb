@@ -223,17 +223,17 @@ Partial Public Class TeamCreator
             Case 0 To 19.44444444
                 QBrunratingRAT = "70"
                 TempLabel.BackColor = Color.Crimson
-            Case 19.44444445 To 22.44444444
+            Case 19.44444444 To 22.44444444
                 QBrunratingRAT = "80"
                 TempLabel.BackColor = Color.DarkGoldenrod
-            Case 22.44444445 To 25.44444444
+            Case 22.44444444 To 25.44444444
                 QBrunratingRAT = "85"
                 TempLabel.BackColor = Color.SeaGreen
-            Case 25.44444445 To 28.44444444
+            Case 25.44444444 To 28.44444444
                 QBrunratingRAT = "90"
                 TempLabel.BackColor = Color.DarkGreen
             ' The top band stops at 111 yards per return; higher averages fall to Case Else.
-            Case 28.44444445 To 111
+            Case 28.44444444 To 111
                 QBrunratingRAT = "100"
                 TempLabel.BackColor = Color.Purple
             ' Yards per return below 0, which comes from negative yards, or above 111 lands here
