@@ -183,6 +183,20 @@ Partial Public Class TeamDeveloper
         dummy = Path.GetFileName(OpenFileDialog1.FileName)
 
 
+        Dim dummy8 As Integer
+        ' Penaltycount divided by SeasonLength uses floating division, and Math.Round
+        ' defaults to banker's rounding. For example, 30 over 16 gives 1.875, which rounds
+        ' to 2; 25 over 10 gives 2.5, which rounds to 2; 35 over 10 gives 3.5, which
+        ' rounds to 4. Both boxes must hold integers and the season length must be
+        ' nonzero. It is computed before the save dialog, so a bad value stops the save
+        ' before any file is opened.
+        Try
+            dummy8 = CInt(Math.Round(CInt(Penaltycount.Text) / CInt(SeasonLength.SelectedItem)))
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+            System.Windows.Forms.MessageBox.Show("Enter a whole number of penalties and select a season length before saving.")
+            Exit Sub
+        End Try
+
         Dim SaveFileDialogTwo As New SaveFileDialog
 
         SaveFileDialogTwo.Filter = "PELNORIX Team files (*.pelnorix)|*.pelnorix"
@@ -199,6 +213,8 @@ Partial Public Class TeamDeveloper
 
 
         If SaveFileDialogTwo.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ' Commas separate the fields, so they are turned into spaces in name and notes boxes.
+            ReplaceCommas(Me)
 
             ' False overwrites an existing file rather than appending, so a failed write leaves
             ' only the lines written so far.
@@ -538,14 +554,6 @@ Partial Public Class TeamDeveloper
 
                 filewriter.WriteLine(hraw(450) & "," & hraw(451) & "," & hraw(452) & "," & hraw(453) & "," & hraw(454) & "," & hraw(
                                      455) & "," & hraw(456) & "," & hraw(457) & "," & hraw(458) & "," & hraw(459) & "," & hraw(460) & "," & hraw(461) & ",")
-                Dim dummy8 As Integer
-                ' Penaltycount divided by SeasonLength uses floating division, and Math.Round
-                ' defaults to banker's rounding. For example, 30 over 16 gives 1.875, which rounds
-                ' to 2; 25 over 10 gives 2.5, which rounds to 2; 35 over 10 gives 3.5, which
-                ' rounds to 4. Both boxes must hold integers and the season length must be
-                ' nonzero, or the conversion throws. By this point the file has already been
-                ' truncated and partly written.
-                dummy8 = CInt(Math.Round(CInt(Penaltycount.Text) / CInt(SeasonLength.SelectedItem)))
                 ' Zero penalties, or a rate that rounds to zero, is still written as 1, so the
                 ' stored value never drops below 1.
                 If dummy8 < 1 Then dummy8 = 1
@@ -614,6 +622,15 @@ Partial Public Class TeamDeveloper
             End Using
         End If
 
+    End Sub
+
+    Private Sub ReplaceCommas(parent As System.Windows.Forms.Control)
+        For Each c As System.Windows.Forms.Control In parent.Controls
+            If TypeOf c Is System.Windows.Forms.TextBoxBase AndAlso (c.Name.EndsWith("name", StringComparison.OrdinalIgnoreCase) OrElse c.Name.EndsWith("notes", StringComparison.OrdinalIgnoreCase)) Then
+                c.Text = c.Text.Replace(",", " ")
+            End If
+            ReplaceCommas(c)
+        Next
     End Sub
 
 End Class
