@@ -15,6 +15,7 @@ Partial Public Class TeamDeveloper
         If KR1name.Text.Length > 1 Then
             ' Blank stat boxes are set to "0" and written back to the form before any CInt reads
             ' them.
+            If KR1exp.Text = "" Then KR1exp.Text = "0"
             If KR1kr.Text = "" Then KR1kr.Text = "0"
             ' Zero kick returns skip the table, which also keeps the division below away from
             ' zero.
@@ -300,6 +301,7 @@ Partial Public Class TeamDeveloper
         End If
         ' The second returner follows the same rules as the first, on the KR2 controls.
         If KR2name.Text.Length > 1 Then
+            If KR2exp.Text = "" Then KR2exp.Text = "0"
             If KR2kr.Text = "" Then KR2kr.Text = "0"
             If CInt(KR2kr.Text) <> 0 Then
                 If KR2kryds.Text = "" Then KR2kryds.Text = "0"
@@ -537,6 +539,7 @@ Partial Public Class TeamDeveloper
         End If
         ' The third returner follows the same rules as the first, on the KR3 controls.
         If KR3name.Text.Length > 1 Then
+            If KR3exp.Text = "" Then KR3exp.Text = "0"
             If KR3kr.Text = "" Then KR3kr.Text = "0"
             If CInt(KR3kr.Text) <> 0 Then
                 If KR3kryds.Text = "" Then KR3kryds.Text = "0"
@@ -774,6 +777,7 @@ Partial Public Class TeamDeveloper
         End If
         ' The fourth returner follows the same rules as the first, on the KR4 controls.
         If KR4name.Text.Length > 1 Then
+            If KR4exp.Text = "" Then KR4exp.Text = "0"
             If KR4kr.Text = "" Then KR4kr.Text = "0"
             If CInt(KR4kr.Text) <> 0 Then
                 If KR4kryds.Text = "" Then KR4kryds.Text = "0"
@@ -1162,7 +1166,7 @@ Partial Public Class TeamDeveloper
                     ' The new value is compared with hraw(225). This branch shows green when the
                     ' value is above the reference and black otherwise; it never shows red.
                     If CInt(K1shortrating.Text) > hraw(225) Then
-                        ToolTip1.SetToolTip(K1shortrating, "+" & (shg - CInt(hraw(225))))
+                        ToolTip1.SetToolTip(K1shortrating, "+" & (CInt(K1shortrating.Text) - CInt(hraw(225))))
                         K1shortrating.ForeColor = Color.White
                         K1shortrating.BackColor = Color.DarkGreen
                     Else
@@ -1227,7 +1231,7 @@ Partial Public Class TeamDeveloper
                         K1midrating.BackColor = Color.Black
                         K1midrating.Text = hraw(226)
                     Else
-                        ToolTip1.SetToolTip(K1midrating, "+" & (CInt(K1midrating.Text) - hraw(226)))
+                        ToolTip1.SetToolTip(K1midrating, "+" & (CInt((CInt(K1midrating.Text) + CInt(hraw(226))) / 2) - CInt(hraw(226))))
                         K1midrating.ForeColor = Color.White
                         K1midrating.BackColor = Color.DarkGreen
                         ' For kickers under 12 seasons the value is averaged a second time, this
@@ -1277,7 +1281,7 @@ Partial Public Class TeamDeveloper
                         K1longrating.BackColor = Color.Black
                         K1longrating.Text = hraw(227)
                     Else
-                        ToolTip1.SetToolTip(K1longrating, "+" & (CInt(K1longrating.Text) - hraw(227)))
+                        ToolTip1.SetToolTip(K1longrating, "+" & (CInt((CInt(K1longrating.Text) + CInt(hraw(227))) / 2) - CInt(hraw(227))))
                         K1longrating.ForeColor = Color.White
                         K1longrating.BackColor = Color.DarkGreen
                         ' A kicker under 12 seasons has his gain halved again by averaging with
@@ -1442,7 +1446,7 @@ Partial Public Class TeamDeveloper
                     K2shortrating.Text = CInt((CInt(K2shortrating.Text) + shg) / 2)
                     If CInt(K2shortrating.Text) > 98 Then K2shortrating.Text = 98
                     If CInt(K2shortrating.Text) > hraw(234) Then
-                        ToolTip1.SetToolTip(K2shortrating, "+" & (shg - CInt(hraw(234))))
+                        ToolTip1.SetToolTip(K2shortrating, "+" & (CInt(K2shortrating.Text) - CInt(hraw(234))))
                         K2shortrating.ForeColor = Color.White
                         K2shortrating.BackColor = Color.DarkGreen
                     Else
@@ -1490,7 +1494,7 @@ Partial Public Class TeamDeveloper
                         K2midrating.BackColor = Color.Black
                         K2midrating.Text = hraw(235)
                     Else
-                        ToolTip1.SetToolTip(K2midrating, "+" & (CInt(K2midrating.Text) - hraw(235)))
+                        ToolTip1.SetToolTip(K2midrating, "+" & (CInt((CInt(K2midrating.Text) + CInt(hraw(235))) / 2) - CInt(hraw(235))))
                         K2midrating.ForeColor = Color.White
                         K2midrating.BackColor = Color.DarkGreen
                         K2midrating.Text = CInt((CInt(K2midrating.Text) + CInt(hraw(235))) / 2)
@@ -1523,7 +1527,7 @@ Partial Public Class TeamDeveloper
                         K2longrating.BackColor = Color.Black
                         K2longrating.Text = hraw(236)
                     Else
-                        ToolTip1.SetToolTip(K2longrating, "+" & (CInt(K2longrating.Text) - hraw(236)))
+                        ToolTip1.SetToolTip(K2longrating, "+" & (CInt((CInt(K2longrating.Text) + CInt(hraw(236))) / 2) - CInt(hraw(236))))
                         K2longrating.ForeColor = Color.White
                         K2longrating.BackColor = Color.DarkGreen
                         K2longrating.Text = CInt((CInt(K2longrating.Text) + CInt(hraw(236))) / 2)
@@ -1671,7 +1675,7 @@ Partial Public Class TeamDeveloper
                     K3shortrating.Text = CInt((CInt(K3shortrating.Text) + shg) / 2)
                     If CInt(K3shortrating.Text) > 98 Then K3shortrating.Text = 98
                     If CInt(K3shortrating.Text) > hraw(243) Then
-                        ToolTip1.SetToolTip(K3shortrating, "+" & (shg - CInt(hraw(243))))
+                        ToolTip1.SetToolTip(K3shortrating, "+" & (CInt(K3shortrating.Text) - CInt(hraw(243))))
                         K3shortrating.ForeColor = Color.White
                         K3shortrating.BackColor = Color.DarkGreen
                     Else
@@ -1719,7 +1723,7 @@ Partial Public Class TeamDeveloper
                         K3midrating.BackColor = Color.Black
                         K3midrating.Text = hraw(244)
                     Else
-                        ToolTip1.SetToolTip(K3midrating, "+" & (CInt(K3midrating.Text) - hraw(244)))
+                        ToolTip1.SetToolTip(K3midrating, "+" & (CInt((CInt(K3midrating.Text) + CInt(hraw(244))) / 2) - CInt(hraw(244))))
                         K3midrating.ForeColor = Color.White
                         K3midrating.BackColor = Color.DarkGreen
                         K3midrating.Text = CInt((CInt(K3midrating.Text) + CInt(hraw(244))) / 2)
@@ -1751,7 +1755,7 @@ Partial Public Class TeamDeveloper
                         K3longrating.BackColor = Color.Black
                         K3longrating.Text = hraw(245)
                     Else
-                        ToolTip1.SetToolTip(K3longrating, "+" & (CInt(K3longrating.Text) - hraw(245)))
+                        ToolTip1.SetToolTip(K3longrating, "+" & (CInt((CInt(K3longrating.Text) + CInt(hraw(245))) / 2) - CInt(hraw(245))))
                         K3longrating.ForeColor = Color.White
                         K3longrating.BackColor = Color.DarkGreen
                         K3longrating.Text = CInt((CInt(K3longrating.Text) + CInt(hraw(245))) / 2)
@@ -1898,7 +1902,7 @@ Partial Public Class TeamDeveloper
                     K4shortrating.Text = CInt((CInt(K4shortrating.Text) + shg) / 2)
                     If CInt(K4shortrating.Text) > 98 Then K4shortrating.Text = 98
                     If CInt(K4shortrating.Text) > hraw(252) Then
-                        ToolTip1.SetToolTip(K4shortrating, "+" & (shg - CInt(hraw(252))))
+                        ToolTip1.SetToolTip(K4shortrating, "+" & (CInt(K4shortrating.Text) - CInt(hraw(252))))
                         K4shortrating.ForeColor = Color.White
                         K4shortrating.BackColor = Color.DarkGreen
                     Else
@@ -1946,7 +1950,7 @@ Partial Public Class TeamDeveloper
                         K4midrating.BackColor = Color.Black
                         K4midrating.Text = hraw(253)
                     Else
-                        ToolTip1.SetToolTip(K4midrating, "+" & (CInt(K4midrating.Text) - hraw(253)))
+                        ToolTip1.SetToolTip(K4midrating, "+" & (CInt((CInt(K4midrating.Text) + CInt(hraw(253))) / 2) - CInt(hraw(253))))
                         K4midrating.ForeColor = Color.White
                         K4midrating.BackColor = Color.DarkGreen
                         K4midrating.Text = CInt((CInt(K4midrating.Text) + CInt(hraw(253))) / 2)
@@ -1978,7 +1982,7 @@ Partial Public Class TeamDeveloper
                         K4longrating.BackColor = Color.Black
                         K4longrating.Text = hraw(254)
                     Else
-                        ToolTip1.SetToolTip(K4longrating, "+" & (CInt(K4longrating.Text) - hraw(254)))
+                        ToolTip1.SetToolTip(K4longrating, "+" & (CInt((CInt(K4longrating.Text) + CInt(hraw(254))) / 2) - CInt(hraw(254))))
                         K4longrating.ForeColor = Color.White
                         K4longrating.BackColor = Color.DarkGreen
                         K4longrating.Text = CInt((CInt(K4longrating.Text) + CInt(hraw(254))) / 2)
@@ -2125,7 +2129,7 @@ Partial Public Class TeamDeveloper
                     K5shortrating.Text = CInt((CInt(K5shortrating.Text) + shg) / 2)
                     If CInt(K5shortrating.Text) > 98 Then K5shortrating.Text = 98
                     If CInt(K5shortrating.Text) > hraw(261) Then
-                        ToolTip1.SetToolTip(K5shortrating, "+" & (shg - CInt(hraw(261))))
+                        ToolTip1.SetToolTip(K5shortrating, "+" & (CInt(K5shortrating.Text) - CInt(hraw(261))))
                         K5shortrating.ForeColor = Color.White
                         K5shortrating.BackColor = Color.DarkGreen
                     Else
@@ -2173,7 +2177,7 @@ Partial Public Class TeamDeveloper
                         K5midrating.BackColor = Color.Black
                         K5midrating.Text = hraw(262)
                     Else
-                        ToolTip1.SetToolTip(K5midrating, "+" & (CInt(K5midrating.Text) - hraw(262)))
+                        ToolTip1.SetToolTip(K5midrating, "+" & (CInt((CInt(K5midrating.Text) + CInt(hraw(262))) / 2) - CInt(hraw(262))))
                         K5midrating.ForeColor = Color.White
                         K5midrating.BackColor = Color.DarkGreen
                         K5midrating.Text = CInt((CInt(K5midrating.Text) + CInt(hraw(262))) / 2)
@@ -2205,7 +2209,7 @@ Partial Public Class TeamDeveloper
                         K5longrating.BackColor = Color.Black
                         K5longrating.Text = hraw(263)
                     Else
-                        ToolTip1.SetToolTip(K5longrating, "+" & (CInt(K5longrating.Text) - hraw(263)))
+                        ToolTip1.SetToolTip(K5longrating, "+" & (CInt((CInt(K5longrating.Text) + CInt(hraw(263))) / 2) - CInt(hraw(263))))
                         K5longrating.ForeColor = Color.White
                         K5longrating.BackColor = Color.DarkGreen
                         K5longrating.Text = CInt((CInt(K5longrating.Text) + CInt(hraw(263))) / 2)
