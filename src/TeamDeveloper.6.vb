@@ -24,8 +24,8 @@ Partial Public Class TeamDeveloper
 
             Dim extension As String = Path.GetExtension(contentfile)
 
-            ' This comparison is case-sensitive, so ".PELNORIX" is skipped.
-            If extension = ".pelnorix" Then
+            ' This comparison ignores case, so ".PELNORIX" is accepted too.
+            If String.Equals(extension, ".pelnorix", StringComparison.OrdinalIgnoreCase) Then
 
                 Dim myFile As System.IO.StreamReader
 
