@@ -190,7 +190,7 @@ Partial Public Class TeamEditor
                 createTFL = 100
             Case 2
                 createTFL = 100
-            Case 5
+            Case 3 To 5
                 createTFL = 95
             Case 6
                 createTFL = 95
@@ -239,7 +239,7 @@ Partial Public Class TeamEditor
                 createSACK = 90
             Case 6
                 createSACK = 90
-            Case 10 To 11
+            Case 7 To 11
                 createSACK = 90
             Case 12 To 13
                 createSACK = 84
@@ -302,7 +302,7 @@ Partial Public Class TeamEditor
                 createTACKLE = 5 * SeasonLength.SelectedItem
             Case 6 To 20
                 createTACKLE = 4 * SeasonLength.SelectedItem
-            Case 23 To 56
+            Case 21 To 56
                 createTACKLE = 3 * SeasonLength.SelectedItem
             Case Else
                 createTACKLE = 2 * SeasonLength.SelectedItem
