@@ -74,13 +74,14 @@ Partial Public Class TeamEditor
     ''' Empty text counts as 0.
     ''' </summary>
     Private Sub accentR_TextChanged(sender As Object, e As EventArgs) Handles accentR.TextChanged
-        If accentR.Text = "" Then
+        If accentR.Text = "" OrElse Not IsNumeric(accentR.Text) Then
             namebackaccentR = 0
         Else
             ' CInt throws on text that is not numeric. Writing 255 back raises TextChanged again
             ' before this call finishes; the nested call then stores 255. Example: typing "300"
             ' leaves "255" in the box and 255 in namebackaccentR.
-            If CInt(accentR.Text) > 255 Then accentR.Text = 255
+            If Val(accentR.Text) > 255 Then accentR.Text = 255
+            If Val(accentR.Text) < 0 Then accentR.Text = 0
             namebackaccentR = accentR.Text
         End If
         ' Color.FromArgb throws unless all three channels are between 0 and 255.
@@ -183,6 +184,7 @@ Partial Public Class TeamEditor
             End If
 
         End If
+        If editNAME1.SelectedIndex < 0 AndAlso editNAME1.Items.Count > 0 Then editNAME1.SelectedIndex = 0
         editNAME1.Visible = True
         editPOS1.Visible = True
 
@@ -352,6 +354,8 @@ Partial Public Class TeamEditor
             End If
 
         End If
+        If editNAME1.SelectedIndex < 0 Then editNAME1.SelectedItem = "(none)"
+        If editNAME2.SelectedIndex < 0 Then editNAME2.SelectedItem = "(none)"
         editNAME1.Visible = True
         editPOS1.Visible = True
         editNAME2.Visible = True
