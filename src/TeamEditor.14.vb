@@ -11,8 +11,10 @@ Partial Public Class TeamEditor
             thirdforeactiveg = 0
         Else
             ' Assigning "255" raises this handler again, which then stores 255.
-            If CInt(thirdforeG.Text) > 255 Then thirdforeG.Text = 255
-            thirdforeactiveg = CInt(thirdforeG.Text)
+            Dim g As Integer
+            If Not Integer.TryParse(thirdforeG.Text, g) OrElse g < 0 Then g = 0
+            If g > 255 Then thirdforeG.Text = 255
+            thirdforeactiveg = Math.Min(g, 255)
         End If
         ' Writing all three boxes back normalises their text: "007" becomes "7", which raises
         ' TextChanged again for that box.
@@ -32,8 +34,8 @@ Partial Public Class TeamEditor
         If ThirdforeB.Text = "" Then
             thirdforeactiveb = 0
         Else
-            If CInt(ThirdforeB.Text) > 255 Then ThirdforeB.Text = 255
-            thirdforeactiveb = CInt(ThirdforeB.Text)
+            If Val(ThirdforeB.Text) > 255 Then ThirdforeB.Text = 255
+            thirdforeactiveb = CInt(Math.Max(0, Val(ThirdforeB.Text)))
         End If
         thirdforer.Text = thirdforeactiver
         thirdforeG.Text = thirdforeactiveg
@@ -49,8 +51,8 @@ Partial Public Class TeamEditor
         If ThirdbackR.Text = "" Then
             thirdbackactiveR = 0
         Else
-            If CInt(ThirdbackR.Text) > 255 Then ThirdbackR.Text = 255
-            thirdbackactiveR = CInt(ThirdbackR.Text)
+            If Val(ThirdbackR.Text) > 255 Then ThirdbackR.Text = 255
+            thirdbackactiveR = CInt(Math.Max(0, Val(ThirdbackR.Text)))
         End If
         ThirdbackR.Text = thirdbackactiveR
         ThirdbackG.Text = thirdbackactiveG
@@ -63,8 +65,8 @@ Partial Public Class TeamEditor
         If ThirdbackG.Text = "" Then
             thirdbackactiveG = 0
         Else
-            If CInt(ThirdbackG.Text) > 255 Then ThirdbackG.Text = 255
-            thirdbackactiveG = CInt(ThirdbackG.Text)
+            If Val(ThirdbackG.Text) > 255 Then ThirdbackG.Text = 255
+            thirdbackactiveG = CInt(Math.Max(0, Val(ThirdbackG.Text)))
         End If
         ThirdbackR.Text = thirdbackactiveR
         ThirdbackG.Text = thirdbackactiveG
@@ -77,8 +79,8 @@ Partial Public Class TeamEditor
         If ThirdbackB.Text = "" Then
             thirdbackactiveB = 0
         Else
-            If CInt(ThirdbackB.Text) > 255 Then ThirdbackB.Text = 255
-            thirdbackactiveB = CInt(ThirdbackB.Text)
+            If Val(ThirdbackB.Text) > 255 Then ThirdbackB.Text = 255
+            thirdbackactiveB = CInt(Math.Max(0, Val(ThirdbackB.Text)))
         End If
         ThirdbackR.Text = thirdbackactiveR
         ThirdbackG.Text = thirdbackactiveG
@@ -159,9 +161,9 @@ Partial Public Class TeamEditor
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        ' Random.Next excludes its upper bound, so the first-name index runs 0 to jcrew - 2 and
-        ' the last-name index 0 to LN - 2.
-        Coachname.Text = firstname(Dice.Next(0, jcrew - 1)) & " " & lastname(Dice.Next(0, LN - 1))
+        ' Random.Next excludes its upper bound, so the first-name index runs 0 to jcrew - 1 and
+        ' the last-name index 0 to LN - 1.
+        Coachname.Text = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
         ' Next(1, 51) returns 1-50, so " Jr" is added about once in 50 clicks.
         If Dice.Next(1, 51) = 25 Then Coachname.Text = Coachname.Text & " Jr"
     End Sub
