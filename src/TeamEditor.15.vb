@@ -56,8 +56,9 @@ Partial Public Class TeamEditor
                         ' pixels. If both lists already share the position, nothing changes.
                         VhelmetPL.SelectedIndex = HhelmetPL.SelectedIndex
                     Else
-                        Dim tempimg As Image = PictureBox2.Image
+                        Dim tempimg As Image = PictureBox1.Image
                         PictureBox1.Image = Image.FromFile(hhelmetload)
+                        If tempimg IsNot Nothing Then tempimg.Dispose()
                         PictureBox1.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
                         CreatorVflip = True
                         CreatorVfromfile = True
@@ -76,7 +77,7 @@ Partial Public Class TeamEditor
                     If CreatorVfromfile = False Then
                         HhelmetPL.SelectedIndex = VhelmetPL.SelectedIndex
                     Else
-                        Dim tempimg As Image = PictureBox1.Image
+                        Dim tempimg As Image = PictureBox2.Image
                         ' If the folder of the last file picked in OpenFileDialog2 has no file
                         ' named hraw(25), both pictures fall back to the visitor template and
                         ' vhelmetload is not read.
@@ -86,6 +87,7 @@ Partial Public Class TeamEditor
                         Else
                             PictureBox2.Image = Image.FromFile(vhelmetload)
                         End If
+                        If tempimg IsNot Nothing Then tempimg.Dispose()
                         ' The flip applies to whichever image was just assigned, so even the
                         ' template ends up mirrored in PictureBox2.
                         PictureBox2.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
