@@ -223,6 +223,9 @@ Partial Public Class TeamEditor
                 editNAME3.SelectedItem = "(none)"
             End If
         End If
+        If editNAME1.SelectedIndex < 0 Then editNAME1.SelectedItem = "(none)"
+        If editNAME2.SelectedIndex < 0 Then editNAME2.SelectedItem = "(none)"
+        If editNAME3.SelectedIndex < 0 Then editNAME3.SelectedItem = "(none)"
         ' The pickers and their position labels are made visible only once their lists and
         ' selections are complete.
         editNAME1.Visible = True
