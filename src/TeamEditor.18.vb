@@ -33,7 +33,7 @@ Partial Public Class TeamEditor
                 ' name text alone, so other slots' labels must already mirror their combo boxes.
                 ' Setting another box to "(none)" can raise that box's own SelectedIndexChanged.
                 If DBstarter4.Text = DBstarter1.Text Then editNAME1.SelectedItem = "(none)"
-                If DBstarter4.Text = DBstarter3.Text Then editNAME3.SelectedItem = "(none)"
+                If DBstarter4.Text = DBstarter2.Text Then editNAME2.SelectedItem = "(none)"
             End If
         ElseIf editPOS1.Text = "LB" Then
             If editNAME4.SelectedItem = "(none)" Then
@@ -42,7 +42,7 @@ Partial Public Class TeamEditor
                 LBstarter4.Text = editNAME4.SelectedItem.substring(0, editNAME4.SelectedItem.indexof(" ["))
                 If LBstarter4.Text = LBstarter3.Text Then editNAME3.SelectedItem = "(none)"
                 If LBstarter4.Text = LBstarter1.Text Then editNAME1.SelectedItem = "(none)"
-                If LBstarter4.Text = LBstarter3.Text Then editNAME3.SelectedItem = "(none)"
+                If LBstarter4.Text = LBstarter2.Text Then editNAME2.SelectedItem = "(none)"
             End If
         ElseIf editPOS1.Text = "DL" Then
             If editNAME4.SelectedItem = "(none)" Then
