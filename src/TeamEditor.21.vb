@@ -356,6 +356,7 @@ Partial Public Class TeamEditor
             ' a lineman.
             Case Else : If editNAME1.Items.Count > 0 Then editNAME1.SelectedItem = "(none)"
         End Select
+        If editNAME1.SelectedIndex = -1 Then editNAME1.SelectedItem = "(none)"
 
         ' Slot 2 follows the same rules as slot 1. The first equal name wins, and the rebuilt
         ' label must equal the entry that was added. Each slot block sets only its own editNAME,
@@ -460,6 +461,7 @@ Partial Public Class TeamEditor
                 editNAME2.SelectedItem = OL8name.Text & " [" & pointvalue & "/" & pbvalue & " (R/P)]"
             Case Else : If editNAME2.Items.Count > 0 Then editNAME2.SelectedItem = "(none)"
         End Select
+        If editNAME2.SelectedIndex = -1 Then editNAME2.SelectedItem = "(none)"
 
         ' Slot 3 repeats the slot 1 rules against OLstarter3.Text and sets only editNAME3.
         Select Case OLstarter3.Text
@@ -562,6 +564,7 @@ Partial Public Class TeamEditor
                 editNAME3.SelectedItem = OL8name.Text & " [" & pointvalue & "/" & pbvalue & " (R/P)]"
             Case Else : If editNAME3.Items.Count > 0 Then editNAME3.SelectedItem = "(none)"
         End Select
+        If editNAME3.SelectedIndex = -1 Then editNAME3.SelectedItem = "(none)"
 
         ' Slot 4 repeats the slot 1 rules against OLstarter4.Text and sets only editNAME4.
         Select Case OLstarter4.Text
@@ -664,6 +667,7 @@ Partial Public Class TeamEditor
                 editNAME4.SelectedItem = OL8name.Text & " [" & pointvalue & "/" & pbvalue & " (R/P)]"
             Case Else : If editNAME4.Items.Count > 0 Then editNAME4.SelectedItem = "(none)"
         End Select
+        If editNAME4.SelectedIndex = -1 Then editNAME4.SelectedItem = "(none)"
 
         ' Slot 5 repeats the slot 1 rules against OLstarter5.Text and sets only editNAME5.
         Select Case OLstarter5.Text
@@ -766,6 +770,7 @@ Partial Public Class TeamEditor
                 editNAME5.SelectedItem = OL8name.Text & " [" & pointvalue & "/" & pbvalue & " (R/P)]"
             Case Else : If editNAME5.Items.Count > 0 Then editNAME5.SelectedItem = "(none)"
         End Select
+        If editNAME5.SelectedIndex = -1 Then editNAME5.SelectedItem = "(none)"
 
         ' The slot editors are shown only after their lists and selections are in place, so they
         ' first appear already filled.
