@@ -553,7 +553,7 @@ Partial Public Class TeamEditor
                 Case Else
             End Select
         Else
-            MrRR = MrRR + 140
+            MrRR = MrRR + 280
             MrCounterR = MrCounterR + 2
         End If
         ' The second RB slot weighs run * 2, half of the first slot. It accepts the same RB and WR
