@@ -14,9 +14,8 @@ Partial Public Class TeamEditor
     ''' later rebuild of this color reads.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        ' The dialog result is not checked. On Cancel, ColorDialog.Color keeps its previous value,
-        ' so the channels are set again to the last picked color.
-        ColorDialog1.ShowDialog()
+        ' On Cancel the channels and the boxes are left as they are.
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         nameforeactiver = ColorDialog1.Color.R
         nameforeactiveg = ColorDialog1.Color.G
         nameforeactiveb = ColorDialog1.Color.B
@@ -40,7 +39,7 @@ Partial Public Class TeamEditor
     ''' nameback fields.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles namebackchange.Click
-        ColorDialog2.ShowDialog()
+        If ColorDialog2.ShowDialog() <> DialogResult.OK Then Exit Sub
         namebackactiver = ColorDialog2.Color.R
         namebackactiveg = ColorDialog2.Color.G
         namebackactiveb = ColorDialog2.Color.B
@@ -109,10 +108,10 @@ Partial Public Class TeamEditor
             ' Writing 255 back to Text raises TextChanged again. The nested run stores 255, then
             ' this run reads the same text. For example, typing 3, 0, 0 gives "300", which is cut
             ' to "255" and a red channel of 255.
-            If CInt(nameforeR.Text) > 255 Then
+            If Val(nameforeR.Text) > 255 Then
                 nameforeR.Text = 255
             End If
-            nameforeactiver = CInt(nameforeR.Text)
+            nameforeactiver = CInt(Math.Max(0, Val(nameforeR.Text)))
         End If
 
         ' The color is rebuilt from all three fields, so editing one channel keeps the other two
@@ -140,10 +139,10 @@ Partial Public Class TeamEditor
         If namebackR.Text = "" Then
             namebackactiver = 0
         Else
-            If CInt(namebackR.Text) > 255 Then
+            If Val(namebackR.Text) > 255 Then
                 namebackR.Text = 255
             End If
-            namebackactiver = CInt(namebackR.Text)
+            namebackactiver = CInt(Math.Max(0, Val(namebackR.Text)))
         End If
 
         teamcolors.BackColor = Color.FromArgb(namebackactiver, namebackactiveg, namebackactiveb)
@@ -165,10 +164,10 @@ Partial Public Class TeamEditor
         If namebackG.Text = "" Then
             namebackactiveg = 0
         Else
-            If CInt(namebackG.Text) > 255 Then
+            If Val(namebackG.Text) > 255 Then
                 namebackG.Text = 255
             End If
-            namebackactiveg = CInt(namebackG.Text)
+            namebackactiveg = CInt(Math.Max(0, Val(namebackG.Text)))
         End If
 
         ' The background is rebuilt from all three nameback fields; only green changed here.
@@ -191,10 +190,10 @@ Partial Public Class TeamEditor
         If namebackB.Text = "" Then
             namebackactiveb = 0
         Else
-            If CInt(namebackB.Text) > 255 Then
+            If Val(namebackB.Text) > 255 Then
                 namebackB.Text = 255
             End If
-            namebackactiveb = CInt(namebackB.Text)
+            namebackactiveb = CInt(Math.Max(0, Val(namebackB.Text)))
         End If
 
         teamcolors.BackColor = Color.FromArgb(namebackactiver, namebackactiveg, namebackactiveb)
@@ -216,10 +215,10 @@ Partial Public Class TeamEditor
         If nameforeG.Text = "" Then
             nameforeactiveg = 0
         Else
-            If CInt(nameforeG.Text) > 255 Then
+            If Val(nameforeG.Text) > 255 Then
                 nameforeG.Text = 255
             End If
-            nameforeactiveg = CInt(nameforeG.Text)
+            nameforeactiveg = CInt(Math.Max(0, Val(nameforeG.Text)))
         End If
 
         teamcolors.ForeColor = Color.FromArgb(nameforeactiver, nameforeactiveg, nameforeactiveb)
@@ -240,10 +239,10 @@ Partial Public Class TeamEditor
         If nameforeB.Text = "" Then
             nameforeactiveb = 0
         Else
-            If CInt(nameforeB.Text) > 255 Then
+            If Val(nameforeB.Text) > 255 Then
                 nameforeB.Text = 255
             End If
-            nameforeactiveb = CInt(nameforeB.Text)
+            nameforeactiveb = CInt(Math.Max(0, Val(nameforeB.Text)))
         End If
 
         teamcolors.ForeColor = Color.FromArgb(nameforeactiver, nameforeactiveg, nameforeactiveb)
@@ -276,6 +275,9 @@ Partial Public Class TeamEditor
         End If
     End Sub
 
+    ' The two banner fonts, made once rather than on every keystroke.
+    Private ReadOnly bannerSmall As New Font("Microsoft Sans Serif", 10)
+    Private ReadOnly bannerLarge As New Font("Microsoft Sans Serif", 11, FontStyle.Bold)
 
     ''' <summary>
     ''' The name is copied to both the banner and nameSTARTERS on every keystroke.
@@ -286,13 +288,10 @@ Partial Public Class TeamEditor
         ' Long names get a smaller plain font so they fit the banner. For example, 24 characters
         ' gives 10 point regular, while 23 or fewer gives 11 point bold.
         If teamcolors.Text.Length > 23 Then
-            teamcolors.Font = New Font("Microsoft Sans Serif", 10)
+            teamcolors.Font = bannerSmall
             teamcolors.Refresh()
         Else
-            teamcolors.Font = New Font("Microsoft Sans Serif", 11)
-            ' The bold face is built from the 11 point font set on the line before. Swapping these
-            ' two lines would lose the size.
-            teamcolors.Font = New Font(teamcolors.Font, FontStyle.Bold)
+            teamcolors.Font = bannerLarge
         End If
         ' Name and banner changes call TransferToDepth. Uniform color changes call Cleardepth
         ' instead.
@@ -335,7 +334,7 @@ Partial Public Class TeamEditor
     ''' picker.
     ''' </summary>
     Private Sub roadiefore_Click(sender As Object, e As EventArgs) Handles Roadiefore.Click
-        ColorDialog3.ShowDialog()
+        If ColorDialog3.ShowDialog() <> DialogResult.OK Then Exit Sub
         roadforeactiver = ColorDialog3.Color.R
         roadforeactiveg = ColorDialog3.Color.G
         roadforeactiveb = ColorDialog3.Color.B
@@ -364,10 +363,10 @@ Partial Public Class TeamEditor
         If roadforer.Text = "" Then
             roadforeactiver = 0
         Else
-            If CInt(roadforer.Text) > 255 Then
+            If Val(roadforer.Text) > 255 Then
                 roadforer.Text = 255
             End If
-            roadforeactiver = CInt(roadforer.Text)
+            roadforeactiver = CInt(Math.Max(0, Val(roadforer.Text)))
         End If
 
         ' Rebuilt from all three roadfore fields; only red changed here.
@@ -390,10 +389,10 @@ Partial Public Class TeamEditor
         If roadforeg.Text = "" Then
             roadforeactiveg = 0
         Else
-            If CInt(roadforeg.Text) > 255 Then
+            If Val(roadforeg.Text) > 255 Then
                 roadforeg.Text = 255
             End If
-            roadforeactiveg = CInt(roadforeg.Text)
+            roadforeactiveg = CInt(Math.Max(0, Val(roadforeg.Text)))
         End If
 
         roadplayer.ForeColor = Color.FromArgb(roadforeactiver, roadforeactiveg, roadforeactiveb)
@@ -415,10 +414,10 @@ Partial Public Class TeamEditor
         If roadforeb.Text = "" Then
             roadforeactiveb = 0
         Else
-            If CInt(roadforeb.Text) > 255 Then
+            If Val(roadforeb.Text) > 255 Then
                 roadforeb.Text = 255
             End If
-            roadforeactiveb = CInt(roadforeb.Text)
+            roadforeactiveb = CInt(Math.Max(0, Val(roadforeb.Text)))
         End If
 
         roadplayer.ForeColor = Color.FromArgb(roadforeactiver, roadforeactiveg, roadforeactiveb)
@@ -443,10 +442,10 @@ Partial Public Class TeamEditor
         If roadbackb.Text = "" Then
             roadbackactiveb = 0
         Else
-            If CInt(roadbackb.Text) > 255 Then
+            If Val(roadbackb.Text) > 255 Then
                 roadbackb.Text = 255
             End If
-            roadbackactiveb = CInt(roadbackb.Text)
+            roadbackactiveb = CInt(Math.Max(0, Val(roadbackb.Text)))
         End If
 
         ' Rebuilt from all three roadback fields, so the red and green set elsewhere are kept.
@@ -468,10 +467,10 @@ Partial Public Class TeamEditor
         If roadbackg.Text = "" Then
             roadbackactiveg = 0
         Else
-            If CInt(roadbackg.Text) > 255 Then
+            If Val(roadbackg.Text) > 255 Then
                 roadbackg.Text = 255
             End If
-            roadbackactiveg = CInt(roadbackg.Text)
+            roadbackactiveg = CInt(Math.Max(0, Val(roadbackg.Text)))
         End If
 
         roadplayer.BackColor = Color.FromArgb(roadbackactiver, roadbackactiveg, roadbackactiveb)
@@ -492,10 +491,10 @@ Partial Public Class TeamEditor
         If roadbackr.Text = "" Then
             roadbackactiver = 0
         Else
-            If CInt(roadbackr.Text) > 255 Then
+            If Val(roadbackr.Text) > 255 Then
                 roadbackr.Text = 255
             End If
-            roadbackactiver = CInt(roadbackr.Text)
+            roadbackactiver = CInt(Math.Max(0, Val(roadbackr.Text)))
         End If
 
         roadplayer.BackColor = Color.FromArgb(roadbackactiver, roadbackactiveg, roadbackactiveb)
@@ -508,7 +507,7 @@ Partial Public Class TeamEditor
     ''' picked channels.
     ''' </summary>
     Private Sub Homiefore_Click(sender As Object, e As EventArgs) Handles Homiefore.Click
-        ColorDialog5.ShowDialog()
+        If ColorDialog5.ShowDialog() <> DialogResult.OK Then Exit Sub
         homeforeactiver = ColorDialog5.Color.R
         homeforeactiveg = ColorDialog5.Color.G
         homeforeactiveb = ColorDialog5.Color.B
@@ -537,10 +536,10 @@ Partial Public Class TeamEditor
         If Homeforer.Text = "" Then
             homeforeactiver = 0
         Else
-            If CInt(Homeforer.Text) > 255 Then
+            If Val(Homeforer.Text) > 255 Then
                 Homeforer.Text = 255
             End If
-            homeforeactiver = CInt(Homeforer.Text)
+            homeforeactiver = CInt(Math.Max(0, Val(Homeforer.Text)))
         End If
 
         homeplayer.ForeColor = Color.FromArgb(homeforeactiver, homeforeactiveg, homeforeactiveb)
@@ -561,10 +560,10 @@ Partial Public Class TeamEditor
         If Homeforeg.Text = "" Then
             homeforeactiveg = 0
         Else
-            If CInt(Homeforeg.Text) > 255 Then
+            If Val(Homeforeg.Text) > 255 Then
                 Homeforeg.Text = 255
             End If
-            homeforeactiveg = CInt(Homeforeg.Text)
+            homeforeactiveg = CInt(Math.Max(0, Val(Homeforeg.Text)))
         End If
 
         homeplayer.ForeColor = Color.FromArgb(homeforeactiver, homeforeactiveg, homeforeactiveb)
@@ -585,10 +584,10 @@ Partial Public Class TeamEditor
         If Homeforeb.Text = "" Then
             homeforeactiveb = 0
         Else
-            If CInt(Homeforeb.Text) > 255 Then
+            If Val(Homeforeb.Text) > 255 Then
                 Homeforeb.Text = 255
             End If
-            homeforeactiveb = CInt(Homeforeb.Text)
+            homeforeactiveb = CInt(Math.Max(0, Val(Homeforeb.Text)))
         End If
 
         homeplayer.ForeColor = Color.FromArgb(homeforeactiver, homeforeactiveg, homeforeactiveb)
@@ -612,10 +611,10 @@ Partial Public Class TeamEditor
         If Homebackr.Text = "" Then
             homebackactiver = 0
         Else
-            If CInt(Homebackr.Text) > 255 Then
+            If Val(Homebackr.Text) > 255 Then
                 Homebackr.Text = 255
             End If
-            homebackactiver = CInt(Homebackr.Text)
+            homebackactiver = CInt(Math.Max(0, Val(Homebackr.Text)))
         End If
 
         ' Rebuilt from all three homeback fields; only red changed here.
@@ -637,10 +636,10 @@ Partial Public Class TeamEditor
         If Homebackg.Text = "" Then
             homebackactiveg = 0
         Else
-            If CInt(Homebackg.Text) > 255 Then
+            If Val(Homebackg.Text) > 255 Then
                 Homebackg.Text = 255
             End If
-            homebackactiveg = CInt(Homebackg.Text)
+            homebackactiveg = CInt(Math.Max(0, Val(Homebackg.Text)))
         End If
         homeplayer.BackColor = Color.FromArgb(homebackactiver, homebackactiveg, homebackactiveb)
         homeplayer.Refresh()
@@ -660,10 +659,10 @@ Partial Public Class TeamEditor
         If Homebackb.Text = "" Then
             homebackactiveb = 0
         Else
-            If CInt(Homebackb.Text) > 255 Then
+            If Val(Homebackb.Text) > 255 Then
                 Homebackb.Text = 255
             End If
-            homebackactiveb = CInt(Homebackb.Text)
+            homebackactiveb = CInt(Math.Max(0, Val(Homebackb.Text)))
         End If
 
         homeplayer.BackColor = Color.FromArgb(homebackactiver, homebackactiveg, homebackactiveb)
@@ -673,11 +672,11 @@ Partial Public Class TeamEditor
 
 
     ''' <summary>
-    ''' Picks the home uniform background through ColorDialog6. On Cancel, the last color chosen in
-    ''' that dialog is applied again.
+    ''' Picks the home uniform background through ColorDialog6. On Cancel, the colors are
+    ''' left as they are.
     ''' </summary>
     Private Sub Homieback_Click(sender As Object, e As EventArgs) Handles Homieback.Click
-        ColorDialog6.ShowDialog()
+        If ColorDialog6.ShowDialog() <> DialogResult.OK Then Exit Sub
         homebackactiver = ColorDialog6.Color.R
         homebackactiveg = ColorDialog6.Color.G
         homebackactiveb = ColorDialog6.Color.B
