@@ -150,12 +150,12 @@ Partial Public Class TeamEditor
             If temp > 10 Then temp = Dice.Next(1, 21)
             If temp > 10 Then temp = Dice.Next(1, 21)
             If temp > 10 Then temp = Dice.Next(1, 21)
-            createCOM = 65 + temp
-            If createCOM < 70 Then createCOM = 70
             ' Attempts per season unit are 1 to 3 for seasons over 8 and 1 to 2 otherwise.
             If SeasonLength.SelectedItem > 8 Then createATT = Dice.Next(1, 4) * SeasonLength.SelectedItem
             If SeasonLength.SelectedItem <= 8 Then createATT = Dice.Next(1, 3) * SeasonLength.SelectedItem
             createCOM = CInt(Math.Round(createATT * (temp / 10), 0))
+            createCOM = 65 + temp
+            If createCOM < 70 Then createCOM = 70
         Else
             createATT = 0
         End If
