@@ -175,4 +175,15 @@ Public Class InGame3Tests
         Assert.True(g.hposssb.Visible Or Module1.postTD)
         Assert.Equal("1,3", Stats(g.vRBData, Module1.vraw(60)))
     End Sub
+
+    <Fact>
+    Public Sub CpuPuntsWithEveryHomeKickerHurt()
+        Dim g As InGame = NewGame()
+        g.vposssb.Visible = False : g.hposssb.Visible = True
+        Module1.hK1injured = True : Module1.hK2injured = True : Module1.hK3injured = True : Module1.hK4injured = True : Module1.hK5injured = True
+        Module1.Down = 4 : Module1.Distance = 10 : Module1.yardline = 38
+        g.Hocoaching()
+        g.Timer3.Stop()
+        Assert.Contains("punting unit", g.pbp.Text)
+    End Sub
 End Class
