@@ -186,4 +186,18 @@ Public Class InGame3Tests
         g.Timer3.Stop()
         Assert.Contains("punting unit", g.pbp.Text)
     End Sub
+
+    <Fact>
+    Public Sub KickoffsGoBackToTheCpuWithItsDefense()
+        Dim g As InGame = NewGame()
+        ' Both visiting units to the CPU, then the defense to a human and back.
+        g.Optionbutton.PerformClick()
+        g.IGoptionVOFF.PerformClick()
+        g.IGoptionVDEF.PerformClick()
+        g.IGoptionVDEF.PerformClick()
+        g.IGoptionVDEF.PerformClick()
+        Assert.Equal("DEFENSE: CPU", g.IGoptionVDEF.Text)
+        Assert.False(Module1.vocontrol)
+        Assert.False(Module1.vkickoffcontrol)
+    End Sub
 End Class
