@@ -116,6 +116,8 @@ Partial Class PlayerTrader
 
         End If
 
+        ' A label that matched a name left out of the list selects nothing; fall back as the Else does.
+        If editNAME1.SelectedIndex = -1 And editNAME1.Items.Count > 0 Then editNAME1.SelectedIndex = 0
         ' The picker and label are shown only after they are filled.
         editNAME1.Visible = True
         editPOS1.Visible = True
