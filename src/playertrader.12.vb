@@ -308,6 +308,9 @@ Partial Public Class PlayerTrader
             End If
         End If
 
+        ' A label that matched a name left out of the list selects nothing; fall back as the Else does.
+        If editNAME1.SelectedIndex = -1 Then editNAME1.SelectedItem = "(none)"
+        If editNAME2.SelectedIndex = -1 Then editNAME2.SelectedItem = "(none)"
         ' The pickers and their position labels are shown only after both lists are filled and
         ' preselected.
         editNAME1.Visible = True
