@@ -128,6 +128,8 @@ Partial Public Class PlayerTrader
 
         End If
 
+        ' A label that matched a name left out of the list selects nothing; fall back as the Else does.
+        If editNAME1.SelectedIndex = -1 And editNAME1.Items.Count > 0 Then editNAME1.SelectedIndex = 0
         ' The edit controls are shown only after the list and its selection are set.
         editNAME1.Visible = True : editPOS1.Visible = True
 
@@ -225,6 +227,8 @@ Partial Public Class PlayerTrader
             End If
 
         End If
+        ' A label that matched a name left out of the list selects nothing; fall back as the Else does.
+        If editNAME1.SelectedIndex = -1 And editNAME1.Items.Count > 0 Then editNAME1.SelectedIndex = 0
 
         editNAME1.Visible = True : editPOS1.Visible = True
 
@@ -327,6 +331,8 @@ Partial Public Class PlayerTrader
 
             editNAME1.Visible = True : editPOS1.Visible = True
         End If
+        ' A label that matched a name left out of the list selects nothing; fall back as the Else does.
+        If editNAME1.SelectedIndex = -1 And editNAME1.Items.Count > 0 Then editNAME1.SelectedIndex = 0
 
     End Sub
 End Class
