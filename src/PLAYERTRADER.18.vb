@@ -508,6 +508,9 @@ Partial Public Class PlayerTrader
                 End If
             End If
         End If
+        ' A label that matched a name left out of the list selects nothing; fall back as the Else does.
+        If editNAME1.SelectedIndex = -1 Then editNAME1.SelectedItem = "(none)"
+        If editNAME2.SelectedIndex = -1 Then editNAME2.SelectedItem = "(none)"
         ' The captions and pickers are shown only after their lists and selections are in place.
         editNAME1.Visible = True
         editPOS1.Visible = True
