@@ -296,6 +296,11 @@ Partial Public Class PlayerTrader
             End If
         End If
 
+        ' A label that matched a name left out of the list selects nothing; fall back as the Else does.
+        If editNAME1.SelectedIndex = -1 Then editNAME1.SelectedItem = "(none)"
+        If editNAME2.SelectedIndex = -1 Then editNAME2.SelectedItem = "(none)"
+        If editNAME3.SelectedIndex = -1 Then editNAME3.SelectedItem = "(none)"
+        If editNAME4.SelectedIndex = -1 Then editNAME4.SelectedItem = "(none)"
         ' The pickers are made visible only after their lists and selections are set, so they
         ' never appear half filled.
         editNAME1.Visible = True
