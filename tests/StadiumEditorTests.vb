@@ -58,6 +58,24 @@ Public Class StadiumEditorTests
     End Sub
 
     <Fact>
+    Public Sub SaveToUpperCaseExtensionReadsThatFile()
+        Dim up = Path.Combine(Path.GetTempPath(), "stadiumcase.PELNORIX")
+        File.WriteAllText(up, File.ReadAllText(TeamFile()))
+        Dim before = File.ReadAllText(up).Split(","c)
+        ' another team's fields left over from an earlier load
+        Module1.hraw = before.Select(Function(x) x & "9").ToArray()
+        Using f = Editor()
+            f.presetplacelist.SelectedIndex = 0
+            f.Stadiumnameload.Text = "New Park"
+            Run(f, "Button4_Click", up)
+        End Using
+        Dim back = String.Join("", File.ReadAllLines(up)).Split(","c)
+        Assert.Equal("Testers", back(0))
+        Assert.Equal("New Park", back(435))
+        Assert.Equal(before(436), back(436))
+    End Sub
+
+    <Fact>
     Public Sub NonNumericTemperatureIsRefused()
         Dim p = TeamFile()
         Dim before = File.ReadAllText(p)
