@@ -61,6 +61,22 @@ Public Class PlayerTraderTests
     End Sub
 
     <Fact>
+    Public Sub LoadingAShortFileKeepsTheLoadedTeam()
+        Using f As New PlayerTrader()
+            f.Show()
+            Load(f, "vLoad", "Road Owls")
+            Load(f, "hload", "Home Bears")
+            Dim v = vraw.ToArray(), h = hraw.ToArray()
+            Dim p = Path.Combine(Path.GetTempPath(), "Broken.pelnorix")
+            File.WriteAllText(p, "Broken,10,20,30,")
+            DialogDriver.Drive(Sub() Run(f, "hload_Click", Nothing, EventArgs.Empty), p)
+            DialogDriver.Drive(Sub() Run(f, "vLoad_Click", Nothing, EventArgs.Empty), p)
+            Assert.Equal(v, vraw)
+            Assert.Equal(h, hraw)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TradeWithNothingQueuedChangesNothing()
         Using f As New PlayerTrader()
             f.Show()
