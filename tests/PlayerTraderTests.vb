@@ -77,6 +77,22 @@ Public Class PlayerTraderTests
     End Sub
 
     <Fact>
+    Public Sub EmptyFirstRunningBackCountsAsA70Player()
+        Using f As New PlayerTrader()
+            f.Show()
+            ' a team rated 90 throughout
+            Dim p = TestTeams.WriteTeamFile("Fast Bears", Path.Combine(Path.GetTempPath(), "FastBears.pelnorix"))
+            File.WriteAllText(p, Text.RegularExpressions.Regex.Replace(File.ReadAllText(p), "(?<=,)70(?=,)", "90"))
+            DialogDriver.Drive(Sub() Run(f, "hload_Click", Nothing, EventArgs.Empty), p)
+            f.hSave.PerformClick()
+            Run(f, "Label143_DoubleClick", Nothing, EventArgs.Empty)
+            f.editNAME1.SelectedItem = "(none)"
+            ' QB 90 + empty first RB 70 x 4 + second RB 90 x 2 = 550, and 550 / 7 rounds to 79
+            Assert.Equal("79", f.ORR.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TradeWithNothingQueuedChangesNothing()
         Using f As New PlayerTrader()
             f.Show()
