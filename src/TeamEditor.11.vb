@@ -645,7 +645,7 @@ Partial Public Class TeamEditor
     ''' swatch, then hands it on.
     ''' </summary>
     Private Sub AccentButton_Click(sender As Object, e As EventArgs) Handles AccentButton.Click
-        ColorDialog7.ShowDialog()
+        If ColorDialog7.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' The components are bytes, so each is 0 to 255 and always in range for FromArgb below.
         namebackaccentR = ColorDialog7.Color.R
         namebackaccentG = ColorDialog7.Color.G
