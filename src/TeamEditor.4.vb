@@ -2,13 +2,12 @@ Partial Public Class TeamEditor
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The dialog result is not checked. On cancel, ColorDialog4.Color still holds its last colour,
-    ''' so the fields and preview are set to that colour again.
+    ''' On cancel the fields and preview are left as they are.
     ''' </summary>
     Private Sub Roadieback_Click(sender As Object, e As EventArgs) Handles Roadieback.Click
 
 
-        ColorDialog4.ShowDialog()
+        If ColorDialog4.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         roadbackactiver = ColorDialog4.Color.R
         roadbackactiveg = ColorDialog4.Color.G
