@@ -294,8 +294,8 @@ Partial Public Class TeamEditor
 
     End Sub
     Private Sub ThirdFore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirdFore.Click
-        ' The dialog result is not checked, so Cancel still applies the dialog's current Color.
-        ColorDialog8.ShowDialog()
+        ' On Cancel the colour is left as it is.
+        If ColorDialog8.ShowDialog() <> DialogResult.OK Then Exit Sub
         thirdforeactiver = ColorDialog8.Color.R
         thirdforeactiveg = ColorDialog8.Color.G
         thirdforeactiveb = ColorDialog8.Color.B
@@ -309,7 +309,7 @@ Partial Public Class TeamEditor
     End Sub
 
     Private Sub ThirdBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirdBack.Click
-        ColorDialog9.ShowDialog()
+        If ColorDialog9.ShowDialog() <> DialogResult.OK Then Exit Sub
         thirdbackactiveR = ColorDialog9.Color.R
         thirdbackactiveG = ColorDialog9.Color.G
         thirdbackactiveB = ColorDialog9.Color.B
