@@ -241,15 +241,15 @@ Partial Public Class TeamEditor
         If accentG.Text = "" Then
             namebackaccentG = 0
         Else
-            ' CInt throws on text that is not numeric. It rounds fractions to even, so "2.5" gives
-            ' 2 and "3.5" gives 4. Only the upper bound is clamped here, and Color.FromArgb
-            ' accepts only 0 to 255 per component.
-            If CInt(accentG.Text) > 255 Then
+            ' Val reads pasted letters as 0, and CInt rounds fractions to even, so "2.5" gives 2
+            ' and "3.5" gives 4. Both bounds are clamped here, since Color.FromArgb accepts only 0
+            ' to 255 per component.
+            If Val(accentG.Text) > 255 Then
                 ' Writing Text raises TextChanged again. The nested call sees "255" and stores it,
                 ' then this call stores the same value. Typing "300" leaves the box showing "255".
                 accentG.Text = 255
             End If
-            namebackaccentG = CInt(accentG.Text)
+            namebackaccentG = CInt(Math.Max(0, Val(accentG.Text)))
         End If
         ' The red and blue parts come from whatever the other handlers last stored, not from their
         ' text boxes.
@@ -263,10 +263,10 @@ Partial Public Class TeamEditor
         If accentB.Text = "" Then
             namebackaccentB = 0
         Else
-            If CInt(accentB.Text) > 255 Then
+            If Val(accentB.Text) > 255 Then
                 accentB.Text = 255
             End If
-            namebackaccentB = CInt(accentB.Text)
+            namebackaccentB = CInt(Math.Max(0, Val(accentB.Text)))
         End If
         Accent.BackColor = Color.FromArgb(namebackaccentR, namebackaccentG, namebackaccentB)
         Accent.Refresh()
@@ -325,10 +325,10 @@ Partial Public Class TeamEditor
         Else
 
 
-            If CInt(thirdforer.Text) > 255 Then
+            If Val(thirdforer.Text) > 255 Then
                 thirdforer.Text = 255
             End If
-            thirdforeactiver = CInt(thirdforer.Text)
+            thirdforeactiver = CInt(Math.Max(0, Val(thirdforer.Text)))
         End If
 
         ' Writing the stored values back normalises the boxes. An empty box becomes "0", and "007"
