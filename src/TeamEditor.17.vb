@@ -159,6 +159,7 @@ Partial Public Class TeamEditor
                 editNAME1.SelectedIndex = 0
             End If
         End If
+        If editNAME1.SelectedIndex < 0 AndAlso editNAME1.Items.Count > 0 Then editNAME1.SelectedIndex = 0
 
         editNAME1.Visible = True
         editPOS1.Visible = True
@@ -222,6 +223,7 @@ Partial Public Class TeamEditor
                 editNAME1.SelectedIndex = 0
             End If
         End If
+        If editNAME1.SelectedIndex < 0 AndAlso editNAME1.Items.Count > 0 Then editNAME1.SelectedIndex = 0
 
         editNAME1.Visible = True
         editPOS1.Visible = True
@@ -287,6 +289,7 @@ Partial Public Class TeamEditor
                 editNAME1.SelectedIndex = 0
             End If
         End If
+        If editNAME1.SelectedIndex < 0 AndAlso editNAME1.Items.Count > 0 Then editNAME1.SelectedIndex = 0
 
         editNAME1.Visible = True
         editPOS1.Visible = True
