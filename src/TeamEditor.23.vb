@@ -264,6 +264,8 @@ Partial Public Class TeamEditor
         Else
             If editNAME2.Items.Count > 0 Then editNAME2.SelectedItem = "(none)"
         End If
+        If editNAME1.SelectedIndex < 0 Then editNAME1.SelectedItem = "(none)"
+        If editNAME2.SelectedIndex < 0 Then editNAME2.SelectedItem = "(none)"
         ' The pickers are shown only after both lists are filled and the preselection is set, so
         ' they never appear empty or half-filled.
         editNAME1.Visible = True
