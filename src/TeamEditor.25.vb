@@ -327,6 +327,8 @@ Partial Public Class TeamEditor
                 editNAME2.SelectedItem = "(none)"
             End If
         End If
+        If editNAME1.SelectedIndex < 0 Then editNAME1.SelectedItem = "(none)"
+        If editNAME2.SelectedIndex < 0 Then editNAME2.SelectedItem = "(none)"
 
         ' The pickers are shown only after their lists and selections are filled, so they never
         ' appear empty or half-built.
