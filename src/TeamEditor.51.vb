@@ -78,7 +78,7 @@ Partial Public Class TeamEditor
         For i As Integer = 0 To 3
             Dim pick As String = "(none)"
             For j As Integer = 0 To 5
-                If starters(i).Text = orig(j) Then
+                If starters(i).Text = orig(j) AndAlso names(j).Text.Length > 1 Then
                     pick = entry(j)
                     Exit For
                 End If
