@@ -3,10 +3,10 @@ Partial Public Class TeamEditor
 
     ''' <summary>
     ''' Runs on every keystroke in the second running back's box, not only when editing ends. A
-    ''' starter slot holding the old name is reset at the first changed character, and typing the
-    ''' old name back does not restore it.
+    ''' starter slot holding the old name follows each changed character, so the player keeps it.
     ''' </summary>
     Private Sub RB2name_TextChanged(sender As Object, e As EventArgs) Handles RB2name.TextChanged
+        FollowRename(RB2name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A slot is kept when its text exactly equals at least one listed name, so duplicate names
         ' among the boxes do no harm. Under the default binary compare, a case difference or a
         ' trailing space counts as no match. If any listed name box is empty, an empty slot also
