@@ -2,11 +2,11 @@ Partial Public Class TeamEditor
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Runs on every change to RB3name's text, including each keystroke, so a partly typed name can
-    ''' clear a starter that matched the old name. Typing the name back does not restore that
-    ''' starter.
+    ''' Runs on every change to RB3name's text, including each keystroke. A starter that matched the
+    ''' old name follows the new one.
     ''' </summary>
     Private Sub RB3name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB3name.TextChanged
+        FollowRename(RB3name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
 
         ' A starter is kept only if its text exactly equals at least one roster box. If the same
         ' name appears in several boxes, one match is enough. An empty starter label matches any
