@@ -2,11 +2,12 @@ Partial Public Class TeamEditor
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Runs on every keystroke in WR5name, so a half-typed rename already clears any starter slot
-    ''' that held the old name. The slot is reset, not renamed: after "Smith" becomes "Smyth", a
-    ''' slot showing "Smith" becomes "(none)" unless "Smith" still appears in another roster box.
+    ''' Runs on every keystroke in WR5name, so a half-typed rename already moves any starter slot
+    ''' that held the old name. The slot is renamed, not reset: after "Smith" becomes "Smyth", a
+    ''' slot showing "Smith" shows "Smyth".
     ''' </summary>
     Private Sub WR5name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WR5name.TextChanged
+        FollowRename(WR5name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A slot is kept only if its text equals at least one roster box exactly. The comparison
         ' is ordinal and case-sensitive unless Option Compare Text is set, so "smith" does not
         ' match "Smith". Because VB And does not short-circuit, every comparison is evaluated. An
