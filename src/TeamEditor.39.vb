@@ -3,10 +3,11 @@ Partial Public Class TeamEditor
 
     ''' <summary>
     ''' Fires on every keystroke in WR6name, so a rename is checked letter by letter. Renaming
-    ''' "Smith" to "Smyth" resets a starter holding "Smith" as soon as the "i" is deleted, and the
-    ''' slot stays "(none)" after typing finishes.
+    ''' "Smith" to "Smyth" moves a starter holding "Smith" along with each letter, so he keeps the
+    ''' slot after typing finishes.
     ''' </summary>
     Private Sub WR6name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WR6name.TextChanged
+        FollowRename(WR6name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A starter is kept if its text exactly equals any one roster box. Duplicate names across
         ' boxes still count as a match. A slot already at "(none)" stays "(none)" unless some box
         ' holds that text.
