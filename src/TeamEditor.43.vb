@@ -3,10 +3,11 @@ Partial Public Class TeamEditor
 
     ''' <summary>
     ''' Runs on every keystroke in OL7name. Each offensive line starter label keeps its pick only if
-    ''' it exactly equals one of OL1name through OL8name; any other value, including a name that was
-    ''' just edited, becomes "(none)".
+    ''' it exactly equals one of OL1name through OL8name; any other value becomes "(none)". A slot
+    ''' holding this box's old name follows the edit first.
     ''' </summary>
     Private Sub OL7name_TextChanged(sender As Object, e As EventArgs) Handles OL7name.TextChanged
+        FollowRename(OL7name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
         ' VB's And evaluates every comparison, so all eight boxes are read even after a match
         ' fails. A starter left blank survives only while some OL name box is also blank, and
         ' "(none)" is simply written back unless a box holds that same text.
@@ -35,6 +36,7 @@ Partial Public Class TeamEditor
     ''' one box could leave a stale starter that editing the other would clear.
     ''' </summary>
     Private Sub OL8name_TextChanged(sender As Object, e As EventArgs) Handles OL8name.TextChanged
+        FollowRename(OL8name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
         If OLstarter1.Text <> OL1name.Text And OLstarter1.Text <> OL2name.Text And OLstarter1.Text <> OL3name.Text And OLstarter1.Text <> OL4name.Text And OLstarter1.Text <> OL5name.Text And OLstarter1.Text <> OL6name.Text And OLstarter1.Text <> OL7name.Text And OLstarter1.Text <> OL8name.Text Then
             OLstarter1.Text = "(none)"
         End If
@@ -59,6 +61,7 @@ Partial Public Class TeamEditor
     ''' before the ratings are rebuilt.
     ''' </summary>
     Private Sub DB1name_TextChanged(sender As Object, e As EventArgs) Handles DB1name.TextChanged
+        FollowRename(DB1name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' Defensive back starters are matched only against DB1name through DB6name. Nothing here
         ' stops two starter labels from holding the same name; each label is checked on its own.
         If DBstarter1.Text <> DB1name.Text And DBstarter1.Text <> DB2name.Text And DBstarter1.Text <> DB3name.Text And DBstarter1.Text <> DB4name.Text And DBstarter1.Text <> DB5name.Text And DBstarter1.Text <> DB6name.Text Then
@@ -74,8 +77,8 @@ Partial Public Class TeamEditor
             DBstarter4.Text = "(none)"
         End If
         ' The kick returner pool is every RB, WR, DB and KR name box, 5 + 8 + 6 + 4 = 23 names in
-        ' all. A starter taken from any of those positions is kept; a renamed or emptied source
-        ' box drops it to "(none)".
+        ' all. A starter taken from any of those positions is kept; an emptied source box drops
+        ' it to "(none)", while a renamed one takes it along.
         If KRstarter1.Text <> RB1name.Text And KRstarter1.Text <> RB2name.Text And KRstarter1.Text <> RB3name.Text And KRstarter1.Text <> RB4name.Text And KRstarter1.Text <> RB5name.Text And KRstarter1.Text <> WR1name.Text And KRstarter1.Text <> WR2name.Text And KRstarter1.Text <> WR3name.Text And KRstarter1.Text <> WR4name.Text And KRstarter1.Text <> WR5name.Text And KRstarter1.Text <> WR6name.Text And KRstarter1.Text <> WR6name.Text And KRstarter1.Text <> WR7name.Text And KRstarter1.Text <> WR8name.Text And KRstarter1.Text <> DB1name.Text And KRstarter1.Text <> DB2name.Text And KRstarter1.Text <> DB3name.Text And KRstarter1.Text <> DB4name.Text And KRstarter1.Text <> DB5name.Text And KRstarter1.Text <> DB6name.Text And KRstarter1.Text <> KR1name.Text And KRstarter1.Text <> KR2name.Text And KRstarter1.Text <> KR3name.Text And KRstarter1.Text <> KR4name.Text Then
             KRstarter1.Text = "(none)"
         End If
