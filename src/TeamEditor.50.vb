@@ -105,9 +105,8 @@ Partial Public Class TeamEditor
             Dim extension As String
             extension = Path.GetExtension(sRVR)
 
-            ' Exact, case-sensitive match, so a file ending in ".PELNORIX" is skipped without a
-            ' message.
-            If extension = ".pelnorix" Then
+            ' The match ignores case, so a file ending in ".PELNORIX" loads too.
+            If String.Equals(extension, ".pelnorix", StringComparison.OrdinalIgnoreCase) Then
 
                 Dim objReader As New System.IO.StreamReader(sRVR)
                 If System.IO.File.Exists(sRVR) Then
