@@ -48,6 +48,19 @@ Public Class TeamDeveloperTests
     End Sub
 
     <Fact>
+    Public Sub DevelopTakesBlankReturnerExperience()
+        TeamFile()
+        Using f As New TeamDeveloper()
+            f.Show()
+            f.KR1exp.Text = ""
+            f.KR1kr.Text = "3"
+            f.KR1kryds.Text = "90"
+            Drive(Sub() f.developbutton.PerformClick())
+            Assert.Equal("1", f.KR1exp.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NumberBoxRefusesLetter()
         TeamFile()
         Using f As New TeamDeveloper()
