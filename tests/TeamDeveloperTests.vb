@@ -61,6 +61,20 @@ Public Class TeamDeveloperTests
     End Sub
 
     <Fact>
+    Public Sub SaveKeepsFieldsInPlaceWhenNameHasComma()
+        Dim p = TeamFile()
+        Using f As New TeamDeveloper()
+            f.Show()
+            f.KR1name.Text = "Joe, Returner"
+            Drive(Sub() f.developbutton.PerformClick())
+            Drive(Sub() f.savebutton.PerformClick(), p)
+        End Using
+        Dim saved = String.Join("", File.ReadAllLines(p)).Split(","c)
+        Assert.Equal("Joe  Returner", saved(203))
+        Assert.Equal("70", saved(204))
+    End Sub
+
+    <Fact>
     Public Sub NumberBoxRefusesLetter()
         TeamFile()
         Using f As New TeamDeveloper()
