@@ -96,6 +96,18 @@ Public Class TeamEditorTests
     End Sub
 
     <Fact>
+    Public Sub ColourBoxTakesPastedLetters()
+        Dim te = OpenEditor(TeamFields())
+        Try
+            ' Pasting bypasses the key filter, so the text is set directly.
+            te.nameforeR.Text = "abc"
+            Assert.Equal(0, te.teamcolors.ForeColor.R)
+        Finally
+            te.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TackleBoxRefusesLetters()
         Dim te = OpenEditor(TeamFields())
         Try
