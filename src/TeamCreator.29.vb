@@ -172,6 +172,7 @@ Partial Public Class TeamCreator
             ' Items always holds at least "(none)" at this point, so the count test always passes.
             If editNAME1.Items.Count > 0 Then editNAME1.SelectedItem = "(none)"
         End If
+        If editNAME1.SelectedIndex = -1 Then editNAME1.SelectedItem = "(none)"
 
         If DBstarter2.Text = k1 Then
             editNAME2.SelectedItem = DB1name.Text + " [" + DB1INTrating.Text + "P " + DB1TFLrating.Text + "R " + DB1SKrating.Text + "B ]"
@@ -188,6 +189,7 @@ Partial Public Class TeamCreator
         Else
             If editNAME2.Items.Count > 0 Then editNAME2.SelectedItem = "(none)"
         End If
+        If editNAME2.SelectedIndex = -1 Then editNAME2.SelectedItem = "(none)"
         If DBstarter3.Text = k1 Then
             editNAME3.SelectedItem = DB1name.Text + " [" + DB1INTrating.Text + "P " + DB1TFLrating.Text + "R " + DB1SKrating.Text + "B ]"
         ElseIf DBstarter3.Text = k2 Then
@@ -203,6 +205,7 @@ Partial Public Class TeamCreator
         Else
             If editNAME3.Items.Count > 0 Then editNAME3.SelectedItem = "(none)"
         End If
+        If editNAME3.SelectedIndex = -1 Then editNAME3.SelectedItem = "(none)"
         If DBstarter4.Text = k1 Then
             editNAME4.SelectedItem = DB1name.Text + " [" + DB1INTrating.Text + "P " + DB1TFLrating.Text + "R " + DB1SKrating.Text + "B ]"
         ElseIf DBstarter4.Text = k2 Then
@@ -218,6 +221,7 @@ Partial Public Class TeamCreator
         Else
             If editNAME4.Items.Count > 0 Then editNAME4.SelectedItem = "(none)"
         End If
+        If editNAME4.SelectedIndex = -1 Then editNAME4.SelectedItem = "(none)"
 
         editNAME1.Visible = True : editPOS1.Visible = True
         editNAME2.Visible = True : editPOS2.Visible = True
