@@ -100,4 +100,24 @@ Public Class TeamCreatorTests
         End Using
     End Sub
 
+    ' The depth chart button on a roster with one receiver, one lineman and one linebacker.
+    <Fact>
+    Public Sub DepthChartFillsEmptySlotsWithNone()
+        Using f As New TeamCreator()
+            f.Show()
+            f.SeasonLength.SelectedItem = "16"
+            f.WR1name.Text = "Will Wide"
+            f.DL1name.Text = "Dan Line"
+            f.LB1name.Text = "Lee Backer"
+            f.TabControl1.SelectedTab = f.TabPage6
+            f.Button8.PerformClick()
+            Assert.Equal("Will Wide", f.WRstarter1.Text)
+            Assert.Equal("(none)", f.WRstarter3.Text)
+            Assert.Equal("Dan Line", f.DLstarter1.Text)
+            Assert.Equal("(none)", f.DLstarter4.Text)
+            Assert.Equal("Lee Backer", f.LBstarter1.Text)
+            Assert.Equal("(none)", f.LBstarter4.Text)
+        End Using
+    End Sub
+
 End Class
