@@ -21,7 +21,8 @@ Partial Public Class TeamCreator
             LB3int.KeyPress, LB3sk.KeyPress, LB3tfl.KeyPress, LB4gp.KeyPress, LB4int.KeyPress,
             LB4sk.KeyPress, LB4tfl.KeyPress, LB4tkl.KeyPress, LB5gp.KeyPress, LB5int.KeyPress,
             LB5sk.KeyPress, LB5tfl.KeyPress, LB5tkl.KeyPress, LB6int.KeyPress, LB6sk.KeyPress,
-            LB6tfl.KeyPress, LB6tkl.KeyPress
+            LB6tfl.KeyPress, LB6tkl.KeyPress, DB1tkl.KeyPress, DB2tkl.KeyPress, DB3tkl.KeyPress,
+            DB4tkl.KeyPress, LB1tkl.KeyPress, LB2tkl.KeyPress, LB3tkl.KeyPress
         ' Code 8 is backspace. It is let through so a typed digit can be removed, which also means
         ' the box can be emptied down to no text at all.
         If Not Asc(e.KeyChar) = 8 Then
