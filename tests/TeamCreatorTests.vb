@@ -120,4 +120,25 @@ Public Class TeamCreatorTests
         End Using
     End Sub
 
+    ' A slip of the finger in a tackles box, then the row's other stats are typed.
+    <Fact>
+    Public Sub TacklesBoxRefusesALetterTypedInARow()
+        Using f As New TeamCreator()
+            f.Show()
+            f.SeasonLength.SelectedItem = "16"
+            TypeInto(f.DB1gp, "16")
+            TypeInto(f.DB1tkl, "5o")
+            TypeInto(f.DB1tfl, "3")
+            TypeInto(f.DB1sk, "1")
+            Assert.Equal("5", f.DB1tkl.Text)
+        End Using
+    End Sub
+
+    ' Each key goes through the box's key filter and, unless refused, lands at the caret.
+    Private Shared Sub TypeInto(box As TextBox, keys As String)
+        For Each k In keys
+            If Not Press(box, k) Then box.SelectedText = k
+        Next
+    End Sub
+
 End Class
