@@ -134,6 +134,18 @@ Public Class TeamCreatorTests
         End Using
     End Sub
 
+    ' 17 tackles for loss in 18 games is 0.9444..., between two bands' written edges.
+    <Fact>
+    Public Sub TacklesForLossOnABandEdgeGetTheBandRating()
+        Using f As New TeamCreator()
+            f.Show()
+            f.SeasonLength.SelectedItem = "18"
+            TypeInto(f.DB1gp, "18")
+            TypeInto(f.DB1tfl, "17")
+            Assert.Equal("95", f.DB1TFLrating.Text)
+        End Using
+    End Sub
+
     ' Each key goes through the box's key filter and, unless refused, lands at the caret.
     Private Shared Sub TypeInto(box As TextBox, keys As String)
         For Each k In keys
