@@ -1640,8 +1640,8 @@ Partial Public Class InGame
                 End If
             End If
             ' FGchooser is rebuilt from the punt list and given a selection as well: vraw(417) if
-            ' listed, otherwise the first entry. Setting SelectedIndex to 0 on an empty list
-            ' throws ArgumentOutOfRangeException, so at least one kicker must be healthy here.
+            ' listed, otherwise the first entry. With every kicker injured the list is empty
+            ' and no entry is selected.
             FGchooser.Items.Clear()
             For xa As Integer = 0 To playerchooser.Items.Count - 1
                 FGchooser.Items.Add(playerchooser.Items(xa))
@@ -1649,7 +1649,7 @@ Partial Public Class InGame
             If FGchooser.Items.Contains(vraw(417)) Then
                 FGchooser.SelectedItem = vraw(417)
             Else
-                FGchooser.SelectedIndex = 0
+                If FGchooser.Items.Count > 0 Then FGchooser.SelectedIndex = 0
             End If
             Call PUNT_Click(Nothing, Nothing)
         ElseIf vcpuspecplaystyle = "FIELD GOAL" Then
