@@ -251,12 +251,14 @@ Partial Public Class TeamEditor
 
             If sunk > 1000 Then
                 retractable = 1
+                Domey = 0
                 isadome.Checked = False
                 isretractable.Checked = True
                 ' Removes the retractable offset, so 2035 becomes 35.
                 sunk = sunk - 2000
             ElseIf sunk = 1000 Then
                 Domey = 1
+                retractable = 0
                 isadome.Checked = True
                 isretractable.Checked = False
                 ' A dome is stored only as exactly 1000, so this always leaves 0.
