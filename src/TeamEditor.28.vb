@@ -344,11 +344,11 @@ Partial Public Class TeamEditor
 
         If (SortMachine(0, 0).Value = "") Then
             SortMachine(0, 0).Value = "(none)"
-            ' With no receivers, row 0 becomes "(none)" and two more rows are added. Rows 1
-            ' and 2 then exist for the second and third WR starters.
-            SortMachine.Rows.Add(New [Object]() {"(none)", 0.0})
-            SortMachine.Rows.Add(New [Object]() {"(none)", 0.0})
         End If
+        ' Two rows always follow the sort, so rows 1 and 2 exist for the second and third WR
+        ' starters even with fewer than three receivers.
+        SortMachine.Rows.Add(New [Object]() {"(none)", 0.0})
+        SortMachine.Rows.Add(New [Object]() {"(none)", 0.0})
         WRstarter1.Text = SortMachine(0, 0).Value
         WRstarter2.Text = SortMachine(0, 1).Value
         WRstarter3.Text = SortMachine(0, 2).Value
