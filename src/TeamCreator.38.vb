@@ -2,14 +2,14 @@ Partial Public Class TeamCreator
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Runs on every keystroke in RB2name, so editing the name of a chosen starter clears that
-    ''' starter at the first changed character. For example, if RBstarter1 shows "Smith" and RB2name
-    ''' goes from "Smith" to "Smit", RBstarter1 becomes "(none)". Nothing here restores it when the
-    ''' text is typed back.
+    ''' Runs on every keystroke in RB2name, so editing the name of a chosen starter moves that
+    ''' starter along with it. For example, if RBstarter1 shows "Smith" and RB2name goes from
+    ''' "Smith" to "Smit", RBstarter1 becomes "Smit", and typing the "h" back makes it "Smith".
     ''' </summary>
     Private Sub RB2name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB2name.TextChanged
+        FollowRename(RB2name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A starter is kept as long as any one listed name equals it, so a name shared by two
-        ' players keeps it even after one of them is renamed.
+        ' players keeps it even after one of them is emptied.
         If RBstarter1.Text <> RB1name.Text And RBstarter1.Text <> RB2name.Text And RBstarter1.Text <> RB3name.Text And RBstarter1.Text <> RB4name.Text And RBstarter1.Text <> RB5name.Text And RBstarter1.Text <> WR1name.Text And RBstarter1.Text <> WR2name.Text And RBstarter1.Text <> WR3name.Text And RBstarter1.Text <> WR4name.Text And RBstarter1.Text <> WR5name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR7name.Text And RBstarter1.Text <> WR8name.Text Then
             ' "(none)" is the value a cleared starter holds. Nothing here picks a replacement, and
             ' a starter already at "(none)" just gets it again.
