@@ -3,13 +3,14 @@ Partial Public Class TeamCreator
 
     ''' <summary>
     ''' Runs on every change to RB3name's text, including each keystroke, so a starter slot holding
-    ''' the old name is cleared as soon as the first character differs. Typing the name back later
-    ''' does not restore the slot.
+    ''' the old name follows each edit. Emptying the box can clear the slot, and typing the name
+    ''' back later does not restore it.
     ''' </summary>
     Private Sub RB3name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB3name.TextChanged
+        FollowRename(RB3name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' Running-back slots accept any name in RB1 to RB5 or WR1 to WR8. A slot is cleared only
-        ' when its text matches none of them. For example, if RB3 changes from "Smith" to "Smit"
-        ' while WR2 still reads "Smith", the slot keeps "Smith". A blank starter label is also
+        ' when its text matches none of them. For example, if RB3 is emptied from "Smith" while
+        ' WR2 still reads "Smith", the slot keeps "Smith". A blank starter label is also
         ' kept while any roster box is blank.
         If RBstarter1.Text <> RB1name.Text And RBstarter1.Text <> RB2name.Text And RBstarter1.Text <> RB3name.Text And RBstarter1.Text <> RB4name.Text And RBstarter1.Text <> RB5name.Text And RBstarter1.Text <> WR1name.Text And RBstarter1.Text <> WR2name.Text And RBstarter1.Text <> WR3name.Text And RBstarter1.Text <> WR4name.Text And RBstarter1.Text <> WR5name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR7name.Text And RBstarter1.Text <> WR8name.Text Then
             ' "(none)" marks an empty slot. An already empty slot fails every match and is just
