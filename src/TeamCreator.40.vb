@@ -3,10 +3,11 @@ Partial Public Class TeamCreator
 
     ''' <summary>
     ''' Runs on every keystroke in RB4name. If RB4name holds "Smith" and a slot shows "Smith",
-    ''' deleting the "h" leaves "Smit", and that slot is reset to "(none)" at once. Retyping the "h"
-    ''' does not bring the slot back.
+    ''' deleting the "h" leaves "Smit", and that slot follows to "Smit" at once. Retyping the "h"
+    ''' makes it "Smith" again.
     ''' </summary>
     Private Sub RB4name_TextChanged(sender As Object, e As EventArgs) Handles RB4name.TextChanged
+        FollowRename(RB4name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A slot is kept only while its exact text equals at least one roster box. Every
         ' comparison must fail before the slot is reset. Because And does not short-circuit, all
         ' the comparisons are evaluated each time.
