@@ -3,9 +3,10 @@ Partial Public Class TeamCreator
 
     'If one of the WR name textboxes has been changed...
     Private Sub WR3name_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles WR3name.TextChanged
+        FollowRename(WR3name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' Only edits to WR3name reach this handler. Starters hold names as plain text, so renaming
-        ' a player (for example "Smith" to "Smyth") leaves a starter who no longer matches any
-        ' roster box; that starter is cleared rather than renamed.
+        ' a player (for example "Smith" to "Smyth") would leave a starter who no longer matches any
+        ' roster box; FollowRename renames that starter first, so he keeps his slot.
         If RBstarter1.Text <> RB1name.Text And RBstarter1.Text <> RB2name.Text And RBstarter1.Text <> RB3name.Text And RBstarter1.Text <> RB4name.Text And RBstarter1.Text <> RB5name.Text And RBstarter1.Text <> WR1name.Text And RBstarter1.Text <> WR2name.Text And RBstarter1.Text <> WR3name.Text And RBstarter1.Text <> WR4name.Text And RBstarter1.Text <> WR5name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR7name.Text And RBstarter1.Text <> WR8name.Text Then
             ' "(none)" never matches a roster name unless a player is actually called that, so an
             ' empty slot is simply written back as "(none)" on every pass.
