@@ -2,13 +2,13 @@ Partial Public Class TeamCreator
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Only WR4name's TextChanged is wired here, and it runs on every keystroke. A starter is
-    ''' cleared as soon as the half-typed name stops matching, and typing the name back does not
-    ''' restore the pick.
+    ''' Only WR4name's TextChanged is wired here, and it runs on every keystroke. A starter showing
+    ''' the old name follows each keystroke, so the half-typed name keeps the pick.
     ''' </summary>
     Private Sub WR4name_TextChanged(sender As System.Object, e As System.EventArgs) Handles WR4name.TextChanged
+        FollowRename(WR4name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' Running back and receiver starters are kept if their text equals any of the five RB or
-        ' eight WR boxes, whatever the slot. For example, WR4name goes from "Smith" to "Smyth": a
+        ' eight WR boxes, whatever the slot. For example, WR4name is emptied from "Smith": a
         ' starter showing "Smith" becomes "(none)" unless RB2name or another box still holds
         ' "Smith".
         If RBstarter1.Text <> RB1name.Text And RBstarter1.Text <> RB2name.Text And RBstarter1.Text <> RB3name.Text And RBstarter1.Text <> RB4name.Text And RBstarter1.Text <> RB5name.Text And RBstarter1.Text <> WR1name.Text And RBstarter1.Text <> WR2name.Text And RBstarter1.Text <> WR3name.Text And RBstarter1.Text <> WR4name.Text And RBstarter1.Text <> WR5name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR7name.Text And RBstarter1.Text <> WR8name.Text Then
