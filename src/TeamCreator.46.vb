@@ -2,11 +2,12 @@ Partial Public Class TeamCreator
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' TextChanged fires on every keystroke, so a starter is cleared as soon as a partial edit
-    ''' stops the names from matching. Typing the full name back does not restore the starter,
-    ''' because this only ever resets a slot to "(none)" and never fills one.
+    ''' TextChanged fires on every keystroke, so a starter showing the old name follows each
+    ''' partial edit. Emptying the box can clear the starter, and typing the name back does not
+    ''' restore it, because the checks below only ever reset a slot to "(none)" and never fill one.
     ''' </summary>
     Private Sub WR6name_TextChanged(sender As Object, e As EventArgs) Handles WR6name.TextChanged
+        FollowRename(WR6name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         'Update position spots as needed
         'RB starters
         If RBstarter1.Text <> RB1name.Text And
