@@ -3,15 +3,16 @@ Partial Public Class TeamCreator
 
     'Do not change WR7name, even though this is where you alter attributes that apply to multiple players, all at once.
     Private Sub WR7name_TextChanged(sender As Object, e As EventArgs) Handles WR7name.TextChanged
+        FollowRename(WR7name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         'If a starting player's position becomes open in the roster, they become open on the depth chart
         If RBstarter1.Text <> RB1name.Text And RBstarter1.Text <> RB2name.Text And RBstarter1.Text <> RB3name.Text And RBstarter1.Text <> RB4name.Text And RBstarter1.Text <> RB5name.Text And _
     RBstarter1.Text <> WR1name.Text And RBstarter1.Text <> WR2name.Text And RBstarter1.Text <> WR3name.Text And RBstarter1.Text <> WR4name.Text And RBstarter1.Text <> WR5name.Text And _
     RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR7name.Text And RBstarter1.Text <> WR8name.Text Then RBstarter1.Text = "(none)"
         ' TextChanged fires on every keystroke and when Text is set from code. So when WR7name is
-        ' retyped letter by letter, a starter who matched only that box is cleared at the first
-        ' keystroke. Finishing the name does not restore the slot. Running back and receiver slots
-        ' accept any name from the RB or WR rows, so a running back may start at receiver and the
-        ' reverse.
+        ' edited letter by letter, a starter showing its old name follows each keystroke. Emptying
+        ' the box can clear the slot, and typing a name back does not restore it. Running back and
+        ' receiver slots accept any name from the RB or WR rows, so a running back may start at
+        ' receiver and the reverse.
         If RBstarter2.Text <> RB1name.Text And RBstarter2.Text <> RB2name.Text And RBstarter2.Text <> RB3name.Text And RBstarter2.Text <> RB4name.Text And RBstarter2.Text <> RB5name.Text And _
     RBstarter2.Text <> WR1name.Text And RBstarter2.Text <> WR2name.Text And RBstarter2.Text <> WR3name.Text And RBstarter2.Text <> WR4name.Text And RBstarter2.Text <> WR5name.Text And _
     RBstarter2.Text <> WR6name.Text And RBstarter2.Text <> WR6name.Text And RBstarter2.Text <> WR7name.Text And RBstarter2.Text <> WR8name.Text Then RBstarter2.Text = "(none)"
