@@ -2,15 +2,17 @@ Partial Public Class TeamCreator
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Runs when a defensive back's name changes. The old name is not kept, so every starter is
-    ''' checked against the whole current list. Only a starter naming no listed player is reset.
+    ''' Runs when a defensive back's name changes. A starter showing the old name follows it first;
+    ''' then every starter is checked against the whole current list. Only a starter naming no
+    ''' listed player is reset.
     ''' Starters that still match are left alone, even if their name belongs to a different box than
     ''' before.
     ''' </summary>
     Private Sub DB2name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DB2name.TextChanged
+        FollowRename(DB2name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
 
         ' A defensive back starter must match one of the six DB boxes. If two boxes share a name,
-        ' renaming one still leaves the starter valid through the other. A starter that is already
+        ' emptying one still leaves the starter valid through the other. A starter that is already
         ' "(none)" stays "(none)" unless a box holds that exact text.
         If DBstarter1.Text <> DB1name.Text And DBstarter1.Text <> DB2name.Text And DBstarter1.Text <> DB3name.Text And DBstarter1.Text <> DB4name.Text And DBstarter1.Text <> DB5name.Text And DBstarter1.Text <> DB6name.Text Then DBstarter1.Text = "(none)"
         If DBstarter2.Text <> DB1name.Text And DBstarter2.Text <> DB2name.Text And DBstarter2.Text <> DB3name.Text And DBstarter2.Text <> DB4name.Text And DBstarter2.Text <> DB5name.Text And DBstarter2.Text <> DB6name.Text Then DBstarter2.Text = "(none)"
