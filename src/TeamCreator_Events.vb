@@ -3,11 +3,11 @@ Partial Public Class TeamCreator
 
     ''' <summary>
     ''' Runs on every TextChanged of WR5name, so each keystroke rechecks every starter label. A
-    ''' starter holding the old WR5 name is cleared on the first changed character and is not
-    ''' restored when the name is typed back. The check for RBstarter1 is on the line below and
-    ''' follows the same rule as RBstarter2.
+    ''' starter holding the old WR5 name first follows each changed character, so he keeps his
+    ''' slot. The check for RBstarter1 comes first and follows the same rule as RBstarter2.
     ''' </summary>
     Private Sub WR5name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WR5name.TextChanged
+        FollowRename(WR5name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         'here reset starters if reshuffled
         If RBstarter1.Text <> RB1name.Text And RBstarter1.Text <> RB2name.Text And RBstarter1.Text <> RB3name.Text And RBstarter1.Text <> RB4name.Text And RBstarter1.Text <> RB5name.Text And RBstarter1.Text <> WR1name.Text And RBstarter1.Text <> WR2name.Text And RBstarter1.Text <> WR3name.Text And RBstarter1.Text <> WR4name.Text And RBstarter1.Text <> WR5name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR7name.Text And RBstarter1.Text <> WR8name.Text Then RBstarter1.Text = "(none)"
         ' Running back and receiver starters are kept only while their text exactly equals one of
