@@ -242,25 +242,25 @@ Partial Public Class TeamCreator
 
     ''' <summary>
     ''' Uniform colour pickers: the chosen colour goes into the three boxes, whose TextChanged
-    ''' handlers repaint the sample.
+    ''' handlers repaint the sample. Cancel leaves the boxes as they are.
     ''' </summary>
     Private Sub Roadiefore_Click(sender As Object, e As EventArgs) Handles Roadiefore.Click
-        ColorDialog3.ShowDialog()
+        If ColorDialog3.ShowDialog() <> DialogResult.OK Then Exit Sub
         roadforer.Text = ColorDialog3.Color.R : roadforeg.Text = ColorDialog3.Color.G : roadforeb.Text = ColorDialog3.Color.B
     End Sub
 
     Private Sub Roadieback_Click(sender As Object, e As EventArgs) Handles Roadieback.Click
-        ColorDialog4.ShowDialog()
+        If ColorDialog4.ShowDialog() <> DialogResult.OK Then Exit Sub
         roadbackr.Text = ColorDialog4.Color.R : roadbackg.Text = ColorDialog4.Color.G : roadbackb.Text = ColorDialog4.Color.B
     End Sub
 
     Private Sub Homiefore_Click(sender As Object, e As EventArgs) Handles Homiefore.Click
-        ColorDialog5.ShowDialog()
+        If ColorDialog5.ShowDialog() <> DialogResult.OK Then Exit Sub
         Homeforer.Text = ColorDialog5.Color.R : Homeforeg.Text = ColorDialog5.Color.G : Homeforeb.Text = ColorDialog5.Color.B
     End Sub
 
     Private Sub Homieback_Click(sender As Object, e As EventArgs) Handles Homieback.Click
-        ColorDialog6.ShowDialog()
+        If ColorDialog6.ShowDialog() <> DialogResult.OK Then Exit Sub
         Homebackr.Text = ColorDialog6.Color.R : Homebackg.Text = ColorDialog6.Color.G : Homebackb.Text = ColorDialog6.Color.B
     End Sub
 
