@@ -202,12 +202,13 @@ Partial Public Class TeamCreator
 
     ''' <summary>
     ''' Value of one colour box: empty counts as 0 and anything over 255 is written back as 255,
-    ''' as in the third-colour boxes.
+    ''' as in the third-colour boxes. Pasted text that is not a number, or a negative number, also
+    ''' counts as 0.
     ''' </summary>
     Function ColorBox(ByVal box As TextBox) As Integer
         If box.Text = "" Then Return 0
-        If CInt(box.Text) > 255 Then box.Text = "255"
-        Return CInt(box.Text)
+        If Val(box.Text) > 255 Then box.Text = "255"
+        Return CInt(Math.Max(0, Val(box.Text)))
     End Function
 
     Private Sub namebackR_TextChanged(sender As Object, e As EventArgs) Handles namebackR.TextChanged
