@@ -11,18 +11,18 @@ Partial Public Class TeamCreator
         Else
 
             ' Each box holds at most 255, so a typed 300 is rewritten as 255 before it is stored.
-            If CInt(ThirdbackG.Text) > 255 Then
+            If Val(ThirdbackG.Text) > 255 Then
                 ThirdbackG.Text = 255
             End If
-            thirdbackactiveG = CInt(ThirdbackG.Text)
+            thirdbackactiveG = CInt(Math.Max(0, Val(ThirdbackG.Text)))
         End If
         ' Writing all three boxes back from the stored values turns an empty box into "0" and
         ' drops leading zeros, so "007" shows as 7.
         ThirdbackR.Text = thirdbackactiveR
         ThirdbackG.Text = thirdbackactiveG
         ThirdbackB.Text = thirdbackactiveB
-        ' FromArgb accepts only 0 to 255 per channel. Digit-only typing rules out negatives and
-        ' the clamp above caps the top.
+        ' FromArgb accepts only 0 to 255 per channel. Digit-only typing rules out negatives, a
+        ' pasted one is stored as 0, and the clamp above caps the top.
         thirdplayer.BackColor = Color.FromArgb(thirdbackactiveR, thirdbackactiveG, thirdbackactiveB)
         thirdplayer.Refresh()
 
@@ -33,10 +33,10 @@ Partial Public Class TeamCreator
             thirdbackactiveB = 0
         Else
 
-            If CInt(ThirdbackB.Text) > 255 Then
+            If Val(ThirdbackB.Text) > 255 Then
                 ThirdbackB.Text = 255
             End If
-            thirdbackactiveB = CInt(ThirdbackB.Text)
+            thirdbackactiveB = CInt(Math.Max(0, Val(ThirdbackB.Text)))
         End If
         ThirdbackR.Text = thirdbackactiveR
         ThirdbackG.Text = thirdbackactiveG
