@@ -296,6 +296,9 @@ Partial Public Class TeamCreator
         End If
     End Sub
 
+    Private ReadOnly bannerSmall As New Font("Microsoft Sans Serif", 10)
+    Private ReadOnly bannerLarge As New Font("Microsoft Sans Serif", 11, FontStyle.Bold)
+
     ''' <summary>
     ''' The name is copied to the banner and nameSTARTERS; long names get a smaller plain font.
     ''' </summary>
@@ -303,9 +306,9 @@ Partial Public Class TeamCreator
         teamcolors.Text = Teamname.Text
         nameSTARTERS.Text = Teamname.Text
         If teamcolors.Text.Length > 23 Then
-            teamcolors.Font = New Font("Microsoft Sans Serif", 10)
+            teamcolors.Font = bannerSmall
         Else
-            teamcolors.Font = New Font("Microsoft Sans Serif", 11, FontStyle.Bold)
+            teamcolors.Font = bannerLarge
         End If
         TransferToDepth()
     End Sub
