@@ -15,7 +15,15 @@ Partial Public Class TeamCreator
     ''' </summary>
     Function TeamRow(ByVal name As String, ByVal count As Integer, ByVal ParamArray fields() As Object) As String
         If name.Length < 2 Then Return New String(","c, count)
-        Return name & "," & String.Join(",", fields) & ","
+        Return name.Replace(",", " ") & "," & TeamLine(fields)
+    End Function
+
+    ''' <summary>
+    ''' One line of the team file: the fields joined by commas, with a comma after the last.
+    ''' Commas separate the fields, so a comma pasted into any box is written as a space.
+    ''' </summary>
+    Function TeamLine(ByVal ParamArray fields() As Object) As String
+        Return String.Join(",", fields.Select(Function(x) (x & "").Replace(",", " "))) & ","
     End Function
 
     ''' <summary>
@@ -44,12 +52,12 @@ Partial Public Class TeamCreator
         If isadome.Checked Then jan = "1000"
         If isretractable.Checked Then jan = CStr(2000 + CInt(JANTedit.Text))
         Using w As New System.IO.StreamWriter(SaveFileDialog1.FileName, False)
-            w.WriteLine(String.Join(",", Teamname.Text, namebackR.Text, namebackG.Text, namebackB.Text, nameforeR.Text, nameforeG.Text, nameforeB.Text) & ",")
-            w.WriteLine(String.Join(",", roadbackr.Text, roadbackg.Text, roadbackb.Text, roadforer.Text, roadforeg.Text, roadforeb.Text) & ",")
-            w.WriteLine(String.Join(",", Homebackr.Text, Homebackg.Text, Homebackb.Text, Homeforer.Text, Homeforeg.Text, Homeforeb.Text) & ",")
+            w.WriteLine(TeamLine(Teamname.Text, namebackR.Text, namebackG.Text, namebackB.Text, nameforeR.Text, nameforeG.Text, nameforeB.Text))
+            w.WriteLine(TeamLine(roadbackr.Text, roadbackg.Text, roadbackb.Text, roadforer.Text, roadforeg.Text, roadforeb.Text))
+            w.WriteLine(TeamLine(Homebackr.Text, Homebackg.Text, Homebackb.Text, Homeforer.Text, Homeforeg.Text, Homeforeb.Text))
             ' "X" in place of the third back red means the team has no third colour.
-            w.WriteLine(String.Join(",", If(Check3rd.Checked, ThirdbackR.Text, "X"), ThirdbackG.Text, ThirdbackB.Text, thirdforer.Text, thirdforeG.Text, ThirdforeB.Text) & ",")
-            w.WriteLine(String.Join(",", vhelmet, hhelmet, Teamabb.Text) & ",")
+            w.WriteLine(TeamLine(If(Check3rd.Checked, ThirdbackR.Text, "X"), ThirdbackG.Text, ThirdbackB.Text, thirdforer.Text, thirdforeG.Text, ThirdforeB.Text))
+            w.WriteLine(TeamLine(vhelmet, hhelmet, Teamabb.Text))
             w.WriteLine(TeamRow(QB1name.Text, 8, QB1passrating.Text, QB1aud.Text, QB1runrating.Text, QB1car.Text, If(QB1mob.Checked, 1, 0), QB1notes.Text, QB1exp.Text))
             w.WriteLine(TeamRow(QB2name.Text, 8, QB2passrating.Text, QB2aud.Text, QB2runrating.Text, QB2car.Text, If(QB2mob.Checked, 1, 0), QB2notes.Text, QB2exp.Text))
             w.WriteLine(TeamRow(QB3name.Text, 8, QB3passrating.Text, QB3aud.Text, QB3runrating.Text, QB3car.Text, If(QB3mob.Checked, 1, 0), QB3notes.Text, QB3exp.Text))
@@ -96,13 +104,13 @@ Partial Public Class TeamCreator
             w.WriteLine(TeamRow(DL6name.Text, 7, DL6INTrating.Text, DL6TFLrating.Text, DL6SKrating.Text, DL6tkl.Text, DL6notes.Text, DL6exp.Text))
             ' Offensive style 2 (run heavy) down to -2 (pass heavy); the fourth front-seven
             ' starter is a lineman in the 4-3 and a linebacker otherwise.
-            w.WriteLine(String.Join(",", Coachname.Text, 2 - offpstyle.SelectedIndex, defpstyle.SelectedItem, Choose(blitzstyle.SelectedIndex + 1, "High", "Mid", "Low")) & ",")
-            w.WriteLine(String.Join(",", QBstarter1.Text, RBstarter1.Text, RBstarter2.Text, WRstarter1.Text, WRstarter2.Text, WRstarter3.Text, Pstarter1.Text, Kstarter1.Text, KOSstarter1.Text, KRstarter1.Text, KRstarter2.Text, PRstarter1.Text, PRstarter2.Text) & ",")
-            w.WriteLine(String.Join(",", DBstarter1.Text, DBstarter2.Text, DBstarter3.Text, DBstarter4.Text, LBstarter1.Text, LBstarter2.Text, LBstarter3.Text, DLstarter1.Text, DLstarter2.Text, DLstarter3.Text, If(defpstyle.SelectedIndex = 1, DLstarter4.Text, LBstarter4.Text)) & ",")
-            w.WriteLine(String.Join(",", citynameload.Text, Stadiumnameload.Text, Attendance.Text, Capacity.Text) & ",")
-            w.WriteLine(String.Join(",", jan, FEBTedit.Text, MARTedit.Text, APRTedit.Text, MAYTedit.Text, JUNTedit.Text, JULTedit.Text, AUGTedit.Text, SEPTedit.Text, OCTTedit.Text, NOVTedit.Text, DECTedit.Text) & ",")
-            w.WriteLine(String.Join(",", JANRedit.Text, FEBRedit.Text, MARRedit.Text, APRRedit.Text, MAYRedit.Text, JUNRedit.Text, JULRedit.Text, AUGRedit.Text, SEPRedit.Text, OCTRedit.Text, NOVRedit.Text, DECRedit.Text) & ",")
-            w.WriteLine(String.Join(",", If(windy.Checked, 1, 0), If(CheckBox3.Checked, 1, 0), PenPG.SelectedItem, TextBox59.Text, accentR.Text, accentG.Text, accentB.Text) & ",")
+            w.WriteLine(TeamLine(Coachname.Text, 2 - offpstyle.SelectedIndex, defpstyle.SelectedItem, Choose(blitzstyle.SelectedIndex + 1, "High", "Mid", "Low")))
+            w.WriteLine(TeamLine(QBstarter1.Text, RBstarter1.Text, RBstarter2.Text, WRstarter1.Text, WRstarter2.Text, WRstarter3.Text, Pstarter1.Text, Kstarter1.Text, KOSstarter1.Text, KRstarter1.Text, KRstarter2.Text, PRstarter1.Text, PRstarter2.Text))
+            w.WriteLine(TeamLine(DBstarter1.Text, DBstarter2.Text, DBstarter3.Text, DBstarter4.Text, LBstarter1.Text, LBstarter2.Text, LBstarter3.Text, DLstarter1.Text, DLstarter2.Text, DLstarter3.Text, If(defpstyle.SelectedIndex = 1, DLstarter4.Text, LBstarter4.Text)))
+            w.WriteLine(TeamLine(citynameload.Text, Stadiumnameload.Text, Attendance.Text, Capacity.Text))
+            w.WriteLine(TeamLine(jan, FEBTedit.Text, MARTedit.Text, APRTedit.Text, MAYTedit.Text, JUNTedit.Text, JULTedit.Text, AUGTedit.Text, SEPTedit.Text, OCTTedit.Text, NOVTedit.Text, DECTedit.Text))
+            w.WriteLine(TeamLine(JANRedit.Text, FEBRedit.Text, MARRedit.Text, APRRedit.Text, MAYRedit.Text, JUNRedit.Text, JULRedit.Text, AUGRedit.Text, SEPRedit.Text, OCTRedit.Text, NOVRedit.Text, DECRedit.Text))
+            w.WriteLine(TeamLine(If(windy.Checked, 1, 0), If(CheckBox3.Checked, 1, 0), PenPG.SelectedItem, TextBox59.Text, accentR.Text, accentG.Text, accentB.Text))
             ' Line run and pass are stored as 1 (Positive), 0 (Neutral) or -1 (Negative).
             w.WriteLine(TeamRow(OL1name.Text, 5, (OL1run.SelectedIndex - 1) * -1, (OL1pass.SelectedIndex - 1) * -1, OL1notes.Text, OL1exp.Text))
             w.WriteLine(TeamRow(OL2name.Text, 5, (OL2run.SelectedIndex - 1) * -1, (OL2pass.SelectedIndex - 1) * -1, OL2notes.Text, OL2exp.Text))
@@ -112,7 +120,7 @@ Partial Public Class TeamCreator
             w.WriteLine(TeamRow(OL6name.Text, 5, (OL6run.SelectedIndex - 1) * -1, (OL6pass.SelectedIndex - 1) * -1, OL6notes.Text, OL6exp.Text))
             w.WriteLine(TeamRow(OL7name.Text, 5, (OL7run.SelectedIndex - 1) * -1, (OL7pass.SelectedIndex - 1) * -1, OL7notes.Text, OL7exp.Text))
             w.WriteLine(TeamRow(OL8name.Text, 5, (OL8run.SelectedIndex - 1) * -1, (OL8pass.SelectedIndex - 1) * -1, OL8notes.Text, OL8exp.Text))
-            w.WriteLine(String.Join(",", OLstarter1.Text, OLstarter2.Text, OLstarter3.Text, OLstarter4.Text, OLstarter5.Text) & ",")
+            w.WriteLine(TeamLine(OLstarter1.Text, OLstarter2.Text, OLstarter3.Text, OLstarter4.Text, OLstarter5.Text))
             w.WriteLine(String.Join(",", Level.SelectedIndex, SeasonLength.SelectedItem) & ",,,,,,,,,,,")
         End Using
     End Sub
