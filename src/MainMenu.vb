@@ -69,9 +69,8 @@ Public Class MainMenu
         If IO.File.Exists(selectedfile) Then
             Dim selectedextension As String = Path.GetExtension(selectedfile)
 
-            ' This comparison is case-sensitive, so only a lowercase ".pelnorix" extension is
-            ' accepted.
-            If selectedextension = ".pelnorix" Then
+            ' This comparison ignores case, so ".PELNORIX" is accepted too.
+            If String.Equals(selectedextension, ".pelnorix", StringComparison.OrdinalIgnoreCase) Then
 
                 Dim objReader As New System.IO.StreamReader(selectedfile)
 
@@ -119,7 +118,7 @@ Public Class MainMenu
         If IO.File.Exists(selectedfile) Then
             Dim selectedextension As String = Path.GetExtension(selectedfile)
 
-            If selectedextension = ".pelnorix" Then
+            If String.Equals(selectedextension, ".pelnorix", StringComparison.OrdinalIgnoreCase) Then
 
                 Dim objReader As New System.IO.StreamReader(selectedfile)
 
