@@ -146,6 +146,16 @@ Public Class TeamCreatorTests
         End Using
     End Sub
 
+    ' A paste skips the colour box's digit filter.
+    <Fact>
+    Public Sub PastedWordInAColourBoxCountsAsZero()
+        Using f As New TeamCreator()
+            f.Show()
+            f.roadforer.Text = "red"
+            Assert.Equal(0, f.roadplayer.ForeColor.R)
+        End Using
+    End Sub
+
     ' Each key goes through the box's key filter and, unless refused, lands at the caret.
     Private Shared Sub TypeInto(box As TextBox, keys As String)
         For Each k In keys
