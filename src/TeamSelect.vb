@@ -38,7 +38,7 @@ Public Class TeamSelect
     ''' and shows it. Any file that is missing or not ".pelnorix" leaves everything as it was.
     ''' </summary>
     Friend Sub ReadTeam(selectedfile As String, home As Boolean)
-        If Not IO.File.Exists(selectedfile) OrElse IO.Path.GetExtension(selectedfile) <> ".pelnorix" Then
+        If Not IO.File.Exists(selectedfile) OrElse Not String.Equals(IO.Path.GetExtension(selectedfile), ".pelnorix", StringComparison.OrdinalIgnoreCase) Then
             MsgBox("File Does Not Exist")
             Exit Sub
         End If
