@@ -68,4 +68,37 @@ Public Class InGame1Tests
         Assert.True(safetypuntAWAY Or puntORsafety = "sends the free kick")
         g.Close()
     End Sub
+
+    ' Runs a step that may never end on a thread of its own; True when it ends within 10 s.
+    Private Function Ends(steps As Action) As Boolean
+        Dim t As New Threading.Thread(Sub() steps()) With {.IsBackground = True}
+        t.Start()
+        Return t.Join(10000)
+    End Function
+
+    ' Every defensive back of both teams struck out in TeamSelect: the pick of the pass defender,
+    ' short (DB draw) or long (DB draw unless the defense is Prevent), still ends.
+    <Fact>
+    Public Sub PassDefenderPickEndsWithEveryBackStruckOut()
+        Dim ts = WindowsApplication1.My.MyProject.Forms.TeamSelect
+        InGame3Tests.NewGame().Close()
+        Dim strike = Sub()
+                         For Each grid In {ts.vDBdata, ts.hDBdata}
+                             For k = 0 To 5
+                                 GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(3, k)})
+                             Next
+                         Next
+                     End Sub
+        strike()
+        Dim g As New InGame()
+        g.Show()
+        strike()
+        For Each t In {0, 6}
+            g.Passtype.SelectedIndex = t
+            For Each pick In {New Action(AddressOf g.Vpassdefended), New Action(AddressOf g.Hpassdefended)}
+                Assert.True(Ends(pick))
+            Next
+        Next
+        g.Close()
+    End Sub
 End Class
