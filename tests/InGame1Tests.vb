@@ -101,4 +101,34 @@ Public Class InGame1Tests
         Next
         g.Close()
     End Sub
+
+    ' The visitors' three backup linemen struck out in TeamSelect: on deeper passes the rare block
+    ' rolls (about one pass in twenty) still pick one of the five healthy starters.
+    <Fact>
+    Public Sub PassBlockRollEndsWithTheBackupLinemenStruckOut()
+        Dim ts = WindowsApplication1.My.MyProject.Forms.TeamSelect
+        InGame3Tests.NewGame().Close()
+        Dim strike = Sub()
+                         For k = 5 To 7
+                             GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ts.vOLdata, {New DataGridViewCellEventArgs(1, k)})
+                         Next
+                     End Sub
+        strike()
+        Dim g As New InGame()
+        g.Show()
+        strike()
+        g.RecalculateDefenses()
+        g.vposssb.Visible = True : g.hposssb.Visible = False
+        Module1.yardline = 40
+        InGame3Tests.CallDefense(g)
+        g.PASS.PerformClick()
+        g.Passtype.SelectedIndex = 3
+        Module1.Dice = New Random(1)
+        Assert.True(Ends(Sub()
+                             For i = 1 To 4000
+                                 GetType(InGame).GetMethod("Vpasscalculate", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, Nothing)
+                             Next
+                         End Sub))
+        g.Close()
+    End Sub
 End Class
