@@ -35,7 +35,7 @@ Partial Class InGame
                 ElseIf Timesb.Text = "0:30" And (Down < 3 Or Down = 3 And vTOL = 0) Then '1st/2nd downs
                     If (100 - yardline) < 30 Then
                         defenseeffect = 1
-                    ElseIf (100 - yardline) > 8 Then
+                    ElseIf (100 - yardline) < 92 Then
                         vcpuDplaystyle = "C"
                     Else
                         vcpuDplaystyle = "NULL"
