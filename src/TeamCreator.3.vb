@@ -493,8 +493,8 @@ Partial Public Class TeamCreator
     ''' "#FF8000".
     ''' </summary>
     Private Function GetWebColorname() As String
-        Dim FeyzColor As Color = System.Drawing.Color.FromArgb(nameforeR.Text, nameforeG.Text, nameforeB.Text)
-        nameeditforecolor = System.Drawing.ColorTranslator.ToHtml(FeyzColor).ToString
+        Dim boxColor As Color = System.Drawing.Color.FromArgb(nameforeR.Text, nameforeG.Text, nameforeB.Text)
+        nameeditforecolor = System.Drawing.ColorTranslator.ToHtml(boxColor).ToString
         Return nameeditforecolor
     End Function
     ''' <summary>
@@ -502,8 +502,8 @@ Partial Public Class TeamCreator
     ''' road1editforecolor.
     ''' </summary>
     Private Function GetWebRColorname() As String
-        Dim FeyzColor As Color = System.Drawing.Color.FromArgb(roadforer.Text, roadforeg.Text, roadforeb.Text)
-        road1editforecolor = System.Drawing.ColorTranslator.ToHtml(FeyzColor).ToString
+        Dim boxColor As Color = System.Drawing.Color.FromArgb(roadforer.Text, roadforeg.Text, roadforeb.Text)
+        road1editforecolor = System.Drawing.ColorTranslator.ToHtml(boxColor).ToString
         Return road1editforecolor
     End Function
     ''' <summary>
@@ -511,8 +511,8 @@ Partial Public Class TeamCreator
     ''' home1editforecolor.
     ''' </summary>
     Private Function GetWebHColorname() As String
-        Dim FeyzColor As Color = System.Drawing.Color.FromArgb(Homeforer.Text, Homeforeg.Text, Homeforeb.Text)
-        home1editforecolor = System.Drawing.ColorTranslator.ToHtml(FeyzColor).ToString
+        Dim boxColor As Color = System.Drawing.Color.FromArgb(Homeforer.Text, Homeforeg.Text, Homeforeb.Text)
+        home1editforecolor = System.Drawing.ColorTranslator.ToHtml(boxColor).ToString
         Return home1editforecolor
     End Function
 
