@@ -16,26 +16,26 @@ Partial Public Class TeamEditor
         SortMachine.Rows.Clear() ' Set Rows count to 0
 
         Dim rat As Decimal = 0
-        Dim Auden As Decimal = 0
+        Dim audibleBonus As Decimal = 0
         Dim RBvaltwo As Decimal = 0
 
         ' QB
 
-        Auden = 0
+        audibleBonus = 0
 
         ' A name of one character or fewer counts as an empty roster slot, and that player is
         ' never ranked.
         If (QB1name.Text.Length > 1) Then
             If QB1Aud.Text = "A" Then
-                Auden = 3
+                audibleBonus = 3
             ElseIf QB1Aud.Text = "B" Then
-                Auden = 1
+                audibleBonus = 1
             End If
 
             ' Pass rating plus the audible bonus, plus a tenth of the run rating. VB's "/"
             ' always divides in floating point, so the fraction is kept. Example: pass 80,
             ' audible A and run 55 give 80 + 3 + 5.5 = 88.5.
-            rat = decimal.Add(CInt(QB1pass.SelectedItem), Auden) + (CInt(QB1run.SelectedItem) / 10)
+            rat = decimal.Add(CInt(QB1pass.SelectedItem), audibleBonus) + (CInt(QB1run.SelectedItem) / 10)
 
             ' Add it all up and display the full values for this player.
 
@@ -44,45 +44,45 @@ Partial Public Class TeamEditor
 
         ' Reset before each QB. A QB whose audible is neither "A" nor "B" would otherwise take
         ' the previous QB's bonus.
-        Auden = 0
+        audibleBonus = 0
         If (QB2name.Text.Length > 1) Then
             If QB2Aud.Text = "A" Then
-                Auden = 3
+                audibleBonus = 3
             ElseIf QB2Aud.Text = "B" Then
-                Auden = 1
+                audibleBonus = 1
             End If
 
-            rat = decimal.Add(CInt(QB2pass.SelectedItem), Auden) + (CInt(QB2run.SelectedItem) / 10)
+            rat = decimal.Add(CInt(QB2pass.SelectedItem), audibleBonus) + (CInt(QB2run.SelectedItem) / 10)
 
             ' Add it all up and display the full values for this player.
 
             SortMachine.Rows.Add(New [Object]() {QB2name.Text, rat})
         End If
 
-        Auden = 0
+        audibleBonus = 0
         If (QB3name.Text.Length > 1) Then
             If QB3Aud.Text = "A" Then
-                Auden = 3
+                audibleBonus = 3
             ElseIf QB3Aud.Text = "B" Then
-                Auden = 1
+                audibleBonus = 1
             End If
 
-            rat = decimal.Add(CInt(QB3pass.SelectedItem), Auden) + (CInt(QB3run.SelectedItem) / 10)
+            rat = decimal.Add(CInt(QB3pass.SelectedItem), audibleBonus) + (CInt(QB3run.SelectedItem) / 10)
 
             ' Add it all up and display the full values for this player.
 
             SortMachine.Rows.Add(New [Object]() {QB3name.Text, rat})
         End If
 
-        Auden = 0
+        audibleBonus = 0
         If (QB4name.Text.Length > 1) Then
             If QB4Aud.Text = "A" Then
-                Auden = 3
+                audibleBonus = 3
             ElseIf QB4Aud.Text = "B" Then
-                Auden = 1
+                audibleBonus = 1
             End If
 
-            rat = decimal.Add(CInt(QB4pass.SelectedItem), Auden) + (CInt(QB4run.SelectedItem) / 10)
+            rat = decimal.Add(CInt(QB4pass.SelectedItem), audibleBonus) + (CInt(QB4run.SelectedItem) / 10)
 
             ' Add it all up and display the full values for this player.
 
@@ -90,7 +90,7 @@ Partial Public Class TeamEditor
         End If
 
         ' Sort results and show them.
-        Auden = 0
+        audibleBonus = 0
         ' Highest score first, so row 0 is the best player and later rows follow in order.
         SortMachine.Sort(SortMachine.Columns(1), System.ComponentModel.ListSortDirection.Descending)
 
@@ -103,7 +103,7 @@ Partial Public Class TeamEditor
         QBstarter1.Text = SortMachine(0, 0).Value
 
         rat = 0
-        Auden = 0
+        audibleBonus = 0
         RBvaltwo = 0
 
         ' RB Runners
@@ -226,7 +226,7 @@ Partial Public Class TeamEditor
         RBstarter2.Text = SortMachine(0, 1).Value
 
         rat = 0
-        Auden = 0
+        audibleBonus = 0
         RBvaltwo = 0
 
         ' The receiver pool must start empty, or the runner scores would be ranked against the
@@ -354,7 +354,7 @@ Partial Public Class TeamEditor
         WRstarter3.Text = SortMachine(0, 2).Value
 
         rat = 0
-        Auden = 0
+        audibleBonus = 0
         RBvaltwo = 0
 
         Dim x As Integer = 0
@@ -442,7 +442,7 @@ Partial Public Class TeamEditor
         DBstarter4.Text = SortMachine(0, 3).Value
 
         rat = 0
-        Auden = 0
+        audibleBonus = 0
         RBvaltwo = 0
 
         ' KOS
@@ -478,7 +478,7 @@ Partial Public Class TeamEditor
         KOSstarter1.Text = SortMachine(0, 0).Value
 
         rat = 0
-        Auden = 0
+        audibleBonus = 0
         RBvaltwo = 0
 
         ' Punter
@@ -514,7 +514,7 @@ Partial Public Class TeamEditor
         ' Reset All The Vals....
 
         rat = 0
-        Auden = 0
+        audibleBonus = 0
         RBvaltwo = 0
 
         ' DL
@@ -597,7 +597,7 @@ Partial Public Class TeamEditor
         DLstarter4.Text = SortMachine(0, 3).Value
 
         rat = 0
-        Auden = 0
+        audibleBonus = 0
         RBvaltwo = 0
 
         ' Rate The LB's
@@ -682,7 +682,7 @@ Partial Public Class TeamEditor
         LBstarter4.Text = SortMachine(0, 3).Value
 
         rat = 0
-        Auden = 0
+        audibleBonus = 0
         RBvaltwo = 0
 
         ' KICKERS....
@@ -735,7 +735,7 @@ Partial Public Class TeamEditor
         ' Reset the rat...
 
         rat = 0 ' Vals
-        Auden = 0
+        audibleBonus = 0
         RBvaltwo = 0
 
         ' KR/PR
@@ -1024,7 +1024,7 @@ Partial Public Class TeamEditor
 
         ' Punt Return!
         rat = 0 ' Vals
-        Auden = 0
+        audibleBonus = 0
         RBvaltwo = 0
 
         SortMachine.Rows.Clear() ' Set Rows count to 0
@@ -1302,7 +1302,7 @@ Partial Public Class TeamEditor
         PRstarter2.Text = SortMachine(0, 1).Value
 
         rat = 0
-        Auden = 0
+        audibleBonus = 0
         RBvaltwo = 0
 
         ' Rate The OL's
@@ -1406,7 +1406,7 @@ Partial Public Class TeamEditor
         OLstarter5.Text = SortMachine(0, 4).Value
 
         rat = 0
-        Auden = 0
+        audibleBonus = 0
         RBvaltwo = 0
 
         ' Called only after every starter field above has been written, so any use it makes of
