@@ -100,16 +100,16 @@ Partial Public Class TeamEditor
         OpenFileDialog2.InitialDirectory = "C:\IAFL\"
         OpenFileDialog2.Filter = "PELNORIX Team Files (.pelnorix) | *.pelnorix"
         OpenFileDialog2.ShowDialog()
-        Dim sRVR As String = OpenFileDialog2.FileName 'Filename
-        If File.Exists(sRVR) Then
+        Dim selectedfile As String = OpenFileDialog2.FileName 'Filename
+        If File.Exists(selectedfile) Then
             Dim extension As String
-            extension = Path.GetExtension(sRVR)
+            extension = Path.GetExtension(selectedfile)
 
             ' The match ignores case, so a file ending in ".PELNORIX" loads too.
             If String.Equals(extension, ".pelnorix", StringComparison.OrdinalIgnoreCase) Then
 
-                Dim objReader As New System.IO.StreamReader(sRVR)
-                If System.IO.File.Exists(sRVR) Then
+                Dim objReader As New System.IO.StreamReader(selectedfile)
+                If System.IO.File.Exists(selectedfile) Then
                     Do While objReader.Peek() <> -1
                         ' ReadLine strips line breaks and nothing is put in their place. For
                         ' example, lines "A,B" and "C,D" become "A,BC,D", which splits into 3
