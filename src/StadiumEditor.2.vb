@@ -85,15 +85,15 @@ Partial Public Class StadiumEditor
 
         OpenFileDialog2.ShowDialog()
 
-        Dim mydocs As String = OpenFileDialog2.FileName
+        Dim selectedfile As String = OpenFileDialog2.FileName
 
-        If System.IO.File.Exists(mydocs) Then
-            Dim testextension As String = System.IO.Path.GetExtension(mydocs)
+        If System.IO.File.Exists(selectedfile) Then
+            Dim testextension As String = System.IO.Path.GetExtension(selectedfile)
             ' This comparison ignores case, so ".PELNORIX" is loaded as well.
             If String.Equals(testextension, ".pelnorix", System.StringComparison.OrdinalIgnoreCase) Then
 
-                Dim objReader As New System.IO.StreamReader(mydocs)
-                If System.IO.File.Exists(mydocs) = True Then
+                Dim objReader As New System.IO.StreamReader(selectedfile)
+                If System.IO.File.Exists(selectedfile) = True Then
                     Do While objReader.Peek() <> -1
                         ' Lines are joined with no separator, so a line break in the file counts
                         ' for nothing when fields are split on commas.
