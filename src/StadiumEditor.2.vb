@@ -75,7 +75,7 @@ Partial Public Class StadiumEditor
             Exit Sub
         End If
 
-        Dim pelnoRixFile As String = ""
+        Dim teamText As String = ""
         OpenFileDialog2.Title = "Please Select a Team"
         ' Clearing the name first means a cancelled dialog leaves an empty path, which fails
         ' File.Exists so nothing loads.
@@ -97,16 +97,16 @@ Partial Public Class StadiumEditor
                     Do While objReader.Peek() <> -1
                         ' Lines are joined with no separator, so a line break in the file counts
                         ' for nothing when fields are split on commas.
-                        pelnoRixFile = pelnoRixFile & objReader.ReadLine()
+                        teamText = teamText & objReader.ReadLine()
                     Loop
                     objReader.Close()
                 Else
                     MsgBox("File Does Not Exist")
                 End If
-                Dim exportstring As String = pelnoRixFile
+                Dim exportstring As String = teamText
                 ' Fields are located purely by comma position, so the file must have at least 463
                 ' fields; a shorter file throws on the first out-of-range index below.
-                hraw = pelnoRixFile.Split(","c)
+                hraw = teamText.Split(","c)
                 'set the appropriate text fields to match what the hraw array has read from
                 'the file we just opened.
 
