@@ -139,11 +139,11 @@ Partial Public Class Draftclassmaker
         End If
     End Sub
 
-    Private Sub RerollProspect(g As String, name As Boolean, ratings As Boolean)
+    Private Sub RerollProspect(g As String, rerollName As Boolean, rerollRatings As Boolean)
         Dim grid As DataGridView = Part(g, "class")
         Dim index As Integer = grid.CurrentRow.Index
-        If name Then grid(0, index).Value = NewName()
-        If ratings Then RollRatings(g, index)
+        If rerollName Then grid(0, index).Value = NewName()
+        If rerollRatings Then RollRatings(g, index)
         ShowProspect(g)
     End Sub
 
