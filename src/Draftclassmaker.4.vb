@@ -62,7 +62,7 @@ Partial Public Class Draftclassmaker
     End Function
 
     Private Function NewName() As String
-        NewName = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
+        NewName = firstname(Dice.Next(0, firstnameCount)) & " " & lastname(Dice.Next(0, LN))
         If Dice.Next(1, 51) = 25 Then
             NewName = NewName & " Jr"
         End If

@@ -25,7 +25,7 @@ Partial Public Class Draftclassmaker
             ' at index plc. Sorting inside the loop would move rows under these writes.
             DBclass.Rows.Add(curlevel)
 
-            fullname = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
+            fullname = firstname(Dice.Next(0, firstnameCount)) & " " & lastname(Dice.Next(0, LN))
             ' A roll of 25 out of 50 values gives a 1 in 50 chance of a Jr suffix.
             If Dice.Next(1, 51) = 25 Then
                 fullname = fullname & " Jr"
@@ -199,7 +199,7 @@ Partial Public Class Draftclassmaker
 
             LBclass.Rows.Add(curlevel)
 
-            fullname = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
+            fullname = firstname(Dice.Next(0, firstnameCount)) & " " & lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 fullname = fullname & " Jr"
             End If
@@ -311,7 +311,7 @@ Partial Public Class Draftclassmaker
 
             DLclass.Rows.Add(curlevel)
 
-            fullname = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
+            fullname = firstname(Dice.Next(0, firstnameCount)) & " " & lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 fullname = fullname & " Jr"
             End If

@@ -42,18 +42,18 @@ Module FormLists
     End Sub
 
     ''' <summary>
-    ''' Fills firstname and lastname from the name resources, with jcrew and LN their counts.
+    ''' Fills firstname and lastname from the name resources, with firstnameCount and LN their counts.
     ''' </summary>
     Sub FillNames()
         Dim firstHOLD As String = My.Resources.malefirstnames
-        jcrew = 0
+        firstnameCount = 0
         ' Splits on CR LF, the resource's line ends, whatever the platform's own new line is.
         ' StringSplitOptions.None keeps blank lines, including an empty last entry after a
         ' trailing line break.
         firstname = firstHOLD.Split({vbCrLf}, StringSplitOptions.None)
-        ' Leaves jcrew one past the last index, which equals the number of entries: three names
-        ' give jcrew = 3.
-        For jcrew = 0 To UBound(firstname)
+        ' Leaves firstnameCount one past the last index, which equals the number of entries: three names
+        ' give firstnameCount = 3.
+        For firstnameCount = 0 To UBound(firstname)
 
         Next
         Dim lastHOLD As String = My.Resources.Lastnames

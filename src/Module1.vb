@@ -6,7 +6,7 @@
 ''' </summary>
 Module Module1
     Friend LN As Integer
-    Friend jcrew As Integer
+    Friend firstnameCount As Integer
     ''' <summary>
     ''' firstname and lastname are unsized, so they stay Nothing until something assigns or ReDims
     ''' them; indexing them or calling UBound before then throws. Nothing here keeps the two the

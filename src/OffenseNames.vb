@@ -17,7 +17,7 @@ Module OffenseNames
         For Each slot In slots
             If Check(f, slot).Checked = True Then
                 Dim name As Control = f.Controls.Find(slot & "name", True)(0)
-                name.Text = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
+                name.Text = firstname(Dice.Next(0, firstnameCount)) & " " & lastname(Dice.Next(0, LN))
                 ' Next's upper bound is exclusive, so this draws 1 to 50, and "Jr" is appended about
                 ' once in 50 names.
                 If Dice.Next(1, 51) = 25 Then name.Text = name.Text & " " & "Jr"

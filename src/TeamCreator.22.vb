@@ -280,44 +280,44 @@ Partial Public Class TeamCreator
     ''' </summary>
     Private Sub Snames_Click(sender As Object, e As EventArgs) Handles Snames.Click
         If Kcheck1.Checked = True Then
-            ' Random.Next excludes its upper bound, so the first name index runs from 0 to jcrew -
-            ' 1 and the last name index from 0 to LN - 1. jcrew and LN must each be at least 1, or
+            ' Random.Next excludes its upper bound, so the first name index runs from 0 to firstnameCount -
+            ' 1 and the last name index from 0 to LN - 1. firstnameCount and LN must each be at least 1, or
             ' there is no name to draw.
-            K1name.Text = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
+            K1name.Text = firstname(Dice.Next(0, firstnameCount)) & " " & lastname(Dice.Next(0, LN))
             ' Next(1, 51) returns 1 to 50, so matching 25 gives a 1 in 50 (2%) chance of " Jr".
             ' Any single value in that range gives the same odds.
             If Dice.Next(1,51) = 25 Then K1name.Text = K1name.Text & " Jr"
         End If
         If Kcheck2.Checked = True Then
-            K2name.Text = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
+            K2name.Text = firstname(Dice.Next(0, firstnameCount)) & " " & lastname(Dice.Next(0, LN))
             If Dice.Next(1,51) = 25 Then K2name.Text = K2name.Text & " Jr"
         End If
         If Kcheck3.Checked = True Then
-            K3name.Text = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
+            K3name.Text = firstname(Dice.Next(0, firstnameCount)) & " " & lastname(Dice.Next(0, LN))
             If Dice.Next(1,51) = 25 Then K3name.Text = K3name.Text & " Jr"
         End If
         If Kcheck4.Checked = True Then
-            K4name.Text = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
+            K4name.Text = firstname(Dice.Next(0, firstnameCount)) & " " & lastname(Dice.Next(0, LN))
             If Dice.Next(1,51) = 25 Then K4name.Text = K4name.Text & " Jr"
         End If
         If Kcheck5.Checked = True Then
-            K5name.Text = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
+            K5name.Text = firstname(Dice.Next(0, firstnameCount)) & " " & lastname(Dice.Next(0, LN))
             If Dice.Next(1,51) = 25 Then K5name.Text = K5name.Text & " Jr"
         End If
         If KRcheck1.Checked = True Then
-            KR1name.Text = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
+            KR1name.Text = firstname(Dice.Next(0, firstnameCount)) & " " & lastname(Dice.Next(0, LN))
             If Dice.Next(1,51) = 25 Then KR1name.Text = KR1name.Text & " Jr"
         End If
         If KRcheck2.Checked = True Then
-            KR2name.Text = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
+            KR2name.Text = firstname(Dice.Next(0, firstnameCount)) & " " & lastname(Dice.Next(0, LN))
             If Dice.Next(1,51) = 25 Then KR2name.Text = KR2name.Text & " Jr"
         End If
         If KRcheck3.Checked = True Then
-            KR3name.Text = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
+            KR3name.Text = firstname(Dice.Next(0, firstnameCount)) & " " & lastname(Dice.Next(0, LN))
             If Dice.Next(1,51) = 25 Then KR3name.Text = KR3name.Text & " Jr"
         End If
         If KRcheck4.Checked = True Then
-            KR4name.Text = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
+            KR4name.Text = firstname(Dice.Next(0, firstnameCount)) & " " & lastname(Dice.Next(0, LN))
             If Dice.Next(1,51) = 25 Then KR4name.Text = KR4name.Text & " Jr"
         End If
     End Sub

@@ -424,10 +424,10 @@ Partial Public Class TeamCreator
 
     Private Sub OLnames_Click(sender As Object, e As EventArgs) Handles OLnames.Click
         If OLcheck1.Checked = True Then
-            ' Name parts are picked by index from firstname and lastname, with jcrew and LN
+            ' Name parts are picked by index from firstname and lastname, with firstnameCount and LN
             ' setting the upper bounds. Both lists must hold at least as many entries as those
             ' bounds allow.
-            OL1name.Text = firstname((Dice.Next(0, jcrew))) & " " & lastname((Dice.Next(0, LN)))
+            OL1name.Text = firstname((Dice.Next(0, firstnameCount))) & " " & lastname((Dice.Next(0, LN)))
             ' Only the single value 25 adds " Jr". Changing the range passed to Dice.Next changes
             ' how often that happens.
             If Dice.Next(1, 51) = 25 Then
@@ -435,43 +435,43 @@ Partial Public Class TeamCreator
             End If
         End If
         If OLcheck2.Checked = True Then
-            OL2name.Text = firstname((Dice.Next(0, jcrew))) & " " & lastname((Dice.Next(0, LN)))
+            OL2name.Text = firstname((Dice.Next(0, firstnameCount))) & " " & lastname((Dice.Next(0, LN)))
             If Dice.Next(1, 51) = 25 Then
                 OL2name.Text = OL2name.Text & " Jr"
             End If
         End If
         If OLcheck3.Checked = True Then
-            OL3name.Text = firstname((Dice.Next(0, jcrew))) & " " & lastname((Dice.Next(0, LN)))
+            OL3name.Text = firstname((Dice.Next(0, firstnameCount))) & " " & lastname((Dice.Next(0, LN)))
             If Dice.Next(1, 51) = 25 Then
                 OL3name.Text = OL3name.Text & " Jr"
             End If
         End If
         If OLcheck4.Checked = True Then
-            OL4name.Text = firstname((Dice.Next(0, jcrew))) & " " & lastname((Dice.Next(0, LN)))
+            OL4name.Text = firstname((Dice.Next(0, firstnameCount))) & " " & lastname((Dice.Next(0, LN)))
             If Dice.Next(1, 51) = 25 Then
                 OL4name.Text = OL4name.Text & " Jr"
             End If
         End If
         If OLcheck5.Checked = True Then
-            OL5name.Text = firstname((Dice.Next(0, jcrew))) & " " & lastname((Dice.Next(0, LN)))
+            OL5name.Text = firstname((Dice.Next(0, firstnameCount))) & " " & lastname((Dice.Next(0, LN)))
             If Dice.Next(1, 51) = 25 Then
                 OL5name.Text = OL5name.Text & " Jr"
             End If
         End If
         If OLcheck6.Checked = True Then
-            OL6name.Text = firstname((Dice.Next(0, jcrew))) & " " & lastname((Dice.Next(0, LN)))
+            OL6name.Text = firstname((Dice.Next(0, firstnameCount))) & " " & lastname((Dice.Next(0, LN)))
             If Dice.Next(1, 51) = 25 Then
                 OL6name.Text = OL6name.Text & " Jr"
             End If
         End If
         If OLcheck7.Checked = True Then
-            OL7name.Text = firstname((Dice.Next(0, jcrew))) & " " & lastname((Dice.Next(0, LN)))
+            OL7name.Text = firstname((Dice.Next(0, firstnameCount))) & " " & lastname((Dice.Next(0, LN)))
             If Dice.Next(1, 51) = 25 Then
                 OL7name.Text = OL7name.Text & " Jr"
             End If
         End If
         If OLcheck8.Checked = True Then
-            OL8name.Text = firstname((Dice.Next(0, jcrew))) & " " & lastname((Dice.Next(0, LN)))
+            OL8name.Text = firstname((Dice.Next(0, firstnameCount))) & " " & lastname((Dice.Next(0, LN)))
             If Dice.Next(1, 51) = 25 Then
                 OL8name.Text = OL8name.Text & " Jr"
             End If

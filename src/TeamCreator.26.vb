@@ -138,9 +138,9 @@ Partial Public Class TeamCreator
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        ' Random.Next excludes its upper bound, so the first-name index runs from 0 to jcrew - 1
+        ' Random.Next excludes its upper bound, so the first-name index runs from 0 to firstnameCount - 1
         ' and the last-name index from 0 to LN - 1.
-        Coachname.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+        Coachname.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
         ' Next(1, 51) yields 1 to 50, so " Jr" is added about once in 50 names.
         If Dice.Next(1, 51) = 25 Then
             Coachname.Text = Coachname.Text + " Jr"

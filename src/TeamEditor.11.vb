@@ -222,7 +222,7 @@ Partial Public Class TeamEditor
 
     Private Sub Snames_Click(sender As Object, e As EventArgs) Handles Snames.Click
         If Kcheck1.Checked = True Then
-            K1name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            K1name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             ' Next(1, 51) gives 1 to 50 and only 25 matches, so about one name in fifty gets "
             ' Jr". It is appended to the name just set, so it must come after that assignment.
@@ -232,7 +232,7 @@ Partial Public Class TeamEditor
             End If
         End If
         If Kcheck2.Checked = True Then
-            K2name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            K2name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then
@@ -240,7 +240,7 @@ Partial Public Class TeamEditor
             End If
         End If
         If Kcheck3.Checked = True Then
-            K3name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            K3name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then
@@ -248,7 +248,7 @@ Partial Public Class TeamEditor
             End If
         End If
         If Kcheck4.Checked = True Then
-            K4name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            K4name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then
@@ -256,7 +256,7 @@ Partial Public Class TeamEditor
             End If
         End If
         If Kcheck5.Checked = True Then
-            K5name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            K5name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then
@@ -265,7 +265,7 @@ Partial Public Class TeamEditor
         End If
         'KR LINE
         If KRcheck1.Checked = True Then
-            KR1name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            KR1name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then
@@ -273,7 +273,7 @@ Partial Public Class TeamEditor
             End If
         End If
         If KRcheck2.Checked = True Then
-            KR2name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            KR2name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then
@@ -281,7 +281,7 @@ Partial Public Class TeamEditor
             End If
         End If
         If KRcheck3.Checked = True Then
-            KR3name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            KR3name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then
@@ -289,7 +289,7 @@ Partial Public Class TeamEditor
             End If
         End If
         If KRcheck4.Checked = True Then
-            KR4name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            KR4name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then
@@ -443,7 +443,7 @@ Partial Public Class TeamEditor
 
     Private Sub OLnames_Click(sender As Object, e As EventArgs) Handles OLnames.Click
         If OLcheck1.Checked = True Then
-            OL1name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            OL1name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then
@@ -451,7 +451,7 @@ Partial Public Class TeamEditor
             End If
         End If
         If OLcheck2.Checked = True Then
-            OL2name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            OL2name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then
@@ -459,7 +459,7 @@ Partial Public Class TeamEditor
             End If
         End If
         If OLcheck3.Checked = True Then
-            OL3name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            OL3name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then
@@ -467,7 +467,7 @@ Partial Public Class TeamEditor
             End If
         End If
         If OLcheck4.Checked = True Then
-            OL4name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            OL4name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then
@@ -475,7 +475,7 @@ Partial Public Class TeamEditor
             End If
         End If
         If OLcheck5.Checked = True Then
-            OL5name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            OL5name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then
@@ -483,7 +483,7 @@ Partial Public Class TeamEditor
             End If
         End If
         If OLcheck6.Checked = True Then
-            OL6name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            OL6name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then
@@ -491,7 +491,7 @@ Partial Public Class TeamEditor
             End If
         End If
         If OLcheck7.Checked = True Then
-            OL7name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            OL7name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then
@@ -499,7 +499,7 @@ Partial Public Class TeamEditor
             End If
         End If
         If OLcheck8.Checked = True Then
-            OL8name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            OL8name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             Dim num As Integer
             num = Dice.Next(1, 51)
             If num = 25 Then

@@ -161,9 +161,9 @@ Partial Public Class TeamEditor
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        ' Random.Next excludes its upper bound, so the first-name index runs 0 to jcrew - 1 and
+        ' Random.Next excludes its upper bound, so the first-name index runs 0 to firstnameCount - 1 and
         ' the last-name index 0 to LN - 1.
-        Coachname.Text = firstname(Dice.Next(0, jcrew)) & " " & lastname(Dice.Next(0, LN))
+        Coachname.Text = firstname(Dice.Next(0, firstnameCount)) & " " & lastname(Dice.Next(0, LN))
         ' Next(1, 51) returns 1-50, so " Jr" is added about once in 50 clicks.
         If Dice.Next(1, 51) = 25 Then Coachname.Text = Coachname.Text & " Jr"
     End Sub

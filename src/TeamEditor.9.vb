@@ -392,9 +392,9 @@ Partial Public Class TeamEditor
     ''' </summary>
     Private Sub Dnames_Click(sender As Object, e As EventArgs) Handles Dnames.Click
         If DBcheck1.Checked = True Then
-            ' Random.Next excludes its upper bound and each list needs an entry to draw, so jcrew
+            ' Random.Next excludes its upper bound and each list needs an entry to draw, so firstnameCount
             ' and LN must each be at least 1. The first and last names use separate draws.
-            DB1name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            DB1name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             ' Next(1, 51) returns 1 through 50, so " Jr" is added with a 1-in-50 (2%) chance per
             ' slot.
             If Dice.Next(1, 51) = 25 Then
@@ -404,103 +404,103 @@ Partial Public Class TeamEditor
         ' Every DB, LB and DL block repeats the same draw. Each slot makes three Dice calls, so
         ' changing the slot order changes which names the slots get.
         If DBcheck2.Checked = True Then
-            DB2name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            DB2name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 DB2name.Text = DB2name.Text + " Jr"
             End If
         End If
         If DBcheck3.Checked = True Then
-            DB3name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            DB3name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 DB3name.Text = DB3name.Text + " Jr"
             End If
         End If
         If DBcheck4.Checked = True Then
-            DB4name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            DB4name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 DB4name.Text = DB4name.Text + " Jr"
             End If
         End If
         If DBcheck5.Checked = True Then
-            DB5name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            DB5name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 DB5name.Text = DB5name.Text + " Jr"
             End If
         End If
         If DBcheck6.Checked = True Then
-            DB6name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            DB6name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 DB6name.Text = DB6name.Text + " Jr"
             End If
         End If
         If LBcheck1.Checked = True Then
-            LB1name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            LB1name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 LB1name.Text = LB1name.Text + " Jr"
             End If
         End If
         If LBcheck2.Checked = True Then
-            LB2name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            LB2name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 LB2name.Text = LB2name.Text + " Jr"
             End If
         End If
         If LBcheck3.Checked = True Then
-            LB3name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            LB3name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 LB3name.Text = LB3name.Text + " Jr"
             End If
         End If
         If LBcheck4.Checked = True Then
-            LB4name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            LB4name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 LB4name.Text = LB4name.Text + " Jr"
             End If
         End If
         If LBcheck5.Checked = True Then
-            LB5name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            LB5name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 LB5name.Text = LB5name.Text + " Jr"
             End If
         End If
         If LBcheck6.Checked = True Then
-            LB6name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            LB6name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 LB6name.Text = LB6name.Text + " Jr"
             End If
         End If
         If DLcheck1.Checked = True Then
-            DL1name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            DL1name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 DL1name.Text = DL1name.Text + " Jr"
             End If
         End If
         If DLcheck2.Checked = True Then
-            DL2name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            DL2name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 DL2name.Text = DL2name.Text + " Jr"
             End If
         End If
         If DLcheck3.Checked = True Then
-            DL3name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            DL3name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 DL3name.Text = DL3name.Text + " Jr"
             End If
         End If
         If DLcheck4.Checked = True Then
-            DL4name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            DL4name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 DL4name.Text = DL4name.Text + " Jr"
             End If
         End If
         If DLcheck5.Checked = True Then
-            DL5name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            DL5name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 DL5name.Text = DL5name.Text + " Jr"
             End If
         End If
         If DLcheck6.Checked = True Then
-            DL6name.Text = firstname(Dice.Next(0, jcrew)) + " " + lastname(Dice.Next(0, LN))
+            DL6name.Text = firstname(Dice.Next(0, firstnameCount)) + " " + lastname(Dice.Next(0, LN))
             If Dice.Next(1, 51) = 25 Then
                 DL6name.Text = DL6name.Text + " Jr"
             End If

@@ -78,7 +78,7 @@ Public Class TeamCreatorTests
     ' Opened straight from the main menu, before any screen that fills the name lists.
     <Fact>
     Public Sub LoadFillsNameListsAndStadiums()
-        Module1.firstname = Nothing : Module1.lastname = Nothing : Module1.jcrew = 0 : Module1.LN = 0
+        Module1.firstname = Nothing : Module1.lastname = Nothing : Module1.firstnameCount = 0 : Module1.LN = 0
         Using f As New TeamCreator()
             f.Show()
             f.TabControl1.SelectedTab = f.TabPage2
