@@ -2364,7 +2364,6 @@ Module Module1
     Friend PR1rat As Integer = 3
     Friend PR2rat As Integer = 3
     Friend Krat As Integer = 0
-    Friend Klooong As Integer = 0
     Friend Kperc As Integer = 0
     Friend Prat As Integer = 36
     ''' <summary>
