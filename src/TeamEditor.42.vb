@@ -1,5 +1,3 @@
-Imports IniReader
-
 Partial Public Class TeamEditor
     Inherits System.Windows.Forms.Form
 
