@@ -17,9 +17,8 @@ Partial Public Class Draftclassmaker
         Dim fullname As String = ""
         ' If nothing is selected, CInt gives 0 and no rows are made.
         Do While CInt(DB_count.SelectedItem) > plc
-            ' Placeholder row that holds a name and five ratings. The array is String, so these
-            ' numbers go in as text, and every cell is overwritten below.
-            curlevel = {"Name", CInt(70), CInt(70), CInt(70), CInt(70), CInt(70)}
+            ' Placeholder row that holds a name and five ratings. Every cell is overwritten below.
+            curlevel = {"Name", "70", "70", "70", "70", "70"}
 
             ' Rows are added in order and sorted only after the loop, so the row just added sits
             ' at index plc. Sorting inside the loop would move rows under these writes.
@@ -195,7 +194,7 @@ Partial Public Class Draftclassmaker
         Do While CInt(LB_count.SelectedItem) > plc
             ' 210 is the total of the three 70 placeholders. All four numbers are overwritten
             ' below.
-            curlevel = {"Name", CInt(70), CInt(70), CInt(70), CInt(210)}
+            curlevel = {"Name", "70", "70", "70", "210"}
 
             LBclass.Rows.Add(curlevel)
 
@@ -307,7 +306,7 @@ Partial Public Class Draftclassmaker
         Dim innum As Integer = 0
         Dim fullname As String = ""
         Do While CInt(DL_count.SelectedItem) > plc
-            curlevel = {"Name", CInt(70), CInt(70), CInt(70), CInt(210)}
+            curlevel = {"Name", "70", "70", "70", "210"}
 
             DLclass.Rows.Add(curlevel)
 
