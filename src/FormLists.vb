@@ -45,20 +45,18 @@ Module FormLists
     ''' Fills firstname and lastname from the name resources, with firstnameCount and LN their counts.
     ''' </summary>
     Sub FillNames()
-        Dim firstHOLD As String = My.Resources.malefirstnames
         firstnameCount = 0
         ' Splits on CR LF, the resource's line ends, whatever the platform's own new line is.
         ' StringSplitOptions.None keeps blank lines, including an empty last entry after a
         ' trailing line break.
-        firstname = firstHOLD.Split({vbCrLf}, StringSplitOptions.None)
+        firstname = My.Resources.malefirstnames.Split({vbCrLf}, StringSplitOptions.None)
         ' Leaves firstnameCount one past the last index, which equals the number of entries: three names
         ' give firstnameCount = 3.
         For firstnameCount = 0 To UBound(firstname)
 
         Next
-        Dim lastHOLD As String = My.Resources.Lastnames
         LN = 0
-        lastname = lastHOLD.Split({vbCrLf}, StringSplitOptions.None)
+        lastname = My.Resources.Lastnames.Split({vbCrLf}, StringSplitOptions.None)
         ' Leaves LN at the count of last names in the same way.
         For LN = 0 To UBound(lastname)
 
