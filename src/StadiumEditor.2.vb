@@ -103,7 +103,6 @@ Partial Public Class StadiumEditor
                 Else
                     MsgBox("File Does Not Exist")
                 End If
-                Dim exportstring As String = teamText
                 ' Fields are located purely by comma position, so the file must have at least 463
                 ' fields; a shorter file throws on the first out-of-range index below.
                 hraw = teamText.Split(","c)
