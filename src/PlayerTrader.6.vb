@@ -30,7 +30,6 @@ Partial Public Class PlayerTrader
                 Else
                     MsgBox("File Does Not Exist")
                 End If
-                Dim output As String = feed
                 ' Field layout used below: index 1 is "F~A~F" for a free agent file, and the level
                 ' is at index 2. A team file instead keeps RGB triples at 1-3, 4-6, 13-15, 16-18
                 ' and 466-468, a label at 465 and the level at 514, so it needs at least 515
