@@ -44,7 +44,6 @@ Partial Public Class TeamDeveloper
                     MsgBox("File Does Not Exist")
                 End If
 
-                Dim content As String = filevar
                 hraw = filevar.Split(","c)
 
                 Dim j As Integer
