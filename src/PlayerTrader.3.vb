@@ -40,7 +40,6 @@ Partial Public Class PlayerTrader
             Else
                 MsgBox("File Does Not Exist")
             End If
-            Dim vcheck = vtextfile
             ' The earlier array is kept, so a file that cannot be read leaves this side's players
             ' as they were.
             Dim keepraw() As String = vraw
