@@ -211,7 +211,6 @@ Partial Public Class PlayerTrader
 						Else
 							MsgBox("File Does Not Exist")
 						End If
-						Dim loadedtextcheck = loadedtext
 						' The visiting array is replaced by the fields just read, so later work
 						' sees the saved scheme and starters.
 						vraw = loadedtext.Split(New Char() {","c})
@@ -462,7 +461,6 @@ Partial Public Class PlayerTrader
 				Else
 					MsgBox("File Does Not Exist")
 				End If
-				Dim loadedtextcheck = loadedtext
 				' The home array is replaced by the saved fields, so later work sees the new
 				' scheme and starters.
 				hraw = loadedtext.Split(New Char() {","c})
