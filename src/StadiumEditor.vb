@@ -259,7 +259,6 @@ Partial Public Class StadiumEditor
                         MsgBox("File Does Not Exist")
                     End If
 
-                    Dim sdrcontinuousstring As String = sdrstadium
                     ' The file is one flat comma-separated list. Every index used below is a
                     ' position in that list, so inserting or removing a field anywhere shifts all
                     ' the fields after it.
