@@ -87,8 +87,6 @@ Public Class MainMenu
                     MsgBox("File Does Not Exist")
                 End If
 
-                Dim huh As String
-                huh = fileReader
                 ' The team's fields go into hraw rather than to the form, and hraw is set before
                 ' TeamEditor is created.
                 hraw = fileReader.Split(","c)
@@ -132,8 +130,6 @@ Public Class MainMenu
                     MsgBox("File Does Not Exist")
                 End If
 
-                Dim huh As String
-                huh = fileReader
                 ' This is the same load as the Team Editor; hraw is filled before TeamDeveloper is
                 ' created.
                 hraw = fileReader.Split(","c)
