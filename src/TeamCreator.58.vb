@@ -43,8 +43,6 @@ Partial Public Class TeamCreator
                     Else
                         MsgBox("File Does Not Exist")
                     End If
-                    Dim rawtext As String
-                    rawtext = bulktexthold
                     ' hraw is a class-level array, so it stays filled after this method returns.
                     ' Any comma inside a name splits that name into two fields and shifts every
                     ' later index by one.
