@@ -362,7 +362,7 @@ Partial Public Class PlayerTrader
 				End If   'CLOSE DOES FILE EXIST CHECK
 				' Shown after every confirmed save of the visiting side, whether or not the file
 				' was read back.
-				Dim result = MsgBox("Your team has been saved. Remember, if you moved the team to a new directory, don't forget to move the helmets as well.", MsgBoxStyle.OkOnly, "PELNORIX Football")
+				MsgBox("Your team has been saved. Remember, if you moved the team to a new directory, don't forget to move the helmets as well.", MsgBoxStyle.OkOnly, "PELNORIX Football")
 
 			End If   'CLOSE FILEDIALOG
 			'HOME
@@ -595,7 +595,7 @@ Partial Public Class PlayerTrader
 					vnotifier.Text = "Double-click a player name to add that player to the trade queue"
 					trade.Visible = True
 				End If
-				Dim result = MsgBox("Your team has been saved. Remember, if you moved the team to a new directory, don't forget to move the helmets as well.", MsgBoxStyle.OkOnly, "PELNORIX Football")
+				MsgBox("Your team has been saved. Remember, if you moved the team to a new directory, don't forget to move the helmets as well.", MsgBoxStyle.OkOnly, "PELNORIX Football")
 			End If
 
 		End If
