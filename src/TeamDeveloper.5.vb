@@ -2240,7 +2240,7 @@ Partial Public Class TeamDeveloper
         developbutton.Enabled = False
         savebutton.Enabled = True
         ' Only an OK button is offered, so the result always comes back as OK.
-        Dim saved As MsgBoxResult = MsgBox("All players have been developed.  Mouse over any number value to see the change.  Don't forget to save your changes!", MsgBoxStyle.OkOnly, "PELNORIX Football")
+        MsgBox("All players have been developed.  Mouse over any number value to see the change.  Don't forget to save your changes!", MsgBoxStyle.OkOnly, "PELNORIX Football")
     End Sub
 
     Private Sub developbutton_Click(sender As Object, e As EventArgs) Handles developbutton.Click
