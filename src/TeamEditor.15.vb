@@ -49,7 +49,7 @@ Partial Public Class TeamEditor
                 ' Refuses when the H picture was itself made by flipping a file image. The index 0
                 ' branch sets exactly these two flags, so the two directions block each other.
                 If (CreatorHflip = True And CreatorHfromfile = True) Then
-                    Dim retVal As String = MsgBox("Cannot re-flip image that has already been flipped.", 0, "Helmet error")
+                    MsgBox("Cannot re-flip image that has already been flipped.", 0, "Helmet error")
                 Else
                     If CreatorHfromfile = False Then
                         ' For list images, mirroring copies the list position rather than flipping
@@ -72,7 +72,7 @@ Partial Public Class TeamEditor
                 ' Same guard in the other direction. It is tripped by the V flags set in the index
                 ' 1 branch.
                 If (CreatorVflip = True And CreatorVfromfile = True) Then
-                    Dim retVal As String = MsgBox("Cannot re-flip image that has already been flipped.", 0, "Helmet error")
+                    MsgBox("Cannot re-flip image that has already been flipped.", 0, "Helmet error")
                 Else
                     If CreatorVfromfile = False Then
                         HhelmetPL.SelectedIndex = VhelmetPL.SelectedIndex
