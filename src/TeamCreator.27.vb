@@ -45,7 +45,7 @@ Partial Public Class TeamCreator
                 ' Refuses when the home image was itself produced by mirroring the visitor file,
                 ' so a mirrored picture is never mirrored a second time.
                 If CreatorHflip = True And CreatorHfromfile = True Then
-                    Dim myvar4 As String = MsgBox("Cannot re-flip image that has already been flipped.", , "Helmet error")
+                    MsgBox("Cannot re-flip image that has already been flipped.", , "Helmet error")
                 Else
                     If CreatorHfromfile <> True Then
                         ' A preloaded home helmet is mirrored by giving the visitor list the same
@@ -74,7 +74,7 @@ Partial Public Class TeamCreator
                 End If
             Else
                 If CreatorVflip = True And CreatorVfromfile = True Then
-                    Dim myvar4 As String = MsgBox("Cannot re-flip image that has already been flipped.", , "Helmet error")
+                    MsgBox("Cannot re-flip image that has already been flipped.", , "Helmet error")
                 Else
                     If CreatorVfromfile <> True Then
                         HhelmetPL.SelectedIndex = VhelmetPL.SelectedIndex
