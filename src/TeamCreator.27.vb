@@ -52,7 +52,6 @@ Partial Public Class TeamCreator
                         ' index as the home list.
                         VhelmetPL.SelectedIndex = HhelmetPL.SelectedIndex
                     Else
-                        Dim myvar1 As Image = PictureBox2.Image
                         ' Reloads the home file instead of reusing PictureBox2.Image, because
                         ' RotateFlip changes an image in place and would otherwise mirror the home
                         ' picture as well.
@@ -79,7 +78,6 @@ Partial Public Class TeamCreator
                     If CreatorVfromfile <> True Then
                         HhelmetPL.SelectedIndex = VhelmetPL.SelectedIndex
                     Else
-                        Dim myvar6 As Image = PictureBox1.Image
                         Dim oldPic2 As Image = PictureBox2.Image
                         PictureBox2.Image = Image.FromFile(vhelmetload)
                         If oldPic2 IsNot Nothing Then oldPic2.Dispose()
