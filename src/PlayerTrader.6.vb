@@ -549,8 +549,7 @@ Partial Public Class PlayerTrader
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Dim warning As Integer = MsgBox("Unsaved changes will be lost. Are you sure you want to return to the main menu?", MsgBoxStyle.YesNo, "PELNORIX Football")
-        ' 6 is the value MsgBox returns for Yes.
-        If warning = 6 Then
+        If warning = MsgBoxResult.Yes Then
             My.Forms.MainMenu.Visible = True
             ' The main menu is made visible before this form is disposed, so a window stays on
             ' screen.
