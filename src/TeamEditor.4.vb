@@ -726,14 +726,12 @@ Partial Public Class TeamEditor
     End Sub
 
     ''' <summary>
-    ''' MsgBox returns MsgBoxResult. Its Yes value is 6, the same as DialogResult.Yes, so this
-    ''' comparison works. The main menu is shown before this form is disposed, so some window always
-    ''' stays visible.
+    ''' The main menu is shown before this form is disposed, so some window always stays visible.
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Dim msgret As Integer
         msgret = MsgBox("Unsaved changes will be lost. Are you sure you want to return to the main menu?", MsgBoxStyle.YesNo, "PELNORIX Football")
-        If msgret = Windows.Forms.DialogResult.Yes Then
+        If msgret = MsgBoxResult.Yes Then
             MainMenu.Visible = True
             Me.Dispose()
         Else
