@@ -290,7 +290,7 @@ Partial Public Class TeamCreator
     ''' dropped, so a comma can never split the name field in the team file.
     ''' </summary>
     Private Sub Teamname_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Teamname.KeyPress
-        If Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 32 And (Asc(e.KeyChar) < 65 Or Asc(e.KeyChar) > 90) And (Asc(e.KeyChar) < 97 Or Asc(e.KeyChar) > 122) Then
+        If Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> Keys.Space And (Asc(e.KeyChar) < 65 Or Asc(e.KeyChar) > 90) And (Asc(e.KeyChar) < 97 Or Asc(e.KeyChar) > 122) Then
             e.KeyChar = ChrW(0)
             e.Handled = True
         End If
