@@ -41,7 +41,7 @@ Public Module DialogDriver
     End Function
 End Module
 
-Friend Module Keys
+Friend Module KeyInput
     ''' <summary>Types one key into a control as the user would; True when the control refuses it.</summary>
     Friend Function Press(c As Control, key As Char) As Boolean
         Dim e As New KeyPressEventArgs(key)
@@ -58,7 +58,6 @@ Friend Module TestTeams
     Function WriteTeamFile(name As String, path As String) As String
         Dim abb As String = (name.Replace(" ", "") + "XXX").Substring(0, 4).ToUpper()
         Dim lines As New List(Of String)
-        Dim starters As New List(Of String)
         ' 0-27: name, name/road/home colours, no third colour, helmets, abbreviation
         lines.Add(name + "," + String.Join(",", Enumerable.Range(1, 18).Select(Function(i) CStr(i * 10))) + ",X,0,0,0,250,250,")
         lines.Add("My.Resources.Denver1,My.Resources.Denver1R," + abb + ",")

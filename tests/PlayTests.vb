@@ -1,5 +1,5 @@
 <Collection("forms")>
-Public Class InGame3Tests
+Public Class PlayTests
     ' A game between two test teams read through TeamSelect, both coached by hand, with the
     ' visitors on offense at their own 40, first and ten, the game under way.
     Friend Shared Function NewGame() As InGame
@@ -199,5 +199,68 @@ Public Class InGame3Tests
         Assert.Equal("DEFENSE: CPU", g.IGoptionVDEF.Text)
         Assert.False(Module1.vocontrol)
         Assert.False(Module1.vkickoffcontrol)
+    End Sub
+
+    ' Runs a step that may never end on a thread of its own; True when it ends within 10 s.
+    Private Function Ends(steps As Action) As Boolean
+        Dim t As New Threading.Thread(Sub() steps()) With {.IsBackground = True}
+        t.Start()
+        Return t.Join(10000)
+    End Function
+
+    ' Every defensive back of both teams struck out in TeamSelect: the pick of the pass defender,
+    ' short (DB draw) or long (DB draw unless the defense is Prevent), still ends.
+    <Fact>
+    Public Sub PassDefenderPickEndsWithEveryBackStruckOut()
+        Dim ts = WindowsApplication1.My.MyProject.Forms.TeamSelect
+        NewGame().Close()
+        Dim strike = Sub()
+                         For Each grid In {ts.vDBdata, ts.hDBdata}
+                             For k = 0 To 5
+                                 GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(3, k)})
+                             Next
+                         Next
+                     End Sub
+        strike()
+        Dim g As New InGame()
+        g.Show()
+        strike()
+        For Each t In {0, 6}
+            g.Passtype.SelectedIndex = t
+            For Each pick In {New Action(AddressOf g.Vpassdefended), New Action(AddressOf g.Hpassdefended)}
+                Assert.True(Ends(pick))
+            Next
+        Next
+        g.Close()
+    End Sub
+
+    ' The visitors' three backup linemen struck out in TeamSelect: on deeper passes the rare block
+    ' rolls (about one pass in twenty) still pick one of the five healthy starters.
+    <Fact>
+    Public Sub PassBlockRollEndsWithTheBackupLinemenStruckOut()
+        Dim ts = WindowsApplication1.My.MyProject.Forms.TeamSelect
+        NewGame().Close()
+        Dim strike = Sub()
+                         For k = 5 To 7
+                             GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ts.vOLdata, {New DataGridViewCellEventArgs(1, k)})
+                         Next
+                     End Sub
+        strike()
+        Dim g As New InGame()
+        g.Show()
+        strike()
+        g.RecalculateDefenses()
+        g.vposssb.Visible = True : g.hposssb.Visible = False
+        Module1.yardline = 40
+        CallDefense(g)
+        g.PASS.PerformClick()
+        g.Passtype.SelectedIndex = 3
+        Module1.Dice = New Random(1)
+        Assert.True(Ends(Sub()
+                             For i = 1 To 4000
+                                 GetType(InGame).GetMethod("Vpasscalculate", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, Nothing)
+                             Next
+                         End Sub))
+        g.Close()
     End Sub
 End Class

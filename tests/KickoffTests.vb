@@ -1,8 +1,7 @@
-' Issue 4 (InGame group 1): kickoff, onside kick and safety free kick chains, driven through
-' Actionroll. NewGame shows InGame with two minimal teams; once Form3_Load is joined it may need
-' the lead's test-team fixture instead.
+' Kickoff, onside kick and safety free kick chains, driven through Actionroll. NewGame shows
+' InGame with two minimal teams.
 <Collection("forms")>
-Public Class InGame1Tests
+Public Class KickoffTests
     Private Function NewGame() As InGame
         vraw = Enumerable.Repeat("", 500).ToArray()
         hraw = Enumerable.Repeat("", 500).ToArray()
@@ -66,69 +65,6 @@ Public Class InGame1Tests
         Run(g, 2)
         Assert.Equal(20, yardline)
         Assert.True(safetypuntAWAY Or puntORsafety = "sends the free kick")
-        g.Close()
-    End Sub
-
-    ' Runs a step that may never end on a thread of its own; True when it ends within 10 s.
-    Private Function Ends(steps As Action) As Boolean
-        Dim t As New Threading.Thread(Sub() steps()) With {.IsBackground = True}
-        t.Start()
-        Return t.Join(10000)
-    End Function
-
-    ' Every defensive back of both teams struck out in TeamSelect: the pick of the pass defender,
-    ' short (DB draw) or long (DB draw unless the defense is Prevent), still ends.
-    <Fact>
-    Public Sub PassDefenderPickEndsWithEveryBackStruckOut()
-        Dim ts = WindowsApplication1.My.MyProject.Forms.TeamSelect
-        InGame3Tests.NewGame().Close()
-        Dim strike = Sub()
-                         For Each grid In {ts.vDBdata, ts.hDBdata}
-                             For k = 0 To 5
-                                 GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(3, k)})
-                             Next
-                         Next
-                     End Sub
-        strike()
-        Dim g As New InGame()
-        g.Show()
-        strike()
-        For Each t In {0, 6}
-            g.Passtype.SelectedIndex = t
-            For Each pick In {New Action(AddressOf g.Vpassdefended), New Action(AddressOf g.Hpassdefended)}
-                Assert.True(Ends(pick))
-            Next
-        Next
-        g.Close()
-    End Sub
-
-    ' The visitors' three backup linemen struck out in TeamSelect: on deeper passes the rare block
-    ' rolls (about one pass in twenty) still pick one of the five healthy starters.
-    <Fact>
-    Public Sub PassBlockRollEndsWithTheBackupLinemenStruckOut()
-        Dim ts = WindowsApplication1.My.MyProject.Forms.TeamSelect
-        InGame3Tests.NewGame().Close()
-        Dim strike = Sub()
-                         For k = 5 To 7
-                             GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ts.vOLdata, {New DataGridViewCellEventArgs(1, k)})
-                         Next
-                     End Sub
-        strike()
-        Dim g As New InGame()
-        g.Show()
-        strike()
-        g.RecalculateDefenses()
-        g.vposssb.Visible = True : g.hposssb.Visible = False
-        Module1.yardline = 40
-        InGame3Tests.CallDefense(g)
-        g.PASS.PerformClick()
-        g.Passtype.SelectedIndex = 3
-        Module1.Dice = New Random(1)
-        Assert.True(Ends(Sub()
-                             For i = 1 To 4000
-                                 GetType(InGame).GetMethod("Vpasscalculate", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, Nothing)
-                             Next
-                         End Sub))
         g.Close()
     End Sub
 End Class

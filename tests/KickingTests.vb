@@ -1,7 +1,7 @@
 ' The game form is created but not shown, so vposssb reads hidden and every step acts for the
 ' home side, which has the ball.
 <Collection("forms")>
-Public Class InGame2Tests
+Public Class KickingTests
 
     Private Function NewGame() As InGame
         Module1.hraw = Enumerable.Repeat("", 600).ToArray()
@@ -53,18 +53,18 @@ Public Class InGame2Tests
     End Sub
 
     ' A punt or a fake on fourth and ten, called with the human buttons in a game between the test
-    ' teams (InGame3Tests), the return team answering the keyboard prompt with key 1.
+    ' teams (PlayTests), the return team answering the keyboard prompt with key 1.
     Private Function FourthDownPunt(choice As String, seed As Integer) As InGame
-        Dim g = InGame3Tests.NewGame()
+        Dim g = PlayTests.NewGame()
         Module1.Down = 4
         Module1.Dice = New Random(seed)
-        InGame3Tests.CallDefense(g)
+        PlayTests.CallDefense(g)
         g.SPECIAL.PerformClick()
         g.PUNT.PerformClick()
-        InGame3Tests.Play(g)
+        PlayTests.Play(g)
         CType(g.Controls.Find(choice, True)(0), Button).PerformClick()
-        InGame3Tests.Key(g, "1"c)
-        InGame3Tests.Play(g)
+        PlayTests.Key(g, "1"c)
+        PlayTests.Play(g)
         Return g
     End Function
 
@@ -84,12 +84,12 @@ Public Class InGame2Tests
     End Sub
     <Fact>
     Public Sub CpuTrailingByTwoAfterALateTouchdownGoesForTwo()
-        Dim g = InGame3Tests.NewGame()
+        Dim g = PlayTests.NewGame()
         Module1.vocontrol = False : Module1.hdcontrol = False
         Module1.qtr = 4 : Module1.vscore = 12 : Module1.hscore = 14
         GetType(InGame).GetMethod("CheckotTD", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, Nothing)
         Assert.Equal("They're going for two!", g.pbp.Text)
-        InGame3Tests.Play(g)
+        PlayTests.Play(g)
         Assert.Contains(Module1.vscore, {12, 14})
         Assert.False(Module1.PATsnap)
     End Sub

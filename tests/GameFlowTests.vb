@@ -1,5 +1,5 @@
 <Collection("forms")>
-Public Class InGame4Tests
+Public Class GameFlowTests
     Private Function NewGame() As InGame
         vraw = Enumerable.Repeat("7", 600).ToArray()
         hraw = Enumerable.Repeat("7", 600).ToArray()
