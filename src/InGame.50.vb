@@ -32,9 +32,9 @@ Partial Public Class InGame
         ' built from yardline before yardline moves below, so it must come first.
         Dim fieldposition As String = ""
         Dim clockrunandstop As Boolean = False
-        ' girafr is the grid row index and clockrunandstop ends each scan loop. Both are shared by
+        ' gridRow is the grid row index and clockrunandstop ends each scan loop. Both are shared by
         ' every scan in this method and must be back at 0 and False before each one starts.
-        Dim girafr As Integer = 0
+        Dim gridRow As Integer = 0
 
         If vposssb.Visible Then
             ' v moves toward 100, so the spot is yardline plus the gain. receiveryards counts from
@@ -119,131 +119,131 @@ Partial Public Class InGame
                     ' Linear scan for the passer's row. A row whose column 0 matches the name is
                     ' updated; otherwise the first row with an empty name cell is claimed. Filled
                     ' rows must sit above empty ones, and an empty row must exist. Nothing else
-                    ' stops girafr before it passes the last row.
+                    ' stops gridRow before it passes the last row.
                     Do While clockrunandstop = False
-                        If passer = vQBData.Item(0, girafr).Value Then
+                        If passer = vQBData.Item(0, gridRow).Value Then
                             ' Columns 1 and 2 each rise by one for this completion. Column 3 takes
                             ' the net yards, which are negative on this path, so a 3-yard loss
                             ' lowers the total by 3.
-                            vQBData.Item(1, girafr).Value = CInt(vQBData.Item(1, girafr).Value) + 1
-                            vQBData.Item(2, girafr).Value = CInt(vQBData.Item(2, girafr).Value) + 1
-                            vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                            vQBData.Item(3, girafr).Value = CInt(vQBData.Item(3, girafr).Value) + receiveryards + caughtat
+                            vQBData.Item(1, gridRow).Value = CInt(vQBData.Item(1, gridRow).Value) + 1
+                            vQBData.Item(2, gridRow).Value = CInt(vQBData.Item(2, gridRow).Value) + 1
+                            vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                            vQBData.Item(3, gridRow).Value = CInt(vQBData.Item(3, gridRow).Value) + receiveryards + caughtat
                             clockrunandstop = True
                         Else
                             ' A new player's row gets every numeric cell written, including zeros
                             ' for columns 4 and 5, so later CInt reads of that row always find a
                             ' value.
-                            If vQBData.Item(0, girafr).Value = "" Then
-                                vQBData.Item(0, girafr).Value = passer
-                                vQBData.Item(1, girafr).Value = 1
-                                vQBData.Item(2, girafr).Value = 1
-                                vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                vQBData.Item(3, girafr).Value = receiveryards + caughtat
-                                vQBData.Item(4, girafr).Value = 0
-                                vQBData.Item(5, girafr).Value = 0
+                            If vQBData.Item(0, gridRow).Value = "" Then
+                                vQBData.Item(0, gridRow).Value = passer
+                                vQBData.Item(1, gridRow).Value = 1
+                                vQBData.Item(2, gridRow).Value = 1
+                                vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                vQBData.Item(3, gridRow).Value = receiveryards + caughtat
+                                vQBData.Item(4, gridRow).Value = 0
+                                vQBData.Item(5, gridRow).Value = 0
                                 clockrunandstop = True
                             Else
-                                girafr = girafr + 1
+                                gridRow = gridRow + 1
                             End If
                         End If
                     Loop
 
                     ' Sorting reorders the rows, so any index found before the sort is stale. That
-                    ' is why girafr goes back to 0 and clockrunandstop back to False before the
+                    ' is why gridRow goes back to 0 and clockrunandstop back to False before the
                     ' next scan.
                     vQBData.Refresh()
                     ' The QB grid is kept in descending order of column 2, and the receiver grid
                     ' below in descending order of column 1. Both counts rise on every completion
                     ' recorded in this method.
                     vQBData.Sort(vQBData.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                    girafr = 0
+                    gridRow = 0
                     clockrunandstop = False
 
                     ' Same scan on the receiver grid. Column 1 rises by one per catch and column 2
                     ' takes the yards. New rows start with 0 in columns 3 and 4.
                     Do While clockrunandstop = False
                         'check if player exists in current save
-                        If receivername = vWRdata.Item(0, girafr).Value Then
-                            vWRdata.Item(1, girafr).Value = CInt(vWRdata.Item(1, girafr).Value) + 1
-                            vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                            vWRdata.Item(2, girafr).Value = CInt(vWRdata.Item(2, girafr).Value) + receiveryards + caughtat
+                        If receivername = vWRdata.Item(0, gridRow).Value Then
+                            vWRdata.Item(1, gridRow).Value = CInt(vWRdata.Item(1, gridRow).Value) + 1
+                            vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                            vWRdata.Item(2, gridRow).Value = CInt(vWRdata.Item(2, gridRow).Value) + receiveryards + caughtat
                             clockrunandstop = True
                         Else
-                            If vWRdata.Item(0, girafr).Value = "" Then
-                                vWRdata.Item(0, girafr).Value = receivername
-                                vWRdata.Item(1, girafr).Value = 1
-                                vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                vWRdata.Item(2, girafr).Value = receiveryards + caughtat
-                                vWRdata.Item(3, girafr).Value = 0 'TDs
-                                vWRdata.Item(4, girafr).Value = 0 'fumbles
+                            If vWRdata.Item(0, gridRow).Value = "" Then
+                                vWRdata.Item(0, gridRow).Value = receivername
+                                vWRdata.Item(1, gridRow).Value = 1
+                                vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                vWRdata.Item(2, gridRow).Value = receiveryards + caughtat
+                                vWRdata.Item(3, gridRow).Value = 0 'TDs
+                                vWRdata.Item(4, gridRow).Value = 0 'fumbles
                                 clockrunandstop = True
                             Else
-                                girafr = girafr + 1
+                                gridRow = gridRow + 1
                             End If
                         End If
                     Loop
 
                     vWRdata.Refresh()
                     vWRdata.Sort(vWRdata.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                    girafr = 0
+                    gridRow = 0
                     clockrunandstop = False
                 Else
 
                     Do While clockrunandstop = False
                         'check if player exists in current save
-                        If passer = hQBdata.Item(0, girafr).Value Then
-                            hQBdata.Item(1, girafr).Value = CInt(hQBdata.Item(1, girafr).Value) + 1
-                            hQBdata.Item(2, girafr).Value = CInt(hQBdata.Item(2, girafr).Value) + 1
-                            hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                            hQBdata.Item(3, girafr).Value = CInt(hQBdata.Item(3, girafr).Value) + receiveryards + caughtat
+                        If passer = hQBdata.Item(0, gridRow).Value Then
+                            hQBdata.Item(1, gridRow).Value = CInt(hQBdata.Item(1, gridRow).Value) + 1
+                            hQBdata.Item(2, gridRow).Value = CInt(hQBdata.Item(2, gridRow).Value) + 1
+                            hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                            hQBdata.Item(3, gridRow).Value = CInt(hQBdata.Item(3, gridRow).Value) + receiveryards + caughtat
                             clockrunandstop = True
                         Else
-                            If hQBdata.Item(0, girafr).Value = "" Then
-                                hQBdata.Item(0, girafr).Value = passer
-                                hQBdata.Item(1, girafr).Value = 1 'games played
-                                hQBdata.Item(2, girafr).Value = 1 'attempts
-                                hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                hQBdata.Item(3, girafr).Value = receiveryards + caughtat 'yards
-                                hQBdata.Item(4, girafr).Value = 0 'TD
-                                hQBdata.Item(5, girafr).Value = 0 'INT
+                            If hQBdata.Item(0, gridRow).Value = "" Then
+                                hQBdata.Item(0, gridRow).Value = passer
+                                hQBdata.Item(1, gridRow).Value = 1 'games played
+                                hQBdata.Item(2, gridRow).Value = 1 'attempts
+                                hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                hQBdata.Item(3, gridRow).Value = receiveryards + caughtat 'yards
+                                hQBdata.Item(4, gridRow).Value = 0 'TD
+                                hQBdata.Item(5, gridRow).Value = 0 'INT
                                 clockrunandstop = True
                             Else
-                                girafr = girafr + 1
+                                gridRow = gridRow + 1
                             End If
                         End If
                     Loop
 
                     hQBdata.Refresh()
                     hQBdata.Sort(hQBdata.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                    girafr = 0
+                    gridRow = 0
                     clockrunandstop = False
 
                     Do While clockrunandstop = False
                         'check if player exists in current save
-                        If receivername = hWRData.Item(0, girafr).Value Then
-                            hWRData.Item(1, girafr).Value = CInt(hWRData.Item(1, girafr).Value) + 1
-                            hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                            hWRData.Item(2, girafr).Value = CInt(hWRData.Item(2, girafr).Value) + receiveryards + caughtat
+                        If receivername = hWRData.Item(0, gridRow).Value Then
+                            hWRData.Item(1, gridRow).Value = CInt(hWRData.Item(1, gridRow).Value) + 1
+                            hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                            hWRData.Item(2, gridRow).Value = CInt(hWRData.Item(2, gridRow).Value) + receiveryards + caughtat
                             clockrunandstop = True
                         Else
-                            If hWRData.Item(0, girafr).Value = "" Then
-                                hWRData.Item(0, girafr).Value = receivername
-                                hWRData.Item(1, girafr).Value = 1
-                                hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                hWRData.Item(2, girafr).Value = receiveryards + caughtat
-                                hWRData.Item(3, girafr).Value = 0 'TDs
-                                hWRData.Item(4, girafr).Value = 0 'fumbles
+                            If hWRData.Item(0, gridRow).Value = "" Then
+                                hWRData.Item(0, gridRow).Value = receivername
+                                hWRData.Item(1, gridRow).Value = 1
+                                hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                hWRData.Item(2, gridRow).Value = receiveryards + caughtat
+                                hWRData.Item(3, gridRow).Value = 0 'TDs
+                                hWRData.Item(4, gridRow).Value = 0 'fumbles
                                 clockrunandstop = True
                             Else
-                                girafr = girafr + 1
+                                gridRow = gridRow + 1
                             End If
                         End If
                     Loop
 
                     hWRData.Refresh()
                     hWRData.Sort(hWRData.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                    girafr = 0
+                    gridRow = 0
                     clockrunandstop = False
 
                 End If
@@ -323,59 +323,59 @@ Partial Public Class InGame
                 ' each grid.
                 If vposssb.Visible = True Then
                     Do While clockrunandstop = False
-                        If passer = vQBData.Item(0, girafr).Value Then
-                            vQBData.Item(1, girafr).Value = CInt(vQBData.Item(1, girafr).Value) + 1
-                            vQBData.Item(2, girafr).Value = CInt(vQBData.Item(2, girafr).Value) + 1
-                            vQBData.Item(2, girafr).Style.ForeColor = Color.White
+                        If passer = vQBData.Item(0, gridRow).Value Then
+                            vQBData.Item(1, gridRow).Value = CInt(vQBData.Item(1, gridRow).Value) + 1
+                            vQBData.Item(2, gridRow).Value = CInt(vQBData.Item(2, gridRow).Value) + 1
+                            vQBData.Item(2, gridRow).Style.ForeColor = Color.White
                             ' Adds the signed net, which lowers the passer's total here.
-                            vQBData.Item(3, girafr).Value = CInt(vQBData.Item(3, girafr).Value) + receiveryards + caughtat
+                            vQBData.Item(3, gridRow).Value = CInt(vQBData.Item(3, gridRow).Value) + receiveryards + caughtat
                             clockrunandstop = True
                         Else
-                            If vQBData.Item(0, girafr).Value = "" Then
-                                vQBData.Item(0, girafr).Value = passer
-                                vQBData.Item(1, girafr).Value = 1
-                                vQBData.Item(2, girafr).Value = 1
-                                vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                vQBData.Item(3, girafr).Value = receiveryards + caughtat
-                                vQBData.Item(4, girafr).Value = 0
-                                vQBData.Item(5, girafr).Value = 0
+                            If vQBData.Item(0, gridRow).Value = "" Then
+                                vQBData.Item(0, gridRow).Value = passer
+                                vQBData.Item(1, gridRow).Value = 1
+                                vQBData.Item(2, gridRow).Value = 1
+                                vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                vQBData.Item(3, gridRow).Value = receiveryards + caughtat
+                                vQBData.Item(4, gridRow).Value = 0
+                                vQBData.Item(5, gridRow).Value = 0
                                 clockrunandstop = True
                             Else
-                                girafr = girafr + 1
+                                gridRow = gridRow + 1
                             End If
                         End If
                     Loop
 
                     vQBData.Refresh()
                     vQBData.Sort(vQBData.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                    girafr = 0
+                    gridRow = 0
                     clockrunandstop = False
 
                     Do While clockrunandstop = False
                         'check if player exists in current save
-                        If receivername = vWRdata.Item(0, girafr).Value Then
-                            vWRdata.Item(1, girafr).Value = CInt(vWRdata.Item(1, girafr).Value) + 1
-                            vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                            vWRdata.Item(2, girafr).Value = CInt(vWRdata.Item(2, girafr).Value) + receiveryards + caughtat
+                        If receivername = vWRdata.Item(0, gridRow).Value Then
+                            vWRdata.Item(1, gridRow).Value = CInt(vWRdata.Item(1, gridRow).Value) + 1
+                            vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                            vWRdata.Item(2, gridRow).Value = CInt(vWRdata.Item(2, gridRow).Value) + receiveryards + caughtat
                             clockrunandstop = True
                         Else
-                            If vWRdata.Item(0, girafr).Value = "" Then
-                                vWRdata.Item(0, girafr).Value = receivername
-                                vWRdata.Item(1, girafr).Value = 1
-                                vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                vWRdata.Item(2, girafr).Value = receiveryards + caughtat
-                                vWRdata.Item(3, girafr).Value = 0 'TDs
-                                vWRdata.Item(4, girafr).Value = 0 'fumbles
+                            If vWRdata.Item(0, gridRow).Value = "" Then
+                                vWRdata.Item(0, gridRow).Value = receivername
+                                vWRdata.Item(1, gridRow).Value = 1
+                                vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                vWRdata.Item(2, gridRow).Value = receiveryards + caughtat
+                                vWRdata.Item(3, gridRow).Value = 0 'TDs
+                                vWRdata.Item(4, gridRow).Value = 0 'fumbles
                                 clockrunandstop = True
                             Else
-                                girafr = girafr + 1
+                                gridRow = gridRow + 1
                             End If
                         End If
                     Loop
 
                     vWRdata.Refresh()
                     vWRdata.Sort(vWRdata.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                    girafr = 0
+                    gridRow = 0
                     clockrunandstop = False
 
 
@@ -383,58 +383,58 @@ Partial Public Class InGame
 
                     Do While clockrunandstop = False
                         'check if player exists in current save
-                        If passer = hQBdata.Item(0, girafr).Value Then
-                            hQBdata.Item(1, girafr).Value = CInt(hQBdata.Item(1, girafr).Value) + 1
-                            hQBdata.Item(2, girafr).Value = CInt(hQBdata.Item(2, girafr).Value) + 1
-                            hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                            hQBdata.Item(3, girafr).Value = CInt(hQBdata.Item(3, girafr).Value) + receiveryards + caughtat
+                        If passer = hQBdata.Item(0, gridRow).Value Then
+                            hQBdata.Item(1, gridRow).Value = CInt(hQBdata.Item(1, gridRow).Value) + 1
+                            hQBdata.Item(2, gridRow).Value = CInt(hQBdata.Item(2, gridRow).Value) + 1
+                            hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                            hQBdata.Item(3, gridRow).Value = CInt(hQBdata.Item(3, gridRow).Value) + receiveryards + caughtat
                             clockrunandstop = True
                         Else
-                            If hQBdata.Item(0, girafr).Value = "" Then
-                                hQBdata.Item(0, girafr).Value = passer
-                                hQBdata.Item(1, girafr).Value = 1 'games played
-                                hQBdata.Item(2, girafr).Value = 1 'attempts
-                                hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                hQBdata.Item(3, girafr).Value = receiveryards + caughtat 'yards
-                                hQBdata.Item(4, girafr).Value = 0 'TD
-                                hQBdata.Item(5, girafr).Value = 0 'INT
+                            If hQBdata.Item(0, gridRow).Value = "" Then
+                                hQBdata.Item(0, gridRow).Value = passer
+                                hQBdata.Item(1, gridRow).Value = 1 'games played
+                                hQBdata.Item(2, gridRow).Value = 1 'attempts
+                                hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                hQBdata.Item(3, gridRow).Value = receiveryards + caughtat 'yards
+                                hQBdata.Item(4, gridRow).Value = 0 'TD
+                                hQBdata.Item(5, gridRow).Value = 0 'INT
                                 clockrunandstop = True
                             Else
-                                girafr = girafr + 1
+                                gridRow = gridRow + 1
                             End If
                         End If
                     Loop
 
                     hQBdata.Refresh()
                     hQBdata.Sort(hQBdata.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                    girafr = 0
+                    gridRow = 0
                     clockrunandstop = False
 
                     Do While clockrunandstop = False
                         'check if player exists in current save
-                        If receivername = hWRData.Item(0, girafr).Value Then
-                            hWRData.Item(1, girafr).Value = CInt(hWRData.Item(1, girafr).Value) + 1
-                            hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                            hWRData.Item(2, girafr).Value = CInt(hWRData.Item(2, girafr).Value) + receiveryards + caughtat
+                        If receivername = hWRData.Item(0, gridRow).Value Then
+                            hWRData.Item(1, gridRow).Value = CInt(hWRData.Item(1, gridRow).Value) + 1
+                            hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                            hWRData.Item(2, gridRow).Value = CInt(hWRData.Item(2, gridRow).Value) + receiveryards + caughtat
                             clockrunandstop = True
                         Else
-                            If hWRData.Item(0, girafr).Value = "" Then
-                                hWRData.Item(0, girafr).Value = receivername
-                                hWRData.Item(1, girafr).Value = 1
-                                hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                hWRData.Item(2, girafr).Value = receiveryards + caughtat
-                                hWRData.Item(3, girafr).Value = 0 'TDs
-                                hWRData.Item(4, girafr).Value = 0 'fumbles
+                            If hWRData.Item(0, gridRow).Value = "" Then
+                                hWRData.Item(0, gridRow).Value = receivername
+                                hWRData.Item(1, gridRow).Value = 1
+                                hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                hWRData.Item(2, gridRow).Value = receiveryards + caughtat
+                                hWRData.Item(3, gridRow).Value = 0 'TDs
+                                hWRData.Item(4, gridRow).Value = 0 'fumbles
                                 clockrunandstop = True
                             Else
-                                girafr = girafr + 1
+                                gridRow = gridRow + 1
                             End If
                         End If
                     Loop
 
                     hWRData.Refresh()
                     hWRData.Sort(hWRData.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                    girafr = 0
+                    gridRow = 0
                     clockrunandstop = False
 
                 End If
@@ -484,59 +484,59 @@ Partial Public Class InGame
             ' No-gain stats still count the completion; the yards added are a literal 0.
             If vposssb.Visible = True Then
                 Do While clockrunandstop = False
-                    If passer = vQBData.Item(0, girafr).Value Then
-                        vQBData.Item(1, girafr).Value = CInt(vQBData.Item(1, girafr).Value) + 1
-                        vQBData.Item(2, girafr).Value = CInt(vQBData.Item(2, girafr).Value) + 1
-                        vQBData.Item(2, girafr).Style.ForeColor = Color.White
+                    If passer = vQBData.Item(0, gridRow).Value Then
+                        vQBData.Item(1, gridRow).Value = CInt(vQBData.Item(1, gridRow).Value) + 1
+                        vQBData.Item(2, gridRow).Value = CInt(vQBData.Item(2, gridRow).Value) + 1
+                        vQBData.Item(2, gridRow).Style.ForeColor = Color.White
                         ' Adds 0, which keeps the cell a number without changing the total.
-                        vQBData.Item(3, girafr).Value = CInt(vQBData.Item(3, girafr).Value) + 0
+                        vQBData.Item(3, gridRow).Value = CInt(vQBData.Item(3, gridRow).Value) + 0
                         clockrunandstop = True
                     Else
-                        If vQBData.Item(0, girafr).Value = "" Then
-                            vQBData.Item(0, girafr).Value = passer
-                            vQBData.Item(1, girafr).Value = 1
-                            vQBData.Item(2, girafr).Value = 1
-                            vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                            vQBData.Item(3, girafr).Value = 0
-                            vQBData.Item(4, girafr).Value = 0
-                            vQBData.Item(5, girafr).Value = 0
+                        If vQBData.Item(0, gridRow).Value = "" Then
+                            vQBData.Item(0, gridRow).Value = passer
+                            vQBData.Item(1, gridRow).Value = 1
+                            vQBData.Item(2, gridRow).Value = 1
+                            vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                            vQBData.Item(3, gridRow).Value = 0
+                            vQBData.Item(4, gridRow).Value = 0
+                            vQBData.Item(5, gridRow).Value = 0
                             clockrunandstop = True
                         Else
-                            girafr = girafr + 1
+                            gridRow = gridRow + 1
                         End If
                     End If
                 Loop
 
                 vQBData.Refresh()
                 vQBData.Sort(vQBData.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                girafr = 0
+                gridRow = 0
                 clockrunandstop = False
 
                 Do While clockrunandstop = False
                     'check if player exists in current save
-                    If receivername = vWRdata.Item(0, girafr).Value Then
-                        vWRdata.Item(1, girafr).Value = CInt(vWRdata.Item(1, girafr).Value) + 1
-                        vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                        vWRdata.Item(2, girafr).Value = CInt(vWRdata.Item(2, girafr).Value) + 0
+                    If receivername = vWRdata.Item(0, gridRow).Value Then
+                        vWRdata.Item(1, gridRow).Value = CInt(vWRdata.Item(1, gridRow).Value) + 1
+                        vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                        vWRdata.Item(2, gridRow).Value = CInt(vWRdata.Item(2, gridRow).Value) + 0
                         clockrunandstop = True
                     Else
-                        If vWRdata.Item(0, girafr).Value = "" Then
-                            vWRdata.Item(0, girafr).Value = receivername
-                            vWRdata.Item(1, girafr).Value = 1
-                            vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                            vWRdata.Item(2, girafr).Value = 0
-                            vWRdata.Item(3, girafr).Value = 0 'TDs
-                            vWRdata.Item(4, girafr).Value = 0 'fumbles
+                        If vWRdata.Item(0, gridRow).Value = "" Then
+                            vWRdata.Item(0, gridRow).Value = receivername
+                            vWRdata.Item(1, gridRow).Value = 1
+                            vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                            vWRdata.Item(2, gridRow).Value = 0
+                            vWRdata.Item(3, gridRow).Value = 0 'TDs
+                            vWRdata.Item(4, gridRow).Value = 0 'fumbles
                             clockrunandstop = True
                         Else
-                            girafr = girafr + 1
+                            gridRow = gridRow + 1
                         End If
                     End If
                 Loop
 
                 vWRdata.Refresh()
                 vWRdata.Sort(vWRdata.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                girafr = 0
+                gridRow = 0
                 clockrunandstop = False
 
 
@@ -544,59 +544,59 @@ Partial Public Class InGame
 
                 Do While clockrunandstop = False
                     'check if player exists in current save
-                    If passer = hQBdata.Item(0, girafr).Value Then
-                        hQBdata.Item(1, girafr).Value = CInt(hQBdata.Item(1, girafr).Value) + 1
-                        hQBdata.Item(2, girafr).Value = CInt(hQBdata.Item(2, girafr).Value) + 1
-                        hQBdata.Item(2, girafr).Style.ForeColor = Color.White
+                    If passer = hQBdata.Item(0, gridRow).Value Then
+                        hQBdata.Item(1, gridRow).Value = CInt(hQBdata.Item(1, gridRow).Value) + 1
+                        hQBdata.Item(2, gridRow).Value = CInt(hQBdata.Item(2, gridRow).Value) + 1
+                        hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
                         ' Adds 0 on the h side as well.
-                        hQBdata.Item(3, girafr).Value = CInt(hQBdata.Item(3, girafr).Value) + 0
+                        hQBdata.Item(3, gridRow).Value = CInt(hQBdata.Item(3, gridRow).Value) + 0
                         clockrunandstop = True
                     Else
-                        If hQBdata.Item(0, girafr).Value = "" Then
-                            hQBdata.Item(0, girafr).Value = passer
-                            hQBdata.Item(1, girafr).Value = 1 'games played
-                            hQBdata.Item(2, girafr).Value = 1 'attempts
-                            hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                            hQBdata.Item(3, girafr).Value = 0 'yards
-                            hQBdata.Item(4, girafr).Value = 0 'TD
-                            hQBdata.Item(5, girafr).Value = 0 'INT
+                        If hQBdata.Item(0, gridRow).Value = "" Then
+                            hQBdata.Item(0, gridRow).Value = passer
+                            hQBdata.Item(1, gridRow).Value = 1 'games played
+                            hQBdata.Item(2, gridRow).Value = 1 'attempts
+                            hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                            hQBdata.Item(3, gridRow).Value = 0 'yards
+                            hQBdata.Item(4, gridRow).Value = 0 'TD
+                            hQBdata.Item(5, gridRow).Value = 0 'INT
                             clockrunandstop = True
                         Else
-                            girafr = girafr + 1
+                            gridRow = gridRow + 1
                         End If
                     End If
                 Loop
 
                 hQBdata.Refresh()
                 hQBdata.Sort(hQBdata.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                girafr = 0
+                gridRow = 0
                 clockrunandstop = False
 
                 Do While clockrunandstop = False
                     'check if player exists in current save
-                    If receivername = hWRData.Item(0, girafr).Value Then
-                        hWRData.Item(1, girafr).Value = CInt(hWRData.Item(1, girafr).Value) + 1
-                        hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                        hWRData.Item(2, girafr).Value = CInt(hWRData.Item(2, girafr).Value) + 0
+                    If receivername = hWRData.Item(0, gridRow).Value Then
+                        hWRData.Item(1, gridRow).Value = CInt(hWRData.Item(1, gridRow).Value) + 1
+                        hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                        hWRData.Item(2, gridRow).Value = CInt(hWRData.Item(2, gridRow).Value) + 0
                         clockrunandstop = True
                     Else
-                        If hWRData.Item(0, girafr).Value = "" Then
-                            hWRData.Item(0, girafr).Value = receivername
-                            hWRData.Item(1, girafr).Value = 1
-                            hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                            hWRData.Item(2, girafr).Value = 0
-                            hWRData.Item(3, girafr).Value = 0 'TDs
-                            hWRData.Item(4, girafr).Value = 0 'fumbles
+                        If hWRData.Item(0, gridRow).Value = "" Then
+                            hWRData.Item(0, gridRow).Value = receivername
+                            hWRData.Item(1, gridRow).Value = 1
+                            hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                            hWRData.Item(2, gridRow).Value = 0
+                            hWRData.Item(3, gridRow).Value = 0 'TDs
+                            hWRData.Item(4, gridRow).Value = 0 'fumbles
                             clockrunandstop = True
                         Else
-                            girafr = girafr + 1
+                            gridRow = gridRow + 1
                         End If
                     End If
                 Loop
 
                 hWRData.Refresh()
                 hWRData.Sort(hWRData.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                girafr = 0
+                gridRow = 0
                 clockrunandstop = False
 
             End If
@@ -711,64 +711,64 @@ Partial Public Class InGame
                     ' to QB column 4 and to receiver column 3.
                     Do While clockrunandstop = False
                         'check if player exists in current save
-                        If passer = vQBData.Item(0, girafr).Value Then
-                            vQBData.Item(1, girafr).Value = CInt(vQBData.Item(1, girafr).Value) + 1
-                            vQBData.Item(2, girafr).Value = CInt(vQBData.Item(2, girafr).Value) + 1
-                            vQBData.Item(2, girafr).Style.ForeColor = Color.White
+                        If passer = vQBData.Item(0, gridRow).Value Then
+                            vQBData.Item(1, gridRow).Value = CInt(vQBData.Item(1, gridRow).Value) + 1
+                            vQBData.Item(2, gridRow).Value = CInt(vQBData.Item(2, gridRow).Value) + 1
+                            vQBData.Item(2, gridRow).Style.ForeColor = Color.White
                             ' Yards come from TDlength, the full distance from scrimmage.
-                            vQBData.Item(3, girafr).Value = CInt(vQBData.Item(3, girafr).Value) + TDlength
-                            vQBData.Item(4, girafr).Value = CInt(vQBData.Item(4, girafr).Value) + 1 'adding 1 TD
+                            vQBData.Item(3, gridRow).Value = CInt(vQBData.Item(3, gridRow).Value) + TDlength
+                            vQBData.Item(4, gridRow).Value = CInt(vQBData.Item(4, gridRow).Value) + 1 'adding 1 TD
                             clockrunandstop = True
                         Else
-                            If vQBData.Item(0, girafr).Value = "" Then
-                                vQBData.Item(0, girafr).Value = passer
-                                vQBData.Item(1, girafr).Value = 1 'games played
-                                vQBData.Item(2, girafr).Value = 1 'attempts
-                                vQBData.Item(2, girafr).Style.ForeColor = Color.White
+                            If vQBData.Item(0, gridRow).Value = "" Then
+                                vQBData.Item(0, gridRow).Value = passer
+                                vQBData.Item(1, gridRow).Value = 1 'games played
+                                vQBData.Item(2, gridRow).Value = 1 'attempts
+                                vQBData.Item(2, gridRow).Style.ForeColor = Color.White
                                 ' A new QB row from a touchdown starts with 1 TD and 0 INT.
-                                vQBData.Item(3, girafr).Value = TDlength 'yards
-                                vQBData.Item(4, girafr).Value = 1 'TD
-                                vQBData.Item(5, girafr).Value = 0 'INT
+                                vQBData.Item(3, gridRow).Value = TDlength 'yards
+                                vQBData.Item(4, gridRow).Value = 1 'TD
+                                vQBData.Item(5, gridRow).Value = 0 'INT
                                 clockrunandstop = True
                             Else
-                                girafr = girafr + 1
+                                gridRow = gridRow + 1
                             End If
                         End If
                     Loop
 
                     vQBData.Refresh()
                     vQBData.Sort(vQBData.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                    girafr = 0
+                    gridRow = 0
                     clockrunandstop = False
 
                     ' Receiver row: yards come from TDlength and column 3 gains one touchdown.
                     Do While clockrunandstop = False
                         'check if player exists in current save
-                        If receivername = vWRdata.Item(0, girafr).Value Then
-                            vWRdata.Item(1, girafr).Value = CInt(vWRdata.Item(1, girafr).Value) + 1
-                            vWRdata.Item(1, girafr).Style.ForeColor = Color.White
+                        If receivername = vWRdata.Item(0, gridRow).Value Then
+                            vWRdata.Item(1, gridRow).Value = CInt(vWRdata.Item(1, gridRow).Value) + 1
+                            vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
                             ' TDlength, not the run after the catch, is what gets credited.
-                            vWRdata.Item(2, girafr).Value = CInt(vWRdata.Item(2, girafr).Value) + TDlength
-                            vWRdata.Item(3, girafr).Value = CInt(vWRdata.Item(3, girafr).Value) + 1
+                            vWRdata.Item(2, gridRow).Value = CInt(vWRdata.Item(2, gridRow).Value) + TDlength
+                            vWRdata.Item(3, gridRow).Value = CInt(vWRdata.Item(3, gridRow).Value) + 1
                             clockrunandstop = True
                         Else
-                            If vWRdata.Item(0, girafr).Value = "" Then
-                                vWRdata.Item(0, girafr).Value = receivername
-                                vWRdata.Item(1, girafr).Value = 1
-                                vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                vWRdata.Item(2, girafr).Value = TDlength
-                                vWRdata.Item(3, girafr).Value = 1
-                                vWRdata.Item(4, girafr).Value = 0 'fumbles
+                            If vWRdata.Item(0, gridRow).Value = "" Then
+                                vWRdata.Item(0, gridRow).Value = receivername
+                                vWRdata.Item(1, gridRow).Value = 1
+                                vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                vWRdata.Item(2, gridRow).Value = TDlength
+                                vWRdata.Item(3, gridRow).Value = 1
+                                vWRdata.Item(4, gridRow).Value = 0 'fumbles
                                 clockrunandstop = True
                             Else
-                                girafr = girafr + 1
+                                gridRow = gridRow + 1
                             End If
                         End If
                     Loop
 
                     vWRdata.Refresh()
                     vWRdata.Sort(vWRdata.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                    girafr = 0
+                    gridRow = 0
                     clockrunandstop = False
 
 
@@ -777,62 +777,62 @@ Partial Public Class InGame
                     ' h-side touchdown stats follow the same rules as the v side above.
                     Do While clockrunandstop = False
                         'check if player exists in current save
-                        If passer = hQBdata.Item(0, girafr).Value Then
-                            hQBdata.Item(1, girafr).Value = CInt(hQBdata.Item(1, girafr).Value) + 1
-                            hQBdata.Item(2, girafr).Value = CInt(hQBdata.Item(2, girafr).Value) + 1
-                            hQBdata.Item(2, girafr).Style.ForeColor = Color.White
+                        If passer = hQBdata.Item(0, gridRow).Value Then
+                            hQBdata.Item(1, gridRow).Value = CInt(hQBdata.Item(1, gridRow).Value) + 1
+                            hQBdata.Item(2, gridRow).Value = CInt(hQBdata.Item(2, gridRow).Value) + 1
+                            hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
                             ' Adds TDlength, measured from h's scrimmage spot to 0.
-                            hQBdata.Item(3, girafr).Value = CInt(hQBdata.Item(3, girafr).Value) + TDlength
-                            hQBdata.Item(4, girafr).Value = CInt(hQBdata.Item(4, girafr).Value) + 1 'adding 1 TD
+                            hQBdata.Item(3, gridRow).Value = CInt(hQBdata.Item(3, gridRow).Value) + TDlength
+                            hQBdata.Item(4, gridRow).Value = CInt(hQBdata.Item(4, gridRow).Value) + 1 'adding 1 TD
                             clockrunandstop = True
                         Else
-                            If hQBdata.Item(0, girafr).Value = "" Then
-                                hQBdata.Item(0, girafr).Value = passer
-                                hQBdata.Item(1, girafr).Value = 1 'games played
-                                hQBdata.Item(2, girafr).Value = 1 'attempts
-                                hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                hQBdata.Item(3, girafr).Value = TDlength 'yards
-                                hQBdata.Item(4, girafr).Value = 1 'TD
-                                hQBdata.Item(5, girafr).Value = 0 'INT
+                            If hQBdata.Item(0, gridRow).Value = "" Then
+                                hQBdata.Item(0, gridRow).Value = passer
+                                hQBdata.Item(1, gridRow).Value = 1 'games played
+                                hQBdata.Item(2, gridRow).Value = 1 'attempts
+                                hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                hQBdata.Item(3, gridRow).Value = TDlength 'yards
+                                hQBdata.Item(4, gridRow).Value = 1 'TD
+                                hQBdata.Item(5, gridRow).Value = 0 'INT
                                 clockrunandstop = True
                             Else
-                                girafr = girafr + 1
+                                gridRow = gridRow + 1
                             End If
                         End If
                     Loop
 
                     hQBdata.Refresh()
                     hQBdata.Sort(hQBdata.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                    girafr = 0
+                    gridRow = 0
                     clockrunandstop = False
 
                     ' The h receiver gains TDlength yards and one touchdown.
                     Do While clockrunandstop = False
                         'check if player exists in current save
-                        If receivername = hWRData.Item(0, girafr).Value Then
-                            hWRData.Item(1, girafr).Value = CInt(hWRData.Item(1, girafr).Value) + 1
-                            hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                            hWRData.Item(2, girafr).Value = CInt(hWRData.Item(2, girafr).Value) + TDlength
-                            hWRData.Item(3, girafr).Value = CInt(hWRData.Item(3, girafr).Value) + 1
+                        If receivername = hWRData.Item(0, gridRow).Value Then
+                            hWRData.Item(1, gridRow).Value = CInt(hWRData.Item(1, gridRow).Value) + 1
+                            hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                            hWRData.Item(2, gridRow).Value = CInt(hWRData.Item(2, gridRow).Value) + TDlength
+                            hWRData.Item(3, gridRow).Value = CInt(hWRData.Item(3, gridRow).Value) + 1
                             clockrunandstop = True
                         Else
-                            If hWRData.Item(0, girafr).Value = "" Then
-                                hWRData.Item(0, girafr).Value = receivername
-                                hWRData.Item(1, girafr).Value = 1
-                                hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                hWRData.Item(2, girafr).Value = TDlength
-                                hWRData.Item(3, girafr).Value = 1
-                                hWRData.Item(4, girafr).Value = 0 'fumbles
+                            If hWRData.Item(0, gridRow).Value = "" Then
+                                hWRData.Item(0, gridRow).Value = receivername
+                                hWRData.Item(1, gridRow).Value = 1
+                                hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                hWRData.Item(2, gridRow).Value = TDlength
+                                hWRData.Item(3, gridRow).Value = 1
+                                hWRData.Item(4, gridRow).Value = 0 'fumbles
                                 clockrunandstop = True
                             Else
-                                girafr = girafr + 1
+                                gridRow = gridRow + 1
                             End If
                         End If
                     Loop
 
                     hWRData.Refresh()
                     hWRData.Sort(hWRData.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                    girafr = 0
+                    gridRow = 0
                     clockrunandstop = False
 
                 End If
@@ -954,117 +954,117 @@ Partial Public Class InGame
                                     If vposssb.Visible = True Then
                                         Do While clockrunandstop = False
                                             'check if player exists in current save
-                                            If passer = vQBData.Item(0, girafr).Value Then
-                                                vQBData.Item(1, girafr).Value = CInt(vQBData.Item(1, girafr).Value) + 1
-                                                vQBData.Item(2, girafr).Value = CInt(vQBData.Item(2, girafr).Value) + 1
-                                                vQBData.Item(2, girafr).Style.ForeColor = Color.White
+                                            If passer = vQBData.Item(0, gridRow).Value Then
+                                                vQBData.Item(1, gridRow).Value = CInt(vQBData.Item(1, gridRow).Value) + 1
+                                                vQBData.Item(2, gridRow).Value = CInt(vQBData.Item(2, gridRow).Value) + 1
+                                                vQBData.Item(2, gridRow).Style.ForeColor = Color.White
                                                 ' Adds the net gain, so a 0-yard out-of-bounds catch
                                                 ' leaves the total unchanged.
-                                                vQBData.Item(3, girafr).Value = CInt(vQBData.Item(3, girafr).Value) + receiveryards
+                                                vQBData.Item(3, gridRow).Value = CInt(vQBData.Item(3, gridRow).Value) + receiveryards
                                                 clockrunandstop = True
                                             Else
-                                                If vQBData.Item(0, girafr).Value = "" Then
-                                                    vQBData.Item(0, girafr).Value = passer
-                                                    vQBData.Item(1, girafr).Value = 1 'games played
-                                                    vQBData.Item(2, girafr).Value = 1 'attempts
-                                                    vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                                    vQBData.Item(3, girafr).Value = receiveryards 'yards
-                                                    vQBData.Item(4, girafr).Value = 0 'TD
-                                                    vQBData.Item(5, girafr).Value = 0 'INT
+                                                If vQBData.Item(0, gridRow).Value = "" Then
+                                                    vQBData.Item(0, gridRow).Value = passer
+                                                    vQBData.Item(1, gridRow).Value = 1 'games played
+                                                    vQBData.Item(2, gridRow).Value = 1 'attempts
+                                                    vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                                    vQBData.Item(3, gridRow).Value = receiveryards 'yards
+                                                    vQBData.Item(4, gridRow).Value = 0 'TD
+                                                    vQBData.Item(5, gridRow).Value = 0 'INT
                                                     clockrunandstop = True
                                                 Else
-                                                    girafr = girafr + 1
+                                                    gridRow = gridRow + 1
                                                 End If
                                             End If
                                         Loop
 
                                         vQBData.Refresh()
                                         vQBData.Sort(vQBData.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                        girafr = 0
+                                        gridRow = 0
                                         clockrunandstop = False
 
                                         Do While clockrunandstop = False
                                             'check if player exists in current save
-                                            If receivername = vWRdata.Item(0, girafr).Value Then
-                                                vWRdata.Item(1, girafr).Value = CInt(vWRdata.Item(1, girafr).Value) + 1
-                                                vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                                vWRdata.Item(2, girafr).Value = CInt(vWRdata.Item(2, girafr).Value) + receiveryards
+                                            If receivername = vWRdata.Item(0, gridRow).Value Then
+                                                vWRdata.Item(1, gridRow).Value = CInt(vWRdata.Item(1, gridRow).Value) + 1
+                                                vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                                vWRdata.Item(2, gridRow).Value = CInt(vWRdata.Item(2, gridRow).Value) + receiveryards
                                                 clockrunandstop = True
                                             Else
-                                                If vWRdata.Item(0, girafr).Value = "" Then
-                                                    vWRdata.Item(0, girafr).Value = receivername
-                                                    vWRdata.Item(1, girafr).Value = 1
-                                                    vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                                    vWRdata.Item(2, girafr).Value = receiveryards
-                                                    vWRdata.Item(3, girafr).Value = 0 'TDs
-                                                    vWRdata.Item(4, girafr).Value = 0 'fumbles
+                                                If vWRdata.Item(0, gridRow).Value = "" Then
+                                                    vWRdata.Item(0, gridRow).Value = receivername
+                                                    vWRdata.Item(1, gridRow).Value = 1
+                                                    vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                                    vWRdata.Item(2, gridRow).Value = receiveryards
+                                                    vWRdata.Item(3, gridRow).Value = 0 'TDs
+                                                    vWRdata.Item(4, gridRow).Value = 0 'fumbles
                                                     clockrunandstop = True
                                                 Else
-                                                    girafr = girafr + 1
+                                                    gridRow = gridRow + 1
                                                 End If
                                             End If
                                         Loop
 
                                         vWRdata.Refresh()
                                         vWRdata.Sort(vWRdata.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                        girafr = 0
+                                        gridRow = 0
                                         clockrunandstop = False
                                     Else
 
                                         Do While clockrunandstop = False
                                             'check if player exists in current save
-                                            If passer = hQBdata.Item(0, girafr).Value Then
-                                                hQBdata.Item(1, girafr).Value = CInt(hQBdata.Item(1, girafr).Value) + 1
-                                                hQBdata.Item(2, girafr).Value = CInt(hQBdata.Item(2, girafr).Value) + 1
-                                                hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                                hQBdata.Item(3, girafr).Value = CInt(hQBdata.Item(3, girafr).Value) + receiveryards
+                                            If passer = hQBdata.Item(0, gridRow).Value Then
+                                                hQBdata.Item(1, gridRow).Value = CInt(hQBdata.Item(1, gridRow).Value) + 1
+                                                hQBdata.Item(2, gridRow).Value = CInt(hQBdata.Item(2, gridRow).Value) + 1
+                                                hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                                hQBdata.Item(3, gridRow).Value = CInt(hQBdata.Item(3, gridRow).Value) + receiveryards
                                                 clockrunandstop = True
                                             Else
-                                                If hQBdata.Item(0, girafr).Value = "" Then
-                                                    hQBdata.Item(0, girafr).Value = passer
-                                                    hQBdata.Item(1, girafr).Value = 1 'games played
-                                                    hQBdata.Item(2, girafr).Value = 1 'attempts
-                                                    hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                                    hQBdata.Item(3, girafr).Value = receiveryards 'yards
-                                                    hQBdata.Item(4, girafr).Value = 0 'TD
-                                                    hQBdata.Item(5, girafr).Value = 0 'INT
+                                                If hQBdata.Item(0, gridRow).Value = "" Then
+                                                    hQBdata.Item(0, gridRow).Value = passer
+                                                    hQBdata.Item(1, gridRow).Value = 1 'games played
+                                                    hQBdata.Item(2, gridRow).Value = 1 'attempts
+                                                    hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                                    hQBdata.Item(3, gridRow).Value = receiveryards 'yards
+                                                    hQBdata.Item(4, gridRow).Value = 0 'TD
+                                                    hQBdata.Item(5, gridRow).Value = 0 'INT
                                                     clockrunandstop = True
                                                 Else
-                                                    girafr = girafr + 1
+                                                    gridRow = gridRow + 1
                                                 End If
                                             End If
                                         Loop
 
                                         hQBdata.Refresh()
                                         hQBdata.Sort(hQBdata.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                        girafr = 0
+                                        gridRow = 0
                                         clockrunandstop = False
 
                                         Do While clockrunandstop = False
                                             'check if player exists in current save
-                                            If receivername = hWRData.Item(0, girafr).Value Then
-                                                hWRData.Item(1, girafr).Value = CInt(hWRData.Item(1, girafr).Value) + 1
-                                                hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                                hWRData.Item(2, girafr).Value = CInt(hWRData.Item(2, girafr).Value) + receiveryards
+                                            If receivername = hWRData.Item(0, gridRow).Value Then
+                                                hWRData.Item(1, gridRow).Value = CInt(hWRData.Item(1, gridRow).Value) + 1
+                                                hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                                hWRData.Item(2, gridRow).Value = CInt(hWRData.Item(2, gridRow).Value) + receiveryards
                                                 clockrunandstop = True
                                             Else
-                                                If hWRData.Item(0, girafr).Value = "" Then
-                                                    hWRData.Item(0, girafr).Value = receivername
-                                                    hWRData.Item(1, girafr).Value = 1
-                                                    hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                                    hWRData.Item(2, girafr).Value = receiveryards
-                                                    hWRData.Item(3, girafr).Value = 0 'TDs
-                                                    hWRData.Item(4, girafr).Value = 0 'fumbles
+                                                If hWRData.Item(0, gridRow).Value = "" Then
+                                                    hWRData.Item(0, gridRow).Value = receivername
+                                                    hWRData.Item(1, gridRow).Value = 1
+                                                    hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                                    hWRData.Item(2, gridRow).Value = receiveryards
+                                                    hWRData.Item(3, gridRow).Value = 0 'TDs
+                                                    hWRData.Item(4, gridRow).Value = 0 'fumbles
                                                     clockrunandstop = True
                                                 Else
-                                                    girafr = girafr + 1
+                                                    gridRow = gridRow + 1
                                                 End If
                                             End If
                                         Loop
 
                                         hWRData.Refresh()
                                         hWRData.Sort(hWRData.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                        girafr = 0
+                                        gridRow = 0
                                         clockrunandstop = False
 
                                     End If
@@ -1241,115 +1241,115 @@ Partial Public Class InGame
                                 If vposssb.Visible = True Then
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If passer = vQBData.Item(0, girafr).Value Then
-                                            vQBData.Item(1, girafr).Value = CInt(vQBData.Item(1, girafr).Value) + 1
-                                            vQBData.Item(2, girafr).Value = CInt(vQBData.Item(2, girafr).Value) + 1
-                                            vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                            vQBData.Item(3, girafr).Value = CInt(vQBData.Item(3, girafr).Value) + receiveryards
+                                        If passer = vQBData.Item(0, gridRow).Value Then
+                                            vQBData.Item(1, gridRow).Value = CInt(vQBData.Item(1, gridRow).Value) + 1
+                                            vQBData.Item(2, gridRow).Value = CInt(vQBData.Item(2, gridRow).Value) + 1
+                                            vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                            vQBData.Item(3, gridRow).Value = CInt(vQBData.Item(3, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If vQBData.Item(0, girafr).Value = "" Then
-                                                vQBData.Item(0, girafr).Value = passer
-                                                vQBData.Item(1, girafr).Value = 1 'games played
-                                                vQBData.Item(2, girafr).Value = 1 'attempts
-                                                vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                                vQBData.Item(3, girafr).Value = receiveryards 'yards
-                                                vQBData.Item(4, girafr).Value = 0 'TD
-                                                vQBData.Item(5, girafr).Value = 0 'INT
+                                            If vQBData.Item(0, gridRow).Value = "" Then
+                                                vQBData.Item(0, gridRow).Value = passer
+                                                vQBData.Item(1, gridRow).Value = 1 'games played
+                                                vQBData.Item(2, gridRow).Value = 1 'attempts
+                                                vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                                vQBData.Item(3, gridRow).Value = receiveryards 'yards
+                                                vQBData.Item(4, gridRow).Value = 0 'TD
+                                                vQBData.Item(5, gridRow).Value = 0 'INT
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     vQBData.Refresh()
                                     vQBData.Sort(vQBData.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If receivername = vWRdata.Item(0, girafr).Value Then
-                                            vWRdata.Item(1, girafr).Value = CInt(vWRdata.Item(1, girafr).Value) + 1
-                                            vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                            vWRdata.Item(2, girafr).Value = CInt(vWRdata.Item(2, girafr).Value) + receiveryards
+                                        If receivername = vWRdata.Item(0, gridRow).Value Then
+                                            vWRdata.Item(1, gridRow).Value = CInt(vWRdata.Item(1, gridRow).Value) + 1
+                                            vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                            vWRdata.Item(2, gridRow).Value = CInt(vWRdata.Item(2, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If vWRdata.Item(0, girafr).Value = "" Then
-                                                vWRdata.Item(0, girafr).Value = receivername
-                                                vWRdata.Item(1, girafr).Value = 1
-                                                vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                                vWRdata.Item(2, girafr).Value = receiveryards
-                                                vWRdata.Item(3, girafr).Value = 0 'TDs
-                                                vWRdata.Item(4, girafr).Value = 0 'fumbles
+                                            If vWRdata.Item(0, gridRow).Value = "" Then
+                                                vWRdata.Item(0, gridRow).Value = receivername
+                                                vWRdata.Item(1, gridRow).Value = 1
+                                                vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                                vWRdata.Item(2, gridRow).Value = receiveryards
+                                                vWRdata.Item(3, gridRow).Value = 0 'TDs
+                                                vWRdata.Item(4, gridRow).Value = 0 'fumbles
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     vWRdata.Refresh()
                                     vWRdata.Sort(vWRdata.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
                                 Else
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If passer = hQBdata.Item(0, girafr).Value Then
-                                            hQBdata.Item(1, girafr).Value = CInt(hQBdata.Item(1, girafr).Value) + 1
-                                            hQBdata.Item(2, girafr).Value = CInt(hQBdata.Item(2, girafr).Value) + 1
-                                            hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                            hQBdata.Item(3, girafr).Value = CInt(hQBdata.Item(3, girafr).Value) + receiveryards
+                                        If passer = hQBdata.Item(0, gridRow).Value Then
+                                            hQBdata.Item(1, gridRow).Value = CInt(hQBdata.Item(1, gridRow).Value) + 1
+                                            hQBdata.Item(2, gridRow).Value = CInt(hQBdata.Item(2, gridRow).Value) + 1
+                                            hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                            hQBdata.Item(3, gridRow).Value = CInt(hQBdata.Item(3, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If hQBdata.Item(0, girafr).Value = "" Then
-                                                hQBdata.Item(0, girafr).Value = passer
-                                                hQBdata.Item(1, girafr).Value = 1 'games played
-                                                hQBdata.Item(2, girafr).Value = 1 'attempts
-                                                hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                                hQBdata.Item(3, girafr).Value = receiveryards 'yards
-                                                hQBdata.Item(4, girafr).Value = 0 'TD
-                                                hQBdata.Item(5, girafr).Value = 0 'INT
+                                            If hQBdata.Item(0, gridRow).Value = "" Then
+                                                hQBdata.Item(0, gridRow).Value = passer
+                                                hQBdata.Item(1, gridRow).Value = 1 'games played
+                                                hQBdata.Item(2, gridRow).Value = 1 'attempts
+                                                hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                                hQBdata.Item(3, gridRow).Value = receiveryards 'yards
+                                                hQBdata.Item(4, gridRow).Value = 0 'TD
+                                                hQBdata.Item(5, gridRow).Value = 0 'INT
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     hQBdata.Refresh()
                                     hQBdata.Sort(hQBdata.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If receivername = hWRData.Item(0, girafr).Value Then
-                                            hWRData.Item(1, girafr).Value = CInt(hWRData.Item(1, girafr).Value) + 1
-                                            hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                            hWRData.Item(2, girafr).Value = CInt(hWRData.Item(2, girafr).Value) + receiveryards
+                                        If receivername = hWRData.Item(0, gridRow).Value Then
+                                            hWRData.Item(1, gridRow).Value = CInt(hWRData.Item(1, gridRow).Value) + 1
+                                            hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                            hWRData.Item(2, gridRow).Value = CInt(hWRData.Item(2, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If hWRData.Item(0, girafr).Value = "" Then
-                                                hWRData.Item(0, girafr).Value = receivername
-                                                hWRData.Item(1, girafr).Value = 1
-                                                hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                                hWRData.Item(2, girafr).Value = receiveryards
-                                                hWRData.Item(3, girafr).Value = 0 'TDs
-                                                hWRData.Item(4, girafr).Value = 0 'fumbles
+                                            If hWRData.Item(0, gridRow).Value = "" Then
+                                                hWRData.Item(0, gridRow).Value = receivername
+                                                hWRData.Item(1, gridRow).Value = 1
+                                                hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                                hWRData.Item(2, gridRow).Value = receiveryards
+                                                hWRData.Item(3, gridRow).Value = 0 'TDs
+                                                hWRData.Item(4, gridRow).Value = 0 'fumbles
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     hWRData.Refresh()
                                     hWRData.Sort(hWRData.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                 End If
@@ -1491,115 +1491,115 @@ Partial Public Class InGame
                                 If vposssb.Visible = True Then
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If passer = vQBData.Item(0, girafr).Value Then
-                                            vQBData.Item(1, girafr).Value = CInt(vQBData.Item(1, girafr).Value) + 1
-                                            vQBData.Item(2, girafr).Value = CInt(vQBData.Item(2, girafr).Value) + 1
-                                            vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                            vQBData.Item(3, girafr).Value = CInt(vQBData.Item(3, girafr).Value) + receiveryards
+                                        If passer = vQBData.Item(0, gridRow).Value Then
+                                            vQBData.Item(1, gridRow).Value = CInt(vQBData.Item(1, gridRow).Value) + 1
+                                            vQBData.Item(2, gridRow).Value = CInt(vQBData.Item(2, gridRow).Value) + 1
+                                            vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                            vQBData.Item(3, gridRow).Value = CInt(vQBData.Item(3, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If vQBData.Item(0, girafr).Value = "" Then
-                                                vQBData.Item(0, girafr).Value = passer
-                                                vQBData.Item(1, girafr).Value = 1 'games played
-                                                vQBData.Item(2, girafr).Value = 1 'attempts
-                                                vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                                vQBData.Item(3, girafr).Value = receiveryards 'yards
-                                                vQBData.Item(4, girafr).Value = 0 'TD
-                                                vQBData.Item(5, girafr).Value = 0 'INT
+                                            If vQBData.Item(0, gridRow).Value = "" Then
+                                                vQBData.Item(0, gridRow).Value = passer
+                                                vQBData.Item(1, gridRow).Value = 1 'games played
+                                                vQBData.Item(2, gridRow).Value = 1 'attempts
+                                                vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                                vQBData.Item(3, gridRow).Value = receiveryards 'yards
+                                                vQBData.Item(4, gridRow).Value = 0 'TD
+                                                vQBData.Item(5, gridRow).Value = 0 'INT
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     vQBData.Refresh()
                                     vQBData.Sort(vQBData.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If receivername = vWRdata.Item(0, girafr).Value Then
-                                            vWRdata.Item(1, girafr).Value = CInt(vWRdata.Item(1, girafr).Value) + 1
-                                            vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                            vWRdata.Item(2, girafr).Value = CInt(vWRdata.Item(2, girafr).Value) + receiveryards
+                                        If receivername = vWRdata.Item(0, gridRow).Value Then
+                                            vWRdata.Item(1, gridRow).Value = CInt(vWRdata.Item(1, gridRow).Value) + 1
+                                            vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                            vWRdata.Item(2, gridRow).Value = CInt(vWRdata.Item(2, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If vWRdata.Item(0, girafr).Value = "" Then
-                                                vWRdata.Item(0, girafr).Value = receivername
-                                                vWRdata.Item(1, girafr).Value = 1
-                                                vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                                vWRdata.Item(2, girafr).Value = receiveryards
-                                                vWRdata.Item(3, girafr).Value = 0 'TDs
-                                                vWRdata.Item(4, girafr).Value = 0 'fumbles
+                                            If vWRdata.Item(0, gridRow).Value = "" Then
+                                                vWRdata.Item(0, gridRow).Value = receivername
+                                                vWRdata.Item(1, gridRow).Value = 1
+                                                vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                                vWRdata.Item(2, gridRow).Value = receiveryards
+                                                vWRdata.Item(3, gridRow).Value = 0 'TDs
+                                                vWRdata.Item(4, gridRow).Value = 0 'fumbles
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     vWRdata.Refresh()
                                     vWRdata.Sort(vWRdata.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
                                 Else
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If passer = hQBdata.Item(0, girafr).Value Then
-                                            hQBdata.Item(1, girafr).Value = CInt(hQBdata.Item(1, girafr).Value) + 1
-                                            hQBdata.Item(2, girafr).Value = CInt(hQBdata.Item(2, girafr).Value) + 1
-                                            hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                            hQBdata.Item(3, girafr).Value = CInt(hQBdata.Item(3, girafr).Value) + receiveryards
+                                        If passer = hQBdata.Item(0, gridRow).Value Then
+                                            hQBdata.Item(1, gridRow).Value = CInt(hQBdata.Item(1, gridRow).Value) + 1
+                                            hQBdata.Item(2, gridRow).Value = CInt(hQBdata.Item(2, gridRow).Value) + 1
+                                            hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                            hQBdata.Item(3, gridRow).Value = CInt(hQBdata.Item(3, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If hQBdata.Item(0, girafr).Value = "" Then
-                                                hQBdata.Item(0, girafr).Value = passer
-                                                hQBdata.Item(1, girafr).Value = 1 'games played
-                                                hQBdata.Item(2, girafr).Value = 1 'attempts
-                                                hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                                hQBdata.Item(3, girafr).Value = receiveryards 'yards
-                                                hQBdata.Item(4, girafr).Value = 0 'TD
-                                                hQBdata.Item(5, girafr).Value = 0 'INT
+                                            If hQBdata.Item(0, gridRow).Value = "" Then
+                                                hQBdata.Item(0, gridRow).Value = passer
+                                                hQBdata.Item(1, gridRow).Value = 1 'games played
+                                                hQBdata.Item(2, gridRow).Value = 1 'attempts
+                                                hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                                hQBdata.Item(3, gridRow).Value = receiveryards 'yards
+                                                hQBdata.Item(4, gridRow).Value = 0 'TD
+                                                hQBdata.Item(5, gridRow).Value = 0 'INT
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     hQBdata.Refresh()
                                     hQBdata.Sort(hQBdata.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If receivername = hWRData.Item(0, girafr).Value Then
-                                            hWRData.Item(1, girafr).Value = CInt(hWRData.Item(1, girafr).Value) + 1
-                                            hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                            hWRData.Item(2, girafr).Value = CInt(hWRData.Item(2, girafr).Value) + receiveryards
+                                        If receivername = hWRData.Item(0, gridRow).Value Then
+                                            hWRData.Item(1, gridRow).Value = CInt(hWRData.Item(1, gridRow).Value) + 1
+                                            hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                            hWRData.Item(2, gridRow).Value = CInt(hWRData.Item(2, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If hWRData.Item(0, girafr).Value = "" Then
-                                                hWRData.Item(0, girafr).Value = receivername
-                                                hWRData.Item(1, girafr).Value = 1
-                                                hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                                hWRData.Item(2, girafr).Value = receiveryards
-                                                hWRData.Item(3, girafr).Value = 0 'TDs
-                                                hWRData.Item(4, girafr).Value = 0 'fumbles
+                                            If hWRData.Item(0, gridRow).Value = "" Then
+                                                hWRData.Item(0, gridRow).Value = receivername
+                                                hWRData.Item(1, gridRow).Value = 1
+                                                hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                                hWRData.Item(2, gridRow).Value = receiveryards
+                                                hWRData.Item(3, gridRow).Value = 0 'TDs
+                                                hWRData.Item(4, gridRow).Value = 0 'fumbles
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     hWRData.Refresh()
                                     hWRData.Sort(hWRData.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                 End If
@@ -1783,115 +1783,115 @@ Partial Public Class InGame
                                 If vposssb.Visible = True Then
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If passer = vQBData.Item(0, girafr).Value Then
-                                            vQBData.Item(1, girafr).Value = CInt(vQBData.Item(1, girafr).Value) + 1
-                                            vQBData.Item(2, girafr).Value = CInt(vQBData.Item(2, girafr).Value) + 1
-                                            vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                            vQBData.Item(3, girafr).Value = CInt(vQBData.Item(3, girafr).Value) + receiveryards
+                                        If passer = vQBData.Item(0, gridRow).Value Then
+                                            vQBData.Item(1, gridRow).Value = CInt(vQBData.Item(1, gridRow).Value) + 1
+                                            vQBData.Item(2, gridRow).Value = CInt(vQBData.Item(2, gridRow).Value) + 1
+                                            vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                            vQBData.Item(3, gridRow).Value = CInt(vQBData.Item(3, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If vQBData.Item(0, girafr).Value = "" Then
-                                                vQBData.Item(0, girafr).Value = passer
-                                                vQBData.Item(1, girafr).Value = 1 'games played
-                                                vQBData.Item(2, girafr).Value = 1 'attempts
-                                                vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                                vQBData.Item(3, girafr).Value = receiveryards 'yards
-                                                vQBData.Item(4, girafr).Value = 0 'TD
-                                                vQBData.Item(5, girafr).Value = 0 'INT
+                                            If vQBData.Item(0, gridRow).Value = "" Then
+                                                vQBData.Item(0, gridRow).Value = passer
+                                                vQBData.Item(1, gridRow).Value = 1 'games played
+                                                vQBData.Item(2, gridRow).Value = 1 'attempts
+                                                vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                                vQBData.Item(3, gridRow).Value = receiveryards 'yards
+                                                vQBData.Item(4, gridRow).Value = 0 'TD
+                                                vQBData.Item(5, gridRow).Value = 0 'INT
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     vQBData.Refresh()
                                     vQBData.Sort(vQBData.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If receivername = vWRdata.Item(0, girafr).Value Then
-                                            vWRdata.Item(1, girafr).Value = CInt(vWRdata.Item(1, girafr).Value) + 1
-                                            vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                            vWRdata.Item(2, girafr).Value = CInt(vWRdata.Item(2, girafr).Value) + receiveryards
+                                        If receivername = vWRdata.Item(0, gridRow).Value Then
+                                            vWRdata.Item(1, gridRow).Value = CInt(vWRdata.Item(1, gridRow).Value) + 1
+                                            vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                            vWRdata.Item(2, gridRow).Value = CInt(vWRdata.Item(2, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If vWRdata.Item(0, girafr).Value = "" Then
-                                                vWRdata.Item(0, girafr).Value = receivername
-                                                vWRdata.Item(1, girafr).Value = 1
-                                                vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                                vWRdata.Item(2, girafr).Value = receiveryards
-                                                vWRdata.Item(3, girafr).Value = 0 'TDs
-                                                vWRdata.Item(4, girafr).Value = 0 'fumbles
+                                            If vWRdata.Item(0, gridRow).Value = "" Then
+                                                vWRdata.Item(0, gridRow).Value = receivername
+                                                vWRdata.Item(1, gridRow).Value = 1
+                                                vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                                vWRdata.Item(2, gridRow).Value = receiveryards
+                                                vWRdata.Item(3, gridRow).Value = 0 'TDs
+                                                vWRdata.Item(4, gridRow).Value = 0 'fumbles
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     vWRdata.Refresh()
                                     vWRdata.Sort(vWRdata.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
                                 Else
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If passer = hQBdata.Item(0, girafr).Value Then
-                                            hQBdata.Item(1, girafr).Value = CInt(hQBdata.Item(1, girafr).Value) + 1
-                                            hQBdata.Item(2, girafr).Value = CInt(hQBdata.Item(2, girafr).Value) + 1
-                                            hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                            hQBdata.Item(3, girafr).Value = CInt(hQBdata.Item(3, girafr).Value) + receiveryards
+                                        If passer = hQBdata.Item(0, gridRow).Value Then
+                                            hQBdata.Item(1, gridRow).Value = CInt(hQBdata.Item(1, gridRow).Value) + 1
+                                            hQBdata.Item(2, gridRow).Value = CInt(hQBdata.Item(2, gridRow).Value) + 1
+                                            hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                            hQBdata.Item(3, gridRow).Value = CInt(hQBdata.Item(3, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If hQBdata.Item(0, girafr).Value = "" Then
-                                                hQBdata.Item(0, girafr).Value = passer
-                                                hQBdata.Item(1, girafr).Value = 1 'games played
-                                                hQBdata.Item(2, girafr).Value = 1 'attempts
-                                                hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                                hQBdata.Item(3, girafr).Value = receiveryards 'yards
-                                                hQBdata.Item(4, girafr).Value = 0 'TD
-                                                hQBdata.Item(5, girafr).Value = 0 'INT
+                                            If hQBdata.Item(0, gridRow).Value = "" Then
+                                                hQBdata.Item(0, gridRow).Value = passer
+                                                hQBdata.Item(1, gridRow).Value = 1 'games played
+                                                hQBdata.Item(2, gridRow).Value = 1 'attempts
+                                                hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                                hQBdata.Item(3, gridRow).Value = receiveryards 'yards
+                                                hQBdata.Item(4, gridRow).Value = 0 'TD
+                                                hQBdata.Item(5, gridRow).Value = 0 'INT
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     hQBdata.Refresh()
                                     hQBdata.Sort(hQBdata.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If receivername = hWRData.Item(0, girafr).Value Then
-                                            hWRData.Item(1, girafr).Value = CInt(hWRData.Item(1, girafr).Value) + 1
-                                            hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                            hWRData.Item(2, girafr).Value = CInt(hWRData.Item(2, girafr).Value) + receiveryards
+                                        If receivername = hWRData.Item(0, gridRow).Value Then
+                                            hWRData.Item(1, gridRow).Value = CInt(hWRData.Item(1, gridRow).Value) + 1
+                                            hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                            hWRData.Item(2, gridRow).Value = CInt(hWRData.Item(2, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If hWRData.Item(0, girafr).Value = "" Then
-                                                hWRData.Item(0, girafr).Value = receivername
-                                                hWRData.Item(1, girafr).Value = 1
-                                                hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                                hWRData.Item(2, girafr).Value = receiveryards
-                                                hWRData.Item(3, girafr).Value = 0 'TDs
-                                                hWRData.Item(4, girafr).Value = 0 'fumbles
+                                            If hWRData.Item(0, gridRow).Value = "" Then
+                                                hWRData.Item(0, gridRow).Value = receivername
+                                                hWRData.Item(1, gridRow).Value = 1
+                                                hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                                hWRData.Item(2, gridRow).Value = receiveryards
+                                                hWRData.Item(3, gridRow).Value = 0 'TDs
+                                                hWRData.Item(4, gridRow).Value = 0 'fumbles
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     hWRData.Refresh()
                                     hWRData.Sort(hWRData.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                 End If
@@ -2011,115 +2011,115 @@ Partial Public Class InGame
                                 If vposssb.Visible = True Then
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If passer = vQBData.Item(0, girafr).Value Then
-                                            vQBData.Item(1, girafr).Value = CInt(vQBData.Item(1, girafr).Value) + 1
-                                            vQBData.Item(2, girafr).Value = CInt(vQBData.Item(2, girafr).Value) + 1
-                                            vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                            vQBData.Item(3, girafr).Value = CInt(vQBData.Item(3, girafr).Value) + receiveryards
+                                        If passer = vQBData.Item(0, gridRow).Value Then
+                                            vQBData.Item(1, gridRow).Value = CInt(vQBData.Item(1, gridRow).Value) + 1
+                                            vQBData.Item(2, gridRow).Value = CInt(vQBData.Item(2, gridRow).Value) + 1
+                                            vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                            vQBData.Item(3, gridRow).Value = CInt(vQBData.Item(3, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If vQBData.Item(0, girafr).Value = "" Then
-                                                vQBData.Item(0, girafr).Value = passer
-                                                vQBData.Item(1, girafr).Value = 1 'games played
-                                                vQBData.Item(2, girafr).Value = 1 'attempts
-                                                vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                                vQBData.Item(3, girafr).Value = receiveryards 'yards
-                                                vQBData.Item(4, girafr).Value = 0 'TD
-                                                vQBData.Item(5, girafr).Value = 0 'INT
+                                            If vQBData.Item(0, gridRow).Value = "" Then
+                                                vQBData.Item(0, gridRow).Value = passer
+                                                vQBData.Item(1, gridRow).Value = 1 'games played
+                                                vQBData.Item(2, gridRow).Value = 1 'attempts
+                                                vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                                vQBData.Item(3, gridRow).Value = receiveryards 'yards
+                                                vQBData.Item(4, gridRow).Value = 0 'TD
+                                                vQBData.Item(5, gridRow).Value = 0 'INT
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     vQBData.Refresh()
                                     vQBData.Sort(vQBData.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If receivername = vWRdata.Item(0, girafr).Value Then
-                                            vWRdata.Item(1, girafr).Value = CInt(vWRdata.Item(1, girafr).Value) + 1
-                                            vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                            vWRdata.Item(2, girafr).Value = CInt(vWRdata.Item(2, girafr).Value) + receiveryards
+                                        If receivername = vWRdata.Item(0, gridRow).Value Then
+                                            vWRdata.Item(1, gridRow).Value = CInt(vWRdata.Item(1, gridRow).Value) + 1
+                                            vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                            vWRdata.Item(2, gridRow).Value = CInt(vWRdata.Item(2, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If vWRdata.Item(0, girafr).Value = "" Then
-                                                vWRdata.Item(0, girafr).Value = receivername
-                                                vWRdata.Item(1, girafr).Value = 1
-                                                vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                                vWRdata.Item(2, girafr).Value = receiveryards
-                                                vWRdata.Item(3, girafr).Value = 0 'TDs
-                                                vWRdata.Item(4, girafr).Value = 0 'fumbles
+                                            If vWRdata.Item(0, gridRow).Value = "" Then
+                                                vWRdata.Item(0, gridRow).Value = receivername
+                                                vWRdata.Item(1, gridRow).Value = 1
+                                                vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                                vWRdata.Item(2, gridRow).Value = receiveryards
+                                                vWRdata.Item(3, gridRow).Value = 0 'TDs
+                                                vWRdata.Item(4, gridRow).Value = 0 'fumbles
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     vWRdata.Refresh()
                                     vWRdata.Sort(vWRdata.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
                                 Else
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If passer = hQBdata.Item(0, girafr).Value Then
-                                            hQBdata.Item(1, girafr).Value = CInt(hQBdata.Item(1, girafr).Value) + 1
-                                            hQBdata.Item(2, girafr).Value = CInt(hQBdata.Item(2, girafr).Value) + 1
-                                            hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                            hQBdata.Item(3, girafr).Value = CInt(hQBdata.Item(3, girafr).Value) + receiveryards
+                                        If passer = hQBdata.Item(0, gridRow).Value Then
+                                            hQBdata.Item(1, gridRow).Value = CInt(hQBdata.Item(1, gridRow).Value) + 1
+                                            hQBdata.Item(2, gridRow).Value = CInt(hQBdata.Item(2, gridRow).Value) + 1
+                                            hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                            hQBdata.Item(3, gridRow).Value = CInt(hQBdata.Item(3, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If hQBdata.Item(0, girafr).Value = "" Then
-                                                hQBdata.Item(0, girafr).Value = passer
-                                                hQBdata.Item(1, girafr).Value = 1 'games played
-                                                hQBdata.Item(2, girafr).Value = 1 'attempts
-                                                hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                                hQBdata.Item(3, girafr).Value = receiveryards 'yards
-                                                hQBdata.Item(4, girafr).Value = 0 'TD
-                                                hQBdata.Item(5, girafr).Value = 0 'INT
+                                            If hQBdata.Item(0, gridRow).Value = "" Then
+                                                hQBdata.Item(0, gridRow).Value = passer
+                                                hQBdata.Item(1, gridRow).Value = 1 'games played
+                                                hQBdata.Item(2, gridRow).Value = 1 'attempts
+                                                hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                                hQBdata.Item(3, gridRow).Value = receiveryards 'yards
+                                                hQBdata.Item(4, gridRow).Value = 0 'TD
+                                                hQBdata.Item(5, gridRow).Value = 0 'INT
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     hQBdata.Refresh()
                                     hQBdata.Sort(hQBdata.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If receivername = hWRData.Item(0, girafr).Value Then
-                                            hWRData.Item(1, girafr).Value = CInt(hWRData.Item(1, girafr).Value) + 1
-                                            hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                            hWRData.Item(2, girafr).Value = CInt(hWRData.Item(2, girafr).Value) + receiveryards
+                                        If receivername = hWRData.Item(0, gridRow).Value Then
+                                            hWRData.Item(1, gridRow).Value = CInt(hWRData.Item(1, gridRow).Value) + 1
+                                            hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                            hWRData.Item(2, gridRow).Value = CInt(hWRData.Item(2, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If hWRData.Item(0, girafr).Value = "" Then
-                                                hWRData.Item(0, girafr).Value = receivername
-                                                hWRData.Item(1, girafr).Value = 1
-                                                hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                                hWRData.Item(2, girafr).Value = receiveryards
-                                                hWRData.Item(3, girafr).Value = 0 'TDs
-                                                hWRData.Item(4, girafr).Value = 0 'fumbles
+                                            If hWRData.Item(0, gridRow).Value = "" Then
+                                                hWRData.Item(0, gridRow).Value = receivername
+                                                hWRData.Item(1, gridRow).Value = 1
+                                                hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                                hWRData.Item(2, gridRow).Value = receiveryards
+                                                hWRData.Item(3, gridRow).Value = 0 'TDs
+                                                hWRData.Item(4, gridRow).Value = 0 'fumbles
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     hWRData.Refresh()
                                     hWRData.Sort(hWRData.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                 End If
@@ -2297,115 +2297,115 @@ Partial Public Class InGame
                                 If vposssb.Visible = True Then
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If passer = vQBData.Item(0, girafr).Value Then
-                                            vQBData.Item(1, girafr).Value = CInt(vQBData.Item(1, girafr).Value) + 1
-                                            vQBData.Item(2, girafr).Value = CInt(vQBData.Item(2, girafr).Value) + 1
-                                            vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                            vQBData.Item(3, girafr).Value = CInt(vQBData.Item(3, girafr).Value) + receiveryards
+                                        If passer = vQBData.Item(0, gridRow).Value Then
+                                            vQBData.Item(1, gridRow).Value = CInt(vQBData.Item(1, gridRow).Value) + 1
+                                            vQBData.Item(2, gridRow).Value = CInt(vQBData.Item(2, gridRow).Value) + 1
+                                            vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                            vQBData.Item(3, gridRow).Value = CInt(vQBData.Item(3, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If vQBData.Item(0, girafr).Value = "" Then
-                                                vQBData.Item(0, girafr).Value = passer
-                                                vQBData.Item(1, girafr).Value = 1 'games played
-                                                vQBData.Item(2, girafr).Value = 1 'attempts
-                                                vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                                vQBData.Item(3, girafr).Value = receiveryards 'yards
-                                                vQBData.Item(4, girafr).Value = 0 'TD
-                                                vQBData.Item(5, girafr).Value = 0 'INT
+                                            If vQBData.Item(0, gridRow).Value = "" Then
+                                                vQBData.Item(0, gridRow).Value = passer
+                                                vQBData.Item(1, gridRow).Value = 1 'games played
+                                                vQBData.Item(2, gridRow).Value = 1 'attempts
+                                                vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                                vQBData.Item(3, gridRow).Value = receiveryards 'yards
+                                                vQBData.Item(4, gridRow).Value = 0 'TD
+                                                vQBData.Item(5, gridRow).Value = 0 'INT
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     vQBData.Refresh()
                                     vQBData.Sort(vQBData.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If receivername = vWRdata.Item(0, girafr).Value Then
-                                            vWRdata.Item(1, girafr).Value = CInt(vWRdata.Item(1, girafr).Value) + 1
-                                            vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                            vWRdata.Item(2, girafr).Value = CInt(vWRdata.Item(2, girafr).Value) + receiveryards
+                                        If receivername = vWRdata.Item(0, gridRow).Value Then
+                                            vWRdata.Item(1, gridRow).Value = CInt(vWRdata.Item(1, gridRow).Value) + 1
+                                            vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                            vWRdata.Item(2, gridRow).Value = CInt(vWRdata.Item(2, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If vWRdata.Item(0, girafr).Value = "" Then
-                                                vWRdata.Item(0, girafr).Value = receivername
-                                                vWRdata.Item(1, girafr).Value = 1
-                                                vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                                vWRdata.Item(2, girafr).Value = receiveryards
-                                                vWRdata.Item(3, girafr).Value = 0 'TDs
-                                                vWRdata.Item(4, girafr).Value = 0 'fumbles
+                                            If vWRdata.Item(0, gridRow).Value = "" Then
+                                                vWRdata.Item(0, gridRow).Value = receivername
+                                                vWRdata.Item(1, gridRow).Value = 1
+                                                vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                                vWRdata.Item(2, gridRow).Value = receiveryards
+                                                vWRdata.Item(3, gridRow).Value = 0 'TDs
+                                                vWRdata.Item(4, gridRow).Value = 0 'fumbles
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     vWRdata.Refresh()
                                     vWRdata.Sort(vWRdata.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
                                 Else
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If passer = hQBdata.Item(0, girafr).Value Then
-                                            hQBdata.Item(1, girafr).Value = CInt(hQBdata.Item(1, girafr).Value) + 1
-                                            hQBdata.Item(2, girafr).Value = CInt(hQBdata.Item(2, girafr).Value) + 1
-                                            hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                            hQBdata.Item(3, girafr).Value = CInt(hQBdata.Item(3, girafr).Value) + receiveryards
+                                        If passer = hQBdata.Item(0, gridRow).Value Then
+                                            hQBdata.Item(1, gridRow).Value = CInt(hQBdata.Item(1, gridRow).Value) + 1
+                                            hQBdata.Item(2, gridRow).Value = CInt(hQBdata.Item(2, gridRow).Value) + 1
+                                            hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                            hQBdata.Item(3, gridRow).Value = CInt(hQBdata.Item(3, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If hQBdata.Item(0, girafr).Value = "" Then
-                                                hQBdata.Item(0, girafr).Value = passer
-                                                hQBdata.Item(1, girafr).Value = 1 'games played
-                                                hQBdata.Item(2, girafr).Value = 1 'attempts
-                                                hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                                hQBdata.Item(3, girafr).Value = receiveryards 'yards
-                                                hQBdata.Item(4, girafr).Value = 0 'TD
-                                                hQBdata.Item(5, girafr).Value = 0 'INT
+                                            If hQBdata.Item(0, gridRow).Value = "" Then
+                                                hQBdata.Item(0, gridRow).Value = passer
+                                                hQBdata.Item(1, gridRow).Value = 1 'games played
+                                                hQBdata.Item(2, gridRow).Value = 1 'attempts
+                                                hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                                hQBdata.Item(3, gridRow).Value = receiveryards 'yards
+                                                hQBdata.Item(4, gridRow).Value = 0 'TD
+                                                hQBdata.Item(5, gridRow).Value = 0 'INT
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     hQBdata.Refresh()
                                     hQBdata.Sort(hQBdata.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If receivername = hWRData.Item(0, girafr).Value Then
-                                            hWRData.Item(1, girafr).Value = CInt(hWRData.Item(1, girafr).Value) + 1
-                                            hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                            hWRData.Item(2, girafr).Value = CInt(hWRData.Item(2, girafr).Value) + receiveryards
+                                        If receivername = hWRData.Item(0, gridRow).Value Then
+                                            hWRData.Item(1, gridRow).Value = CInt(hWRData.Item(1, gridRow).Value) + 1
+                                            hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                            hWRData.Item(2, gridRow).Value = CInt(hWRData.Item(2, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If hWRData.Item(0, girafr).Value = "" Then
-                                                hWRData.Item(0, girafr).Value = receivername
-                                                hWRData.Item(1, girafr).Value = 1
-                                                hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                                hWRData.Item(2, girafr).Value = receiveryards
-                                                hWRData.Item(3, girafr).Value = 0 'TDs
-                                                hWRData.Item(4, girafr).Value = 0 'fumbles
+                                            If hWRData.Item(0, gridRow).Value = "" Then
+                                                hWRData.Item(0, gridRow).Value = receivername
+                                                hWRData.Item(1, gridRow).Value = 1
+                                                hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                                hWRData.Item(2, gridRow).Value = receiveryards
+                                                hWRData.Item(3, gridRow).Value = 0 'TDs
+                                                hWRData.Item(4, gridRow).Value = 0 'fumbles
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     hWRData.Refresh()
                                     hWRData.Sort(hWRData.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                 End If
@@ -2533,116 +2533,116 @@ Partial Public Class InGame
                                 If vposssb.Visible = True Then
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If passer = vQBData.Item(0, girafr).Value Then
-                                            vQBData.Item(1, girafr).Value = CInt(vQBData.Item(1, girafr).Value) + 1
-                                            vQBData.Item(2, girafr).Value = CInt(vQBData.Item(2, girafr).Value) + 1
-                                            vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                            vQBData.Item(3, girafr).Value = CInt(vQBData.Item(3, girafr).Value) + receiveryards
+                                        If passer = vQBData.Item(0, gridRow).Value Then
+                                            vQBData.Item(1, gridRow).Value = CInt(vQBData.Item(1, gridRow).Value) + 1
+                                            vQBData.Item(2, gridRow).Value = CInt(vQBData.Item(2, gridRow).Value) + 1
+                                            vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                            vQBData.Item(3, gridRow).Value = CInt(vQBData.Item(3, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If vQBData.Item(0, girafr).Value = "" Then
-                                                vQBData.Item(0, girafr).Value = passer
-                                                vQBData.Item(1, girafr).Value = 1 'games played
-                                                vQBData.Item(2, girafr).Value = 1 'attempts
-                                                vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                                vQBData.Item(3, girafr).Value = receiveryards 'yards
-                                                vQBData.Item(4, girafr).Value = 0 'TD
-                                                vQBData.Item(5, girafr).Value = 0 'INT
+                                            If vQBData.Item(0, gridRow).Value = "" Then
+                                                vQBData.Item(0, gridRow).Value = passer
+                                                vQBData.Item(1, gridRow).Value = 1 'games played
+                                                vQBData.Item(2, gridRow).Value = 1 'attempts
+                                                vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                                vQBData.Item(3, gridRow).Value = receiveryards 'yards
+                                                vQBData.Item(4, gridRow).Value = 0 'TD
+                                                vQBData.Item(5, gridRow).Value = 0 'INT
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     vQBData.Refresh()
                                     vQBData.Sort(vQBData.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If receivername = vWRdata.Item(0, girafr).Value Then
-                                            vWRdata.Item(1, girafr).Value = CInt(vWRdata.Item(1, girafr).Value) + 1
-                                            vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                            vWRdata.Item(2, girafr).Value = CInt(vWRdata.Item(2, girafr).Value) + receiveryards
+                                        If receivername = vWRdata.Item(0, gridRow).Value Then
+                                            vWRdata.Item(1, gridRow).Value = CInt(vWRdata.Item(1, gridRow).Value) + 1
+                                            vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                            vWRdata.Item(2, gridRow).Value = CInt(vWRdata.Item(2, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If vWRdata.Item(0, girafr).Value = "" Then
-                                                vWRdata.Item(0, girafr).Value = receivername
-                                                vWRdata.Item(1, girafr).Value = 1
-                                                vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                                vWRdata.Item(2, girafr).Value = receiveryards
-                                                vWRdata.Item(3, girafr).Value = 0 'TDs
-                                                vWRdata.Item(4, girafr).Value = 0 'fumbles
+                                            If vWRdata.Item(0, gridRow).Value = "" Then
+                                                vWRdata.Item(0, gridRow).Value = receivername
+                                                vWRdata.Item(1, gridRow).Value = 1
+                                                vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                                vWRdata.Item(2, gridRow).Value = receiveryards
+                                                vWRdata.Item(3, gridRow).Value = 0 'TDs
+                                                vWRdata.Item(4, gridRow).Value = 0 'fumbles
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     vWRdata.Refresh()
                                     vWRdata.Sort(vWRdata.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
                                 Else
 
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If passer = hQBdata.Item(0, girafr).Value Then
-                                            hQBdata.Item(1, girafr).Value = CInt(hQBdata.Item(1, girafr).Value) + 1
-                                            hQBdata.Item(2, girafr).Value = CInt(hQBdata.Item(2, girafr).Value) + 1
-                                            hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                            hQBdata.Item(3, girafr).Value = CInt(hQBdata.Item(3, girafr).Value) + receiveryards
+                                        If passer = hQBdata.Item(0, gridRow).Value Then
+                                            hQBdata.Item(1, gridRow).Value = CInt(hQBdata.Item(1, gridRow).Value) + 1
+                                            hQBdata.Item(2, gridRow).Value = CInt(hQBdata.Item(2, gridRow).Value) + 1
+                                            hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                            hQBdata.Item(3, gridRow).Value = CInt(hQBdata.Item(3, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If hQBdata.Item(0, girafr).Value = "" Then
-                                                hQBdata.Item(0, girafr).Value = passer
-                                                hQBdata.Item(1, girafr).Value = 1 'games played
-                                                hQBdata.Item(2, girafr).Value = 1 'attempts
-                                                hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                                hQBdata.Item(3, girafr).Value = receiveryards 'yards
-                                                hQBdata.Item(4, girafr).Value = 0 'TD
-                                                hQBdata.Item(5, girafr).Value = 0 'INT
+                                            If hQBdata.Item(0, gridRow).Value = "" Then
+                                                hQBdata.Item(0, gridRow).Value = passer
+                                                hQBdata.Item(1, gridRow).Value = 1 'games played
+                                                hQBdata.Item(2, gridRow).Value = 1 'attempts
+                                                hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                                hQBdata.Item(3, gridRow).Value = receiveryards 'yards
+                                                hQBdata.Item(4, gridRow).Value = 0 'TD
+                                                hQBdata.Item(5, gridRow).Value = 0 'INT
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     hQBdata.Refresh()
                                     hQBdata.Sort(hQBdata.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If receivername = hWRData.Item(0, girafr).Value Then
-                                            hWRData.Item(1, girafr).Value = CInt(hWRData.Item(1, girafr).Value) + 1
-                                            hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                            hWRData.Item(2, girafr).Value = CInt(hWRData.Item(2, girafr).Value) + receiveryards
+                                        If receivername = hWRData.Item(0, gridRow).Value Then
+                                            hWRData.Item(1, gridRow).Value = CInt(hWRData.Item(1, gridRow).Value) + 1
+                                            hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                            hWRData.Item(2, gridRow).Value = CInt(hWRData.Item(2, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If hWRData.Item(0, girafr).Value = "" Then
-                                                hWRData.Item(0, girafr).Value = receivername
-                                                hWRData.Item(1, girafr).Value = 1
-                                                hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                                hWRData.Item(2, girafr).Value = receiveryards
-                                                hWRData.Item(3, girafr).Value = 0 'TDs
-                                                hWRData.Item(4, girafr).Value = 0 'fumbles
+                                            If hWRData.Item(0, gridRow).Value = "" Then
+                                                hWRData.Item(0, gridRow).Value = receivername
+                                                hWRData.Item(1, gridRow).Value = 1
+                                                hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                                hWRData.Item(2, gridRow).Value = receiveryards
+                                                hWRData.Item(3, gridRow).Value = 0 'TDs
+                                                hWRData.Item(4, gridRow).Value = 0 'fumbles
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     hWRData.Refresh()
                                     hWRData.Sort(hWRData.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                 End If
@@ -2829,115 +2829,115 @@ Partial Public Class InGame
                                 If vposssb.Visible = True Then
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If passer = vQBData.Item(0, girafr).Value Then
-                                            vQBData.Item(1, girafr).Value = CInt(vQBData.Item(1, girafr).Value) + 1
-                                            vQBData.Item(2, girafr).Value = CInt(vQBData.Item(2, girafr).Value) + 1
-                                            vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                            vQBData.Item(3, girafr).Value = CInt(vQBData.Item(3, girafr).Value) + receiveryards
+                                        If passer = vQBData.Item(0, gridRow).Value Then
+                                            vQBData.Item(1, gridRow).Value = CInt(vQBData.Item(1, gridRow).Value) + 1
+                                            vQBData.Item(2, gridRow).Value = CInt(vQBData.Item(2, gridRow).Value) + 1
+                                            vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                            vQBData.Item(3, gridRow).Value = CInt(vQBData.Item(3, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If vQBData.Item(0, girafr).Value = "" Then
-                                                vQBData.Item(0, girafr).Value = passer
-                                                vQBData.Item(1, girafr).Value = 1 'games played
-                                                vQBData.Item(2, girafr).Value = 1 'attempts
-                                                vQBData.Item(2, girafr).Style.ForeColor = Color.White
-                                                vQBData.Item(3, girafr).Value = receiveryards 'yards
-                                                vQBData.Item(4, girafr).Value = 0 'TD
-                                                vQBData.Item(5, girafr).Value = 0 'INT
+                                            If vQBData.Item(0, gridRow).Value = "" Then
+                                                vQBData.Item(0, gridRow).Value = passer
+                                                vQBData.Item(1, gridRow).Value = 1 'games played
+                                                vQBData.Item(2, gridRow).Value = 1 'attempts
+                                                vQBData.Item(2, gridRow).Style.ForeColor = Color.White
+                                                vQBData.Item(3, gridRow).Value = receiveryards 'yards
+                                                vQBData.Item(4, gridRow).Value = 0 'TD
+                                                vQBData.Item(5, gridRow).Value = 0 'INT
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     vQBData.Refresh()
                                     vQBData.Sort(vQBData.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If receivername = vWRdata.Item(0, girafr).Value Then
-                                            vWRdata.Item(1, girafr).Value = CInt(vWRdata.Item(1, girafr).Value) + 1
-                                            vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                            vWRdata.Item(2, girafr).Value = CInt(vWRdata.Item(2, girafr).Value) + receiveryards
+                                        If receivername = vWRdata.Item(0, gridRow).Value Then
+                                            vWRdata.Item(1, gridRow).Value = CInt(vWRdata.Item(1, gridRow).Value) + 1
+                                            vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                            vWRdata.Item(2, gridRow).Value = CInt(vWRdata.Item(2, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If vWRdata.Item(0, girafr).Value = "" Then
-                                                vWRdata.Item(0, girafr).Value = receivername
-                                                vWRdata.Item(1, girafr).Value = 1
-                                                vWRdata.Item(1, girafr).Style.ForeColor = Color.White
-                                                vWRdata.Item(2, girafr).Value = receiveryards
-                                                vWRdata.Item(3, girafr).Value = 0 'TDs
-                                                vWRdata.Item(4, girafr).Value = 0 'fumbles
+                                            If vWRdata.Item(0, gridRow).Value = "" Then
+                                                vWRdata.Item(0, gridRow).Value = receivername
+                                                vWRdata.Item(1, gridRow).Value = 1
+                                                vWRdata.Item(1, gridRow).Style.ForeColor = Color.White
+                                                vWRdata.Item(2, gridRow).Value = receiveryards
+                                                vWRdata.Item(3, gridRow).Value = 0 'TDs
+                                                vWRdata.Item(4, gridRow).Value = 0 'fumbles
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     vWRdata.Refresh()
                                     vWRdata.Sort(vWRdata.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
                                 Else
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If passer = hQBdata.Item(0, girafr).Value Then
-                                            hQBdata.Item(1, girafr).Value = CInt(hQBdata.Item(1, girafr).Value) + 1
-                                            hQBdata.Item(2, girafr).Value = CInt(hQBdata.Item(2, girafr).Value) + 1
-                                            hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                            hQBdata.Item(3, girafr).Value = CInt(hQBdata.Item(3, girafr).Value) + receiveryards
+                                        If passer = hQBdata.Item(0, gridRow).Value Then
+                                            hQBdata.Item(1, gridRow).Value = CInt(hQBdata.Item(1, gridRow).Value) + 1
+                                            hQBdata.Item(2, gridRow).Value = CInt(hQBdata.Item(2, gridRow).Value) + 1
+                                            hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                            hQBdata.Item(3, gridRow).Value = CInt(hQBdata.Item(3, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If hQBdata.Item(0, girafr).Value = "" Then
-                                                hQBdata.Item(0, girafr).Value = passer
-                                                hQBdata.Item(1, girafr).Value = 1 'games played
-                                                hQBdata.Item(2, girafr).Value = 1 'attempts
-                                                hQBdata.Item(2, girafr).Style.ForeColor = Color.White
-                                                hQBdata.Item(3, girafr).Value = receiveryards 'yards
-                                                hQBdata.Item(4, girafr).Value = 0 'TD
-                                                hQBdata.Item(5, girafr).Value = 0 'INT
+                                            If hQBdata.Item(0, gridRow).Value = "" Then
+                                                hQBdata.Item(0, gridRow).Value = passer
+                                                hQBdata.Item(1, gridRow).Value = 1 'games played
+                                                hQBdata.Item(2, gridRow).Value = 1 'attempts
+                                                hQBdata.Item(2, gridRow).Style.ForeColor = Color.White
+                                                hQBdata.Item(3, gridRow).Value = receiveryards 'yards
+                                                hQBdata.Item(4, gridRow).Value = 0 'TD
+                                                hQBdata.Item(5, gridRow).Value = 0 'INT
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     hQBdata.Refresh()
                                     hQBdata.Sort(hQBdata.Columns(2), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                     Do While clockrunandstop = False
                                         'check if player exists in current save
-                                        If receivername = hWRData.Item(0, girafr).Value Then
-                                            hWRData.Item(1, girafr).Value = CInt(hWRData.Item(1, girafr).Value) + 1
-                                            hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                            hWRData.Item(2, girafr).Value = CInt(hWRData.Item(2, girafr).Value) + receiveryards
+                                        If receivername = hWRData.Item(0, gridRow).Value Then
+                                            hWRData.Item(1, gridRow).Value = CInt(hWRData.Item(1, gridRow).Value) + 1
+                                            hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                            hWRData.Item(2, gridRow).Value = CInt(hWRData.Item(2, gridRow).Value) + receiveryards
                                             clockrunandstop = True
                                         Else
-                                            If hWRData.Item(0, girafr).Value = "" Then
-                                                hWRData.Item(0, girafr).Value = receivername
-                                                hWRData.Item(1, girafr).Value = 1
-                                                hWRData.Item(1, girafr).Style.ForeColor = Color.White
-                                                hWRData.Item(2, girafr).Value = receiveryards
-                                                hWRData.Item(3, girafr).Value = 0 'TDs
-                                                hWRData.Item(4, girafr).Value = 0 'fumbles
+                                            If hWRData.Item(0, gridRow).Value = "" Then
+                                                hWRData.Item(0, gridRow).Value = receivername
+                                                hWRData.Item(1, gridRow).Value = 1
+                                                hWRData.Item(1, gridRow).Style.ForeColor = Color.White
+                                                hWRData.Item(2, gridRow).Value = receiveryards
+                                                hWRData.Item(3, gridRow).Value = 0 'TDs
+                                                hWRData.Item(4, gridRow).Value = 0 'fumbles
                                                 clockrunandstop = True
                                             Else
-                                                girafr = girafr + 1
+                                                gridRow = gridRow + 1
                                             End If
                                         End If
                                     Loop
 
                                     hWRData.Refresh()
                                     hWRData.Sort(hWRData.Columns(1), System.ComponentModel.ListSortDirection.Descending)
-                                    girafr = 0
+                                    gridRow = 0
                                     clockrunandstop = False
 
                                 End If
