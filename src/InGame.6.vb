@@ -2127,8 +2127,8 @@ Partial Public Class InGame
             ' Long passes: 70 of 100 stop at the catch point. 25 add a bonus whose top grows by 3
             ' for each 5 rating points, from 1 to 6 at 70 to 1 to 24 at 100. The last 5 add 1 to
             ' 85.
-            Dim floydaweather As Integer = Dice.Next(1, 101)
-            Select Case floydaweather
+            Dim afterCatchRoll As Integer = Dice.Next(1, 101)
+            Select Case afterCatchRoll
                 Case 1 To 70 '70% chance gricatch caught yard line
                     receiveryards = caughtat
                 Case 71 To 95 '25% chance of catch
@@ -2153,8 +2153,8 @@ Partial Public Class InGame
             End Select
         Else
             ' Remaining types: 95 of 100 stop at the catch point and 5 add 1 to 3.
-            Dim griphony As Integer = Dice.Next(1, 101)
-            Select Case griphony
+            Dim afterCatchRoll As Integer = Dice.Next(1, 101)
+            Select Case afterCatchRoll
                 Case 1 To 95 '95% chance gricatch caught yard line
                     receiveryards = caughtat
                 Case 96 To 100 '5% chance of break away play
