@@ -81,16 +81,16 @@ Partial Public Class InGame
         ' The defending side's pdSTAR text is read: hpdSTAR when vposssb is shown, vpdSTAR
         ' otherwise. The text is converted implicitly to Integer, so non-numeric text throws an
         ' InvalidCastException.
-        Dim achtung As Integer = 0
+        Dim passDefense As Integer = 0
         If vposssb.Visible = True Then
-            achtung = hpdSTAR.Text
+            passDefense = hpdSTAR.Text
         Else
-            achtung = vpdSTAR.Text
+            passDefense = vpdSTAR.Text
         End If
 
         ' Higher defensive values lower the rating, from +10 below 75 down to -20 at 95 and above.
         ' Values outside 0 to 100 match no case and add nothing.
-        Select Case achtung
+        Select Case passDefense
             Case 0 To 74
                 QBthrowrating = QBthrowrating + 10
             Case 75 To 79
@@ -708,9 +708,9 @@ Partial Public Class InGame
         If passresult = 0 And interceutick = 49 And (vposssb.Visible = True And yardline > 49 Or hposssb.Visible = True And yardline < 51) Then passresult = -2
 
         'PRESSURE TABLE
-        'achtung thing. p-d herei!!!
+        ' Pass-defense (p-d) pressure.
         Dim protection As Integer = 0
-        ' Same defending-side value as achtung at 61, read again from the text box.
+        ' Same defending-side value as passDefense at the top of this sub, read again from the text box.
         If vposssb.Visible = True Then
             protection = hpdSTAR.Text
         Else
@@ -722,7 +722,7 @@ Partial Public Class InGame
         ' protection 90 to 100, 5 for 80 to 89 and 2 for 0 to 79. A protection value outside 0 to
         ' 100 changes nothing.
         Dim manpack As Integer = Dice.Next(1, 101)
-        'achtung P-D code line
+        'pass-defense (P-D) pressure
         If passresult = -1 = False And defenseeffect = 5 Then
             Select Case protection
                 Case 90 To 100
