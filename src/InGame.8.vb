@@ -272,7 +272,7 @@ Partial Public Class InGame
         Stats.AppendText(Environment.NewLine & vraw(465).PadRight(24, abbspacer) & "PASSING      | " & hraw(465).PadRight(24, abbspacer) & "PASSING")
         Stats.AppendText(Environment.NewLine & "                     CM/AT YDS TD-IN |                      CM/AT YDS TD-IN")
         Dim noacbox As String = "                                     |"
-        Dim nogoghost As String = " "
+        Dim trailingSpace As String = " "
         k = 0
         ' This reads rows 0 to 18, so both QB grids need at least 19 rows or the indexer throws.
         ' Setting k to 18 lets the k += 1 end the loop at the first row where both names are
@@ -298,7 +298,7 @@ Partial Public Class InGame
             k += 1
         End While
         k = 0
-        Stats.AppendText(Environment.NewLine & noacbox & nogoghost)
+        Stats.AppendText(Environment.NewLine & noacbox & trailingSpace)
         ' Example: 3 sacks with a sacky total of 21 prints "3  for (21)    |".
         Stats.AppendText(Environment.NewLine & "        TIMES SACKED: " & vsacks.ToString().PadRight(3, abbspacer) & "for (" & vsacksOPBOX.PadRight(7, abbspacer) & "|        TIMES SACKED: " & hsacks.ToString().PadRight(3, abbspacer) & "for (" & hsacksOPBOX)
         Stats.AppendText(Environment.NewLine & "                                     |")
@@ -319,7 +319,7 @@ Partial Public Class InGame
             k += 1
         End While
         k = 0
-        Stats.AppendText(Environment.NewLine & noacbox & nogoghost)
+        Stats.AppendText(Environment.NewLine & noacbox & trailingSpace)
 
         Stats.AppendText(Environment.NewLine & vraw(465).PadRight(23, abbspacer) & "RECEIVING     | " & hraw(465).PadRight(23, abbspacer) & "RECEIVING")
         Stats.AppendText(Environment.NewLine & "                    REC YDS TD-FLST  |                     REC YDS TD-FLST")
@@ -336,7 +336,7 @@ Partial Public Class InGame
             k += 1
         End While
         k = 0
-        Stats.AppendText(Environment.NewLine & noacbox & nogoghost)
+        Stats.AppendText(Environment.NewLine & noacbox & trailingSpace)
 
         Stats.AppendText(Environment.NewLine & vraw(465).PadRight(21, abbspacer) & "KICK RETURNS    | " & hraw(465).PadRight(21, abbspacer) & "KICK RETURNS")
         Stats.AppendText(Environment.NewLine & "                    RET YDS TD-FLST  |                     RET YDS TD-FLST")
@@ -354,7 +354,7 @@ Partial Public Class InGame
             k += 1
         End While
         k = 0
-        Stats.AppendText(Environment.NewLine & noacbox & nogoghost)
+        Stats.AppendText(Environment.NewLine & noacbox & trailingSpace)
 
         Stats.AppendText(Environment.NewLine & vraw(465).PadRight(21, abbspacer) & "PUNT RETURNS    | " & hraw(465).PadRight(21, abbspacer) & "PUNT RETURNS")
         Stats.AppendText(Environment.NewLine & "                    RET YDS TD-FLST  |                     RET YDS TD-FLST")
@@ -370,7 +370,7 @@ Partial Public Class InGame
             k += 1
         End While
         k = 0
-        Stats.AppendText(Environment.NewLine & noacbox & nogoghost)
+        Stats.AppendText(Environment.NewLine & noacbox & trailingSpace)
 
         Stats.AppendText(Environment.NewLine & vraw(465).PadRight(24, abbspacer) & "PUNTING      | " & hraw(465).PadRight(24, abbspacer) & "PUNTING")
         Stats.AppendText(Environment.NewLine & "                      # AVERAGE LONG |                       # AVERAGE LONG")
@@ -389,7 +389,7 @@ Partial Public Class InGame
             k += 1
         End While
         k = 0
-        Stats.AppendText(Environment.NewLine & noacbox & nogoghost)
+        Stats.AppendText(Environment.NewLine & noacbox & trailingSpace)
 
         Stats.AppendText(Environment.NewLine & vraw(465).PadRight(23, abbspacer) & "KICKOFFS      | " & hraw(465).PadRight(23, abbspacer) & "KICKOFFS")
         Stats.AppendText(Environment.NewLine & "                        TB/KO        |                         TB/KO ")
@@ -408,7 +408,7 @@ Partial Public Class InGame
             k += 1
         End While
         k = 0
-        Stats.AppendText(Environment.NewLine & noacbox & nogoghost)
+        Stats.AppendText(Environment.NewLine & noacbox & trailingSpace)
 
         Stats.AppendText(Environment.NewLine & vraw(465).PadRight(22, abbspacer) & "FIELD GOALS    | " & hraw(465).PadRight(22, abbspacer) & "FIELD GOALS")
         Stats.AppendText(Environment.NewLine & "                   <30 30-49 50+  LG |                    <30 30-49 50+  LG")
@@ -427,7 +427,7 @@ Partial Public Class InGame
             k += 1
         End While
         k = 0
-        Stats.AppendText(Environment.NewLine & noacbox & nogoghost)
+        Stats.AppendText(Environment.NewLine & noacbox & trailingSpace)
 
         Stats.AppendText(Environment.NewLine & vraw(465).PadRight(24, abbspacer) & "DEFENSIVE    | " & hraw(465).PadRight(24, abbspacer) & "DEFENSIVE")
         Stats.AppendText(Environment.NewLine & "                   TKL IN TFL SK TD  |                    TKL IN TFL SK TD")
@@ -444,7 +444,7 @@ Partial Public Class InGame
             k += 1
         End While
         k = 0
-        Stats.AppendText(Environment.NewLine & noacbox & nogoghost)
+        Stats.AppendText(Environment.NewLine & noacbox & trailingSpace)
 
         Stats.AppendText(Environment.NewLine & vraw(465).PadRight(21, abbspacer) & "OFF. LINEMEN    | " & hraw(465).PadRight(21, abbspacer) & "OFF. LINEMEN")
         Stats.AppendText(Environment.NewLine & "                    RB+ PB+ RB- PB-  |                     RB+ PB+ RB- PB-")
@@ -554,7 +554,7 @@ Partial Public Class InGame
             End If
             k += 1
         End While
-        Stats.AppendText(Environment.NewLine & noacbox & nogoghost)
+        Stats.AppendText(Environment.NewLine & noacbox & trailingSpace)
         'start game from live report
         If (Timer3.Enabled = True And BACK.Visible = False And SPECIAL.Visible = False And NEXTPLAY.Visible = False And
                Squibkick.Visible = False And gofor2.Visible = False And Heads.Visible = False And
