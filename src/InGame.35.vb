@@ -493,9 +493,9 @@ Partial Public Class InGame
                 soundcatch()
                 ' Dice.Next(1, 41) yields 1 to 40, so a fielded punt is muffed one time in 40. The
                 ' catch sound plays before the roll, including on a muff.
-                Dim itwasaMUFF As Integer = Dice.Next(1, 41)
+                Dim muffRoll As Integer = Dice.Next(1, 41)
                 Timer3.Interval = speeed * 2
-                If itwasaMUFF = 1 Then
+                If muffRoll = 1 Then
                     'The return man muffs the ball...safety.
                     puntORsafety = "punts"
                     safetypuntMUFF = True
