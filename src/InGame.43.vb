@@ -100,19 +100,19 @@ Partial Public Class InGame
                     ' Each team's flag band is half its 464 entry, stacked on a 1-100 roll. For
                     ' example, with vraw(464) 6 and hraw(464) 10, rolls 1-3 flag the visitors and
                     ' 4-8 flag the home team.
-                    Dim vumx As Decimal = CDec(vraw(464)) / 2
-                    Dim humx As Decimal = CDec(hraw(464)) / 2
-                    humx = vumx + humx
+                    Dim vFlagBand As Decimal = CDec(vraw(464)) / 2
+                    Dim hFlagBand As Decimal = CDec(hraw(464)) / 2
+                    hFlagBand = vFlagBand + hFlagBand
                     ' A flag on the team with the ball is 5, holding on the offense. A flag on the
                     ' defending team is 3, a personal foul. With PenaltyBOX not "ON", no code from
                     ' 3 to 6 survives past the remapping below.
-                    If penaltyroll <= vumx And TeamSelect.PenaltyBOX.Text = "ON" Then
+                    If penaltyroll <= vFlagBand And TeamSelect.PenaltyBOX.Text = "ON" Then
                         If vposssb.Visible = True Then
                             unipenalty = 5
                         Else
                             unipenalty = 3
                         End If
-                    ElseIf penaltyroll <= humx And TeamSelect.PenaltyBOX.Text = "ON" Then
+                    ElseIf penaltyroll <= hFlagBand And TeamSelect.PenaltyBOX.Text = "ON" Then
                         If vposssb.Visible = False Then
                             unipenalty = 5
                         Else
@@ -397,17 +397,17 @@ Partial Public Class InGame
                     ' condition.
                     Call Obroller()
                     Dim penaltyroll As Integer = Dice.Next(1, 101)
-                    Dim vumx As Decimal = CDec(vraw(464)) / 2
-                    Dim humx As Decimal = CDec(hraw(464)) / 2
-                    humx = vumx + humx
-                    If penaltyroll <= vumx And TeamSelect.PenaltyBOX.Text = "ON" Then
+                    Dim vFlagBand As Decimal = CDec(vraw(464)) / 2
+                    Dim hFlagBand As Decimal = CDec(hraw(464)) / 2
+                    hFlagBand = vFlagBand + hFlagBand
+                    If penaltyroll <= vFlagBand And TeamSelect.PenaltyBOX.Text = "ON" Then
                         If vposssb.Visible = True Then
                             unipenalty = 5
                         Else
                             unipenalty = 3
                         End If
 
-                    ElseIf penaltyroll <= humx And TeamSelect.PenaltyBOX.Text = "ON" Then
+                    ElseIf penaltyroll <= hFlagBand And TeamSelect.PenaltyBOX.Text = "ON" Then
                         If vposssb.Visible = False Then unipenalty = 5 Else unipenalty = 3
                     Else
 
