@@ -426,11 +426,11 @@ Partial Public Class InGame
     Sub ActionOnsidesResult()
         Dim vkick As Boolean = gotovkickoff = 1
         If vkick Then yardline = 35 + kickoffdistance Else yardline = 65 - kickoffdistance
-        Dim kickers As Boolean = Dice.Next(1, 5) = 1
-        If vkick = kickers Then BalltoVisteam() Else BalltoHometeam()
+        Dim kickersRecover As Boolean = Dice.Next(1, 5) = 1
+        If vkick = kickersRecover Then BalltoVisteam() Else BalltoHometeam()
         Dim team As String = If(vposssb.Visible, vraw(0), hraw(0))
         If vposssb.Visible Then soundvonsides() Else soundhonsides()
-        If kickers Then
+        If kickersRecover Then
             pbp.Text = "The " & team & " RECOVER the onside kick at " & KickSpot() & "!"
         Else
             pbp.Text = "The " & team & " fall on it at " & KickSpot() & ". The onside kick fails."
