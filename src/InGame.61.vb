@@ -459,15 +459,15 @@ Partial Public Class InGame
     ''' </summary>
     Sub ActionSKRTD()
         Dim side As String = If(vposssb.Visible, "v", "h")
-        Dim what As String = If(puntORsafety = "punts", "Punt", "Free Kick")
-        KRcount(side, If(what = "Punt", "pry", "kry"), puntreturnyds)
-        KRcount(side, If(what = "Punt", "prt", "krt"), 1)
-        If what = "Punt" Then
+        Dim kickKind As String = If(puntORsafety = "punts", "Punt", "Free Kick")
+        KRcount(side, If(kickKind = "Punt", "pry", "kry"), puntreturnyds)
+        KRcount(side, If(kickKind = "Punt", "prt", "krt"), 1)
+        If kickKind = "Punt" Then
             KRgridAdd(If(side = "v", vPRdata, hPRdata), puntreturnyds, 1)
         Else
             KRgridAdd(If(side = "v", vKRData, hKRdata), puntreturnyds, 1)
         End If
-        ReturnTouchdown(If(puntORsafety = "sends the free kick", "- & --", Down & " & " & Distancesb.Text) & YLspace & "@ " & priorside & " " & prioryardline & " " & playerchooser.SelectedItem & " " & puntORsafety & " " & puntlength & " yards -- returned by " & kickreturner & " " & puntreturnyds & " yards for a touchdown", puntreturnyds & " yd " & what & " Return")
+        ReturnTouchdown(If(puntORsafety = "sends the free kick", "- & --", Down & " & " & Distancesb.Text) & YLspace & "@ " & priorside & " " & prioryardline & " " & playerchooser.SelectedItem & " " & puntORsafety & " " & puntlength & " yards -- returned by " & kickreturner & " " & puntreturnyds & " yards for a touchdown", puntreturnyds & " yd " & kickKind & " Return")
     End Sub
 
     Sub ReturnTouchdown(ByVal summaryline As String, ByVal scoreline As String)
