@@ -288,21 +288,21 @@ Partial Class InGame
         Dim vThrew As Boolean = vposssb.Visible
         If vThrew Then yardline = yardline - intreturnyds Else yardline = yardline + intreturnyds
         If speeed = 1990 Then Timer3.Interval = speeed * 2.5 Else Timer3.Interval = speeed * 3
-        Dim what As String = "pass intercepted by " & intid & ", returned " & intreturnyds & " yards"
+        Dim playText As String = "pass intercepted by " & intid & ", returned " & intreturnyds & " yards"
         isFakePuntPass = False
         If vThrew And yardline <= 0 Or Not vThrew And yardline >= 100 Then
             Soundscore()
             pbp.Text = intid & " takes it all the way back for the TOUCHDOWN!"
             pbp.Refresh()
             StatRow(If(vThrew, hDefense, vDefense), 1, intid, 0, 0, 0, 0, 1)
-            Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & priorside & " " & prioryardline & " " & passer & " " & what & " for TD (vs " & Dchoice & ")")
+            Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & priorside & " " & prioryardline & " " & passer & " " & playText & " for TD (vs " & Dchoice & ")")
             Gamesummary.Refresh()
             Turnover(vThrew, True, intid & " " & intreturnyds & " yd Interception Return")
         Else
             soundtackle()
             pbp.Text = intid & " is brought down after a return of " & intreturnyds & " yards."
             pbp.Refresh()
-            Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & priorside & " " & prioryardline & " " & passer & " " & what & " (vs " & Dchoice & ")")
+            Gamesummary.AppendText(Environment.NewLine & Down & " & " & Distancesb.Text & YLspace & "@ " & priorside & " " & prioryardline & " " & passer & " " & playText & " (vs " & Dchoice & ")")
             Gamesummary.Refresh()
             Turnover(vThrew, False, "")
         End If
