@@ -7,8 +7,8 @@ Partial Public Class InGame
     ''' otherwise the SEND FREE KICK button waits for a click.
     ''' </summary>
     Sub Safetykickoff()
-        Dim vk As Boolean = vposssb.Visible
-        If vk Then
+        Dim vkick As Boolean = vposssb.Visible
+        If vkick Then
             yardline = 20
             PrepareKickoff(vraw, hraw, New Boolean() {vK1injured, vK2injured, vK3injured, vK4injured, vK5injured})
             If playerchooser.Items.Contains(vraw(416)) Then playerchooser.SelectedItem = vraw(416)
@@ -22,9 +22,9 @@ Partial Public Class InGame
         prioryardline = "20"
         puntORsafety = "sends the free kick"
         puntreturnaverage = kickreturnrating
-        pbp.Text = "After the safety, the " & If(vk, vraw(0), hraw(0)) & " will free kick from their own 20. " & playerchooser.SelectedItem & " will send it to " & kickreturner & "..."
+        pbp.Text = "After the safety, the " & If(vkick, vraw(0), hraw(0)) & " will free kick from their own 20. " & playerchooser.SelectedItem & " will send it to " & kickreturner & "..."
         pbp.Refresh()
-        If vk And vstcontrol Or Not vk And hstcontrol Then
+        If vkick And vstcontrol Or Not vkick And hstcontrol Then
             safetyPunter.Visible = True
             Timer3.Enabled = False
         Else
