@@ -1,5 +1,4 @@
 Imports System.Media
-Imports WindowsApplication1.DialogBox
 
 Partial Public Class InGame
     Inherits Form
