@@ -358,7 +358,7 @@ Partial Public Class InGame
                 ' Example: time 2:05 padded to "02:05", label padded to 4 characters, and score
                 ' "10-7" padded to "10-7   " so the kicker names line up. The scoring side's score
                 ' comes first.
-                Summary.AppendText(Environment.NewLine + qtr.ToString + "Q " + timetosumm.PadLeft(5, "0") + "  " + vraw(27).ToString.PadRight(4, " ") + " " + (vscore.ToString + "-" + hscore.ToString).ToString.PadRight(7, " ") + KickerName + " " + FGlength.ToString + " yd Field Goal")
+                Summary.AppendText(Environment.NewLine + qtr.ToString + "Q " + timetosumm.PadLeft(5, "0") + "  " + vraw(27).PadRight(4, " ") + " " + (vscore.ToString + "-" + hscore.ToString).ToString.PadRight(7, " ") + KickerName + " " + FGlength.ToString + " yd Field Goal")
             Else
                 hscoresb.Refresh()
                 If Summary.Text = "---------------------------------------------------------------------------" Then
@@ -366,7 +366,7 @@ Partial Public Class InGame
                 Else : Summary.AppendText(Environment.NewLine + "----------")
                 End If
                 Timeforsum()
-                Summary.AppendText(Environment.NewLine + qtr.ToString + "Q " + timetosumm.PadLeft(5, "0") + "  " + hraw(27).ToString.PadRight(4, " ") + " " + (hscore.ToString + "-" + vscore.ToString).ToString.PadRight(7, " ") + KickerName + " " + FGlength.ToString + " yd Field Goal")
+                Summary.AppendText(Environment.NewLine + qtr.ToString + "Q " + timetosumm.PadLeft(5, "0") + "  " + hraw(27).PadRight(4, " ") + " " + (hscore.ToString + "-" + vscore.ToString).ToString.PadRight(7, " ") + KickerName + " " + FGlength.ToString + " yd Field Goal")
             End If
             ' timeoutallow is cleared after every made kick.
             timeoutallow = 0

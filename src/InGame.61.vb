@@ -491,10 +491,10 @@ Partial Public Class InGame
         If Summary.Text = "---------------------------------------------------------------------------" Then Else Summary.AppendText(Environment.NewLine & "----------")
         Timeforsum()
         If vposssb.Visible = True Then
-            Summary.AppendText(Environment.NewLine & qtr.ToString & "Q " & timetosumm.PadLeft(5, "0") & "  " & vraw(27).ToString.PadRight(4, " ") & " " & (vscore.ToString & "-" & hscore.ToString).ToString.PadRight(7, " ") & kickreturner & " " & scoreline)
+            Summary.AppendText(Environment.NewLine & qtr.ToString & "Q " & timetosumm.PadLeft(5, "0") & "  " & vraw(27).PadRight(4, " ") & " " & (vscore.ToString & "-" & hscore.ToString).ToString.PadRight(7, " ") & kickreturner & " " & scoreline)
             yardline = 100 - CInt(TeamSelect.PATBOX.SelectedItem)
         Else
-            Summary.AppendText(Environment.NewLine & qtr.ToString & "Q " & timetosumm.PadLeft(5, "0") & "  " & hraw(27).ToString.PadRight(4, " ") & " " & (hscore.ToString & "-" & vscore.ToString).ToString.PadRight(7, " ") & kickreturner & " " & scoreline)
+            Summary.AppendText(Environment.NewLine & qtr.ToString & "Q " & timetosumm.PadLeft(5, "0") & "  " & hraw(27).PadRight(4, " ") & " " & (hscore.ToString & "-" & vscore.ToString).ToString.PadRight(7, " ") & kickreturner & " " & scoreline)
             yardline = TeamSelect.PATBOX.SelectedItem
         End If
         BallOn = TeamSelect.PATBOX.SelectedItem

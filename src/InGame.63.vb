@@ -328,9 +328,9 @@ Partial Class InGame
             If Summary.Text <> "---------------------------------------------------------------------------" Then Summary.AppendText(Environment.NewLine & "----------")
             Timeforsum()
             If vLost Then
-                Summary.AppendText(Environment.NewLine & qtr.ToString & "Q " & timetosumm.PadLeft(5, "0"c) & "  " & hraw(27).ToString.PadRight(4, " "c) & " " & (hscore.ToString & "-" & vscore.ToString).PadRight(7, " "c) & summ)
+                Summary.AppendText(Environment.NewLine & qtr.ToString & "Q " & timetosumm.PadLeft(5, "0"c) & "  " & hraw(27).PadRight(4, " "c) & " " & (hscore.ToString & "-" & vscore.ToString).PadRight(7, " "c) & summ)
             Else
-                Summary.AppendText(Environment.NewLine & qtr.ToString & "Q " & timetosumm.PadLeft(5, "0"c) & "  " & vraw(27).ToString.PadRight(4, " "c) & " " & (vscore.ToString & "-" & hscore.ToString).PadRight(7, " "c) & summ)
+                Summary.AppendText(Environment.NewLine & qtr.ToString & "Q " & timetosumm.PadLeft(5, "0"c) & "  " & vraw(27).PadRight(4, " "c) & " " & (vscore.ToString & "-" & hscore.ToString).PadRight(7, " "c) & summ)
             End If
         End If
         Down = 1
