@@ -43,13 +43,13 @@ Partial Public Class InGame
         ' The message keys on the count after the decrement: 2 is the first timeout, 1 the second,
         ' anything else the final.
         If hTOL = 2 Then
-            pbp.Text = "The " & hraw(0 + 0) & " stop the clock with a timeout."
+            pbp.Text = "The " & hraw(0) & " stop the clock with a timeout."
             pbp.Refresh()
         ElseIf hTOL = 1 Then
-            pbp.Text = "The " & hraw(0 + 0) & " use their second timeout."
+            pbp.Text = "The " & hraw(0) & " use their second timeout."
             pbp.Refresh()
         Else
-            pbp.Text = "The " & hraw(0 + 0) & " have called their final timeout."
+            pbp.Text = "The " & hraw(0) & " have called their final timeout."
             pbp.Refresh()
         End If
 
@@ -61,7 +61,7 @@ Partial Public Class InGame
         End If
 
         ' Example: Down 3 with Distancesb "7" starts the line as "3 & 7  @ ".
-        Gamesummary.AppendText(Environment.NewLine & CStr(Down) & " & " & Distancesb.Text & YLspace & "@ " & priorside & " " & prioryardline & " Timeout " & hraw(0 + 27))
+        Gamesummary.AppendText(Environment.NewLine & CStr(Down) & " & " & Distancesb.Text & YLspace & "@ " & priorside & " " & prioryardline & " Timeout " & hraw(27))
         Gamesummary.Refresh()
 
         vcpuotimecheck = False
@@ -125,9 +125,9 @@ Partial Public Class InGame
         End If
 
         If yardline < 50 Then
-            priorside = vraw(0 + 27)
+            priorside = vraw(27)
         ElseIf yardline > 50 Then
-            priorside = hraw(0 + 27)
+            priorside = hraw(27)
         Else
             priorside = ""
         End If
@@ -249,9 +249,9 @@ Partial Public Class InGame
         End If
 
         If yardline < 50 Then
-            priorside = vraw(0 + 27)
+            priorside = vraw(27)
         ElseIf yardline > 50 Then
-            priorside = hraw(0 + 27)
+            priorside = hraw(27)
         Else
             priorside = ""
         End If

@@ -275,9 +275,9 @@ Partial Public Class InGame
             prioryardline = "50   "
         End If
         If yardline < 50 Then
-            priorside = vraw(0 + 27)
+            priorside = vraw(27)
         ElseIf yardline > 50 Then
-            priorside = hraw(0 + 27)
+            priorside = hraw(27)
         Else
             priorside = ""
         End If
@@ -302,11 +302,11 @@ Partial Public Class InGame
         vTOLsb.Refresh()
         soundwhistles()
         If vTOL = 2 Then
-            pbp.Text = "The " & vraw(0 + 0) & " stop the clock with a timeout."
+            pbp.Text = "The " & vraw(0) & " stop the clock with a timeout."
         ElseIf vTOL = 1 Then
-            pbp.Text = "The " & vraw(0 + 0) & " use their second timeout."
+            pbp.Text = "The " & vraw(0) & " use their second timeout."
         Else
-            pbp.Text = "The " & vraw(0 + 0) & " have called their final timeout."
+            pbp.Text = "The " & vraw(0) & " have called their final timeout."
         End If
         pbp.Refresh()
         If Distance < 10 Then
@@ -314,7 +314,7 @@ Partial Public Class InGame
         Else
             YLspace = " "
         End If
-        Gamesummary.AppendText(Environment.NewLine & CStr(Down) & " & " & Distancesb.Text & YLspace & "@ " & priorside & " " & prioryardline & " Timeout " & vraw(0 + 27))
+        Gamesummary.AppendText(Environment.NewLine & CStr(Down) & " & " & Distancesb.Text & YLspace & "@ " & priorside & " " & prioryardline & " Timeout " & vraw(27))
         Gamesummary.Refresh()
         hcpuotimecheck = False
         nextPlayQBpicker = True
