@@ -639,10 +639,6 @@ Partial Public Class InGame
                 End If
             End If
         End If
-        Dim tokenspecial As Integer
-        Dim gamer As Integer
-        tokenspecial = 0
-        gamer = 0
         ' A timeout skips all the clock and play setup below. HTIMEOUT_Click receives Nothing for
         ' sender and e, so that handler must not dereference its arguments.
         If cpudtimeout = 1 Then

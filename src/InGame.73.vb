@@ -574,10 +574,6 @@ Partial Class InGame
                 End If
             End If
         End If
-        Dim tokenspecial As Integer
-        Dim gamer As Integer
-        tokenspecial = 0
-        gamer = 0
         If cpudtimeout = 1 Then
             vdefensecpucontrolled = 0
             VTIMEOUT_Click(Nothing, Nothing)
