@@ -322,8 +322,7 @@ Partial Public Class InGame
     ''' line. The defense takes the ball and punthelper holds the yards of its return.
     ''' </summary>
     Sub BlockedpuntretACTION()
-        Dim toHome As Boolean = vposssb.Visible
-        If toHome = True Then
+        If vposssb.Visible Then
             yardline = yardline - 7
             If yardline < 1 Then yardline = 1
             BalltoHometeam()
