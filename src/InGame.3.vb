@@ -2371,10 +2371,6 @@ Partial Public Class InGame
         voffensebox.Text = voffenseguide
         hoffensebox.Text = hoffenseguide
 
-        Dim longname As String = "LONG"
-        Dim normalname As String = "NORMAL"
-        Dim shortname As String = "SHORT"
-
         ' Fixed 15-pixel rows with user resizing off keep every row of the stat table the same
         ' height. The KR, PR, punt, kicker and specialist grids use 20 pixels.
         vRBData.AllowUserToResizeRows = False
