@@ -1,4 +1,0 @@
-Partial Class InGame
-    Inherits System.Windows.Forms.Form
-
-End Class

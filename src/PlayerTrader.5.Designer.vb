@@ -1,4 +1,0 @@
-Partial Class PlayerTrader
-    Inherits System.Windows.Forms.Form
-
-End Class

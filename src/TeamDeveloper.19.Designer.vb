@@ -1,4 +1,0 @@
-Partial Class TeamDeveloper
-    Inherits System.Windows.Forms.Form
-
-End Class
