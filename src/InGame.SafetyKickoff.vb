@@ -152,7 +152,8 @@ Partial Public Class InGame
 
     ''' <summary>
     ''' Counts a kickoff ("KO") or touchback ("TB") for the kicker in playerchooser and shows
-    ''' "touchbacks / kickoffs" in his row of the specialist table, as VactionKicksoffknee does.
+    ''' "touchbacks / kickoffs" in his row of the specialist table: the first row that is blank or
+    ''' already holds him, else a new row.
     ''' </summary>
     Sub KickerCount(ByVal side As String, ByVal what As String)
         Dim raw() As String = If(side = "v", vraw, hraw)

@@ -67,4 +67,17 @@ Public Class KickoffTests
         Assert.True(safetypuntAWAY Or puntORsafety = "sends the free kick")
         g.Close()
     End Sub
+
+    ' A third kicker's touchback on a visiting kickoff goes to the first blank row of the
+    ' specialist table, below the two kickers already listed.
+    <Fact>
+    Public Sub ThirdKickerTouchbackTakesTheNextBlankRow()
+        Dim g = PlayTests.NewGame()
+        g.vSpecialist(0, 0).Value = "First" : g.vSpecialist(0, 1).Value = "Second"
+        g.playerchooser.Items.Add(vraw(241)) : g.playerchooser.SelectedItem = vraw(241)
+        g.VactionKicksoffknee()
+        Assert.Equal(vraw(241), g.vSpecialist(0, 2).Value)
+        Assert.Equal("", g.vSpecialist(0, 4).Value)
+        g.Close()
+    End Sub
 End Class
