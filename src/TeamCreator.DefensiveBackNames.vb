@@ -9,7 +9,7 @@ Partial Public Class TeamCreator
     ''' player's slot follows the new name first, so it stays picked.
     ''' </summary>
     Private Sub DB4name_TextChanged(sender As System.Object, e As System.EventArgs) Handles DB4name.TextChanged
-        FollowRename(DB4name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, DB4name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
 
         ' A slot survives if its text equals any one DB box. When two boxes hold the same name,
         ' clearing one of them keeps the slot. A blank label also survives while any DB box is
@@ -177,7 +177,7 @@ Partial Public Class TeamCreator
     ''' checks, which also cover the kick and punt return slots, and recalculates ratings.
     ''' </summary>
     Private Sub DB5name_TextChanged(sender As System.Object, e As System.EventArgs) Handles DB5name.TextChanged
-        FollowRename(DB5name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, DB5name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
 
         If DBstarter1.Text <> DB1name.Text And
             DBstarter1.Text <> DB2name.Text And
@@ -223,7 +223,7 @@ Partial Public Class TeamCreator
     ''' Same DB slot checks as the DB5name handler, run when DB6name changes.
     ''' </summary>
     Private Sub DB6name_TextChanged(sender As System.Object, e As System.EventArgs) Handles DB6name.TextChanged
-        FollowRename(DB6name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, DB6name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
 
         If DBstarter1.Text <> DB1name.Text And
             DBstarter1.Text <> DB2name.Text And
@@ -269,7 +269,7 @@ Partial Public Class TeamCreator
     ''' so only the four LB slots can change here.
     ''' </summary>
     Private Sub LB1name_TextChanged(sender As System.Object, e As System.EventArgs) Handles LB1name.TextChanged
-        FollowRename(LB1name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
+        FollowRename(namePrev, LB1name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
 
         If LBstarter1.Text <> LB1name.Text And
             LBstarter1.Text <> LB2name.Text And
@@ -314,7 +314,7 @@ Partial Public Class TeamCreator
     ''' longer in an LB box becomes "(none)" before ratings are recalculated.
     ''' </summary>
     Private Sub LB2name_TextChanged(sender As System.Object, e As System.EventArgs) Handles LB2name.TextChanged
-        FollowRename(LB2name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
+        FollowRename(namePrev, LB2name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
 
         If LBstarter1.Text <> LB1name.Text And
             LBstarter1.Text <> LB2name.Text And

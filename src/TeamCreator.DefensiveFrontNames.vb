@@ -6,7 +6,7 @@ Partial Public Class TeamCreator
     ''' refreshes ratings. Defensive line names are never consulted here.
     ''' </summary>
     Private Sub LB3name_TextChanged(sender As System.Object, e As System.EventArgs) Handles LB3name.TextChanged
-        FollowRename(LB3name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
+        FollowRename(namePrev, LB3name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
         ' A slot survives if it equals any one of the six names. "And" evaluates all six
         ' comparisons, and the test is exact text equality under the file's Option Compare
         ' setting, with no trimming. An empty starter label matches any empty name box, so it is
@@ -39,7 +39,7 @@ Partial Public Class TeamCreator
     ''' four slots, not only ones that held this box's old name.
     ''' </summary>
     Private Sub LB4name_TextChanged(sender As System.Object, e As System.EventArgs) Handles LB4name.TextChanged
-        FollowRename(LB4name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
+        FollowRename(namePrev, LB4name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
         If LBstarter1.Text <> LB1name.Text And LBstarter1.Text <> LB2name.Text And LBstarter1.Text <> LB3name.Text And LBstarter1.Text <> LB4name.Text And LBstarter1.Text <> LB5name.Text And LBstarter1.Text <> LB6name.Text Then
             LBstarter1.Text = "(none)"
         End If
@@ -56,7 +56,7 @@ Partial Public Class TeamCreator
     End Sub
 
     Private Sub LB5name_TextChanged(sender As System.Object, e As System.EventArgs) Handles LB5name.TextChanged
-        FollowRename(LB5name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
+        FollowRename(namePrev, LB5name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
         If LBstarter1.Text <> LB1name.Text And LBstarter1.Text <> LB2name.Text And LBstarter1.Text <> LB3name.Text And LBstarter1.Text <> LB4name.Text And LBstarter1.Text <> LB5name.Text And LBstarter1.Text <> LB6name.Text Then
             LBstarter1.Text = "(none)"
         End If
@@ -73,7 +73,7 @@ Partial Public Class TeamCreator
     End Sub
 
     Private Sub LB6name_TextChanged(sender As System.Object, e As System.EventArgs) Handles LB6name.TextChanged
-        FollowRename(LB6name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
+        FollowRename(namePrev, LB6name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
         If LBstarter1.Text <> LB1name.Text And LBstarter1.Text <> LB2name.Text And LBstarter1.Text <> LB3name.Text And LBstarter1.Text <> LB4name.Text And LBstarter1.Text <> LB5name.Text And LBstarter1.Text <> LB6name.Text Then
             LBstarter1.Text = "(none)"
         End If
@@ -95,7 +95,7 @@ Partial Public Class TeamCreator
     ''' keystroke-by-keystroke reset rules.
     ''' </summary>
     Private Sub DL1name_TextChanged(sender As System.Object, e As System.EventArgs) Handles DL1name.TextChanged
-        FollowRename(DL1name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
+        FollowRename(namePrev, DL1name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
         ' Editing a name reaches the slot that held the old text only here, because the starter
         ' labels keep copies of the text rather than links to the boxes.
         If DLstarter1.Text <> DL1name.Text And DLstarter1.Text <> DL2name.Text And DLstarter1.Text <> DL3name.Text And DLstarter1.Text <> DL4name.Text And DLstarter1.Text <> DL5name.Text And DLstarter1.Text <> DL6name.Text Then
@@ -120,7 +120,7 @@ Partial Public Class TeamCreator
     ''' rechecked.
     ''' </summary>
     Private Sub DL2name_TextChanged(sender As System.Object, e As System.EventArgs) Handles DL2name.TextChanged
-        FollowRename(DL2name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
+        FollowRename(namePrev, DL2name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
         If DLstarter1.Text <> DL1name.Text And DLstarter1.Text <> DL2name.Text And DLstarter1.Text <> DL3name.Text And DLstarter1.Text <> DL4name.Text And DLstarter1.Text <> DL5name.Text And DLstarter1.Text <> DL6name.Text Then
             DLstarter1.Text = "(none)"
         End If
@@ -137,7 +137,7 @@ Partial Public Class TeamCreator
     End Sub
 
     Private Sub DL3name_TextChanged(sender As System.Object, e As System.EventArgs) Handles DL3name.TextChanged
-        FollowRename(DL3name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
+        FollowRename(namePrev, DL3name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
         If DLstarter1.Text <> DL1name.Text And DLstarter1.Text <> DL2name.Text And DLstarter1.Text <> DL3name.Text And DLstarter1.Text <> DL4name.Text And DLstarter1.Text <> DL5name.Text And DLstarter1.Text <> DL6name.Text Then
             DLstarter1.Text = "(none)"
         End If
@@ -154,7 +154,7 @@ Partial Public Class TeamCreator
     End Sub
 
     Private Sub DL4name_TextChanged(sender As System.Object, e As System.EventArgs) Handles DL4name.TextChanged
-        FollowRename(DL4name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
+        FollowRename(namePrev, DL4name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
         If DLstarter1.Text <> DL1name.Text And DLstarter1.Text <> DL2name.Text And DLstarter1.Text <> DL3name.Text And DLstarter1.Text <> DL4name.Text And DLstarter1.Text <> DL5name.Text And DLstarter1.Text <> DL6name.Text Then
             DLstarter1.Text = "(none)"
         End If
@@ -175,7 +175,7 @@ Partial Public Class TeamCreator
     ''' of the six defensive line names.
     ''' </summary>
     Private Sub DL5name_TextChanged(sender As System.Object, e As System.EventArgs) Handles DL5name.TextChanged
-        FollowRename(DL5name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
+        FollowRename(namePrev, DL5name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
         If DLstarter1.Text <> DL1name.Text And DLstarter1.Text <> DL2name.Text And DLstarter1.Text <> DL3name.Text And DLstarter1.Text <> DL4name.Text And DLstarter1.Text <> DL5name.Text And DLstarter1.Text <> DL6name.Text Then
             DLstarter1.Text = "(none)"
         End If

@@ -10,7 +10,7 @@ Partial Public Class TeamCreator
     ''' return slots are checked here too because their pool includes the RB and WR boxes.
     ''' </summary>
     Private Sub WR8name_TextChanged(sender As System.Object, e As System.EventArgs) Handles WR8name.TextChanged
-        FollowRename(WR8name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, WR8name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
 
         ' A slot is kept if its text equals any box in the pool, including a box of another
         ' position, so a WR name can stay in an RB slot. And evaluates every comparison; none is
@@ -95,7 +95,7 @@ Partial Public Class TeamCreator
     ''' take a name from another position.
     ''' </summary>
     Private Sub OL1name_TextChanged(sender As System.Object, e As System.EventArgs) Handles OL1name.TextChanged
-        FollowRename(OL1name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
+        FollowRename(namePrev, OL1name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
 
         ' Each slot is tested on its own, so two slots may hold the same name. A slot stays as
         ' long as at least one box still carries its name, even if several boxes held it before

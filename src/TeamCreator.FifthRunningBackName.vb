@@ -7,7 +7,7 @@ Partial Public Class TeamCreator
     ''' "Smit", and typing the "h" back makes it "Smith" again.
     ''' </summary>
     Private Sub RB5name_TextChanged(sender As Object, e As EventArgs) Handles RB5name.TextChanged
-        FollowRename(RB5name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, RB5name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A starter keeps its name if it matches any single roster box, so a running back starter
         ' may be any RB or WR name. VB's And does not short-circuit, so every comparison runs. The
         ' test is an exact string match, which means a change in spacing alone counts as a

@@ -6,7 +6,7 @@ Partial Public Class TeamCreator
     ''' the old name follows each keystroke, so the half-typed name keeps the pick.
     ''' </summary>
     Private Sub WR4name_TextChanged(sender As System.Object, e As System.EventArgs) Handles WR4name.TextChanged
-        FollowRename(WR4name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, WR4name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' Running back and receiver starters are kept if their text equals any of the five RB or
         ' eight WR boxes, whatever the slot. For example, WR4name is emptied from "Smith": a
         ' starter showing "Smith" becomes "(none)" unless RB2name or another box still holds

@@ -6,7 +6,7 @@ Partial Public Class TeamCreator
     ''' listed player, then recalculates ratings.
     ''' </summary>
     Private Sub KR4name_TextChanged(sender As System.Object, e As System.EventArgs) Handles KR4name.TextChanged
-        FollowRename(KR4name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, KR4name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A pick survives only if it exactly equals the text of at least one RB, WR, DB or KR name
         ' box. Any extra or missing space counts as a mismatch. VB's And does not short-circuit,
         ' so every comparison runs, but none has side effects.

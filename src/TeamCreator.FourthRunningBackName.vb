@@ -7,7 +7,7 @@ Partial Public Class TeamCreator
     ''' makes it "Smith" again.
     ''' </summary>
     Private Sub RB4name_TextChanged(sender As Object, e As EventArgs) Handles RB4name.TextChanged
-        FollowRename(RB4name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, RB4name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A slot is kept only while its exact text equals at least one roster box. Every
         ' comparison must fail before the slot is reset. Because And does not short-circuit, all
         ' the comparisons are evaluated each time.

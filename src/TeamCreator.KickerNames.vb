@@ -7,7 +7,7 @@ Partial Public Class TeamCreator
     ''' follows each changed character first, so renaming a starter's player keeps his slot.
     ''' </summary>
     Private Sub DL6name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DL6name.TextChanged
-        FollowRename(DL6name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
+        FollowRename(namePrev, DL6name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
         ' Matching is by exact text only. A starter survives if any box holds that name, including
         ' a duplicate name typed into another box.
         If DLstarter1.Text <> DL1name.Text And DLstarter1.Text <> DL2name.Text And DLstarter1.Text <> DL3name.Text And DLstarter1.Text <> DL4name.Text And DLstarter1.Text <> DL5name.Text And DLstarter1.Text <> DL6name.Text Then DLstarter1.Text = "(none)"
@@ -25,7 +25,7 @@ Partial Public Class TeamCreator
     ''' repeated in all five handlers.
     ''' </summary>
     Private Sub K1name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles K1name.TextChanged
-        FollowRename(K1name, {Kstarter1, Pstarter1, KOSstarter1})
+        FollowRename(namePrev, K1name, {Kstarter1, Pstarter1, KOSstarter1})
         ' Code that sets any K name box also runs this check. So a team must have all five K names
         ' filled before its starter labels are set; otherwise valid starters are reset to
         ' "(none)".
@@ -38,7 +38,7 @@ Partial Public Class TeamCreator
     End Sub
 
     Private Sub K2name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles K2name.TextChanged
-        FollowRename(K2name, {Kstarter1, Pstarter1, KOSstarter1})
+        FollowRename(namePrev, K2name, {Kstarter1, Pstarter1, KOSstarter1})
         If Kstarter1.Text <> K1name.Text And Kstarter1.Text <> K2name.Text And Kstarter1.Text <> K3name.Text And Kstarter1.Text <> K4name.Text And Kstarter1.Text <> K5name.Text Then Kstarter1.Text = "(none)"
         If Pstarter1.Text <> K1name.Text And Pstarter1.Text <> K2name.Text And Pstarter1.Text <> K3name.Text And Pstarter1.Text <> K4name.Text And Pstarter1.Text <> K5name.Text Then Pstarter1.Text = "(none)"
         If KOSstarter1.Text <> K1name.Text And KOSstarter1.Text <> K2name.Text And KOSstarter1.Text <> K3name.Text And KOSstarter1.Text <> K4name.Text And KOSstarter1.Text <> K5name.Text Then KOSstarter1.Text = "(none)"
@@ -46,7 +46,7 @@ Partial Public Class TeamCreator
     End Sub
 
     Private Sub K3name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles K3name.TextChanged
-        FollowRename(K3name, {Kstarter1, Pstarter1, KOSstarter1})
+        FollowRename(namePrev, K3name, {Kstarter1, Pstarter1, KOSstarter1})
         If Kstarter1.Text <> K1name.Text And Kstarter1.Text <> K2name.Text And Kstarter1.Text <> K3name.Text And Kstarter1.Text <> K4name.Text And Kstarter1.Text <> K5name.Text Then Kstarter1.Text = "(none)"
         If Pstarter1.Text <> K1name.Text And Pstarter1.Text <> K2name.Text And Pstarter1.Text <> K3name.Text And Pstarter1.Text <> K4name.Text And Pstarter1.Text <> K5name.Text Then Pstarter1.Text = "(none)"
         If KOSstarter1.Text <> K1name.Text And KOSstarter1.Text <> K2name.Text And KOSstarter1.Text <> K3name.Text And KOSstarter1.Text <> K4name.Text And KOSstarter1.Text <> K5name.Text Then KOSstarter1.Text = "(none)"
@@ -54,7 +54,7 @@ Partial Public Class TeamCreator
     End Sub
 
     Private Sub K4name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles K4name.TextChanged
-        FollowRename(K4name, {Kstarter1, Pstarter1, KOSstarter1})
+        FollowRename(namePrev, K4name, {Kstarter1, Pstarter1, KOSstarter1})
         If Kstarter1.Text <> K1name.Text And Kstarter1.Text <> K2name.Text And Kstarter1.Text <> K3name.Text And Kstarter1.Text <> K4name.Text And Kstarter1.Text <> K5name.Text Then Kstarter1.Text = "(none)"
         If Pstarter1.Text <> K1name.Text And Pstarter1.Text <> K2name.Text And Pstarter1.Text <> K3name.Text And Pstarter1.Text <> K4name.Text And Pstarter1.Text <> K5name.Text Then Pstarter1.Text = "(none)"
         If KOSstarter1.Text <> K1name.Text And KOSstarter1.Text <> K2name.Text And KOSstarter1.Text <> K3name.Text And KOSstarter1.Text <> K4name.Text And KOSstarter1.Text <> K5name.Text Then KOSstarter1.Text = "(none)"
@@ -62,7 +62,7 @@ Partial Public Class TeamCreator
     End Sub
 
     Private Sub K5name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles K5name.TextChanged
-        FollowRename(K5name, {Kstarter1, Pstarter1, KOSstarter1})
+        FollowRename(namePrev, K5name, {Kstarter1, Pstarter1, KOSstarter1})
         If Kstarter1.Text <> K1name.Text And Kstarter1.Text <> K2name.Text And Kstarter1.Text <> K3name.Text And Kstarter1.Text <> K4name.Text And Kstarter1.Text <> K5name.Text Then Kstarter1.Text = "(none)"
         If Pstarter1.Text <> K1name.Text And Pstarter1.Text <> K2name.Text And Pstarter1.Text <> K3name.Text And Pstarter1.Text <> K4name.Text And Pstarter1.Text <> K5name.Text Then Pstarter1.Text = "(none)"
         If KOSstarter1.Text <> K1name.Text And KOSstarter1.Text <> K2name.Text And KOSstarter1.Text <> K3name.Text And KOSstarter1.Text <> K4name.Text And KOSstarter1.Text <> K5name.Text Then KOSstarter1.Text = "(none)"
@@ -74,7 +74,7 @@ Partial Public Class TeamCreator
     ''' both KRstarter and both PRstarter labels against all of those boxes, not just the KR ones.
     ''' </summary>
     Private Sub KR1name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles KR1name.TextChanged
-        FollowRename(KR1name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, KR1name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' VB's And evaluates every comparison with no early exit. That costs nothing with plain
         ' Text reads, but it matters if a comparison is ever replaced by a call with side effects.
         If KRstarter1.Text <> RB1name.Text And KRstarter1.Text <> RB2name.Text And KRstarter1.Text <> RB3name.Text And KRstarter1.Text <> RB4name.Text And KRstarter1.Text <> RB5name.Text And KRstarter1.Text <> WR1name.Text And KRstarter1.Text <> WR2name.Text And KRstarter1.Text <> WR3name.Text And KRstarter1.Text <> WR4name.Text And KRstarter1.Text <> WR5name.Text And KRstarter1.Text <> WR6name.Text And KRstarter1.Text <> WR6name.Text And KRstarter1.Text <> WR7name.Text And KRstarter1.Text <> WR8name.Text And KRstarter1.Text <> DB1name.Text And KRstarter1.Text <> DB2name.Text And KRstarter1.Text <> DB3name.Text And KRstarter1.Text <> DB4name.Text And KRstarter1.Text <> DB5name.Text And KRstarter1.Text <> DB6name.Text And KRstarter1.Text <> KR1name.Text And KRstarter1.Text <> KR2name.Text And KRstarter1.Text <> KR3name.Text And KRstarter1.Text <> KR4name.Text Then KRstarter1.Text = "(none)"

@@ -8,7 +8,7 @@ Partial Public Class TeamCreator
     ''' can clear that starter, and typing the name back does not restore it.
     ''' </summary>
     Private Sub OL7name_TextChanged(sender As Object, e As EventArgs) Handles OL7name.TextChanged
-        FollowRename(OL7name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
+        FollowRename(namePrev, OL7name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
         ' If two boxes hold the same name, the starter stays as long as either box still holds it.
         ' An empty label also stays while any OL box is empty.
         If OLstarter1.Text <> OL1name.Text And OLstarter1.Text <> OL2name.Text And OLstarter1.Text <> OL3name.Text And OLstarter1.Text <> OL4name.Text And OLstarter1.Text <> OL5name.Text And OLstarter1.Text <> OL6name.Text And OLstarter1.Text <> OL7name.Text And OLstarter1.Text <> OL8name.Text Then OLstarter1.Text = "(none)"
@@ -27,7 +27,7 @@ Partial Public Class TeamCreator
     ''' rules has to be made in both places.
     ''' </summary>
     Private Sub OL8name_TextChanged(sender As Object, e As EventArgs) Handles OL8name.TextChanged
-        FollowRename(OL8name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
+        FollowRename(namePrev, OL8name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
         If OLstarter1.Text <> OL1name.Text And OLstarter1.Text <> OL2name.Text And OLstarter1.Text <> OL3name.Text And OLstarter1.Text <> OL4name.Text And OLstarter1.Text <> OL5name.Text And OLstarter1.Text <> OL6name.Text And OLstarter1.Text <> OL7name.Text And OLstarter1.Text <> OL8name.Text Then OLstarter1.Text = "(none)"
         If OLstarter2.Text <> OL1name.Text And OLstarter2.Text <> OL2name.Text And OLstarter2.Text <> OL3name.Text And OLstarter2.Text <> OL4name.Text And OLstarter2.Text <> OL5name.Text And OLstarter2.Text <> OL6name.Text And OLstarter2.Text <> OL7name.Text And OLstarter2.Text <> OL8name.Text Then OLstarter2.Text = "(none)"
         If OLstarter3.Text <> OL1name.Text And OLstarter3.Text <> OL2name.Text And OLstarter3.Text <> OL3name.Text And OLstarter3.Text <> OL4name.Text And OLstarter3.Text <> OL5name.Text And OLstarter3.Text <> OL6name.Text And OLstarter3.Text <> OL7name.Text And OLstarter3.Text <> OL8name.Text Then OLstarter3.Text = "(none)"
@@ -42,7 +42,7 @@ Partial Public Class TeamCreator
     ''' because a DB can also be a returner.
     ''' </summary>
     Private Sub DB1name_TextChanged(sender As Object, e As EventArgs) Handles DB1name.TextChanged
-        FollowRename(DB1name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, DB1name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         If DBstarter1.Text <> DB1name.Text And DBstarter1.Text <> DB2name.Text And DBstarter1.Text <> DB3name.Text And DBstarter1.Text <> DB4name.Text And DBstarter1.Text <> DB5name.Text And DBstarter1.Text <> DB6name.Text Then DBstarter1.Text = "(none)"
         If DBstarter2.Text <> DB1name.Text And DBstarter2.Text <> DB2name.Text And DBstarter2.Text <> DB3name.Text And DBstarter2.Text <> DB4name.Text And DBstarter2.Text <> DB5name.Text And DBstarter2.Text <> DB6name.Text Then DBstarter2.Text = "(none)"
         If DBstarter3.Text <> DB1name.Text And DBstarter3.Text <> DB2name.Text And DBstarter3.Text <> DB3name.Text And DBstarter3.Text <> DB4name.Text And DBstarter3.Text <> DB5name.Text And DBstarter3.Text <> DB6name.Text Then DBstarter3.Text = "(none)"

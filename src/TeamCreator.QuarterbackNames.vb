@@ -2,7 +2,7 @@ Partial Public Class TeamCreator
     Inherits System.Windows.Forms.Form
 
     Private Sub QB1name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QB1name.TextChanged
-        FollowRename(QB1name, {QBstarter1})
+        FollowRename(namePrev, QB1name, {QBstarter1})
         ' Each keystroke in any QB box raises TextChanged, so a rename passes through partial
         ' names. Renaming "Jones" to "Jonas" passes through "Jon"; FollowRename moves QBstarter1
         ' along at each step, so it ends as "Jonas". Emptying the box clears the starter unless
@@ -21,7 +21,7 @@ Partial Public Class TeamCreator
     ''' re-validates QBstarter1. Change all four together.
     ''' </summary>
     Private Sub QB2name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QB2name.TextChanged
-        FollowRename(QB2name, {QBstarter1})
+        FollowRename(namePrev, QB2name, {QBstarter1})
         If QBstarter1.Text <> QB1name.Text And QBstarter1.Text <> QB2name.Text And QBstarter1.Text <> QB3name.Text And QBstarter1.Text <> QB4name.Text Then
             QBstarter1.Text = "(none)"
             CalcRatings()
@@ -33,7 +33,7 @@ Partial Public Class TeamCreator
     ''' This is the same QB check, repeated per box. The four handlers must list the same boxes.
     ''' </summary>
     Private Sub QB3name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QB3name.TextChanged
-        FollowRename(QB3name, {QBstarter1})
+        FollowRename(namePrev, QB3name, {QBstarter1})
         If QBstarter1.Text <> QB1name.Text And QBstarter1.Text <> QB2name.Text And QBstarter1.Text <> QB3name.Text And QBstarter1.Text <> QB4name.Text Then
             QBstarter1.Text = "(none)"
             CalcRatings()
@@ -45,7 +45,7 @@ Partial Public Class TeamCreator
     ''' This is the same QB check, repeated per box.
     ''' </summary>
     Private Sub QB4name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QB4name.TextChanged
-        FollowRename(QB4name, {QBstarter1})
+        FollowRename(namePrev, QB4name, {QBstarter1})
         If QBstarter1.Text <> QB1name.Text And QBstarter1.Text <> QB2name.Text And QBstarter1.Text <> QB3name.Text And QBstarter1.Text <> QB4name.Text Then
             QBstarter1.Text = "(none)"
             CalcRatings()
@@ -59,7 +59,7 @@ Partial Public Class TeamCreator
     ''' at "(none)" is set to it again.
     ''' </summary>
     Private Sub RB1name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB1name.TextChanged
-        FollowRename(RB1name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, RB1name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         'RB
         If RBstarter1.Text <> RB1name.Text And RBstarter1.Text <> RB2name.Text And RBstarter1.Text <> RB3name.Text And RBstarter1.Text <> RB4name.Text And RBstarter1.Text <> RB5name.Text And RBstarter1.Text <> WR1name.Text And RBstarter1.Text <> WR2name.Text And RBstarter1.Text <> WR3name.Text And RBstarter1.Text <> WR4name.Text And RBstarter1.Text <> WR5name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR7name.Text And RBstarter1.Text <> WR8name.Text Then RBstarter1.Text = "(none)"
         ' RB starters may be any name from the RB or WR boxes, so the RB and WR slots share one

@@ -8,7 +8,7 @@ Partial Public Class TeamCreator
     ''' here.
     ''' </summary>
     Private Sub KR2name_TextChanged(sender As Object, e As EventArgs) Handles KR2name.TextChanged
-        FollowRename(KR2name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, KR2name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A starter is kept only while its label text exactly equals some name box, under the
         ' file's Option Compare setting. An empty label matches any empty box. "(none)" stays as
         ' it is because reassigning it changes nothing.
@@ -34,7 +34,7 @@ Partial Public Class TeamCreator
     ''' reset rule must be made in both.
     ''' </summary>
     Private Sub KR3name_TextChanged(sender As Object, e As EventArgs) Handles KR3name.TextChanged
-        FollowRename(KR3name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, KR3name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         If KRstarter1.Text <> RB1name.Text And KRstarter1.Text <> RB2name.Text And KRstarter1.Text <> RB3name.Text And KRstarter1.Text <> RB4name.Text And KRstarter1.Text <> RB5name.Text And KRstarter1.Text <> WR1name.Text And KRstarter1.Text <> WR2name.Text And KRstarter1.Text <> WR3name.Text And KRstarter1.Text <> WR4name.Text And KRstarter1.Text <> WR5name.Text And KRstarter1.Text <> WR6name.Text And KRstarter1.Text <> WR6name.Text And KRstarter1.Text <> WR7name.Text And KRstarter1.Text <> WR8name.Text And KRstarter1.Text <> DB1name.Text And KRstarter1.Text <> DB2name.Text And KRstarter1.Text <> DB3name.Text And KRstarter1.Text <> DB4name.Text And KRstarter1.Text <> DB5name.Text And KRstarter1.Text <> DB6name.Text And KRstarter1.Text <> KR1name.Text And KRstarter1.Text <> KR2name.Text And KRstarter1.Text <> KR3name.Text And KRstarter1.Text <> KR4name.Text Then KRstarter1.Text = "(none)"
 
         If KRstarter2.Text <> RB1name.Text And KRstarter2.Text <> RB2name.Text And KRstarter2.Text <> RB3name.Text And KRstarter2.Text <> RB4name.Text And KRstarter2.Text <> RB5name.Text And KRstarter2.Text <> WR1name.Text And KRstarter2.Text <> WR2name.Text And KRstarter2.Text <> WR3name.Text And KRstarter2.Text <> WR4name.Text And KRstarter2.Text <> WR5name.Text And KRstarter2.Text <> WR6name.Text And KRstarter2.Text <> WR6name.Text And KRstarter2.Text <> WR7name.Text And KRstarter2.Text <> WR8name.Text And KRstarter2.Text <> DB1name.Text And KRstarter2.Text <> DB2name.Text And KRstarter2.Text <> DB3name.Text And KRstarter2.Text <> DB4name.Text And KRstarter2.Text <> DB5name.Text And KRstarter2.Text <> DB6name.Text And KRstarter2.Text <> KR1name.Text And KRstarter2.Text <> KR2name.Text And KRstarter2.Text <> KR3name.Text And KRstarter2.Text <> KR4name.Text Then KRstarter2.Text = "(none)"

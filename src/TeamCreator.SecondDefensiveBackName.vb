@@ -9,7 +9,7 @@ Partial Public Class TeamCreator
     ''' before.
     ''' </summary>
     Private Sub DB2name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DB2name.TextChanged
-        FollowRename(DB2name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, DB2name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
 
         ' A defensive back starter must match one of the six DB boxes. If two boxes share a name,
         ' emptying one still leaves the starter valid through the other. A starter that is already

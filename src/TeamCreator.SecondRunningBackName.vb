@@ -7,7 +7,7 @@ Partial Public Class TeamCreator
     ''' "Smith" to "Smit", RBstarter1 becomes "Smit", and typing the "h" back makes it "Smith".
     ''' </summary>
     Private Sub RB2name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB2name.TextChanged
-        FollowRename(RB2name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, RB2name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A starter is kept as long as any one listed name equals it, so a name shared by two
         ' players keeps it even after one of them is emptied.
         If RBstarter1.Text <> RB1name.Text And RBstarter1.Text <> RB2name.Text And RBstarter1.Text <> RB3name.Text And RBstarter1.Text <> RB4name.Text And RBstarter1.Text <> RB5name.Text And RBstarter1.Text <> WR1name.Text And RBstarter1.Text <> WR2name.Text And RBstarter1.Text <> WR3name.Text And RBstarter1.Text <> WR4name.Text And RBstarter1.Text <> WR5name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR7name.Text And RBstarter1.Text <> WR8name.Text Then

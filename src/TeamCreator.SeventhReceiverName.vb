@@ -3,7 +3,7 @@ Partial Public Class TeamCreator
 
     'Do not change WR7name, even though this is where you alter attributes that apply to multiple players, all at once.
     Private Sub WR7name_TextChanged(sender As Object, e As EventArgs) Handles WR7name.TextChanged
-        FollowRename(WR7name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, WR7name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         'If a starting player's position becomes open in the roster, they become open on the depth chart
         If RBstarter1.Text <> RB1name.Text And RBstarter1.Text <> RB2name.Text And RBstarter1.Text <> RB3name.Text And RBstarter1.Text <> RB4name.Text And RBstarter1.Text <> RB5name.Text And _
     RBstarter1.Text <> WR1name.Text And RBstarter1.Text <> WR2name.Text And RBstarter1.Text <> WR3name.Text And RBstarter1.Text <> WR4name.Text And RBstarter1.Text <> WR5name.Text And _

@@ -7,7 +7,7 @@ Partial Public Class TeamCreator
     ''' restore it, because the checks below only ever reset a slot to "(none)" and never fill one.
     ''' </summary>
     Private Sub WR6name_TextChanged(sender As Object, e As EventArgs) Handles WR6name.TextChanged
-        FollowRename(WR6name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, WR6name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         'Update position spots as needed
         'RB starters
         If RBstarter1.Text <> RB1name.Text And

@@ -19,14 +19,6 @@ Partial Public Class TeamCreator
     End Function
 
     ''' <summary>
-    ''' One line of the team file: the fields joined by commas, with a comma after the last.
-    ''' Commas separate the fields, so a comma pasted into any box is written as a space.
-    ''' </summary>
-    Function TeamLine(ByVal ParamArray fields() As Object) As String
-        Return String.Join(",", fields.Select(Function(x) (x & "").Replace(",", " "))) & ","
-    End Function
-
-    ''' <summary>
     ''' Saves the team in the comma-separated layout the framework loader reads back by index:
     ''' colours and helmets 0-27, player rows 28-405, coaching, starters, stadium and weather
     ''' 406-468, the line 469-508, line starters 509-513, level and season length 514-515.

@@ -6,7 +6,7 @@ Partial Public Class TeamCreator
     ''' the old name to the new one. Emptying the box can clear that starter instead.
     ''' </summary>
     Private Sub DB3name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DB3name.TextChanged
-        FollowRename(DB3name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, DB3name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A defensive-back starter stays only if its label text exactly equals one of the six DB
         ' name boxes. Running backs, receivers and returners never count here.
         If DBstarter1.Text <> DB1name.Text And DBstarter1.Text <> DB2name.Text And DBstarter1.Text <> DB3name.Text And DBstarter1.Text <> DB4name.Text And DBstarter1.Text <> DB5name.Text And DBstarter1.Text <> DB6name.Text Then DBstarter1.Text = "(none)"

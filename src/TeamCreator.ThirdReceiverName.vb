@@ -3,7 +3,7 @@ Partial Public Class TeamCreator
 
     'If one of the WR name textboxes has been changed...
     Private Sub WR3name_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles WR3name.TextChanged
-        FollowRename(WR3name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, WR3name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' Only edits to WR3name reach this handler. Starters hold names as plain text, so renaming
         ' a player (for example "Smith" to "Smyth") would leave a starter who no longer matches any
         ' roster box; FollowRename renames that starter first, so he keeps his slot.

@@ -7,7 +7,7 @@ Partial Public Class TeamCreator
     ''' back later does not restore it.
     ''' </summary>
     Private Sub RB3name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB3name.TextChanged
-        FollowRename(RB3name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, RB3name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' Running-back slots accept any name in RB1 to RB5 or WR1 to WR8. A slot is cleared only
         ' when its text matches none of them. For example, if RB3 is emptied from "Smith" while
         ' WR2 still reads "Smith", the slot keeps "Smith". A blank starter label is also

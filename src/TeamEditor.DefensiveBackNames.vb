@@ -12,7 +12,7 @@ Partial Public Class TeamEditor
     ''' handler also rechecks the kick and punt returner starters.
     ''' </summary>
     Private Sub DB4name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DB4name.TextChanged
-        FollowRename(DB4name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, DB4name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A starter is kept only when its whole text exactly matches one of the six defensive back
         ' boxes. Each starter is tested on its own, so two starter labels may show the same name.
         ' And evaluates every comparison, but none of them has side effects.
@@ -56,7 +56,7 @@ Partial Public Class TeamEditor
     ''' labels when this box changes.
     ''' </summary>
     Private Sub DB5name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DB5name.TextChanged
-        FollowRename(DB5name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, DB5name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         If DBstarter1.Text <> DB1name.Text And DBstarter1.Text <> DB2name.Text And DBstarter1.Text <> DB3name.Text And DBstarter1.Text <> DB4name.Text And DBstarter1.Text <> DB5name.Text And DBstarter1.Text <> DB6name.Text Then
             DBstarter1.Text = "(none)"
         End If
@@ -89,7 +89,7 @@ Partial Public Class TeamEditor
     ''' defensive back names count toward them.
     ''' </summary>
     Private Sub DB6name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DB6name.TextChanged
-        FollowRename(DB6name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, DB6name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         If DBstarter1.Text <> DB1name.Text And DBstarter1.Text <> DB2name.Text And DBstarter1.Text <> DB3name.Text And DBstarter1.Text <> DB4name.Text And DBstarter1.Text <> DB5name.Text And DBstarter1.Text <> DB6name.Text Then
             DBstarter1.Text = "(none)"
         End If
@@ -122,7 +122,7 @@ Partial Public Class TeamEditor
     ''' the old text of this box is reset, unless another linebacker box holds that same text.
     ''' </summary>
     Private Sub LB1name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LB1name.TextChanged
-        FollowRename(LB1name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
+        FollowRename(namePrev, LB1name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
         If LBstarter1.Text <> LB1name.Text And LBstarter1.Text <> LB2name.Text And LBstarter1.Text <> LB3name.Text And LBstarter1.Text <> LB4name.Text And LBstarter1.Text <> LB5name.Text And LBstarter1.Text <> LB6name.Text Then
             LBstarter1.Text = "(none)"
         End If
@@ -144,7 +144,7 @@ Partial Public Class TeamEditor
     ''' too.
     ''' </summary>
     Private Sub LB2name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LB2name.TextChanged
-        FollowRename(LB2name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
+        FollowRename(namePrev, LB2name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
         If LBstarter1.Text <> LB1name.Text And LBstarter1.Text <> LB2name.Text And LBstarter1.Text <> LB3name.Text And LBstarter1.Text <> LB4name.Text And LBstarter1.Text <> LB5name.Text And LBstarter1.Text <> LB6name.Text Then
             LBstarter1.Text = "(none)"
         End If

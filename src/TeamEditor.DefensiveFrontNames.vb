@@ -9,7 +9,7 @@ Partial Public Class TeamEditor
     ''' linebacker name boxes. Otherwise it becomes "(none)".
     ''' </summary>
     Private Sub LB3name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LB3name.TextChanged
-        FollowRename(LB3name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
+        FollowRename(namePrev, LB3name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
 
         ' A rename carries over to the slot. If slot 1 shows "Smith" and that player's box
         ' is edited to "Smithe", FollowRename updates the slot to "Smithe". The comparison below is
@@ -31,7 +31,7 @@ Partial Public Class TeamEditor
     ''' in every copy.
     ''' </summary>
     Private Sub LB4name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LB4name.TextChanged
-        FollowRename(LB4name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
+        FollowRename(namePrev, LB4name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
         If LBstarter1.Text <> LB1name.Text And LBstarter1.Text <> LB2name.Text And LBstarter1.Text <> LB3name.Text And LBstarter1.Text <> LB4name.Text And LBstarter1.Text <> LB5name.Text And LBstarter1.Text <> LB6name.Text Then LBstarter1.Text = "(none)"
         If LBstarter2.Text <> LB1name.Text And LBstarter2.Text <> LB2name.Text And LBstarter2.Text <> LB3name.Text And LBstarter2.Text <> LB4name.Text And LBstarter2.Text <> LB5name.Text And LBstarter2.Text <> LB6name.Text Then LBstarter2.Text = "(none)"
         If LBstarter3.Text <> LB1name.Text And LBstarter3.Text <> LB2name.Text And LBstarter3.Text <> LB3name.Text And LBstarter3.Text <> LB4name.Text And LBstarter3.Text <> LB5name.Text And LBstarter3.Text <> LB6name.Text Then LBstarter3.Text = "(none)"
@@ -40,7 +40,7 @@ Partial Public Class TeamEditor
     End Sub
 
     Private Sub LB5name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LB5name.TextChanged
-        FollowRename(LB5name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
+        FollowRename(namePrev, LB5name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
         If LBstarter1.Text <> LB1name.Text And LBstarter1.Text <> LB2name.Text And LBstarter1.Text <> LB3name.Text And LBstarter1.Text <> LB4name.Text And LBstarter1.Text <> LB5name.Text And LBstarter1.Text <> LB6name.Text Then LBstarter1.Text = "(none)"
         If LBstarter2.Text <> LB1name.Text And LBstarter2.Text <> LB2name.Text And LBstarter2.Text <> LB3name.Text And LBstarter2.Text <> LB4name.Text And LBstarter2.Text <> LB5name.Text And LBstarter2.Text <> LB6name.Text Then LBstarter2.Text = "(none)"
         If LBstarter3.Text <> LB1name.Text And LBstarter3.Text <> LB2name.Text And LBstarter3.Text <> LB3name.Text And LBstarter3.Text <> LB4name.Text And LBstarter3.Text <> LB5name.Text And LBstarter3.Text <> LB6name.Text Then LBstarter3.Text = "(none)"
@@ -49,7 +49,7 @@ Partial Public Class TeamEditor
     End Sub
 
     Private Sub LB6name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LB6name.TextChanged
-        FollowRename(LB6name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
+        FollowRename(namePrev, LB6name, {LBstarter1, LBstarter2, LBstarter3, LBstarter4})
         If LBstarter1.Text <> LB1name.Text And LBstarter1.Text <> LB2name.Text And LBstarter1.Text <> LB3name.Text And LBstarter1.Text <> LB4name.Text And LBstarter1.Text <> LB5name.Text And LBstarter1.Text <> LB6name.Text Then LBstarter1.Text = "(none)"
         If LBstarter2.Text <> LB1name.Text And LBstarter2.Text <> LB2name.Text And LBstarter2.Text <> LB3name.Text And LBstarter2.Text <> LB4name.Text And LBstarter2.Text <> LB5name.Text And LBstarter2.Text <> LB6name.Text Then LBstarter2.Text = "(none)"
         If LBstarter3.Text <> LB1name.Text And LBstarter3.Text <> LB2name.Text And LBstarter3.Text <> LB3name.Text And LBstarter3.Text <> LB4name.Text And LBstarter3.Text <> LB5name.Text And LBstarter3.Text <> LB6name.Text Then LBstarter3.Text = "(none)"
@@ -62,7 +62,7 @@ Partial Public Class TeamEditor
     ''' with the six DL name boxes, so a linebacker name in a DL slot is always reset.
     ''' </summary>
     Private Sub DL1name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DL1name.TextChanged
-        FollowRename(DL1name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
+        FollowRename(namePrev, DL1name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
 
         ' Renaming works the same way as for linebackers: editing the box of a DL starter moves
         ' that slot to the new name on each keystroke.
@@ -77,7 +77,7 @@ Partial Public Class TeamEditor
     ''' The DL handlers share one rule and must be changed together.
     ''' </summary>
     Private Sub DL2name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DL2name.TextChanged
-        FollowRename(DL2name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
+        FollowRename(namePrev, DL2name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
 
         If DLstarter1.Text <> DL1name.Text And DLstarter1.Text <> DL2name.Text And DLstarter1.Text <> DL3name.Text And DLstarter1.Text <> DL4name.Text And DLstarter1.Text <> DL5name.Text And DLstarter1.Text <> DL6name.Text Then DLstarter1.Text = "(none)"
         If DLstarter2.Text <> DL1name.Text And DLstarter2.Text <> DL2name.Text And DLstarter2.Text <> DL3name.Text And DLstarter2.Text <> DL4name.Text And DLstarter2.Text <> DL5name.Text And DLstarter2.Text <> DL6name.Text Then DLstarter2.Text = "(none)"
@@ -86,7 +86,7 @@ Partial Public Class TeamEditor
         CalcRatings()
     End Sub
     Private Sub DL3name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DL3name.TextChanged
-        FollowRename(DL3name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
+        FollowRename(namePrev, DL3name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
         If DLstarter1.Text <> DL1name.Text And DLstarter1.Text <> DL2name.Text And DLstarter1.Text <> DL3name.Text And DLstarter1.Text <> DL4name.Text And DLstarter1.Text <> DL5name.Text And DLstarter1.Text <> DL6name.Text Then DLstarter1.Text = "(none)"
         If DLstarter2.Text <> DL1name.Text And DLstarter2.Text <> DL2name.Text And DLstarter2.Text <> DL3name.Text And DLstarter2.Text <> DL4name.Text And DLstarter2.Text <> DL5name.Text And DLstarter2.Text <> DL6name.Text Then DLstarter2.Text = "(none)"
         If DLstarter3.Text <> DL1name.Text And DLstarter3.Text <> DL2name.Text And DLstarter3.Text <> DL3name.Text And DLstarter3.Text <> DL4name.Text And DLstarter3.Text <> DL5name.Text And DLstarter3.Text <> DL6name.Text Then DLstarter3.Text = "(none)"
@@ -94,7 +94,7 @@ Partial Public Class TeamEditor
         CalcRatings()
     End Sub
     Private Sub DL4name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DL4name.TextChanged
-        FollowRename(DL4name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
+        FollowRename(namePrev, DL4name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
         If DLstarter1.Text <> DL1name.Text And DLstarter1.Text <> DL2name.Text And DLstarter1.Text <> DL3name.Text And DLstarter1.Text <> DL4name.Text And DLstarter1.Text <> DL5name.Text And DLstarter1.Text <> DL6name.Text Then DLstarter1.Text = "(none)"
         If DLstarter2.Text <> DL1name.Text And DLstarter2.Text <> DL2name.Text And DLstarter2.Text <> DL3name.Text And DLstarter2.Text <> DL4name.Text And DLstarter2.Text <> DL5name.Text And DLstarter2.Text <> DL6name.Text Then DLstarter2.Text = "(none)"
         If DLstarter3.Text <> DL1name.Text And DLstarter3.Text <> DL2name.Text And DLstarter3.Text <> DL3name.Text And DLstarter3.Text <> DL4name.Text And DLstarter3.Text <> DL5name.Text And DLstarter3.Text <> DL6name.Text Then DLstarter3.Text = "(none)"
@@ -102,7 +102,7 @@ Partial Public Class TeamEditor
         CalcRatings()
     End Sub
     Private Sub DL5name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DL5name.TextChanged
-        FollowRename(DL5name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
+        FollowRename(namePrev, DL5name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
         If DLstarter1.Text <> DL1name.Text And DLstarter1.Text <> DL2name.Text And DLstarter1.Text <> DL3name.Text And DLstarter1.Text <> DL4name.Text And DLstarter1.Text <> DL5name.Text And DLstarter1.Text <> DL6name.Text Then DLstarter1.Text = "(none)"
         If DLstarter2.Text <> DL1name.Text And DLstarter2.Text <> DL2name.Text And DLstarter2.Text <> DL3name.Text And DLstarter2.Text <> DL4name.Text And DLstarter2.Text <> DL5name.Text And DLstarter2.Text <> DL6name.Text Then DLstarter2.Text = "(none)"
         If DLstarter3.Text <> DL1name.Text And DLstarter3.Text <> DL2name.Text And DLstarter3.Text <> DL3name.Text And DLstarter3.Text <> DL4name.Text And DLstarter3.Text <> DL5name.Text And DLstarter3.Text <> DL6name.Text Then DLstarter3.Text = "(none)"

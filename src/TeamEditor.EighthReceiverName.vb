@@ -9,7 +9,7 @@ Partial Public Class TeamEditor
     ''' keystroke, so retyping "Smith" as "Smyth" keeps the renamed player in his slot.
     ''' </summary>
     Private Sub WR8name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WR8name.TextChanged
-        FollowRename(WR8name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, WR8name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
 
         ' Backs and receivers share one pool, so a name in any RB or WR box can fill either RB
         ' slot. The comparison is exact and case-sensitive, and And evaluates every term. A
@@ -43,7 +43,7 @@ Partial Public Class TeamEditor
     ''' boxes can keep an OL starter.
     ''' </summary>
     Private Sub OL1name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OL1name.TextChanged
-        FollowRename(OL1name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
+        FollowRename(namePrev, OL1name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
         If OLstarter1.Text <> OL1name.Text And OLstarter1.Text <> OL2name.Text And OLstarter1.Text <> OL3name.Text And OLstarter1.Text <> OL4name.Text And OLstarter1.Text <> OL5name.Text And OLstarter1.Text <> OL6name.Text And OLstarter1.Text <> OL7name.Text And OLstarter1.Text <> OL8name.Text Then OLstarter1.Text = "(none)"
         If OLstarter2.Text <> OL1name.Text And OLstarter2.Text <> OL2name.Text And OLstarter2.Text <> OL3name.Text And OLstarter2.Text <> OL4name.Text And OLstarter2.Text <> OL5name.Text And OLstarter2.Text <> OL6name.Text And OLstarter2.Text <> OL7name.Text And OLstarter2.Text <> OL8name.Text Then OLstarter2.Text = "(none)"
         If OLstarter3.Text <> OL1name.Text And OLstarter3.Text <> OL2name.Text And OLstarter3.Text <> OL3name.Text And OLstarter3.Text <> OL4name.Text And OLstarter3.Text <> OL5name.Text And OLstarter3.Text <> OL6name.Text And OLstarter3.Text <> OL7name.Text And OLstarter3.Text <> OL8name.Text Then OLstarter3.Text = "(none)"

@@ -7,7 +7,7 @@ Partial Public Class TeamEditor
     ''' slot showing "Smith" shows "Smyth".
     ''' </summary>
     Private Sub WR5name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WR5name.TextChanged
-        FollowRename(WR5name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, WR5name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A slot is kept only if its text equals at least one roster box exactly. The comparison
         ' is ordinal and case-sensitive unless Option Compare Text is set, so "smith" does not
         ' match "Smith". Because VB And does not short-circuit, every comparison is evaluated. An

@@ -8,7 +8,7 @@ Partial Public Class TeamEditor
     ''' may have held the old RB5 name.
     ''' </summary>
     Private Sub RB5name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RB5name.TextChanged
-        FollowRename(RB5name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, RB5name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A slot is kept only if its exact text equals some roster box. VB's <> follows the
         ' project's Option Compare setting, so case handling is decided there. An empty slot
         ' matches any empty roster box and is kept. Example: RB5name goes from "X" to "Y" while

@@ -8,7 +8,7 @@ Partial Public Class TeamEditor
     ''' moves that slot along with each keystroke. The slot follows the new spelling.
     ''' </summary>
     Private Sub WR1name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WR1name.TextChanged
-        FollowRename(WR1name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, WR1name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' An RB starter may only be a listed RB or WR. A name found only among the DB or KR boxes
         ' still counts as no match here and resets the slot. VB's And does not short-circuit, so
         ' every comparison runs even after one matches.

@@ -6,7 +6,7 @@ Partial Public Class TeamEditor
     ''' a starter one character at a time moves his slot along with each change.
     ''' </summary>
     Private Sub WR4name_TextChanged(sender As Object, e As EventArgs) Handles WR4name.TextChanged
-        FollowRename(WR4name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, WR4name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A starter label is kept only if its text exactly equals the text of at least one roster
         ' box. Running back and receiver starters are matched against the RB and WR boxes only,
         ' never the DB or KR ones. "And" does not short-circuit, so every comparison is evaluated.

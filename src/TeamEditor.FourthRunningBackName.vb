@@ -6,7 +6,7 @@ Partial Public Class TeamEditor
     ''' RB4 name follows each edited character, so he keeps his slot.
     ''' </summary>
     Private Sub RB4name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB4name.TextChanged
-        FollowRename(RB4name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, RB4name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A running back slot is kept if its text equals any running back or receiver name, so a
         ' receiver may fill it. VB's And evaluates every comparison, but none has side effects, so
         ' their order does not matter. If the slot text is empty and any listed name box is empty,

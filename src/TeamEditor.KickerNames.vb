@@ -2,7 +2,7 @@ Partial Public Class TeamEditor
     Inherits System.Windows.Forms.Form
 
     Private Sub DL6name_TextChanged(sender As Object, e As EventArgs) Handles DL6name.TextChanged
-        FollowRename(DL6name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
+        FollowRename(namePrev, DL6name, {DLstarter1, DLstarter2, DLstarter3, DLstarter4})
         ' TextChanged fires on every keystroke, so renaming a listed starter moves the slot on
         ' each edit. For example, DLstarter1 shows "Ace" and DL2name is edited from "Ace" to
         ' "Aces". After the "s", the slot shows "Aces".
@@ -31,7 +31,7 @@ Partial Public Class TeamEditor
     End Sub
 
     Private Sub K1name_TextChanged(sender As Object, e As EventArgs) Handles K1name.TextChanged
-        FollowRename(K1name, {Kstarter1, Pstarter1, KOSstarter1})
+        FollowRename(namePrev, K1name, {Kstarter1, Pstarter1, KOSstarter1})
         ' Kicker, punter and kickoff slots are all checked against the same five K name boxes.
         ' Each of the five K handlers repeats all three checks, so editing any one kicker name
         ' revalidates every kicking slot.
@@ -48,7 +48,7 @@ Partial Public Class TeamEditor
     End Sub
 
     Private Sub K2name_TextChanged(sender As Object, e As EventArgs) Handles K2name.TextChanged
-        FollowRename(K2name, {Kstarter1, Pstarter1, KOSstarter1})
+        FollowRename(namePrev, K2name, {Kstarter1, Pstarter1, KOSstarter1})
         If Kstarter1.Text <> K1name.Text And Kstarter1.Text <> K2name.Text And Kstarter1.Text <> K3name.Text And Kstarter1.Text <> K4name.Text And Kstarter1.Text <> K5name.Text Then
             Kstarter1.Text = "(none)"
         End If
@@ -62,7 +62,7 @@ Partial Public Class TeamEditor
     End Sub
 
     Private Sub K3name_TextChanged(sender As Object, e As EventArgs) Handles K3name.TextChanged
-        FollowRename(K3name, {Kstarter1, Pstarter1, KOSstarter1})
+        FollowRename(namePrev, K3name, {Kstarter1, Pstarter1, KOSstarter1})
         If Kstarter1.Text <> K1name.Text And Kstarter1.Text <> K2name.Text And Kstarter1.Text <> K3name.Text And Kstarter1.Text <> K4name.Text And Kstarter1.Text <> K5name.Text Then
             Kstarter1.Text = "(none)"
         End If
@@ -76,7 +76,7 @@ Partial Public Class TeamEditor
     End Sub
 
     Private Sub K4name_TextChanged(sender As Object, e As EventArgs) Handles K4name.TextChanged
-        FollowRename(K4name, {Kstarter1, Pstarter1, KOSstarter1})
+        FollowRename(namePrev, K4name, {Kstarter1, Pstarter1, KOSstarter1})
         If Kstarter1.Text <> K1name.Text And Kstarter1.Text <> K2name.Text And Kstarter1.Text <> K3name.Text And Kstarter1.Text <> K4name.Text And Kstarter1.Text <> K5name.Text Then
             Kstarter1.Text = "(none)"
         End If
@@ -90,7 +90,7 @@ Partial Public Class TeamEditor
     End Sub
 
     Private Sub K5name_TextChanged(sender As Object, e As EventArgs) Handles K5name.TextChanged
-        FollowRename(K5name, {Kstarter1, Pstarter1, KOSstarter1})
+        FollowRename(namePrev, K5name, {Kstarter1, Pstarter1, KOSstarter1})
         If Kstarter1.Text <> K1name.Text And Kstarter1.Text <> K2name.Text And Kstarter1.Text <> K3name.Text And Kstarter1.Text <> K4name.Text And Kstarter1.Text <> K5name.Text Then
             Kstarter1.Text = "(none)"
         End If
@@ -104,7 +104,7 @@ Partial Public Class TeamEditor
     End Sub
 
     Private Sub KR1name_TextChanged(sender As Object, e As EventArgs) Handles KR1name.TextChanged
-        FollowRename(KR1name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, KR1name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' Kick return and punt return slots share one pool made of the RB, WR, DB and KR name
         ' boxes. A returner stays valid if the name appears at any of those positions, not only
         ' among KR1 to KR4.

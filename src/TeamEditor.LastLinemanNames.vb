@@ -7,7 +7,7 @@ Partial Public Class TeamEditor
     ''' holding this box's old name follows the edit first.
     ''' </summary>
     Private Sub OL7name_TextChanged(sender As Object, e As EventArgs) Handles OL7name.TextChanged
-        FollowRename(OL7name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
+        FollowRename(namePrev, OL7name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
         ' VB's And evaluates every comparison, so all eight boxes are read even after a match
         ' fails. A starter left blank survives only while some OL name box is also blank, and
         ' "(none)" is simply written back unless a box holds that same text.
@@ -36,7 +36,7 @@ Partial Public Class TeamEditor
     ''' one box could leave a stale starter that editing the other would clear.
     ''' </summary>
     Private Sub OL8name_TextChanged(sender As Object, e As EventArgs) Handles OL8name.TextChanged
-        FollowRename(OL8name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
+        FollowRename(namePrev, OL8name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
         If OLstarter1.Text <> OL1name.Text And OLstarter1.Text <> OL2name.Text And OLstarter1.Text <> OL3name.Text And OLstarter1.Text <> OL4name.Text And OLstarter1.Text <> OL5name.Text And OLstarter1.Text <> OL6name.Text And OLstarter1.Text <> OL7name.Text And OLstarter1.Text <> OL8name.Text Then
             OLstarter1.Text = "(none)"
         End If
@@ -61,7 +61,7 @@ Partial Public Class TeamEditor
     ''' before the ratings are rebuilt.
     ''' </summary>
     Private Sub DB1name_TextChanged(sender As Object, e As EventArgs) Handles DB1name.TextChanged
-        FollowRename(DB1name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, DB1name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' Defensive back starters are matched only against DB1name through DB6name. Nothing here
         ' stops two starter labels from holding the same name; each label is checked on its own.
         If DBstarter1.Text <> DB1name.Text And DBstarter1.Text <> DB2name.Text And DBstarter1.Text <> DB3name.Text And DBstarter1.Text <> DB4name.Text And DBstarter1.Text <> DB5name.Text And DBstarter1.Text <> DB6name.Text Then

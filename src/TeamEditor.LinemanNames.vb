@@ -7,7 +7,7 @@ Partial Public Class TeamEditor
     ''' as the "e" is typed, so the slot keeps the player.
     ''' </summary>
     Private Sub OL2name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OL2name.TextChanged
-        FollowRename(OL2name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
+        FollowRename(namePrev, OL2name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
         ' The slot survives only if its text equals at least one of the eight linemen's names
         ' exactly. VB "And" evaluates every comparison, with no short-circuit, which is harmless
         ' here because none has side effects. Each slot is checked on its own, so two slots
@@ -41,7 +41,7 @@ Partial Public Class TeamEditor
     ''' is reset, then the ratings are recalculated.
     ''' </summary>
     Private Sub OL3name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OL3name.TextChanged
-        FollowRename(OL3name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
+        FollowRename(namePrev, OL3name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
         If OLstarter1.Text <> OL1name.Text And OLstarter1.Text <> OL2name.Text And OLstarter1.Text <> OL3name.Text And OLstarter1.Text <> OL4name.Text And OLstarter1.Text <> OL5name.Text And OLstarter1.Text <> OL6name.Text And OLstarter1.Text <> OL7name.Text And OLstarter1.Text <> OL8name.Text Then
             OLstarter1.Text = "(none)"
         End If
@@ -65,7 +65,7 @@ Partial Public Class TeamEditor
     ''' because any starter could have held the old name.
     ''' </summary>
     Private Sub OL4name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OL4name.TextChanged
-        FollowRename(OL4name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
+        FollowRename(namePrev, OL4name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
         If OLstarter1.Text <> OL1name.Text And OLstarter1.Text <> OL2name.Text And OLstarter1.Text <> OL3name.Text And OLstarter1.Text <> OL4name.Text And OLstarter1.Text <> OL5name.Text And OLstarter1.Text <> OL6name.Text And OLstarter1.Text <> OL7name.Text And OLstarter1.Text <> OL8name.Text Then
             OLstarter1.Text = "(none)"
         End If
@@ -88,7 +88,7 @@ Partial Public Class TeamEditor
     ''' Same rule as the OL2name handler, applied after each edit to this box.
     ''' </summary>
     Private Sub OL5name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OL5name.TextChanged
-        FollowRename(OL5name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
+        FollowRename(namePrev, OL5name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
         If OLstarter1.Text <> OL1name.Text And OLstarter1.Text <> OL2name.Text And OLstarter1.Text <> OL3name.Text And OLstarter1.Text <> OL4name.Text And OLstarter1.Text <> OL5name.Text And OLstarter1.Text <> OL6name.Text And OLstarter1.Text <> OL7name.Text And OLstarter1.Text <> OL8name.Text Then
             OLstarter1.Text = "(none)"
         End If
@@ -111,7 +111,7 @@ Partial Public Class TeamEditor
     ''' Same rule as the OL2name handler, applied after each edit to this box.
     ''' </summary>
     Private Sub OL6name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OL6name.TextChanged
-        FollowRename(OL6name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
+        FollowRename(namePrev, OL6name, {OLstarter1, OLstarter2, OLstarter3, OLstarter4, OLstarter5})
         If OLstarter1.Text <> OL1name.Text And OLstarter1.Text <> OL2name.Text And OLstarter1.Text <> OL3name.Text And OLstarter1.Text <> OL4name.Text And OLstarter1.Text <> OL5name.Text And OLstarter1.Text <> OL6name.Text And OLstarter1.Text <> OL7name.Text And OLstarter1.Text <> OL8name.Text Then
             OLstarter1.Text = "(none)"
         End If

@@ -6,7 +6,7 @@ Partial Public Class TeamEditor
     ''' slot. Keep the four copies identical, or edits to some boxes will check a different rule.
     ''' </summary>
     Private Sub QB1name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles QB1name.TextChanged
-        FollowRename(QB1name, {QBstarter1})
+        FollowRename(namePrev, QB1name, {QBstarter1})
 
         ' The starter stays only if its text exactly equals one of the four QB name boxes.
         ' FollowRename has already moved a starter holding the old name to the new one, so
@@ -23,7 +23,7 @@ Partial Public Class TeamEditor
     End Sub
 
     Private Sub QB2name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles QB2name.TextChanged
-        FollowRename(QB2name, {QBstarter1})
+        FollowRename(namePrev, QB2name, {QBstarter1})
 
         If QBstarter1.Text <> QB1name.Text And QBstarter1.Text <> QB2name.Text And QBstarter1.Text <> QB3name.Text And QBstarter1.Text <> QB4name.Text Then
             QBstarter1.Text = "(none)"
@@ -33,7 +33,7 @@ Partial Public Class TeamEditor
     End Sub
 
     Private Sub QB3name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles QB3name.TextChanged
-        FollowRename(QB3name, {QBstarter1})
+        FollowRename(namePrev, QB3name, {QBstarter1})
 
         If QBstarter1.Text <> QB1name.Text And QBstarter1.Text <> QB2name.Text And QBstarter1.Text <> QB3name.Text And QBstarter1.Text <> QB4name.Text Then
             QBstarter1.Text = "(none)"
@@ -43,7 +43,7 @@ Partial Public Class TeamEditor
     End Sub
 
     Private Sub QB4name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles QB4name.TextChanged
-        FollowRename(QB4name, {QBstarter1})
+        FollowRename(namePrev, QB4name, {QBstarter1})
 
         If QBstarter1.Text <> QB1name.Text And QBstarter1.Text <> QB2name.Text And QBstarter1.Text <> QB3name.Text And QBstarter1.Text <> QB4name.Text Then
             QBstarter1.Text = "(none)"
@@ -57,7 +57,7 @@ Partial Public Class TeamEditor
     ''' running back's box can empty several slots in one pass.
     ''' </summary>
     Private Sub RB1name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RB1name.TextChanged
-        FollowRename(RB1name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, RB1name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
 
         ' A running back slot accepts any RB or WR name. A receiver listed under WR can therefore
         ' start at RB and stay there.

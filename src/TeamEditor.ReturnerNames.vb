@@ -6,7 +6,7 @@ Partial Public Class TeamEditor
     ''' edit, so the pick is kept.
     ''' </summary>
     Private Sub KR2name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KR2name.TextChanged
-        FollowRename(KR2name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, KR2name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A starter is kept only if its text equals one of the 23 name boxes: RB1-5, WR1-8, DB1-6
         ' and KR1-4. Empty text matches an empty box, so a blank starter survives while any slot
         ' is blank. Whether case matters depends on the file's Option Compare setting.
@@ -37,7 +37,7 @@ Partial Public Class TeamEditor
     ''' marker has to be made in both handlers.
     ''' </summary>
     Private Sub KR3name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KR3name.TextChanged
-        FollowRename(KR3name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, KR3name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         If KRstarter1.Text <> RB1name.Text And KRstarter1.Text <> RB2name.Text And KRstarter1.Text <> RB3name.Text And KRstarter1.Text <> RB4name.Text And KRstarter1.Text <> RB5name.Text And KRstarter1.Text <> WR1name.Text And KRstarter1.Text <> WR2name.Text And KRstarter1.Text <> WR3name.Text And KRstarter1.Text <> WR4name.Text And KRstarter1.Text <> WR5name.Text And KRstarter1.Text <> WR6name.Text And KRstarter1.Text <> WR6name.Text And KRstarter1.Text <> WR7name.Text And KRstarter1.Text <> WR8name.Text And KRstarter1.Text <> DB1name.Text And KRstarter1.Text <> DB2name.Text And KRstarter1.Text <> DB3name.Text And KRstarter1.Text <> DB4name.Text And KRstarter1.Text <> DB5name.Text And KRstarter1.Text <> DB6name.Text And KRstarter1.Text <> KR1name.Text And KRstarter1.Text <> KR2name.Text And KRstarter1.Text <> KR3name.Text And KRstarter1.Text <> KR4name.Text Then
             KRstarter1.Text = "(none)"
         End If

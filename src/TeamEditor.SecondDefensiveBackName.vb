@@ -7,7 +7,7 @@ Partial Public Class TeamEditor
     ''' "Smit". Typing the letter back makes it "Smith" again.
     ''' </summary>
     Private Sub DB2name_TextChanged(sender As Object, e As EventArgs) Handles DB2name.TextChanged
-        FollowRename(DB2name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, DB2name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A defensive back slot is kept only if its text equals one of DB1–DB6. An empty slot also
         ' counts as listed while any of those boxes is empty. A slot already at "(none)" stays
         ' "(none)" unless a name box holds that exact text.

@@ -1,22 +1,8 @@
 Partial Public Class TeamEditor
     Inherits System.Windows.Forms.Form
 
-    ' Each roster name box's text before its last change.
+    ' Each roster name box's text before its last change, kept for FollowRename.
     Private namePrev As New Dictionary(Of TextBox, String)
-
-    ''' <summary>
-    ''' Starter slots that show the box's previous name take its new name, so a renamed starter
-    ''' keeps his slots. A box emptied or filled from empty is not followed.
-    ''' </summary>
-    Private Sub FollowRename(ByVal box As TextBox, ByVal slots() As Control)
-        Dim prev As String = Nothing
-        namePrev.TryGetValue(box, prev)
-        namePrev(box) = box.Text
-        If prev = "" OrElse box.Text = "" Then Exit Sub
-        For Each slot As Control In slots
-            If slot.Text = prev Then slot.Text = box.Text
-        Next
-    End Sub
 
     ''' <summary>
     ''' Runs on every keystroke in WR2name, not only on a finished edit. If WR2name held "Smith" and
@@ -24,7 +10,7 @@ Partial Public Class TeamEditor
     ''' player. Slots naming nobody on the roster become "(none)".
     ''' </summary>
     Private Sub WR2name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WR2name.TextChanged
-        FollowRename(WR2name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, WR2name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' Running back slots accept any RB1-RB5 or WR1-WR8 name. A receiver may therefore start at
         ' running back.
         If RBstarter1.Text <> RB1name.Text And RBstarter1.Text <> RB2name.Text And RBstarter1.Text <> RB3name.Text And RBstarter1.Text <> RB4name.Text And RBstarter1.Text <> RB5name.Text And RBstarter1.Text <> WR1name.Text And RBstarter1.Text <> WR2name.Text And RBstarter1.Text <> WR3name.Text And RBstarter1.Text <> WR4name.Text And RBstarter1.Text <> WR5name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR6name.Text And RBstarter1.Text <> WR7name.Text And RBstarter1.Text <> WR8name.Text Then RBstarter1.Text = "(none)"

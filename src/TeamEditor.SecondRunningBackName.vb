@@ -6,7 +6,7 @@ Partial Public Class TeamEditor
     ''' starter slot holding the old name follows each changed character, so the player keeps it.
     ''' </summary>
     Private Sub RB2name_TextChanged(sender As Object, e As EventArgs) Handles RB2name.TextChanged
-        FollowRename(RB2name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, RB2name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A slot is kept when its text exactly equals at least one listed name, so duplicate names
         ' among the boxes do no harm. Under the default binary compare, a case difference or a
         ' trailing space counts as no match. If any listed name box is empty, an empty slot also

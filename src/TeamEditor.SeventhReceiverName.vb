@@ -11,7 +11,7 @@ Partial Public Class TeamEditor
     ''' showing "(none)" is simply set to "(none)" again.
     ''' </summary>
     Private Sub WR7name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WR7name.TextChanged
-        FollowRename(WR7name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, WR7name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
 
         '------------------------- RB Starter Conditions
         If RBstarter1.Text <> RB1name.Text And _

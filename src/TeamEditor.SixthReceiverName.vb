@@ -7,7 +7,7 @@ Partial Public Class TeamEditor
     ''' slot after typing finishes.
     ''' </summary>
     Private Sub WR6name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WR6name.TextChanged
-        FollowRename(WR6name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, WR6name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A starter is kept if its text exactly equals any one roster box. Duplicate names across
         ' boxes still count as a match. A slot already at "(none)" stays "(none)" unless some box
         ' holds that text.

@@ -13,7 +13,7 @@ Partial Public Class TeamEditor
     ''' is case-sensitive, so "Smith" does not match "smith".
     ''' </summary>
     Private Sub KR4name_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles KR4name.TextChanged
-        FollowRename(KR4name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, KR4name, {KRstarter1, KRstarter2, PRstarter1, PRstarter2})
 
         ' And does not short-circuit, so every comparison is evaluated. An empty label stays as it
         ' is whenever any name box is also empty.

@@ -205,7 +205,6 @@ Partial Public Class TeamEditor
         Next
         f.AddRange({OLstarter1.Text, OLstarter2.Text, OLstarter3.Text, OLstarter4.Text, OLstarter5.Text, CStr(Level.SelectedIndex), SeasonLength.SelectedItem & ""})
 
-        ' Commas separate the fields, so a comma typed into any box is written as a space.
-        IO.File.WriteAllText(SaveFileDialog1.FileName, String.Join(",", f.Select(Function(x) (x & "").Replace(",", " "))) & ",")
+        IO.File.WriteAllText(SaveFileDialog1.FileName, TeamLine(f.ToArray()))
     End Sub
 End Class

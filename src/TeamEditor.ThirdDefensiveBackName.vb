@@ -7,7 +7,7 @@ Partial Public Class TeamEditor
     ''' the slot follows the new name.
     ''' </summary>
     Private Sub DB3name_TextChanged(sender As Object, e As EventArgs) Handles DB3name.TextChanged
-        FollowRename(DB3name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, DB3name, {DBstarter1, DBstarter2, DBstarter3, DBstarter4, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
         ' A slot keeps its text only if it equals at least one listed name. Every comparison is
         ' made, with no short-circuit. An empty starter text matches any empty name box and is
         ' kept. Once a slot shows "(none)" it stays "(none)" on later edits unless a name box

@@ -6,7 +6,7 @@ Partial Public Class TeamEditor
     ''' old name follows the new one.
     ''' </summary>
     Private Sub RB3name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB3name.TextChanged
-        FollowRename(RB3name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
+        FollowRename(namePrev, RB3name, {RBstarter1, RBstarter2, WRstarter1, WRstarter2, WRstarter3, KRstarter1, KRstarter2, PRstarter1, PRstarter2})
 
         ' A starter is kept only if its text exactly equals at least one roster box. If the same
         ' name appears in several boxes, one match is enough. An empty starter label matches any
