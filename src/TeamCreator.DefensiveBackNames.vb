@@ -216,7 +216,6 @@ Partial Public Class TeamCreator
         End If
 
         DB4name_TextChanged(sender, e)
-        CalcRatings()
     End Sub
 
     ''' <summary>
@@ -261,7 +260,6 @@ Partial Public Class TeamCreator
             DBstarter4.Text = "(none)"
         End If
         DB4name_TextChanged(sender, e)
-        CalcRatings()
     End Sub
 
     ''' <summary>
