@@ -217,18 +217,10 @@ Partial Public Class PlayerTrader
             End If
             ' A label that matched a slot left out of the list selects nothing, so those pickers
             ' fall back to "(none)".
-            If editNAME1.SelectedIndex < 0 Then
-                editNAME1.SelectedItem = ("(none)")
-            End If
-            If editNAME2.SelectedIndex < 0 Then
-                editNAME2.SelectedItem = ("(none)")
-            End If
-            If editNAME3.SelectedIndex < 0 Then
-                editNAME3.SelectedItem = ("(none)")
-            End If
-            If editNAME4.SelectedIndex < 0 Then
-                editNAME4.SelectedItem = ("(none)")
-            End If
+            If editNAME1.SelectedIndex < 0 Then editNAME1.SelectedItem = "(none)"
+            If editNAME2.SelectedIndex < 0 Then editNAME2.SelectedItem = "(none)"
+            If editNAME3.SelectedIndex < 0 Then editNAME3.SelectedItem = "(none)"
+            If editNAME4.SelectedIndex < 0 Then editNAME4.SelectedItem = "(none)"
         Else
             ' The home-team copy of the branch above. The slot layout, the colour entries and the
             ' display format are the same, read from hraw.
@@ -410,18 +402,10 @@ Partial Public Class PlayerTrader
             End If
             ' A label that matched a slot left out of the list selects nothing, so those pickers
             ' fall back to "(none)".
-            If editNAME1.SelectedIndex < 0 Then
-                editNAME1.SelectedItem = ("(none)")
-            End If
-            If editNAME2.SelectedIndex < 0 Then
-                editNAME2.SelectedItem = ("(none)")
-            End If
-            If editNAME3.SelectedIndex < 0 Then
-                editNAME3.SelectedItem = ("(none)")
-            End If
-            If editNAME4.SelectedIndex < 0 Then
-                editNAME4.SelectedItem = ("(none)")
-            End If
+            If editNAME1.SelectedIndex < 0 Then editNAME1.SelectedItem = "(none)"
+            If editNAME2.SelectedIndex < 0 Then editNAME2.SelectedItem = "(none)"
+            If editNAME3.SelectedIndex < 0 Then editNAME3.SelectedItem = "(none)"
+            If editNAME4.SelectedIndex < 0 Then editNAME4.SelectedItem = "(none)"
         End If
         ' The pickers are shown only after their items and selections are set, so they first
         ' appear already filled.
