@@ -222,7 +222,7 @@ Partial Public Class InGame
             Select Case CInt(hpassd + vraw(i))
                 Case 94
                     vraw(i) = 17
-                Case 100
+                Case 97 To 100
                     vraw(i) = 18
                 Case 103 To 106
                     vraw(i) = 19

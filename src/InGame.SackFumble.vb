@@ -323,9 +323,9 @@ Partial Public Class InGame
                 BalltoVisteam()
             End If
             If vposssb.Visible = True Then
-                ' yardline counts from one fixed goal, while BallOn is what the spot shows. With a
-                ' PATBOX value of 2, the home try goes to yardline 98 and the visitor try to 2,
-                ' and BallOn is 2 for both.
+                ' yardline counts from one fixed goal, while BallOn is what the spot shows. The
+                ' scorers now hold the ball: with a PATBOX value of 2, the visitor try goes to
+                ' yardline 98 and the home try to 2, and BallOn is 2 for both.
                 yardline = 100 - CInt(TeamSelect.PATBOX.SelectedItem)
                 BallOn = TeamSelect.PATBOX.SelectedItem
             Else

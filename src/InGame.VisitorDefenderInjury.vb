@@ -228,7 +228,7 @@ Partial Public Class InGame
 			Select Case resst
 				Case 94
 					hraw(v) = 17
-				Case 100
+				Case 97 To 100
 					hraw(v) = 18
 				Case 103 To 106
 					hraw(v) = 19

@@ -93,4 +93,17 @@ Public Class KickingTests
         Assert.Contains(Module1.vscore, {12, 14})
         Assert.False(Module1.PATsnap)
     End Sub
+    <Fact>
+    Public Sub MissedFieldGoalInOvertimeEndsTheKickersPossession()
+        ' The home side misses after the visitors have had their overtime possession, so the game
+        ' is over with the visitors ahead.
+        Dim g = PlayTests.NewGame()
+        g.vposssb.Visible = False : g.hposssb.Visible = True
+        Module1.qtr = 5 : Module1.overtimeselection = 2 : Module1.votposs = 1 : Module1.hotposs = 0
+        Module1.vscore = 3 : Module1.hscore = 0
+        g.ENDmissedFG()
+        g.Timer3.Stop()
+        Assert.True(Module1.game_is_overPOSTSCORE)
+        Module1.qtr = 1 : Module1.votposs = 0 : Module1.hotposs = 0 : Module1.game_is_overPOSTSCORE = False
+    End Sub
 End Class

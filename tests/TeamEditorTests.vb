@@ -116,4 +116,16 @@ Public Class TeamEditorTests
             te.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub StarterFollowsANameTypedKeyByKey()
+        Dim te = OpenEditor(TeamFields())
+        Try
+            ' Each keystroke is one TextChanged: "Back1" loses its digit, then takes new letters.
+            For Each t In {"Back", "Backs", "Backst"} : te.DB2name.Text = t : Next
+            Assert.Equal("Backst", te.DBstarter2.Text)
+        Finally
+            te.Dispose()
+        End Try
+    End Sub
 End Class
