@@ -101,9 +101,12 @@ Public Class KickingTests
         g.vposssb.Visible = False : g.hposssb.Visible = True
         Module1.qtr = 5 : Module1.overtimeselection = 2 : Module1.votposs = 1 : Module1.hotposs = 0
         Module1.vscore = 3 : Module1.hscore = 0
-        g.ENDmissedFG()
-        g.Timer3.Stop()
-        Assert.True(Module1.game_is_overPOSTSCORE)
-        Module1.qtr = 1 : Module1.votposs = 0 : Module1.hotposs = 0 : Module1.game_is_overPOSTSCORE = False
+        Try
+            g.ENDmissedFG()
+            g.Timer3.Stop()
+            Assert.True(Module1.game_is_overPOSTSCORE)
+        Finally
+            Module1.qtr = 1 : Module1.votposs = 0 : Module1.hotposs = 0 : Module1.game_is_overPOSTSCORE = False
+        End Try
     End Sub
 End Class
